@@ -1,0 +1,642 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmReportOfVouchersDiscount
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmReportOfVouchersDiscount))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle31 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle32 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle33 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle34 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.TxtFromNo = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TxtToNo = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.DGVINVOICE = New System.Windows.Forms.DataGridView()
+        Me.Sr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VoucherCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VoucherID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DateGr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ToAccID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AccName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VoucherDetails = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TaxAmountExp = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.VoucherTotal = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DUOrder = New System.Windows.Forms.ComboBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.CmbTypeDiscount = New System.Windows.Forms.ComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.DTTo = New Classes.NullableDateTimePicker1()
+        Me.DTFrom = New Classes.NullableDateTimePicker1()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LabelCostCenter = New System.Windows.Forms.Label()
+        Me.CmbCostCenter = New System.Windows.Forms.ComboBox()
+        Me.TxtCusProv = New Classes.UserCusProv()
+        Me.BtnShow = New System.Windows.Forms.Button()
+        Me.BtnPrint = New System.Windows.Forms.Button()
+        Me.BtnExit = New System.Windows.Forms.Button()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.TxtAmountTo = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.TxtAmountFrom = New System.Windows.Forms.TextBox()
+        Me.TxtPurNo = New System.Windows.Forms.TextBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.CmbNameSalesman = New System.Windows.Forms.ComboBox()
+        CType(Me.DGVINVOICE, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label5
+        '
+        resources.ApplyResources(Me.Label5, "Label5")
+        Me.Label5.BackColor = System.Drawing.Color.LightGray
+        Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label5.Name = "Label5"
+        Me.Label5.Tag = ""
+        '
+        'TxtFromNo
+        '
+        resources.ApplyResources(Me.TxtFromNo, "TxtFromNo")
+        Me.TxtFromNo.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.TxtFromNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtFromNo.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.TxtFromNo.Name = "TxtFromNo"
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.BackColor = System.Drawing.Color.LightGray
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label1.Name = "Label1"
+        Me.Label1.Tag = ""
+        '
+        'TxtToNo
+        '
+        resources.ApplyResources(Me.TxtToNo, "TxtToNo")
+        Me.TxtToNo.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.TxtToNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtToNo.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.TxtToNo.Name = "TxtToNo"
+        '
+        'Label2
+        '
+        resources.ApplyResources(Me.Label2, "Label2")
+        Me.Label2.BackColor = System.Drawing.Color.LightGray
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label2.Name = "Label2"
+        Me.Label2.Tag = ""
+        '
+        'Label3
+        '
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.BackColor = System.Drawing.Color.LightGray
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label3.Name = "Label3"
+        Me.Label3.Tag = ""
+        '
+        'DGVINVOICE
+        '
+        resources.ApplyResources(Me.DGVINVOICE, "DGVINVOICE")
+        Me.DGVINVOICE.AllowUserToAddRows = False
+        Me.DGVINVOICE.AllowUserToDeleteRows = False
+        Me.DGVINVOICE.AllowUserToResizeColumns = False
+        Me.DGVINVOICE.AllowUserToResizeRows = False
+        Me.DGVINVOICE.BackgroundColor = System.Drawing.Color.WhiteSmoke
+        Me.DGVINVOICE.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.DGVINVOICE.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.[Single]
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(11, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(123, Byte), Integer))
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.White
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DGVINVOICE.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.DGVINVOICE.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Me.DGVINVOICE.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Sr, Me.VoucherCode, Me.VoucherID, Me.DateGr, Me.ToAccID, Me.AccName, Me.VoucherDetails, Me.TaxAmountExp, Me.VoucherTotal})
+        Me.DGVINVOICE.Cursor = System.Windows.Forms.Cursors.Hand
+        DataGridViewCellStyle31.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle31.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle31.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        DataGridViewCellStyle31.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle31.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle31.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle31.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DGVINVOICE.DefaultCellStyle = DataGridViewCellStyle31
+        Me.DGVINVOICE.EnableHeadersVisualStyles = False
+        Me.DGVINVOICE.GridColor = System.Drawing.Color.Gray
+        Me.DGVINVOICE.Name = "DGVINVOICE"
+        Me.DGVINVOICE.ReadOnly = True
+        Me.DGVINVOICE.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
+        DataGridViewCellStyle32.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle32.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle32.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle32.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle32.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle32.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle32.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DGVINVOICE.RowHeadersDefaultCellStyle = DataGridViewCellStyle32
+        Me.DGVINVOICE.RowHeadersVisible = False
+        Me.DGVINVOICE.RowTemplate.Height = 28
+        Me.DGVINVOICE.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        '
+        'Sr
+        '
+        Me.Sr.DataPropertyName = "Sr"
+        DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle10.BackColor = System.Drawing.Color.FromArgb(CType(CType(11, Byte), Integer), CType(CType(67, Byte), Integer), CType(CType(123, Byte), Integer))
+        DataGridViewCellStyle10.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle10.ForeColor = System.Drawing.Color.White
+        Me.Sr.DefaultCellStyle = DataGridViewCellStyle10
+        resources.ApplyResources(Me.Sr, "Sr")
+        Me.Sr.Name = "Sr"
+        Me.Sr.ReadOnly = True
+        Me.Sr.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'VoucherCode
+        '
+        Me.VoucherCode.DataPropertyName = "VoucherCode"
+        resources.ApplyResources(Me.VoucherCode, "VoucherCode")
+        Me.VoucherCode.Name = "VoucherCode"
+        Me.VoucherCode.ReadOnly = True
+        Me.VoucherCode.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'VoucherID
+        '
+        Me.VoucherID.DataPropertyName = "VoucherID"
+        resources.ApplyResources(Me.VoucherID, "VoucherID")
+        Me.VoucherID.Name = "VoucherID"
+        Me.VoucherID.ReadOnly = True
+        '
+        'DateGr
+        '
+        Me.DateGr.DataPropertyName = "DateGr"
+        DataGridViewCellStyle11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.DateGr.DefaultCellStyle = DataGridViewCellStyle11
+        resources.ApplyResources(Me.DateGr, "DateGr")
+        Me.DateGr.Name = "DateGr"
+        Me.DateGr.ReadOnly = True
+        Me.DateGr.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'ToAccID
+        '
+        Me.ToAccID.DataPropertyName = "ToAccID"
+        resources.ApplyResources(Me.ToAccID, "ToAccID")
+        Me.ToAccID.Name = "ToAccID"
+        Me.ToAccID.ReadOnly = True
+        Me.ToAccID.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'AccName
+        '
+        Me.AccName.DataPropertyName = "AccName"
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.AccName.DefaultCellStyle = DataGridViewCellStyle12
+        resources.ApplyResources(Me.AccName, "AccName")
+        Me.AccName.Name = "AccName"
+        Me.AccName.ReadOnly = True
+        Me.AccName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'VoucherDetails
+        '
+        Me.VoucherDetails.DataPropertyName = "VoucherDetails"
+        DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.VoucherDetails.DefaultCellStyle = DataGridViewCellStyle13
+        resources.ApplyResources(Me.VoucherDetails, "VoucherDetails")
+        Me.VoucherDetails.Name = "VoucherDetails"
+        Me.VoucherDetails.ReadOnly = True
+        Me.VoucherDetails.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'TaxAmountExp
+        '
+        Me.TaxAmountExp.DataPropertyName = "TaxAmountExp"
+        DataGridViewCellStyle33.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        DataGridViewCellStyle33.Format = "N2"
+        DataGridViewCellStyle33.NullValue = Nothing
+        Me.TaxAmountExp.DefaultCellStyle = DataGridViewCellStyle33
+        resources.ApplyResources(Me.TaxAmountExp, "TaxAmountExp")
+        Me.TaxAmountExp.Name = "TaxAmountExp"
+        Me.TaxAmountExp.ReadOnly = True
+        Me.TaxAmountExp.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'VoucherTotal
+        '
+        Me.VoucherTotal.DataPropertyName = "VoucherTotal"
+        DataGridViewCellStyle34.ForeColor = System.Drawing.Color.Navy
+        DataGridViewCellStyle34.Format = "N2"
+        DataGridViewCellStyle34.NullValue = Nothing
+        Me.VoucherTotal.DefaultCellStyle = DataGridViewCellStyle34
+        resources.ApplyResources(Me.VoucherTotal, "VoucherTotal")
+        Me.VoucherTotal.Name = "VoucherTotal"
+        Me.VoucherTotal.ReadOnly = True
+        Me.VoucherTotal.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DUOrder
+        '
+        resources.ApplyResources(Me.DUOrder, "DUOrder")
+        Me.DUOrder.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.DUOrder.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.DUOrder.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.DUOrder.FormattingEnabled = True
+        Me.DUOrder.Items.AddRange(New Object() {resources.GetString("DUOrder.Items"), resources.GetString("DUOrder.Items1"), resources.GetString("DUOrder.Items2"), resources.GetString("DUOrder.Items3"), resources.GetString("DUOrder.Items4")})
+        Me.DUOrder.Name = "DUOrder"
+        '
+        'Label8
+        '
+        resources.ApplyResources(Me.Label8, "Label8")
+        Me.Label8.BackColor = System.Drawing.Color.LightGray
+        Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label8.Name = "Label8"
+        Me.Label8.Tag = ""
+        '
+        'CmbTypeDiscount
+        '
+        resources.ApplyResources(Me.CmbTypeDiscount, "CmbTypeDiscount")
+        Me.CmbTypeDiscount.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CmbTypeDiscount.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbTypeDiscount.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.CmbTypeDiscount.FormattingEnabled = True
+        Me.CmbTypeDiscount.Items.AddRange(New Object() {resources.GetString("CmbTypeDiscount.Items"), resources.GetString("CmbTypeDiscount.Items1"), resources.GetString("CmbTypeDiscount.Items2")})
+        Me.CmbTypeDiscount.Name = "CmbTypeDiscount"
+        '
+        'Label6
+        '
+        resources.ApplyResources(Me.Label6, "Label6")
+        Me.Label6.BackColor = System.Drawing.Color.LightGray
+        Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label6.Name = "Label6"
+        Me.Label6.Tag = ""
+        '
+        'Label9
+        '
+        resources.ApplyResources(Me.Label9, "Label9")
+        Me.Label9.BackColor = System.Drawing.Color.LightGray
+        Me.Label9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label9.Name = "Label9"
+        Me.Label9.Tag = ""
+        '
+        'DTTo
+        '
+        resources.ApplyResources(Me.DTTo, "DTTo")
+        Me.DTTo.BackColor = System.Drawing.Color.Transparent
+        Me.DTTo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DTTo.Name = "DTTo"
+        Me.DTTo.Value = Nothing
+        '
+        'DTFrom
+        '
+        resources.ApplyResources(Me.DTFrom, "DTFrom")
+        Me.DTFrom.BackColor = System.Drawing.Color.Transparent
+        Me.DTFrom.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DTFrom.Name = "DTFrom"
+        Me.DTFrom.Value = Nothing
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Sr"
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Navy
+        Me.DataGridViewTextBoxColumn1.DefaultCellStyle = DataGridViewCellStyle2
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn1, "DataGridViewTextBoxColumn1")
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.ReadOnly = True
+        Me.DataGridViewTextBoxColumn1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "VoucherCode"
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn2, "DataGridViewTextBoxColumn2")
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        Me.DataGridViewTextBoxColumn2.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "VoucherID"
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn3, "DataGridViewTextBoxColumn3")
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "DateGr"
+        DataGridViewCellStyle3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.DataGridViewTextBoxColumn4.DefaultCellStyle = DataGridViewCellStyle3
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn4, "DataGridViewTextBoxColumn4")
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.ReadOnly = True
+        Me.DataGridViewTextBoxColumn4.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "AccName"
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.DataGridViewTextBoxColumn5.DefaultCellStyle = DataGridViewCellStyle4
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn5, "DataGridViewTextBoxColumn5")
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        Me.DataGridViewTextBoxColumn5.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "VoucherDetails"
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.DataGridViewTextBoxColumn6.DefaultCellStyle = DataGridViewCellStyle5
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn6, "DataGridViewTextBoxColumn6")
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
+        Me.DataGridViewTextBoxColumn6.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "VoucherTotal"
+        DataGridViewCellStyle6.ForeColor = System.Drawing.Color.Navy
+        DataGridViewCellStyle6.Format = "N2"
+        DataGridViewCellStyle6.NullValue = Nothing
+        Me.DataGridViewTextBoxColumn7.DefaultCellStyle = DataGridViewCellStyle6
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn7, "DataGridViewTextBoxColumn7")
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        Me.DataGridViewTextBoxColumn7.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "TaxAmountExp"
+        DataGridViewCellStyle7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        DataGridViewCellStyle7.Format = "N2"
+        DataGridViewCellStyle7.NullValue = Nothing
+        Me.DataGridViewTextBoxColumn8.DefaultCellStyle = DataGridViewCellStyle7
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn8, "DataGridViewTextBoxColumn8")
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "VoucherTotal"
+        DataGridViewCellStyle8.ForeColor = System.Drawing.Color.Navy
+        DataGridViewCellStyle8.Format = "N2"
+        DataGridViewCellStyle8.NullValue = Nothing
+        Me.DataGridViewTextBoxColumn9.DefaultCellStyle = DataGridViewCellStyle8
+        resources.ApplyResources(Me.DataGridViewTextBoxColumn9, "DataGridViewTextBoxColumn9")
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'LabelCostCenter
+        '
+        resources.ApplyResources(Me.LabelCostCenter, "LabelCostCenter")
+        Me.LabelCostCenter.BackColor = System.Drawing.Color.LightGray
+        Me.LabelCostCenter.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LabelCostCenter.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.LabelCostCenter.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.LabelCostCenter.Name = "LabelCostCenter"
+        Me.LabelCostCenter.Tag = ""
+        '
+        'CmbCostCenter
+        '
+        resources.ApplyResources(Me.CmbCostCenter, "CmbCostCenter")
+        Me.CmbCostCenter.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.CmbCostCenter.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.CmbCostCenter.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CmbCostCenter.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbCostCenter.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.CmbCostCenter.FormattingEnabled = True
+        Me.CmbCostCenter.Name = "CmbCostCenter"
+        '
+        'TxtCusProv
+        '
+        resources.ApplyResources(Me.TxtCusProv, "TxtCusProv")
+        Me.TxtCusProv.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtCusProv.Name = "TxtCusProv"
+        '
+        'BtnShow
+        '
+        resources.ApplyResources(Me.BtnShow, "BtnShow")
+        Me.BtnShow.BackColor = System.Drawing.Color.Transparent
+        Me.BtnShow.ForeColor = System.Drawing.Color.Black
+        Me.BtnShow.Image = My.Resources.Resources.lens_32x32
+        Me.BtnShow.Name = "BtnShow"
+        Me.BtnShow.UseVisualStyleBackColor = False
+        '
+        'BtnPrint
+        '
+        resources.ApplyResources(Me.BtnPrint, "BtnPrint")
+        Me.BtnPrint.BackColor = System.Drawing.Color.Transparent
+        Me.BtnPrint.ForeColor = System.Drawing.Color.Black
+        Me.BtnPrint.Image = My.Resources.Resources.print_32x32
+        Me.BtnPrint.Name = "BtnPrint"
+        Me.BtnPrint.UseVisualStyleBackColor = False
+        '
+        'BtnExit
+        '
+        resources.ApplyResources(Me.BtnExit, "BtnExit")
+        Me.BtnExit.BackColor = System.Drawing.Color.Transparent
+        Me.BtnExit.ForeColor = System.Drawing.Color.Black
+        Me.BtnExit.Image = My.Resources.Resources.Exit_32x32
+        Me.BtnExit.Name = "BtnExit"
+        Me.BtnExit.UseVisualStyleBackColor = False
+        '
+        'Label4
+        '
+        resources.ApplyResources(Me.Label4, "Label4")
+        Me.Label4.BackColor = System.Drawing.Color.LightGray
+        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label4.Name = "Label4"
+        Me.Label4.Tag = ""
+        '
+        'TxtAmountTo
+        '
+        resources.ApplyResources(Me.TxtAmountTo, "TxtAmountTo")
+        Me.TxtAmountTo.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.TxtAmountTo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtAmountTo.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.TxtAmountTo.Name = "TxtAmountTo"
+        '
+        'Label7
+        '
+        resources.ApplyResources(Me.Label7, "Label7")
+        Me.Label7.BackColor = System.Drawing.Color.LightGray
+        Me.Label7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label7.Name = "Label7"
+        Me.Label7.Tag = ""
+        '
+        'TxtAmountFrom
+        '
+        resources.ApplyResources(Me.TxtAmountFrom, "TxtAmountFrom")
+        Me.TxtAmountFrom.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.TxtAmountFrom.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtAmountFrom.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.TxtAmountFrom.Name = "TxtAmountFrom"
+        '
+        'TxtPurNo
+        '
+        resources.ApplyResources(Me.TxtPurNo, "TxtPurNo")
+        Me.TxtPurNo.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.TxtPurNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtPurNo.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.TxtPurNo.Name = "TxtPurNo"
+        '
+        'Label13
+        '
+        resources.ApplyResources(Me.Label13, "Label13")
+        Me.Label13.BackColor = System.Drawing.Color.LightGray
+        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label13.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label13.Name = "Label13"
+        Me.Label13.Tag = ""
+        '
+        'Label11
+        '
+        resources.ApplyResources(Me.Label11, "Label11")
+        Me.Label11.BackColor = System.Drawing.Color.LightGray
+        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label11.Name = "Label11"
+        Me.Label11.Tag = ""
+        '
+        'CmbNameSalesman
+        '
+        resources.ApplyResources(Me.CmbNameSalesman, "CmbNameSalesman")
+        Me.CmbNameSalesman.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.CmbNameSalesman.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.CmbNameSalesman.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CmbNameSalesman.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbNameSalesman.ForeColor = System.Drawing.Color.DarkSlateGray
+        Me.CmbNameSalesman.FormattingEnabled = True
+        Me.CmbNameSalesman.Name = "CmbNameSalesman"
+        '
+        'FrmReportOfVouchersDiscount
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.CmbNameSalesman)
+        Me.Controls.Add(Me.TxtPurNo)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.TxtAmountTo)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.TxtAmountFrom)
+        Me.Controls.Add(Me.TxtCusProv)
+        Me.Controls.Add(Me.LabelCostCenter)
+        Me.Controls.Add(Me.CmbCostCenter)
+        Me.Controls.Add(Me.DTTo)
+        Me.Controls.Add(Me.DTFrom)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.CmbTypeDiscount)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.DUOrder)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.BtnShow)
+        Me.Controls.Add(Me.BtnPrint)
+        Me.Controls.Add(Me.BtnExit)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.TxtToNo)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.TxtFromNo)
+        Me.Controls.Add(Me.DGVINVOICE)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Name = "FrmReportOfVouchersDiscount"
+        CType(Me.DGVINVOICE, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TxtFromNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TxtToNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents DGVINVOICE As System.Windows.Forms.DataGridView
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents BtnPrint As System.Windows.Forms.Button
+    Friend WithEvents BtnShow As System.Windows.Forms.Button
+    Friend WithEvents DUOrder As System.Windows.Forms.ComboBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents CmbTypeDiscount As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents DTFrom As Classes.NullableDateTimePicker1
+    Friend WithEvents DTTo As Classes.NullableDateTimePicker1
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LabelCostCenter As System.Windows.Forms.Label
+    Friend WithEvents CmbCostCenter As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtCusProv As Classes.UserCusProv
+    Friend WithEvents Sr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VoucherCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VoucherID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateGr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToAccID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AccName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VoucherDetails As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxAmountExp As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VoucherTotal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TxtAmountTo As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TxtAmountFrom As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPurNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents CmbNameSalesman As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,265 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmDepartment
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TxtBranchID As System.Windows.Forms.TextBox
+    Friend WithEvents TxtNameArb As System.Windows.Forms.TextBox
+    Friend WithEvents TxtDepNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmDepartment))
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.TxtBranchID = New System.Windows.Forms.TextBox
+        Me.TxtNameArb = New System.Windows.Forms.TextBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.TxtDepNo = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.LisBSearch = New System.Windows.Forms.ListBox
+        Me.CmbDepartmentManager = New System.Windows.Forms.ComboBox
+        Me.BtnUndo = New System.Windows.Forms.Button
+        Me.BtnExit = New System.Windows.Forms.Button
+        Me.BtnNew = New System.Windows.Forms.Button
+        Me.BtnDelete = New System.Windows.Forms.Button
+        Me.BtnEdit = New System.Windows.Forms.Button
+        Me.BtnSave = New System.Windows.Forms.Button
+        Me.TxtSearch = New System.Windows.Forms.TextBox
+        Me.TxtNameEng = New System.Windows.Forms.TextBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.CmbSearch = New System.Windows.Forms.ComboBox
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.SuspendLayout()
+        '
+        'Label5
+        '
+        resources.ApplyResources(Me.Label5, "Label5")
+        Me.Label5.BackColor = System.Drawing.Color.Transparent
+        Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label5.Name = "Label5"
+        '
+        'TxtBranchID
+        '
+        resources.ApplyResources(Me.TxtBranchID, "TxtBranchID")
+        Me.TxtBranchID.Name = "TxtBranchID"
+        '
+        'TxtNameArb
+        '
+        resources.ApplyResources(Me.TxtNameArb, "TxtNameArb")
+        Me.TxtNameArb.BackColor = System.Drawing.Color.White
+        Me.TxtNameArb.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtNameArb.ForeColor = System.Drawing.Color.Black
+        Me.TxtNameArb.Name = "TxtNameArb"
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label1.Name = "Label1"
+        '
+        'TxtDepNo
+        '
+        resources.ApplyResources(Me.TxtDepNo, "TxtDepNo")
+        Me.TxtDepNo.BackColor = System.Drawing.Color.White
+        Me.TxtDepNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtDepNo.ForeColor = System.Drawing.Color.Navy
+        Me.TxtDepNo.Name = "TxtDepNo"
+        Me.TxtDepNo.ReadOnly = True
+        '
+        'Label2
+        '
+        resources.ApplyResources(Me.Label2, "Label2")
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label2.Name = "Label2"
+        '
+        'LisBSearch
+        '
+        resources.ApplyResources(Me.LisBSearch, "LisBSearch")
+        Me.LisBSearch.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LisBSearch.ForeColor = System.Drawing.Color.Navy
+        Me.LisBSearch.FormattingEnabled = True
+        Me.LisBSearch.Name = "LisBSearch"
+        '
+        'CmbDepartmentManager
+        '
+        resources.ApplyResources(Me.CmbDepartmentManager, "CmbDepartmentManager")
+        Me.CmbDepartmentManager.BackColor = System.Drawing.SystemColors.Control
+        Me.CmbDepartmentManager.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbDepartmentManager.FormattingEnabled = True
+        Me.CmbDepartmentManager.Name = "CmbDepartmentManager"
+        Me.CmbDepartmentManager.Sorted = True
+        '
+        'BtnUndo
+        '
+        resources.ApplyResources(Me.BtnUndo, "BtnUndo")
+        Me.BtnUndo.BackColor = System.Drawing.Color.Transparent
+        Me.BtnUndo.ForeColor = System.Drawing.Color.Black
+        Me.BtnUndo.Image = My.Resources.Resources.block_icon
+        Me.BtnUndo.Name = "BtnUndo"
+        Me.BtnUndo.UseVisualStyleBackColor = False
+        '
+        'BtnExit
+        '
+        resources.ApplyResources(Me.BtnExit, "BtnExit")
+        Me.BtnExit.BackColor = System.Drawing.Color.Transparent
+        Me.BtnExit.ForeColor = System.Drawing.Color.Black
+        Me.BtnExit.Image = My.Resources.Resources.Exit_32x32
+        Me.BtnExit.Name = "BtnExit"
+        Me.BtnExit.UseVisualStyleBackColor = False
+        '
+        'BtnNew
+        '
+        resources.ApplyResources(Me.BtnNew, "BtnNew")
+        Me.BtnNew.BackColor = System.Drawing.Color.Transparent
+        Me.BtnNew.ForeColor = System.Drawing.Color.Black
+        Me.BtnNew.Image = My.Resources.Resources.add_32x32
+        Me.BtnNew.Name = "BtnNew"
+        Me.BtnNew.UseVisualStyleBackColor = False
+        '
+        'BtnDelete
+        '
+        resources.ApplyResources(Me.BtnDelete, "BtnDelete")
+        Me.BtnDelete.BackColor = System.Drawing.Color.Transparent
+        Me.BtnDelete.ForeColor = System.Drawing.Color.Black
+        Me.BtnDelete.Image = My.Resources.Resources.delete_32x32
+        Me.BtnDelete.Name = "BtnDelete"
+        Me.BtnDelete.UseVisualStyleBackColor = False
+        '
+        'BtnEdit
+        '
+        resources.ApplyResources(Me.BtnEdit, "BtnEdit")
+        Me.BtnEdit.BackColor = System.Drawing.Color.Transparent
+        Me.BtnEdit.ForeColor = System.Drawing.Color.Black
+        Me.BtnEdit.Image = My.Resources.Resources.edit_32x32
+        Me.BtnEdit.Name = "BtnEdit"
+        Me.BtnEdit.UseVisualStyleBackColor = False
+        '
+        'BtnSave
+        '
+        resources.ApplyResources(Me.BtnSave, "BtnSave")
+        Me.BtnSave.BackColor = System.Drawing.Color.Transparent
+        Me.BtnSave.ForeColor = System.Drawing.Color.Black
+        Me.BtnSave.Image = My.Resources.Resources.save_32x32
+        Me.BtnSave.Name = "BtnSave"
+        Me.BtnSave.UseVisualStyleBackColor = False
+        '
+        'TxtSearch
+        '
+        resources.ApplyResources(Me.TxtSearch, "TxtSearch")
+        Me.TxtSearch.BackColor = System.Drawing.Color.White
+        Me.TxtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtSearch.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.TxtSearch.Name = "TxtSearch"
+        '
+        'TxtNameEng
+        '
+        resources.ApplyResources(Me.TxtNameEng, "TxtNameEng")
+        Me.TxtNameEng.BackColor = System.Drawing.Color.White
+        Me.TxtNameEng.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TxtNameEng.ForeColor = System.Drawing.Color.Black
+        Me.TxtNameEng.Name = "TxtNameEng"
+        '
+        'Label3
+        '
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label3.Name = "Label3"
+        '
+        'CmbSearch
+        '
+        resources.ApplyResources(Me.CmbSearch, "CmbSearch")
+        Me.CmbSearch.BackColor = System.Drawing.SystemColors.Control
+        Me.CmbSearch.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbSearch.ForeColor = System.Drawing.Color.Navy
+        Me.CmbSearch.FormattingEnabled = True
+        Me.CmbSearch.Items.AddRange(New Object() {resources.GetString("CmbSearch.Items"), resources.GetString("CmbSearch.Items1")})
+        Me.CmbSearch.Name = "CmbSearch"
+        '
+        'Label8
+        '
+        resources.ApplyResources(Me.Label8, "Label8")
+        Me.Label8.BackColor = System.Drawing.Color.Transparent
+        Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label8.ForeColor = System.Drawing.Color.Maroon
+        Me.Label8.Name = "Label8"
+        '
+        'Panel1
+        '
+        resources.ApplyResources(Me.Panel1, "Panel1")
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Name = "Panel1"
+        '
+        'FrmDepartment
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.CmbSearch)
+        Me.Controls.Add(Me.TxtNameEng)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.TxtSearch)
+        Me.Controls.Add(Me.CmbDepartmentManager)
+        Me.Controls.Add(Me.BtnUndo)
+        Me.Controls.Add(Me.LisBSearch)
+        Me.Controls.Add(Me.TxtBranchID)
+        Me.Controls.Add(Me.BtnExit)
+        Me.Controls.Add(Me.BtnNew)
+        Me.Controls.Add(Me.BtnDelete)
+        Me.Controls.Add(Me.BtnEdit)
+        Me.Controls.Add(Me.BtnSave)
+        Me.Controls.Add(Me.TxtNameArb)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.TxtDepNo)
+        Me.Controls.Add(Me.Panel1)
+        Me.DoubleBuffered = True
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.MaximizeBox = False
+        Me.Name = "FrmDepartment"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents LisBSearch As System.Windows.Forms.ListBox
+    Friend WithEvents BtnUndo As System.Windows.Forms.Button
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents BtnNew As System.Windows.Forms.Button
+    Friend WithEvents BtnDelete As System.Windows.Forms.Button
+    Friend WithEvents BtnEdit As System.Windows.Forms.Button
+    Friend WithEvents BtnSave As System.Windows.Forms.Button
+    Friend WithEvents CmbDepartmentManager As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtSearch As System.Windows.Forms.TextBox
+    Friend WithEvents TxtNameEng As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CmbSearch As System.Windows.Forms.ComboBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+End Class
