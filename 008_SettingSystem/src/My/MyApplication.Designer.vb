@@ -13,7 +13,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.SettingSystem.FrmPrintes
+            Me.MainForm = Global.SettingSystem.FrmMain
         End Sub
     End Class
 End Namespace
