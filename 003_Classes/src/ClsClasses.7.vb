@@ -399,7 +399,7 @@ Partial Public Class ClsClasses
     ''' SettingSystem.TypeCalendarNo: 0 targets Gregorian and any other value targets Hijri. Hijri
     ''' input is passed as the year, month and day of an ordinary Date.
     ''' </summary>
-    Function GetDate(ByVal MyDate As Date) As String
+    Function GetDate(ByVal MyDate As Date, Optional ByVal TypeDateR As String = "") As String
         Dim Day, Year, Month As Integer
         Dim SDay, SYear, SMonth As String
         Dim TypeDate As String = ""
@@ -408,6 +408,7 @@ Partial Public Class ClsClasses
         Else
             TypeDate = "H"
         End If
+        If TypeDateR <> "" Then TypeDate = TypeDateR
         If TypeDate = "G" Then
             ' A year above 1700 is taken as already Gregorian, and a year below 1700 as already
             ' Hijri. Either one is returned unconverted. A year of exactly 1700 falls through to

@@ -35,13 +35,15 @@ Module ModStart
     Public Sub SetSession(ByVal ConString As String, ByVal UserID As String, ByVal Branch As String, ByVal Financial As String, ByVal Language As String)
         Dim csb As New SqlConnectionStringBuilder(ConString)
         Dim Typ As String = If(csb.IntegratedSecurity, "0", "1")
-        Dim Per As String = ""
+        Dim Per As String = "", UserName As String = ""
         Using con As New SqlConnection(ConString)
             con.Open()
             Dim cmd As New SqlCommand("Select PermssisonString from UserDataPermission where UserID=@UserID and BranchID=@BranchID", con)
             cmd.Parameters.AddWithValue("@UserID", UserID)
             cmd.Parameters.AddWithValue("@BranchID", Branch)
             Per = If(cmd.ExecuteScalar(), "").ToString
+            cmd.CommandText = "Select UserName from UsersData where UserID=@UserID"
+            UserName = If(cmd.ExecuteScalar(), "").ToString
         End Using
 
         Classes.ModClasses.SqlConstring = ConString : Classes.ModClasses.BranchID = Branch
@@ -49,7 +51,7 @@ Module ModStart
         Classes.ModClasses.currentLanguage = Language
 
         Reports.ModReports.SqlConstring = ConString : Reports.ModReports.BranchID = Branch
-        Reports.ModReports.FinancialID = Financial
+        Reports.ModReports.FinancialID = Financial : Reports.ModReports.UserNameEnter = UserName
 
         BasicData.ModBaiscData.SqlConstring = ConString : BasicData.ModBaiscData.BranchID = Branch
         BasicData.ModBaiscData.UserLoginID = UserID : BasicData.ModBaiscData.FinancialID = Financial
@@ -60,7 +62,7 @@ Module ModStart
         Accounting.ModAccounting.currentLanguage = Language : Accounting.ModAccounting.PermissionString = Per
         Accounting.ModAccounting.DBName = csb.InitialCatalog : Accounting.ModAccounting.DbPath = csb.DataSource
         Accounting.ModAccounting.AppTyp = Typ : Accounting.ModAccounting.UserIdRemote = csb.UserID
-        Accounting.ModAccounting.UserPasswordRemote = csb.Password
+        Accounting.ModAccounting.UserPasswordRemote = csb.Password : Accounting.ModAccounting.UserNameEnter = UserName
 
         Data_Synchronization.ModData_Syn.SqlConstring = ConString : Data_Synchronization.ModData_Syn.BranchID = Branch
         Data_Synchronization.ModData_Syn.UserLoginID = UserID : Data_Synchronization.ModData_Syn.FinancialID = Financial
