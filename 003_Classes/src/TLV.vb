@@ -15,7 +15,7 @@ Public Class TLV
     ''' <summary>
     ''' The Base64 text of the invoice's TLV fields.
     ''' </summary>
-    Private Function toTlvBase64(ByVal Seller As String, ByVal VatNo As String, ByVal TimeStamp As String, ByVal Total As Double, ByVal Vat As Double) As String
+    Friend Function toTlvBase64(ByVal Seller As String, ByVal VatNo As String, ByVal TimeStamp As String, ByVal Total As Double, ByVal Vat As Double) As String
         Dim Bytes As New List(Of Byte)
         AddField(Bytes, 1, Seller)
         AddField(Bytes, 2, VatNo)
