@@ -12,9 +12,9 @@ Partial Public Class FrmBankDeposits
             Tb.Clear()
             '------------------------------
             '------------------------------
-            TxtID.Text = MaxRecord2("AllVouchers", "VoucherID")
+            TxtID.Text = Clsmain.MaxRecord2("AllVouchers", "VoucherID")
             ' Entry numbers are counted per BranchID, FinancialID and FrmValueVoucher 4.
-            TxtEntryNo.Text = MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 4)
+            TxtEntryNo.Text = Clsmain.MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 4)
             ' The field is left editable so a number can be typed; SaveRecord keeps a typed number
             ' and regenerates it only when read-only.
             TxtEntryNo.ReadOnly = False
@@ -48,8 +48,8 @@ Partial Public Class FrmBankDeposits
         Try
             X = False
             '-------------------
-            TxtID.Text = MaxRecord2("AllVouchers", "VoucherID")
-            TxtEntryNo.Text = MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 4)
+            TxtID.Text = Clsmain.MaxRecord2("AllVouchers", "VoucherID")
+            TxtEntryNo.Text = Clsmain.MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 4)
             TxtTime.Text = Format(Now(), "HH:mm")
             TxtEntryNo.ReadOnly = False
             DTInvoice.Text = Format(Now(), "yyyy/MM/dd")
@@ -92,7 +92,7 @@ Partial Public Class FrmBankDeposits
     Private Sub DELETERECORDmESSGE()
         If TxtID.Text <> "" Then
             Dim MsgResult As String
-            MsgResult = MessageBox.Show(GetMsg("DeleteDocN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
+            MsgResult = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
                                 MessageBoxDefaultButton.Button3, _
                                 MessageBoxOptions.RightAlign)
             ' 6 is the value of DialogResult.Yes.
@@ -111,7 +111,7 @@ Partial Public Class FrmBankDeposits
                 Exit Sub
             End If
         Else
-            MessageBox.Show(GetMsg("SelectDeleteDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectDeleteDocN"), Clsmain.GetMsg("HeaderRepN"))
         End If
     End Sub
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
@@ -138,12 +138,12 @@ Partial Public Class FrmBankDeposits
             i = cmd.ExecuteNonQuery
             '----------------
             '----------------
-            Dim MoveID As String = GetEnter10("ViewMovementsEntry", "MoveID", "DocNo", TxtEntryNo.Text, "BranchID", BranchID, "FinancialID", FinancialID, "GaneralType", 37).ToString
+            Dim MoveID As String = Clsmain.GetEnter10("ViewMovementsEntry", "MoveID", "DocNo", TxtEntryNo.Text, "BranchID", BranchID, "FinancialID", FinancialID, "GaneralType", 37).ToString
             '--------------------
             If MoveID <> "" Then
                 ' A count of "0" deletes the whole move. Any other count removes only the lines
                 ' for this document number and type 37, leaving the move itself.
-                If GetCountGaid(MoveID, BranchID, FinancialID, TxtEntryNo.Text, 37) = "0" Then
+                If Clsmain.GetCountGaid(MoveID, BranchID, FinancialID, TxtEntryNo.Text, 37) = "0" Then
                     cmd.Parameters.Clear()
                     cmd.CommandText = "Delete_MoveGaid"
                     cmd.Parameters.Add("@MoveID", SqlDbType.Int).Direction = ParameterDirection.Input
@@ -164,12 +164,12 @@ Partial Public Class FrmBankDeposits
             '--------------------
             trans.Commit()
             ' This runs after commit, outside the transaction, using the MoveID found before it.
-            UPDATERECORDGAIDDEBITORCREDIT(MoveID)
+            Clsmain.UPDATERECORDGAIDDEBITORCREDIT(MoveID)
             ' Action code 2 marks a delete in the audit trail. SaveRecord uses 0 for add and 1 for
             ' edit, all under form type 220.
-            SaveAllTransferDoc("حذف إيداعات بنكية", 220, 2, TxtEntryNo.Text, BranchID, GetDisNo(TxtNet.Text), 0, DGVINVOICE.Rows.Count(), 0, DTInvoice.Text, "")
+            Clsmain.SaveAllTransferDoc("حذف إيداعات بنكية", 220, 2, TxtEntryNo.Text, BranchID, Clsmain.GetDisNo(TxtNet.Text), 0, DGVINVOICE.Rows.Count(), 0, DTInvoice.Text, "")
             '-----------------
-            FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "4", LisNo, TxtEntryNo.Text, PermissionString)
+            Clsmain.FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "4", LisNo, TxtEntryNo.Text, PermissionString)
             BTNLASTRECORD()
             Beep()
         Catch ex As Exception
@@ -203,9 +203,9 @@ Partial Public Class FrmBankDeposits
 ' This is the retry target. The entry number is regenerated only while TxtEntryNo is read-only; a
 ' number typed after NEWRECORD is kept.
 GetMaxNumber:
-                TxtID.Text = MaxRecord2("AllVouchers", "VoucherID")
+                TxtID.Text = Clsmain.MaxRecord2("AllVouchers", "VoucherID")
                 If TxtEntryNo.ReadOnly = True Then
-                    TxtEntryNo.Text = MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 4)
+                    TxtEntryNo.Text = Clsmain.MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 4)
                 End If
             End If
 
@@ -236,9 +236,9 @@ GetMaxNumber:
             cmd.Parameters.Add("@DateHi ", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
             ' CalnderID decides which converter fills the second date from the picker date.
             If CalnderID = 0 Then
-                cmd.Parameters(6).Value = ConvertDateCalendarH(CDate(DTInvoice.Text))
+                cmd.Parameters(6).Value = Clsmain.ConvertDateCalendarH(CDate(DTInvoice.Text))
             Else
-                cmd.Parameters(6).Value = ConvertDateCalendarG(CDate(DTInvoice.Text))
+                cmd.Parameters(6).Value = Clsmain.ConvertDateCalendarG(CDate(DTInvoice.Text))
             End If
             cmd.Parameters.Add("@DateVoucher ", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
             cmd.Parameters(7).Value = TxtTime.Text
@@ -249,7 +249,7 @@ GetMaxNumber:
             cmd.Parameters.Add("@Done", SqlDbType.Bit).Direction = ParameterDirection.Input
             cmd.Parameters(10).Value = False
             cmd.Parameters.Add("@VoucherTotal", SqlDbType.Money).Direction = ParameterDirection.Input
-            cmd.Parameters(11).Value = GetDisNo(TxtNet.Text)
+            cmd.Parameters(11).Value = Clsmain.GetDisNo(TxtNet.Text)
             cmd.Parameters.Add("@RefDocNo", SqlDbType.NVarChar, 20).Direction = ParameterDirection.Input
             cmd.Parameters(12).Value = ""
             cmd.Parameters.Add("@RefDocDate", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
@@ -339,11 +339,11 @@ GetMaxNumber:
                 ' When document type 37 posts automatically, ValdationPostDoc always runs.
                 ' Otherwise it runs only if a move already exists for this entry number, branch
                 ' and FinancialID.
-                If GetPostDoc("37") = True Then
-                    ValdationPostDoc(37, TxtID.Text, GetDisNo(TxtNet.Text))
+                If Clsmain.GetPostDoc("37") = True Then
+                    Clsmain.ValdationPostDoc(37, TxtID.Text, Clsmain.GetDisNo(TxtNet.Text))
                 Else
-                    If GetEnter10("ViewMovementsEntry", "MoveID", "DocNo", TxtEntryNo.Text, "BranchID", BranchID, "FinancialID", FinancialID, "GaneralType", 37).ToString <> "" Then
-                        ValdationPostDoc(37, TxtID.Text, GetDisNo(TxtNet.Text))
+                    If Clsmain.GetEnter10("ViewMovementsEntry", "MoveID", "DocNo", TxtEntryNo.Text, "BranchID", BranchID, "FinancialID", FinancialID, "GaneralType", 37).ToString <> "" Then
+                        Clsmain.ValdationPostDoc(37, TxtID.Text, Clsmain.GetDisNo(TxtNet.Text))
                     End If
                 End If
                 '--------------------
@@ -351,11 +351,11 @@ GetMaxNumber:
                 '------------------
                 BTNENABLEDTRUE()
                 If X = False Then
-                    SaveAllTransfer("إضافة إيداعات بنكية", 220, 0, TxtEntryNo.Text, BranchID)
-                    FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "4", LisNo, "", PermissionString)
+                    Clsmain.SaveAllTransfer("إضافة إيداعات بنكية", 220, 0, TxtEntryNo.Text, BranchID)
+                    Clsmain.FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "4", LisNo, "", PermissionString)
                     BTNLASTRECORD()
                 Else
-                    SaveAllTransferDoc("تعديل إيداعات بنكية", 220, 1, TxtEntryNo.Text, BranchID, GetDisNo(AmountBefer), GetDisNo(TxtNet.Text), RecordBefer, DGVINVOICE.Rows.Count(), DateBefer, DTInvoice.Text)
+                    Clsmain.SaveAllTransferDoc("تعديل إيداعات بنكية", 220, 1, TxtEntryNo.Text, BranchID, Clsmain.GetDisNo(AmountBefer), Clsmain.GetDisNo(TxtNet.Text), RecordBefer, DGVINVOICE.Rows.Count(), DateBefer, DTInvoice.Text)
                     ' After an edit, the list is pointed at this entry number and shown again.
                     LisNo.Text = TxtEntryNo.Text
                     ListNoShow()
@@ -407,16 +407,16 @@ GetMaxNumber:
             ' New vouchers check AddEmailAuto and edits check UpdateEmailAuto, both for the
             ' MDDCode in Frm; "False" turns the notice off.
             If X = False Then
-                If GetEnter4("MainDataDefault", "AddEmailAuto", "MDDCode", Frm) = "False" Then
+                If Clsmain.GetEnter4("MainDataDefault", "AddEmailAuto", "MDDCode", Frm) = "False" Then
                     Exit Function
                 End If
             ElseIf X = True Then
-                If GetEnter4("MainDataDefault", "UpdateEmailAuto", "MDDCode", Frm) = "False" Then
+                If Clsmain.GetEnter4("MainDataDefault", "UpdateEmailAuto", "MDDCode", Frm) = "False" Then
                     Exit Function
                 End If
             End If
             Dim str(2) As Object
-            str = GetEmailData()
+            str = Clsmain.GetEmailData()
             Namefrom = str(0)
             Passwordfrom = str(1)
             Accountfrom = str(2)
@@ -430,7 +430,7 @@ GetMaxNumber:
             SmtpServer.Credentials = New System.Net.NetworkCredential(Passwordfrom, Accountfrom)
             ' Port 587 with EnableSsl means the connection is upgraded with STARTTLS.
             SmtpServer.Port = 587
-            SmtpServer.Host = GetSMDT(Passwordfrom)
+            SmtpServer.Host = Clsmain.GetSMDT(Passwordfrom)
             SmtpServer.EnableSsl = True
             Msg.From = New System.Net.Mail.MailAddress(Passwordfrom, Namefrom, System.Text.Encoding.UTF8)
             ' The notice goes to the sender's own address.
@@ -441,7 +441,7 @@ GetMaxNumber:
             Else
                 Msg.Subject = "تعديل إيداع بنكي"
             End If
-            B += "<table border=1 bgcolor=oldlace   >" & "<tr> <th align=Center  > اسم الفرع </th>" & "<th align=Center > " & GetEnter4("BranchsAndWarehouse", "BWBrWaName", "BWCode", BranchID) & " </th></tr>"
+            B += "<table border=1 bgcolor=oldlace   >" & "<tr> <th align=Center  > اسم الفرع </th>" & "<th align=Center > " & Clsmain.GetEnter4("BranchsAndWarehouse", "BWBrWaName", "BWCode", BranchID) & " </th></tr>"
             B += "<tr><td align=Center> رقم الإيداع </td>" & "<td align=Center>" & TxtEntryNo.Text & "</td>"
             B += "<tr><td align=Center> تاريخ الإيداع </td>" & "<td align=Center>" & DTInvoice.Text & "  " & TxtTime.Text & "</td>"
             ' With more than one grid row, the account cell shows a multiple-parties label instead

@@ -20,34 +20,34 @@ Partial Public Class FrmBankDeposits
             Rst = ""
             Msg = ""
             MobileNO = ""
-            If Update = False Then
-                Rst = GetEnter6("MainDataDefault", "TypeSMSAuto", "AddSMSAuto", "True", "MDDCode", Frm)
-            ElseIf Update = True Then
-                Rst = GetEnter6("MainDataDefault", "TypeSMSAuto", "UpdateSMSAuto", "True", "MDDCode", Frm)
+            If X = False Then
+                Rst = Clsmain.GetEnter6("MainDataDefault", "TypeSMSAuto", "AddSMSAuto", "True", "MDDCode", Frm)
+            ElseIf X = True Then
+                Rst = Clsmain.GetEnter6("MainDataDefault", "TypeSMSAuto", "UpdateSMSAuto", "True", "MDDCode", Frm)
             End If
             If Val(Rst) = 0 Then
             ElseIf Val(Rst) = 1 Then
-                MobileNO = GetEnter6("ProviderCustomers", "Mobile", "AccID", TxtAccountNo.Text, "BranchID", BranchID)
+                MobileNO = Clsmain.GetEnter6("ProviderCustomers", "Mobile", "AccID", TxtAccountNo.Text, "BranchID", BranchID)
             ElseIf Val(Rst) = 2 Then
-                MobileNO = GetEnter6("BranchsAndWarehouse", "BWMobile", "BWType", "0", "BWCode", BranchID)
+                MobileNO = Clsmain.GetEnter6("BranchsAndWarehouse", "BWMobile", "BWType", "0", "BWCode", BranchID)
             End If
             If MobileNO <> "" Then
                 ' With more than one grid row the message says the deposit covers multiple
                 ' accounts instead of naming the one source account.
                 If DGVINVOICE.Rows.Count > 1 Then
 
-                    If Update = False Then
+                    If X = False Then
                         Msg = "إضافة إيداع بنكي :" & vbCrLf & " متعدد الحسابات " & vbCrLf & " مبلغ الإيداع " & TxtNet.Text & " " & CurrCode
 
-                    ElseIf Update = True Then
+                    ElseIf X = True Then
                         Msg = "تعديل إيداع بنكي :" & vbCrLf & " متعدد الحسابات " & vbCrLf & " مبلغ الإيداع " & TxtNet.Text & " " & CurrCode
 
                     End If
                 Else
-                    If Update = False Then
+                    If X = False Then
                         Msg = "إضافة إيداع بنكي :" & vbCrLf & CmbAccountNameFrom.Text & vbCrLf & " مبلغ الإيداع " & TxtNet.Text & " " & CurrCode
 
-                    ElseIf Update = True Then
+                    ElseIf X = True Then
                         Msg = "تعديل إيداع بنكي :" & vbCrLf & CmbAccountNameFrom.Text & vbCrLf & " مبلغ الإيداع " & TxtNet.Text & " " & CurrCode
 
                     End If
@@ -55,7 +55,7 @@ Partial Public Class FrmBankDeposits
 
                 ' Nothing is sent when the setting is 0 or no mobile number is found, because
                 ' MobileNO stays empty.
-                Clsmain.SendMobile(CheckMobileCustomer(MobileNO), Msg, "C")
+                Clsmain.SendMobile(Clsmain.CheckMobileCustomer(MobileNO), Msg, "C")
             End If
         Catch ex As Exception
 
@@ -78,19 +78,19 @@ Partial Public Class FrmBankDeposits
 
     Private Sub BTNEDITRECORD()
         If TxtEntryNo.Text = "" Then
-            MessageBox.Show(GetMsg("SelectEditDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectEditDocN"), Clsmain.GetMsg("HeaderRepN"))
             Exit Sub
         End If
         ' Without permission 581 the user must confirm a PIN, and a result of P = 0 cancels the
         ' edit.
-        If HasPermission(PermissionString, 581) = False Then
+        If ClsPer.HasPermission(PermissionString, 581) = False Then
             Dim FrmConfimPass As New FrmConfimPasswordPIN
             FrmConfimPass.ShowDialog()
             If FrmConfimPass.P = 0 Then
                 Exit Sub
             End If
         End If
-        Update = True
+        X = True
         BtnEnableFalse()
         ClearText()
         DeleteROW = ""
@@ -109,22 +109,22 @@ Partial Public Class FrmBankDeposits
         Dim ReturnValue As Boolean
         ReturnValue = True
         If Not IsNumeric(TxtEntryNo.Text) Then
-            MessageBox.Show(GetMsg("SelectDocNoN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectDocNoN"), Clsmain.GetMsg("HeaderRepN"))
             TxtEntryNo.Focus()
             Return False
             Exit Function
         ElseIf CmbAccountNameTo.Text.Trim = "" Then
-            MessageBox.Show(GetMsg("CashFundN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("CashFundN"), Clsmain.GetMsg("HeaderRepN"))
             CmbAccountNameTo.Focus()
             Return False
             Exit Function
         ElseIf CmbAccountNameTo.SelectedValue = 0 Then
-            MessageBox.Show(GetMsg("AccFundNotN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("AccFundNotN"), Clsmain.GetMsg("HeaderRepN"))
             CmbAccountNameTo.Focus()
             Return False
             Exit Function
         ElseIf Val(TxtNet.Text) <= 0 Then
-            MessageBox.Show(GetMsg("AddAmounDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("AddAmounDocN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNet.Focus()
             Return False
             Exit Function
@@ -135,8 +135,8 @@ Partial Public Class FrmBankDeposits
             Exit Function
         End If
         '-------------Date Not in current year -------------
-        If (DTInvoice.Text > GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", FinancialID)) Or (DTInvoice.Text < GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", FinancialID)) Then
-            MessageBox.Show(GetMsg("DateNotInYearN"), GetMsg("HeaderRepN"))
+        If (DTInvoice.Text > Clsmain.GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", FinancialID)) Or (DTInvoice.Text < Clsmain.GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", FinancialID)) Then
+            MessageBox.Show(Clsmain.GetMsg("DateNotInYearN"), Clsmain.GetMsg("HeaderRepN"))
             DTInvoice.Focus()
             Return False
             Exit Function
@@ -146,10 +146,10 @@ Partial Public Class FrmBankDeposits
         ' it.
         If TxtEntryNo.ReadOnly = False Then
             '--------------add new record-------------------------
-            If GetCount9("AllVouchers", "FrmValueVoucher", 4, "BranchID", BranchID, "FinancialID", FinancialID, "VoucherCode", TxtEntryNo.Text) = "0" Then
+            If Clsmain.GetCount9("AllVouchers", "FrmValueVoucher", 4, "BranchID", BranchID, "FinancialID", FinancialID, "VoucherCode", TxtEntryNo.Text) = "0" Then
 
             Else
-                MessageBox.Show(GetMsg("NoFoundDocN"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("NoFoundDocN"), Clsmain.GetMsg("HeaderRepN"))
                 TxtEntryNo.Focus()
                 Return False
                 Exit Function
@@ -165,9 +165,9 @@ Partial Public Class FrmBankDeposits
     Private Sub BTNUNDORECORD()
         Dim rslt As String
         ' On Yes the form leaves edit mode, re-enables the buttons and shows the last record.
-        rslt = MessageBox.Show(GetMsg("UndoDocNo"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        rslt = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
         If rslt = vbYes Then
-            Update = False
+            X = False
             BTNENABLEDTRUE()
             BTNLASTRECORD()
 
@@ -240,7 +240,7 @@ Partial Public Class FrmBankDeposits
 
             frm.Show()
             ' Voucher type "4" matches the type used in the entry-number uniqueness check.
-            UpdateCopayVoNo(TxtEntryNo.Text, BranchID, "4")
+            Clsmain.UpdateCopayVoNo(TxtEntryNo.Text, BranchID, "4")
 
             BtnPrint.Enabled = True
         Catch ex As Exception
@@ -282,9 +282,9 @@ Partial Public Class FrmBankDeposits
                 ' branch, then restored.
                 Dim RD As Integer = CmbAccountNameTo.SelectedValue
                 If currentLanguage = "ar-Sa" Then
-                    FILLCOMBOBOX8("MainData", "MName", "MAccID", "MFrmValue", "0", "MBranchID", BranchID, CmbAccountNameTo)
+                    Clsmain.FILLCOMBOBOX8("MainData", "MName", "MAccID", "MFrmValue", "0", "MBranchID", BranchID, CmbAccountNameTo)
                 ElseIf currentLanguage = "en-Us" Then
-                    FILLCOMBOBOX8("MainData", "MNameEng", "MAccID", "MFrmValue", "0", "MBranchID", BranchID, CmbAccountNameTo)
+                    Clsmain.FILLCOMBOBOX8("MainData", "MNameEng", "MAccID", "MFrmValue", "0", "MBranchID", BranchID, CmbAccountNameTo)
                 End If
 
 
@@ -326,10 +326,10 @@ Partial Public Class FrmBankDeposits
 
                 ' Writes the amount in words in the current language. If conversion fails, the
                 ' label keeps its previous text.
-                LblLetterAmount.Text = tafketArb(GetDisNo(TxtNet.Text), CurrName, PartCurr)
+                LblLetterAmount.Text = Clsmain.tafketArb(Clsmain.GetDisNo(TxtNet.Text), CurrName, PartCurr)
             ElseIf currentLanguage = "en-Us" Then
 
-                LblLetterAmount.Text = tafketEng(GetDisNo(TxtNet.Text), CurrName, PartCurr)
+                LblLetterAmount.Text = Clsmain.tafketEng(Clsmain.GetDisNo(TxtNet.Text), CurrName, PartCurr)
             End If
         Catch ex As Exception
 
@@ -375,7 +375,7 @@ Partial Public Class FrmBankDeposits
 
             ' Shows the balance of the deposit account. It is then masked with "***" when the
             ' check on the account number and the account permissions returns True.
-            LblBalance.Text = GetDis(Val(GetBalanceCurrent(CmbAccountNameTo.SelectedValue)))
+            LblBalance.Text = Clsmain.GetDis(Val(Clsmain.GetBalanceCurrent(CmbAccountNameTo.SelectedValue)))
             If Clsmain.GetBalanceAcc(TxtAccountNo.Text, PermissionStringAcc) = True Then
                 LblBalance.Text = "***"
             End If
@@ -461,7 +461,7 @@ Partial Public Class FrmBankDeposits
             If e.ColumnIndex = DGVINVOICE.CurrentRow.Cells("Delete").ColumnIndex Then
 
                 If BtnSave.Enabled = True Then
-                    rst = MessageBox.Show(GetMsg("DeleteAccN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                    rst = MessageBox.Show(Clsmain.GetMsg("DeleteAccN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
                     If rst = vbYes Then
                         DGVINVOICE.Rows.RemoveAt(DeleteROW)
                         DeleteROW = ""
@@ -473,9 +473,9 @@ Partial Public Class FrmBankDeposits
             Else
                 TxtIDDe.Text = DGVINVOICE.CurrentRow.Cells("ID").Value.ToString()
                 If currentLanguage = "ar-Sa" Then
-                    CmbAccountNameFrom.Text = GetEnter4("TreeAccount", "AccName", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString())
+                    CmbAccountNameFrom.Text = Clsmain.GetEnter4("TreeAccount", "AccName", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString())
                 ElseIf currentLanguage = "en-Us" Then
-                    CmbAccountNameFrom.Text = GetEnter4("TreeAccount", "AccNameEng", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString())
+                    CmbAccountNameFrom.Text = Clsmain.GetEnter4("TreeAccount", "AccNameEng", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString())
                 End If
                 TxtAccountNo.Text = DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString()
                 ' The row amount is rounded to 2 decimals for the entry box, so 150.456 shows as
@@ -557,17 +557,17 @@ Partial Public Class FrmBankDeposits
         Dim ReturnValue As Boolean
         ReturnValue = True
         If TxtAccountNo.Text.Trim = "" Then
-            MessageBox.Show(GetMsg("TxtAccountNameN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("TxtAccountNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtAccountNo.Focus()
             Return False
             Exit Function
         ElseIf TxtAccountNo.Text = CmbAccountNameTo.SelectedValue Then
-            MessageBox.Show(GetMsg("SameAccN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SameAccN"), Clsmain.GetMsg("HeaderRepN"))
             TxtAccountNo.Focus()
             Return False
             Exit Function
         ElseIf Val(TxtAmount.Text) <= 0 Then
-            MessageBox.Show(GetMsg("AddAmounDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("AddAmounDocN"), Clsmain.GetMsg("HeaderRepN"))
             TxtAmount.Focus()
             Return False
             Exit Function

@@ -205,7 +205,7 @@ Partial Public Class FrmDiscountVouchers
         Dim NowD As String
         Dim DateInvo As String
         NowD = Format(Now, "yyyy/MM/dd")
-        DateInvo = Format(DateAdd(DateInterval.Day, CInt(PostDayNo), DTInvoice.Text), "yyy/MM/dd")
+        DateInvo = Format(DateAdd(DateInterval.Day, CInt(PostDayNo), CDate(DTInvoice.Text)), "yyy/MM/dd")
 
         ' Edit and delete are locked once today is later than the invoice date plus PostDayNo
         ' days. With an invoice dated day 10 and PostDayNo 5, the lock starts on day 16.

@@ -12,16 +12,16 @@ Partial Public Class FrmDiscountVouchers
         Validations = True
 
         If IsNumeric(TxtEntryNo.Text) = False Then
-            MessageBox.Show(GetMsg("SelectDocNoN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectDocNoN"), Clsmain.GetMsg("HeaderRepN"))
             TxtEntryNo.Focus()
             Validations = False
             Exit Function
         ElseIf TxtAccountNo.Text.Trim = "" Then
-            MessageBox.Show(GetMsg("TxtAccountNameN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("TxtAccountNameN"), Clsmain.GetMsg("HeaderRepN"))
             Validations = False
             Exit Function
         ElseIf Math.Round(Val(TxtNet.Text), 2) <= 0 Then
-            MessageBox.Show(GetMsg("AddAmounDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("AddAmounDocN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNet.Focus()
             Validations = False
             Exit Function
@@ -35,16 +35,16 @@ Partial Public Class FrmDiscountVouchers
 
         ' An account whose FrmValueCust is "0" needs posting account 17 set up. Any other value
         ' needs posting account 18. If the needed one is 0, the voucher cannot be saved.
-        If GetEnter6("ProviderCustomers", "FrmValueCust", "AccID", TxtAccountNo.Text, "BranchID", BranchID) = "0" Then
-            If GetAccountPost(17) = 0 Then
-                MessageBox.Show(GetMsg("DiscoutCuN"), GetMsg("HeaderRepN"))
+        If Clsmain.GetEnter6("ProviderCustomers", "FrmValueCust", "AccID", TxtAccountNo.Text, "BranchID", BranchID) = "0" Then
+            If Clsmain.GetAccountPost(17) = 0 Then
+                MessageBox.Show(Clsmain.GetMsg("DiscoutCuN"), Clsmain.GetMsg("HeaderRepN"))
                 Validations = False
                 Exit Function
 
             End If
         Else
-            If GetAccountPost(18) = 0 Then
-                MessageBox.Show(GetMsg("DiscoutPuN"), GetMsg("HeaderRepN"))
+            If Clsmain.GetAccountPost(18) = 0 Then
+                MessageBox.Show(Clsmain.GetMsg("DiscoutPuN"), Clsmain.GetMsg("HeaderRepN"))
                 Validations = False
                 Exit Function
 
@@ -52,15 +52,15 @@ Partial Public Class FrmDiscountVouchers
         End If
 
 
-        If DTInvoice.Text > GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", FinancialID) Or DTInvoice.Text < GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", FinancialID) Then
-            MessageBox.Show(GetMsg("DateNotInYearN"), GetMsg("HeaderRepN"))
+        If DTInvoice.Text > Clsmain.GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", FinancialID) Or DTInvoice.Text < Clsmain.GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", FinancialID) Then
+            MessageBox.Show(Clsmain.GetMsg("DateNotInYearN"), Clsmain.GetMsg("HeaderRepN"))
             DTInvoice.Focus()
             Validations = False
             Exit Function
         End If
         If CmbCostCenter.Visible Then
             If CmbCostCenter.Text = "" Then
-                MessageBox.Show(GetMsg("SelectCostCenter"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("SelectCostCenter"), Clsmain.GetMsg("HeaderRepN"))
                 CmbCostCenter.Focus()
                 Validations = False
                 Exit Function
@@ -69,9 +69,9 @@ Partial Public Class FrmDiscountVouchers
         If TxtEntryNo.ReadOnly = False Then
             ' The duplicate check runs only while the entry number can be edited. The number must
             ' have no existing FrmValueVoucher 2 voucher in this branch and financial year.
-            If GetCount9("AllVouchers", "FrmValueVoucher", 2, "BranchID", BranchID, "FinancialID", FinancialID, "VoucherCode", TxtEntryNo.Text) = "0" Then
+            If Clsmain.GetCount9("AllVouchers", "FrmValueVoucher", 2, "BranchID", BranchID, "FinancialID", FinancialID, "VoucherCode", TxtEntryNo.Text) = "0" Then
             Else
-                MessageBox.Show(GetMsg("NoFoundDocN"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("NoFoundDocN"), Clsmain.GetMsg("HeaderRepN"))
                 TxtEntryNo.Focus()
                 Validations = False
                 Exit Function
@@ -86,7 +86,7 @@ Partial Public Class FrmDiscountVouchers
     End Sub
     Private Sub BTNUNDORECORD()
         Dim B As String
-        B = MessageBox.Show(GetMsg("UndoDocNo"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        B = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
         ' Undo resets X, turns the buttons back on and shows the last record.
         If B = vbYes Then
             X = False
@@ -150,11 +150,11 @@ Partial Public Class FrmDiscountVouchers
 
             Frmview.Show()
 
-            UpdateCopayVoNo(TxtEntryNo.Text, BranchID, "2")
+            Clsmain.UpdateCopayVoNo(TxtEntryNo.Text, BranchID, "2")
             BtnPrint.Enabled = True
             ' Without permission 791, the print button stays disabled once the copy count is above
             ' zero.
-            If HasPermission(PermissionString, 791) = False Then
+            If ClsPer.HasPermission(PermissionString, 791) = False Then
                 If Val(LblCopyNo.Text) > 0 Then
                     BtnPrint.Enabled = False
                 End If
@@ -310,7 +310,7 @@ Partial Public Class FrmDiscountVouchers
                 Dim Sa As String
                 ' While saving is possible, the salesman defaults to the one on the customer
                 ' record, or to 0 when that is blank.
-                Sa = GetEnter8("ProviderCustomers", "SalemanID", "BranchID", BranchID, "AccID", TxtAccountNo.Text, "FrmValueCust", 0)
+                Sa = Clsmain.GetEnter8("ProviderCustomers", "SalemanID", "BranchID", BranchID, "AccID", TxtAccountNo.Text, "FrmValueCust", 0)
                 If Sa = "" Then
                     CmbNameSalesman.SelectedValue = 0
                 Else
@@ -330,10 +330,10 @@ Partial Public Class FrmDiscountVouchers
             If currentLanguage = "ar-Sa" Then
                 ' The amount in words is rebuilt on every change. Languages other than these two
                 ' leave it unchanged.
-                LblLetterAmount.Text = tafketArb(Val(TxtNet.Text), CurrName, PartCurr)
+                LblLetterAmount.Text = Clsmain.tafketArb(Val(TxtNet.Text), CurrName, PartCurr)
 
             ElseIf currentLanguage = "en-Us" Then
-                LblLetterAmount.Text = tafketEng(Val(TxtNet.Text), CurrName, PartCurr)
+                LblLetterAmount.Text = Clsmain.tafketEng(Val(TxtNet.Text), CurrName, PartCurr)
             End If
         Catch ex As Exception
 
@@ -545,7 +545,7 @@ Partial Public Class FrmDiscountVouchers
             ' For the account stored in MainAccCompany under AccountValue "19", a second query's
             ' rows are appended to Tb1 without clearing it. That query lists every FrmValue 9
             ' invoice with PayType 0 in the branch and year, for any account.
-            If AccID = GetEnter4("MainAccCompany", "AccountID", "AccountValue", "19") Then
+            If AccID = Clsmain.GetEnter4("MainAccCompany", "AccountID", "AccountValue", "19") Then
                 Dim PP11 As String = "isnull((Select sum(VoucherAmount) from ViewAllVouchers_VouchersDetails where  ViewAllVouchers_VouchersDetails.InvoiceNo=ViewAllInvoice.InvoiceID and FrmValueVoucher=2 and ViewAllVouchers_VouchersDetails.BranchID=ViewAllInvoice.BranchID and ViewAllVouchers_VouchersDetails.FinancialID=ViewAllInvoice.FinancialID And ViewAllVouchers_VouchersDetails.TypeDoc=1),0)"
                 Dim PP12 As String = "isnull((Select sum(VoucherAmount) from ViewAllVouchers_VouchersDetails where  ViewAllVouchers_VouchersDetails.InvoiceNo=ViewAllInvoice.InvoiceID and FrmValueVoucher=1 and ViewAllVouchers_VouchersDetails.BranchID=ViewAllInvoice.BranchID and ViewAllVouchers_VouchersDetails.FinancialID=ViewAllInvoice.FinancialID),0)"
                 Dim PP13 As String = "isnull((Select sum(NetInv) from AllInvoices where  AllInvoices.ReturnInvoiceID=ViewAllInvoice.InvoiceID and FrmValue=10 and AllInvoices.BranchID=ViewAllInvoice.BranchID and AllInvoices.FinancialID=ViewAllInvoice.FinancialID and AllInvoices.PayType =0),0)"

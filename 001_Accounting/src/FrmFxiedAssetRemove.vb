@@ -454,7 +454,7 @@ Public Class FrmFxiedAssetRemove
             e.Handled = True
         End If
     End Sub
-    Private Sub TxtAccountNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TxtAccountNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtAccountNo.KeyPress
         If Not Asc(e.KeyChar) = 8 Then
             e.Handled = True
         Else

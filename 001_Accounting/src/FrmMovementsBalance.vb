@@ -8,7 +8,7 @@ Public Class FrmMovementsBalance
     Private Tb1 As New DataTable
     Private Ad1 As SqlDataAdapter
     Private cmd1 As SqlCommandBuilder
-    Private D As String
+    Private D As Int32
     Private DL As String
     Private DE As String
     Private Add As String
@@ -290,7 +290,7 @@ Public Class FrmMovementsBalance
         Catch ex As Exception
         End Try
     End Function
-    Private Sub DGVINVOICE_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DGVINVOICE_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGVINVOICE.DataError
         Try
 
         Catch ex As Exception

@@ -39,11 +39,11 @@ Partial Public Class FrmMovementsEntry
             ' Only "ar-Sa" and "en-Us" fill these lists. Any other language leaves them empty and
             ' unflipped.
             If currentLanguage = "ar-Sa" Then
-                Call FILLCOMBOBOXORDER6("MainDataDefault", "MDDName", "MDDValueNo", "MDDFrmValue", "5", CmbGaidType)
-                Call FILLCOMBOBOX6("MainData", "MName", "MDCode", "MFrmValue", "5", CostCenter)
+                Call Clsmain.FILLCOMBOBOXORDER6("MainDataDefault", "MDDName", "MDDValueNo", "MDDFrmValue", "5", CmbGaidType)
+                Call Clsmain.FILLCOMBOBOX6("MainData", "MName", "MDCode", "MFrmValue", "5", CostCenter)
             ElseIf currentLanguage = "en-Us" Then
-                Call FILLCOMBOBOXORDER6("MainDataDefault", "MDDNameEng", "MDDValueNo", "MDDFrmValue", "5", CmbGaidType)
-                Call FILLCOMBOBOX6("MainData", "MNameEng", "MDCode", "MFrmValue", "5", CostCenter)
+                Call Clsmain.FILLCOMBOBOXORDER6("MainDataDefault", "MDDNameEng", "MDDValueNo", "MDDFrmValue", "5", CmbGaidType)
+                Call Clsmain.FILLCOMBOBOX6("MainData", "MNameEng", "MDCode", "MFrmValue", "5", CostCenter)
                 Call flipflop()
             End If
 
@@ -60,11 +60,11 @@ Partial Public Class FrmMovementsEntry
 
     Sub FillAccount()
         If currentLanguage = "ar-Sa" Then
-            FILLCOMBOBOX10("ViewChartOfAccount", "AccName", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, AccountName) ' Ar
-            FILLCOMBOBOX10("ViewChartOfAccount", "AccName", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, CmbAccountName)
+            Clsmain.FILLCOMBOBOX10("ViewChartOfAccount", "AccName", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, AccountName) ' Ar
+            Clsmain.FILLCOMBOBOX10("ViewChartOfAccount", "AccName", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, CmbAccountName)
         ElseIf currentLanguage = "en-Us" Then
-            FILLCOMBOBOX10("ViewChartOfAccount", "AccNameEng", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, AccountName)
-            FILLCOMBOBOX10("ViewChartOfAccount", "AccNameEng", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, CmbAccountName)
+            Clsmain.FILLCOMBOBOX10("ViewChartOfAccount", "AccNameEng", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, AccountName)
+            Clsmain.FILLCOMBOBOX10("ViewChartOfAccount", "AccNameEng", "AccID", "MainOrSub", "1", "BranchID", BranchID, "FinancialID", FinancialID, CmbAccountName)
         End If
     End Sub
 
@@ -109,17 +109,17 @@ Partial Public Class FrmMovementsEntry
             Dim clscolor As New ColorConverter
             ' The colour name comes from SettingColor row 14. A name that cannot be converted is
             ' swallowed and the default colour stays.
-            BackColor = clscolor.ConvertFromString(GetEnter4("SettingColor", "NameColor", "ID", "14"))
+            BackColor = clscolor.ConvertFromString(Clsmain.GetEnter4("SettingColor", "NameColor", "ID", "14"))
         Catch ex As Exception
         End Try
     End Sub
     Private Sub FrmMovementsEntry_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
         ' Both permission strings must be loaded before BTNENABLEDTRUE, because it calls
         ' SetThisFormPermissions.
-        PermissionString = GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
-        PermissionStringAcc = GetEnter6("UserDataPermission", "PermssisonStringAcc", "UserID", UserLoginID, "BranchID", BranchID)
+        PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        PermissionStringAcc = Clsmain.GetEnter6("UserDataPermission", "PermssisonStringAcc", "UserID", UserLoginID, "BranchID", BranchID)
         BTNENABLEDTRUE()
-        FILLCOMBOBOXUSER6("MoveGaid", "MoveCode", "MoveID", "BranchID", BranchID, LisNo, DocNoR, PermissionString)
+        Clsmain.FILLCOMBOBOXUSER6("MoveGaid", "MoveCode", "MoveID", "BranchID", BranchID, LisNo, DocNoR, PermissionString)
 
         ' DocNoR is set through GetTypeAddj before the form is shown. The entry opens only when
         ' the list accepts that text and yields an ID. Otherwise a message is shown and the last
@@ -130,7 +130,7 @@ Partial Public Class FrmMovementsEntry
             If LisNo.Text.ToString = DocNoR.ToString And Not TxtID.Text = "" Then
                 GetInvoiceShow()
             Else
-                MessageBox.Show(GetMsg("NotShowInvoie"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("NotShowInvoie"), Clsmain.GetMsg("HeaderRepN"))
                 BTNLASTRECORD()
             End If
         Else
@@ -206,10 +206,10 @@ Partial Public Class FrmMovementsEntry
                 TxtTime.Text = dr.Item("TimeGa").ToString
 
                 CmbGaidType.SelectedValue = dr.Item("MoveGaidType").ToString
-                TxtDebitNet.Text = GetDis(Val(dr.Item("DebitGaid").ToString))
-                TxtCreditNet.Text = GetDis(Val(dr.Item("CreditGaid").ToString))
+                TxtDebitNet.Text = Clsmain.GetDis(Val(dr.Item("DebitGaid").ToString))
+                TxtCreditNet.Text = Clsmain.GetDis(Val(dr.Item("CreditGaid").ToString))
                 ' Rounded to three decimals, so debit 100.5 and credit 40.25 give 60.25.
-                TxtDifBalance.Text = GetDis(Math.Round(Val(dr.Item("DebitGaid").ToString) - Val(dr.Item("CreditGaid").ToString), 3))
+                TxtDifBalance.Text = Clsmain.GetDis(Math.Round(Val(dr.Item("DebitGaid").ToString) - Val(dr.Item("CreditGaid").ToString), 3))
                 ' The stored Done value is converted from its string form to the check state.
                 ChPost.Checked = dr.Item("Done").ToString
                 UserOldNo = dr.Item("UserID").ToString
@@ -282,7 +282,7 @@ Partial Public Class FrmMovementsEntry
             ' One-based for display, so index 4 of 10 items reads as 5 of 10. With no selection it
             ' shows 0.
             Dim Position As Integer = LisNo.SelectedIndex + 1
-            RECORDSLABEL.Text = GetMsg("FromN") & Position.ToString & GetMsg("ToN") & count.ToString
+            RECORDSLABEL.Text = Clsmain.GetMsg("FromN") & Position.ToString & Clsmain.GetMsg("ToN") & count.ToString
             ' These flags disable First and Previous on the first item and Next and Last on the
             ' last. This keeps the navigation buttons from moving the index out of range.
             If LisNo.SelectedIndex > 0 Then
@@ -366,7 +366,7 @@ Partial Public Class FrmMovementsEntry
 
                     Dim v As String
 
-                    v = MessageBox.Show(GetMsg("DeleteAccN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                    v = MessageBox.Show(Clsmain.GetMsg("DeleteAccN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
 
                     If v = vbYes Then
 
@@ -382,9 +382,9 @@ Partial Public Class FrmMovementsEntry
                     TxtIDDe.Text = DGVINVOICE.CurrentRow.Cells("ID").Value.ToString
 
                     If currentLanguage = "ar-Sa" Then
-                        CmbAccountName.Text = GetEnter4("TreeAccount", "AccName", "AccID", DGVINVOICE.CurrentRow.Cells("AccID").Value.ToString)
+                        CmbAccountName.Text = Clsmain.GetEnter4("TreeAccount", "AccName", "AccID", DGVINVOICE.CurrentRow.Cells("AccID").Value.ToString)
                     ElseIf currentLanguage = "en-Us" Then
-                        CmbAccountName.Text = GetEnter4("TreeAccount", "AccNameEng", "AccID", DGVINVOICE.CurrentRow.Cells("AccID").Value.ToString)
+                        CmbAccountName.Text = Clsmain.GetEnter4("TreeAccount", "AccNameEng", "AccID", DGVINVOICE.CurrentRow.Cells("AccID").Value.ToString)
                     End If
 
 
@@ -545,20 +545,20 @@ Partial Public Class FrmMovementsEntry
             ' and colours.
             If Not TxtEntryNo.Text = "" Then
                 If ChPost.Checked = True Then
-                    Me.Text = GetMsg("VochersGaid") & " | " & GetMsg("PostGaid") & " | " & GetMsg("UserName") & " : " & GetEnter4("UsersData", "UserName", "UserID", UserIDR)
+                    Me.Text = Clsmain.GetMsg("VochersGaid") & " | " & Clsmain.GetMsg("PostGaid") & " | " & Clsmain.GetMsg("UserName") & " : " & Clsmain.GetEnter4("UsersData", "UserName", "UserID", UserIDR)
                     ' The button offers the opposite action. A posted entry shows "NoPost" with
                     ' the unlock icon.
-                    BTNPOST.Text = GetMsg("NoPost")
+                    BTNPOST.Text = Clsmain.GetMsg("NoPost")
                     BTNPOST.Image = My.Resources.unlock_32x32
                     LblPost.BackColor = Color.Green
-                    LblPost.Text = GetMsg("Done")
+                    LblPost.Text = Clsmain.GetMsg("Done")
                     POST.Image = My.Resources.lock_32x32
                 Else
-                    Me.Text = GetMsg("VochersGaid") & " | " & GetMsg("NoPostGaid") & " | " & GetMsg("UserName") & " : " & GetEnter4("UsersData", "UserName", "UserID", UserIDR)
-                    BTNPOST.Text = GetMsg("Post")
+                    Me.Text = Clsmain.GetMsg("VochersGaid") & " | " & Clsmain.GetMsg("NoPostGaid") & " | " & Clsmain.GetMsg("UserName") & " : " & Clsmain.GetEnter4("UsersData", "UserName", "UserID", UserIDR)
+                    BTNPOST.Text = Clsmain.GetMsg("Post")
                     BTNPOST.Image = My.Resources.lock_32x32
                     LblPost.BackColor = Color.Red
-                    LblPost.Text = GetMsg("NotDone")
+                    LblPost.Text = Clsmain.GetMsg("NotDone")
                     POST.Image = My.Resources.unlock_32x32
                 End If
 

@@ -8,27 +8,27 @@ Partial Public Class FrmMovementsEntry
       ' matches the interface language; an empty lookup result counts as not found. Other language
       ' values skip this lookup.
       If CmbAccountName.SelectedValue Is Nothing Then
-        MessageBox.Show(GetMsg("NotAccNoN"), GetMsg("HeaderRepN"))
+        MessageBox.Show(Clsmain.GetMsg("NotAccNoN"), Clsmain.GetMsg("HeaderRepN"))
         CmbAccountName.Focus()
         ValidationsData = False
         Exit Function
       ElseIf currentLanguage = "ar-Sa" Then
         If Clsmain.GetEnter4("TreeAccount", "AccID", "AccName", CmbAccountName.Text) = "" Then
-          MessageBox.Show(GetMsg("NotAccNoN"), GetMsg("HeaderRepN"))
+          MessageBox.Show(Clsmain.GetMsg("NotAccNoN"), Clsmain.GetMsg("HeaderRepN"))
           CmbAccountName.Focus()
           ValidationsData = False
           Exit Function
         End If
       ElseIf currentLanguage = "en-Us" Then
         If Clsmain.GetEnter4("TreeAccount", "AccID", "AccNameEng", CmbAccountName.Text) = "" Then
-          MessageBox.Show(GetMsg("NotAccNoN"), GetMsg("HeaderRepN"))
+          MessageBox.Show(Clsmain.GetMsg("NotAccNoN"), Clsmain.GetMsg("HeaderRepN"))
           CmbAccountName.Focus()
           ValidationsData = False
           Exit Function
         End If
       End If
       If CmbAccountName.Text.Trim = "" Then
-        MessageBox.Show(GetMsg("TxtAccountNameN"), GetMsg("HeaderRepN"))
+        MessageBox.Show(Clsmain.GetMsg("TxtAccountNameN"), Clsmain.GetMsg("HeaderRepN"))
         CmbAccountName.Focus()
         ValidationsData = False
         Exit Function
@@ -36,7 +36,7 @@ Partial Public Class FrmMovementsEntry
       ' Val reads blank or non-numeric text as 0, so an empty field counts as zero. Only a line
       ' with both sides zero is rejected here; the Leave handlers keep the other side at zero.
       If Val(TxtDebit.Text) = 0 And Val(TxtCredit.Text) = 0 Then
-        MessageBox.Show(GetMsg("DebitCreditAmountN"), GetMsg("HeaderRepN"))
+        MessageBox.Show(Clsmain.GetMsg("DebitCreditAmountN"), Clsmain.GetMsg("HeaderRepN"))
         TxtCredit.Focus()
         ValidationsData = False
         Exit Function
@@ -46,7 +46,7 @@ Partial Public Class FrmMovementsEntry
       ' fixed-width format for the order to hold.
       If DTDocNo.Text > Clsmain.GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", FinancialID) _
         Or DTDocNo.Text < Clsmain.GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", FinancialID) Then
-        MessageBox.Show(GetMsg("DateNotInYearN"), GetMsg("HeaderRepN"))
+        MessageBox.Show(Clsmain.GetMsg("DateNotInYearN"), Clsmain.GetMsg("HeaderRepN"))
         DTDocNo.Focus()
         ValidationsData = False
         Exit Function
@@ -453,7 +453,7 @@ Partial Public Class FrmMovementsEntry
 
         TxtBalance.PasswordChar = ""
         TxtAccountNo.Text = CmbAccountName.SelectedValue
-        If GetBalanceAcc(TxtAccountNo.Text, PermissionStringAcc) = True Then TxtBalance.PasswordChar = "*"
+        If Clsmain.GetBalanceAcc(TxtAccountNo.Text, PermissionStringAcc) = True Then TxtBalance.PasswordChar = "*"
         TxtBalance.Text = Clsmain.GetDis(Val(Clsmain.GetBalanceCurrent(TxtAccountNo.Text)))
       End If
     Catch ex As Exception
@@ -483,7 +483,7 @@ Partial Public Class FrmMovementsEntry
   Private Sub TxtEntryNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtEntryNo.TextChanged
   End Sub
 
-  Private Sub DTInvoice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+  Private Sub DTInvoice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DTInvoice.KeyDown
     If e.KeyCode = Keys.Enter Then
       e.SuppressKeyPress = True
     End If

@@ -12,11 +12,11 @@ Partial Public Class FrmPaymentVouchers
 
         ' Both permission strings must be loaded before BTNENABLEDTRUE, which applies them through
         ' SetThisFormPermissions.
-        PermissionString = GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
-        PermissionStringAcc = GetEnter6("UserDataPermission", "PermssisonStringAcc", "UserID", UserLoginID, "BranchID", BranchID)
+        PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
+        PermissionStringAcc = Clsmain.GetEnter6("UserDataPermission", "PermssisonStringAcc", "UserID", UserLoginID, "BranchID", BranchID)
 
         BTNENABLEDTRUE()
-        FILLCOMBOBOXVOUVHAERSUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "0", LisNo,
+        Clsmain.FILLCOMBOBOXVOUVHAERSUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "0", LisNo,
                                    DocNoR, PermissionString)
 
 
@@ -30,7 +30,7 @@ Partial Public Class FrmPaymentVouchers
             If LisNo.Text.ToString() = DocNoR.ToString() And TxtID.Text <> "" Then
                 GetInvoiceShow()
             Else
-                MessageBox.Show(GetMsg("NotShowInvoie"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("NotShowInvoie"), Clsmain.GetMsg("HeaderRepN"))
                 BTNLASTRECORD()
             End If
 
@@ -63,16 +63,16 @@ Partial Public Class FrmPaymentVouchers
 
 
     Private Sub SetThisFormPermissions()
-        BtnNew.Enabled = HasPermission(PermissionString, 207)
-        BtnEdit.Enabled = HasPermission(PermissionString, 208)
-        BtnDelete.Enabled = HasPermission(PermissionString, 209)
-        BtnPrint.Enabled = HasPermission(PermissionString, 210)
-        BtnArchive.Enabled = HasPermission(PermissionString, 698)
-        BtnFind.Enabled = HasPermission(PermissionString, 77)
+        BtnNew.Enabled = ClsPer.HasPermission(PermissionString, 207)
+        BtnEdit.Enabled = ClsPer.HasPermission(PermissionString, 208)
+        BtnDelete.Enabled = ClsPer.HasPermission(PermissionString, 209)
+        BtnPrint.Enabled = ClsPer.HasPermission(PermissionString, 210)
+        BtnArchive.Enabled = ClsPer.HasPermission(PermissionString, 698)
+        BtnFind.Enabled = ClsPer.HasPermission(PermissionString, 77)
 
         ' Without permission 789, a voucher that has been printed at least once cannot be printed
         ' again.
-        If HasPermission(PermissionString, 789) = False Then
+        If ClsPer.HasPermission(PermissionString, 789) = False Then
             If Val(LblCopyNo.Text) > 0 Then
 
                 BtnPrint.Enabled = False
@@ -223,7 +223,7 @@ Partial Public Class FrmPaymentVouchers
 
             ' Unmasked first, because the previous voucher's account may have been masked.
             TxtBalanceFrom.PasswordChar = ""
-            TxtBalanceFrom.Text = GetDis(Val(GetBalanceCurrent(TxtAccountNo.Text)))
+            TxtBalanceFrom.Text = Clsmain.GetDis(Val(Clsmain.GetBalanceCurrent(TxtAccountNo.Text)))
             ' The balance is masked when Clsmain.GetBalanceAcc returns True for this account and
             ' the user's account permissions.
             If Clsmain.GetBalanceAcc(TxtAccountNo.Text, PermissionStringAcc) = True Then
@@ -315,7 +315,7 @@ Partial Public Class FrmPaymentVouchers
             row = LisNo.Items.Count
             ' SelectedIndex is zero-based. For example, index 0 of 5 items shows position 1 of 5.
             Rnum = LisNo.SelectedIndex + 1
-            RECORDSLABEL.Text = GetMsg("FromN") + Rnum.ToString + GetMsg("ToN") + row.ToString
+            RECORDSLABEL.Text = Clsmain.GetMsg("FromN") + Rnum.ToString + Clsmain.GetMsg("ToN") + row.ToString
 
             ' First and Previous are enabled only when not on the first item. Next and Last are
             ' enabled only when not on the last item.
@@ -494,12 +494,12 @@ Partial Public Class FrmPaymentVouchers
         g.GetValType("")
 
         ' Permission 699 governs whether the entry code stays editable.
-        If HasPermission(PermissionString, 699) = True = "False" Then
+        If ClsPer.HasPermission(PermissionString, 699) = True = "False" Then
             TxtEntryNo.ReadOnly = True
         End If
 
         ' Changing the voucher date needs permission 700.
-        DTInvoice.Enabled = HasPermission(PermissionString, 700)
+        DTInvoice.Enabled = ClsPer.HasPermission(PermissionString, 700)
 
         TxtTime.Enabled = False
         Panel1.Enabled = True
@@ -574,7 +574,7 @@ Partial Public Class FrmPaymentVouchers
         ' PostDayNo days. The comparison is between strings, so it holds only while both sides
         ' keep a fixed-width year, month, day order. For example, with PostDayNo = 30, edit and
         ' delete stay on through day 30 and go off from day 31.
-        Dim Date2 As String = Format(DateAdd(DateInterval.Day, CInt(PostDayNo), DTInvoice.Text), "yyy/MM/dd")
+        Dim Date2 As String = Format(DateAdd(DateInterval.Day, CInt(PostDayNo), CDate(DTInvoice.Text)), "yyy/MM/dd")
         If Date1 > Date2 Then
             BtnEdit.Enabled = False
             BtnDelete.Enabled = False
@@ -583,8 +583,8 @@ Partial Public Class FrmPaymentVouchers
 
         ' Without permission 342, a voucher already posted to the journal under document type 14
         ' cannot be edited or deleted. With it, only the date deadline applies.
-        If HasPermission(PermissionString, 342) = False Then
-            If DocmentPost(BranchID, FinancialID, TxtEntryNo.Text, 14) <> 0 Then
+        If ClsPer.HasPermission(PermissionString, 342) = False Then
+            If Clsmain.DocmentPost(BranchID, FinancialID, TxtEntryNo.Text, 14) <> 0 Then
                 BtnEdit.Enabled = False
                 BtnDelete.Enabled = False
             End If
@@ -593,13 +593,13 @@ Partial Public Class FrmPaymentVouchers
         ' The security label follows the button states left above, in this order. Deletable is the
         ' lowest level, editable only is the middle level, and neither is the highest.
         If BtnDelete.Enabled = True Then
-            LblSecurityInNo.Text = GetMsg("LewSe")
+            LblSecurityInNo.Text = Clsmain.GetMsg("LewSe")
             LblSecurityInNo.BackColor = Color.Pink
         ElseIf BtnEdit.Enabled = True Then
-            LblSecurityInNo.Text = GetMsg("MidSe")
+            LblSecurityInNo.Text = Clsmain.GetMsg("MidSe")
             LblSecurityInNo.BackColor = Color.Khaki
         Else
-            LblSecurityInNo.Text = GetMsg("HiSe")
+            LblSecurityInNo.Text = Clsmain.GetMsg("HiSe")
             LblSecurityInNo.BackColor = Color.GreenYellow
         End If
     End Sub
@@ -610,15 +610,15 @@ Partial Public Class FrmPaymentVouchers
             If TxtEntryNo.Text <> "" Then
 
 
-                GPost = DocmentPost(BranchID, FinancialID, TxtEntryNo.Text, 14)
+                GPost = Clsmain.DocmentPost(BranchID, FinancialID, TxtEntryNo.Text, 14)
                 If GPost <> 0 Then
                     ' The title shows the journal number when the voucher is posted, and the user
                     ' who created the voucher.
-                    Me.Text = GetMsg("VochersPayment") & " | " & GetMsg("PostVochers") & " : " & GPost & " | " & GetMsg("UserName") & " : " & GetEnter4("UsersData", "UserName", "UserID", UserIDR)
+                    Me.Text = Clsmain.GetMsg("VochersPayment") & " | " & Clsmain.GetMsg("PostVochers") & " : " & GPost & " | " & Clsmain.GetMsg("UserName") & " : " & Clsmain.GetEnter4("UsersData", "UserName", "UserID", UserIDR)
                     BtnBrowseGaid.Enabled = True
                 Else
 
-                    Me.Text = GetMsg("VochersPayment") & " | " & GetMsg("NotPostVochers") & " | " & GetMsg("UserName") & " : " & GetEnter4("UsersData", "UserName", "UserID", UserIDR)
+                    Me.Text = Clsmain.GetMsg("VochersPayment") & " | " & Clsmain.GetMsg("NotPostVochers") & " | " & Clsmain.GetMsg("UserName") & " : " & Clsmain.GetEnter4("UsersData", "UserName", "UserID", UserIDR)
                     BtnBrowseGaid.Enabled = False
 
                 End If
@@ -642,8 +642,8 @@ Partial Public Class FrmPaymentVouchers
 
             ' The ID comes from all vouchers. The entry code is scoped to branch, financial year
             ' and FrmValueVoucher 0, the same filter used for the list.
-            TxtID.Text = MaxRecord2("AllVouchers", "VoucherID")
-            TxtEntryNo.Text = MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 0)
+            TxtID.Text = Clsmain.MaxRecord2("AllVouchers", "VoucherID")
+            TxtEntryNo.Text = Clsmain.MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", 0)
             TxtEntryNo.ReadOnly = False
 
             TxtTime.Text = Format(Now, "HH:mm")
@@ -720,11 +720,11 @@ Partial Public Class FrmPaymentVouchers
 
     Private Sub DELETERECORDmESSGE()
         If TxtID.Text <> "" Then
-            Dim Mass As String = MessageBox.Show(GetMsg("DeleteDocN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim Mass As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
             If Mass = vbYes Then
                 ' Users without permission 581 must also confirm with a PIN. A result of 0 cancels
                 ' the delete.
-                If HasPermission(PermissionString, 581) = False Then
+                If ClsPer.HasPermission(PermissionString, 581) = False Then
                     Dim FrmConfimPasswordPIN As New Classes.FrmConfimPasswordPIN
                     FrmConfimPasswordPIN.ShowDialog()
                     If FrmConfimPasswordPIN.P = 0 Then
@@ -739,7 +739,7 @@ Partial Public Class FrmPaymentVouchers
             End If
 
         Else
-            MessageBox.Show(GetMsg("SelectDeleteDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectDeleteDocN"), Clsmain.GetMsg("HeaderRepN"))
 
         End If
     End Sub
@@ -779,7 +779,7 @@ Partial Public Class FrmPaymentVouchers
             cmd1.Parameters(0).Value = CInt(TxtID.Text)
             rows = cmd1.ExecuteNonQuery()
 
-            Dim GetM As String = GetEnter10("ViewMovementsEntry", "MoveID", "DocNo", TxtEntryNo.Text, "BranchID", BranchID, "FinancialID", FinancialID, "GaneralType", 14).ToString
+            Dim GetM As String = Clsmain.GetEnter10("ViewMovementsEntry", "MoveID", "DocNo", TxtEntryNo.Text, "BranchID", BranchID, "FinancialID", FinancialID, "GaneralType", 14).ToString
 
             If GetM <> "" Then
 
@@ -787,7 +787,7 @@ Partial Public Class FrmPaymentVouchers
                 ' When GetCountGaid returns "0", the whole journal move is deleted by MoveID.
                 ' Otherwise only the lines for this voucher number and type 14 are removed, and
                 ' the rest of the move stays.
-                If GetCountGaid(GetM, BranchID, FinancialID, TxtEntryNo.Text, 14) = "0" Then
+                If Clsmain.GetCountGaid(GetM, BranchID, FinancialID, TxtEntryNo.Text, 14) = "0" Then
 
                     cmd1.Parameters.Clear()
 
@@ -822,14 +822,14 @@ Partial Public Class FrmPaymentVouchers
             ' Everything after Commit runs outside the transaction. The balance update, the
             ' deletion log and the list reload are not undone by the rollback below.
             tran1.Commit()
-            UPDATERECORDGAIDDEBITORCREDIT(GetM)
+            Clsmain.UPDATERECORDGAIDDEBITORCREDIT(GetM)
 
-            SaveAllTransferDoc("حذف سند صرف", 32, 2, TxtEntryNo.Text, BranchID, GetDisNo(TxtNet.Text), 0, 2, 0, DTInvoice.Text, "")
+            Clsmain.SaveAllTransferDoc("حذف سند صرف", 32, 2, TxtEntryNo.Text, BranchID, Clsmain.GetDisNo(TxtNet.Text), 0, 2, 0, DTInvoice.Text, "")
 
 
             ' The list is rebuilt with no target document, then the last voucher is shown in place
             ' of the deleted one.
-            FILLCOMBOBOXVOUVHAERSUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "0", LisNo, "", PermissionString)
+            Clsmain.FILLCOMBOBOXVOUVHAERSUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "0", LisNo, "", PermissionString)
 
             BTNLASTRECORD()
             Beep()

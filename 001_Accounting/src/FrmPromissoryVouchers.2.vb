@@ -205,15 +205,15 @@ Partial Public Class FrmPromissoryVouchers
         End If
     End Sub
     Private Sub SetThisFormPermissions()
-        BtnNew.Enabled = HasPermission(PermissionString, 680)
-        BtnEdit.Enabled = HasPermission(PermissionString, 681)
-        BtnDelete.Enabled = HasPermission(PermissionString, 682)
-        BtnPrint.Enabled = HasPermission(PermissionString, 683)
-        BtnArchive.Enabled = HasPermission(PermissionString, 704)
-        BtnFind.Enabled = HasPermission(PermissionString, 684)
+        BtnNew.Enabled = ClsPer.HasPermission(PermissionString, 680)
+        BtnEdit.Enabled = ClsPer.HasPermission(PermissionString, 681)
+        BtnDelete.Enabled = ClsPer.HasPermission(PermissionString, 682)
+        BtnPrint.Enabled = ClsPer.HasPermission(PermissionString, 683)
+        BtnArchive.Enabled = ClsPer.HasPermission(PermissionString, 704)
+        BtnFind.Enabled = ClsPer.HasPermission(PermissionString, 684)
         ' Without permission 792, a voucher that has already been printed (PrintCopyNo > 0) cannot
         ' be printed again.
-        If HasPermission(PermissionString, 792) = False Then
+        If ClsPer.HasPermission(PermissionString, 792) = False Then
             If Val(LblCopyNo.Text) > 0 Then
                 BtnPrint.Enabled = False
             End If
@@ -288,8 +288,8 @@ Partial Public Class FrmPromissoryVouchers
     End Sub
     Function FromAccountBalance()
         Try
-            LblBalance.Text = Clsmain.GetDis(Val(GetBalanceCurrent(TxtAccountNo.Text)))
-            If GetBalanceAcc(TxtAccountNo.Text, PermissionStringAcc) = True Then
+            LblBalance.Text = Clsmain.GetDis(Val(Clsmain.GetBalanceCurrent(TxtAccountNo.Text)))
+            If Clsmain.GetBalanceAcc(TxtAccountNo.Text, PermissionStringAcc) = True Then
                 ' The balance is worked out first and then hidden with "***" when GetBalanceAcc
                 ' returns True for this user's account permissions.
                 LblBalance.Text = "***"

@@ -8,7 +8,7 @@ Partial Public Class FrmPromissoryVouchers
         ' The vbTab only separates "from" and the table name. An empty TxtID gives Val = 0, so
         ' this counts rows of VoucherID 0. Example: 5 grid rows with 2 paid gives paid 2 and
         ' unpaid 5 - 2 = 3.
-        LblPayCountNo.Text = Val(MaxAccount("Select Count(*) from" & vbTab & "AllVouchersDetails where VoucherID=" & Val(TxtID.Text) & " and PromissoryStats='True'"))
+        LblPayCountNo.Text = Val(Clsmain.MaxAccount("Select Count(*) from" & vbTab & "AllVouchersDetails where VoucherID=" & Val(TxtID.Text) & " and PromissoryStats='True'"))
         LblNotPayCountNo.Text = Val(LblCountNo.Text) - Val(LblPayCountNo.Text)
     End Sub
 
@@ -69,7 +69,7 @@ Partial Public Class FrmPromissoryVouchers
             B = Me.LisNo.SelectedIndex + 1
             ' The label shows the 1-based position and the total. Example: SelectedIndex 2 of 5
             ' items shows 3 and 5, with all four navigation buttons enabled.
-            Me.RECORDSLABEL.Text = GetMsg("FromN") & B.ToString & GetMsg("ToN") & I.ToString
+            Me.RECORDSLABEL.Text = Clsmain.GetMsg("FromN") & B.ToString & Clsmain.GetMsg("ToN") & I.ToString
             ' With nothing selected, SelectedIndex is -1, so First and Previous stay disabled.
             If Me.LisNo.SelectedIndex > 0 Then
                 Bac = True
@@ -180,10 +180,10 @@ Partial Public Class FrmPromissoryVouchers
         g.GetValType("")
         ' EnableTrueTextBox has just enabled every box, so these permission locks must come after
         ' it. Without 705 the entry number stays auto-assigned, and 706 controls the date picker.
-        If HasPermission(PermissionString, 705) = "False" Then
+        If ClsPer.HasPermission(PermissionString, 705) = "False" Then
             TxtEntryNo.ReadOnly = True
         End If
-        DTInvoice.Enabled = HasPermission(PermissionString, 706)
+        DTInvoice.Enabled = ClsPer.HasPermission(PermissionString, 706)
         TxtTime.Enabled = False
         DGVINVOICE.Columns.Item("VoucherAmount").ReadOnly = False
         DGVINVOICE.Columns.Item("CheckDate").ReadOnly = False
@@ -233,13 +233,13 @@ Partial Public Class FrmPromissoryVouchers
         LblGaidNo.Text = "0"
         ' The security label reflects the highest right still enabled: delete first, then edit.
         If BtnDelete.Enabled = True Then
-            LblSecurityInNo.Text = GetMsg("LewSe")
+            LblSecurityInNo.Text = Clsmain.GetMsg("LewSe")
             LblSecurityInNo.BackColor = Color.Pink
         ElseIf BtnEdit.Enabled = True Then
-            LblSecurityInNo.Text = GetMsg("MidSe")
+            LblSecurityInNo.Text = Clsmain.GetMsg("MidSe")
             LblSecurityInNo.BackColor = Color.Khaki
         Else
-            LblSecurityInNo.Text = GetMsg("HiSe")
+            LblSecurityInNo.Text = Clsmain.GetMsg("HiSe")
             LblSecurityInNo.BackColor = Color.GreenYellow
         End If
     End Sub
@@ -248,7 +248,7 @@ Partial Public Class FrmPromissoryVouchers
         Try
             ' The user name goes into the title only when an entry number exists.
             If TxtEntryNo.Text <> "" Then
-                Me.Text = GetMsg("PromissoryVouchers") & " | " & GetMsg("UserName") & " : " & GetEnter4("UsersData", "UserName", "UserID", UserIDR)
+                Me.Text = Clsmain.GetMsg("PromissoryVouchers") & " | " & Clsmain.GetMsg("UserName") & " : " & Clsmain.GetEnter4("UsersData", "UserName", "UserID", UserIDR)
             End If
             LblUserNo.Text = UserIDR
         Catch ex As Exception
@@ -263,8 +263,8 @@ Partial Public Class FrmPromissoryVouchers
             X = False
             CLEARDATA()
             Tb.Clear()
-            TxtID.Text = MaxRecord2("AllVouchers", "VoucherID")
-            TxtEntryNo.Text = MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", CStr(3))
+            TxtID.Text = Clsmain.MaxRecord2("AllVouchers", "VoucherID")
+            TxtEntryNo.Text = Clsmain.MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", CStr(3))
             TxtEntryNo.ReadOnly = False
             TxtTime.Text = Format(Now(), "HH:mm")
             DTInvoice.Text = Format(Now, "yyyy/MM/dd")
@@ -316,14 +316,14 @@ Partial Public Class FrmPromissoryVouchers
             ' FillGridAdju and CountInstallPayment must run first so the paid count belongs to
             ' this voucher. Any paid installment blocks deletion.
             If Val(LblPayCountNo.Text) <> 0 Then
-                MessageBox.Show(GetMsg("DeletePromissTransfer"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("DeletePromissTransfer"), Clsmain.GetMsg("HeaderRepN"))
                 Exit Sub
             End If
-            Dim Msgr As String = MessageBox.Show(GetMsg("DeleteDocN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim Msgr As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
             If Msgr = vbYes Then
                 ' Without permission 581 the PIN dialog must return a nonzero P, or the delete is
                 ' abandoned.
-                If HasPermission(PermissionString, 581) = "False" Then
+                If ClsPer.HasPermission(PermissionString, 581) = "False" Then
                     Dim Frm As New FrmConfimPasswordPIN()
                     Frm.ShowDialog()
                     If Frm.P = 0 Then
@@ -335,7 +335,7 @@ Partial Public Class FrmPromissoryVouchers
                 Exit Sub
             End If
         Else
-            MessageBox.Show(GetMsg("SelectDeleteDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectDeleteDocN"), Clsmain.GetMsg("HeaderRepN"))
         End If
     End Sub
 
@@ -365,9 +365,9 @@ Partial Public Class FrmPromissoryVouchers
             ' not decide whether the record is gone.
             tran.Commit()
 
-            SaveAllTransferDoc("حذف سند أمر", 217, 2, TxtEntryNo.Text, BranchID, GetDisNo(TxtNet.Text), 0, DGVINVOICE.Rows.Count, 0, DTInvoice.Text, "")
+            Clsmain.SaveAllTransferDoc("حذف سند أمر", 217, 2, TxtEntryNo.Text, BranchID, Clsmain.GetDisNo(TxtNet.Text), 0, DGVINVOICE.Rows.Count, 0, DTInvoice.Text, "")
 
-            FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "3", LisNo, "", PermissionString)
+            Clsmain.FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "3", LisNo, "", PermissionString)
 
             ' After a delete the view moves to the last remaining record.
             Call BTNLASTRECORD()
@@ -408,9 +408,9 @@ Partial Public Class FrmPromissoryVouchers
 ' The entry number is re-read only while it is read-only, so a number typed by a user holding
 ' permission 705 is kept.
 Back:
-                TxtID.Text = MaxRecord2("AllVouchers", "VoucherID")
+                TxtID.Text = Clsmain.MaxRecord2("AllVouchers", "VoucherID")
                 If TxtEntryNo.ReadOnly = True Then
-                    TxtEntryNo.Text = MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", CStr(3))
+                    TxtEntryNo.Text = Clsmain.MaxRecord8("AllVouchers", "VoucherCode", "BranchID", BranchID, "FinancialID", FinancialID, "FrmValueVoucher", CStr(3))
                 End If
             End If
             cmd.Parameters.Clear()
@@ -442,9 +442,9 @@ Back:
             ' The second date is converted from DTInvoice, and the converter used depends on
             ' whether CalnderID is 0.
             If CalnderID = 0 Then
-                cmd.Parameters(6).Value = ConvertDateCalendarH(DTInvoice.Text)
+                cmd.Parameters(6).Value = Clsmain.ConvertDateCalendarH(DTInvoice.Text)
             Else
-                cmd.Parameters(6).Value = ConvertDateCalendarG(DTInvoice.Text)
+                cmd.Parameters(6).Value = Clsmain.ConvertDateCalendarG(DTInvoice.Text)
             End If
             cmd.Parameters.Add("@DateVoucher ", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
             cmd.Parameters(7).Value = TxtTime.Text
@@ -455,7 +455,7 @@ Back:
             cmd.Parameters.Add("@Done", SqlDbType.Bit).Direction = ParameterDirection.Input
             cmd.Parameters(10).Value = 0
             cmd.Parameters.Add("@VoucherTotal", SqlDbType.Money).Direction = ParameterDirection.Input
-            cmd.Parameters(11).Value = GetDisNo(TxtNet.Text)
+            cmd.Parameters(11).Value = Clsmain.GetDisNo(TxtNet.Text)
             cmd.Parameters.Add("@RefDocNo", SqlDbType.NVarChar, 20).Direction = ParameterDirection.Input
             cmd.Parameters(12).Value = ""
             cmd.Parameters.Add("@RefDocDate", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
@@ -542,12 +542,12 @@ Back:
                 Call BTNENABLEDTRUE()
 
                 If X = False Then
-                    SaveAllTransfer("إضافة سند أمر", 217, 0, TxtEntryNo.Text, BranchID)
-                    FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "3", LisNo, TxtEntryNo.Text, PermissionString)
+                    Clsmain.SaveAllTransfer("إضافة سند أمر", 217, 0, TxtEntryNo.Text, BranchID)
+                    Clsmain.FILLCOMBOBOXUSER8("AllVouchers", "VoucherCode", "VoucherID", "BranchID", BranchID, "FrmValueVoucher", "3", LisNo, TxtEntryNo.Text, PermissionString)
                     Call BTNLASTRECORD()
                 Else
                     ' The edit log records before and after values: amount, row count and date.
-                    SaveAllTransferDoc("تعديل سند أمر", 217, 1, TxtEntryNo.Text, BranchID, GetDisNo(AmountBefer), GetDisNo(TxtNet.Text), RecordBefer, DGVINVOICE.Rows.Count, DateBefer, DTInvoice.Text)
+                    Clsmain.SaveAllTransferDoc("تعديل سند أمر", 217, 1, TxtEntryNo.Text, BranchID, Clsmain.GetDisNo(AmountBefer), Clsmain.GetDisNo(TxtNet.Text), RecordBefer, DGVINVOICE.Rows.Count, DateBefer, DTInvoice.Text)
                     LisNo.Text = TxtEntryNo.Text
                     Call ListNoShow()
                 End If

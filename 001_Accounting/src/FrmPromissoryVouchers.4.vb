@@ -48,7 +48,7 @@ Partial Public Class FrmPromissoryVouchers
             SmtpServer.Credentials = New System.Net.NetworkCredential(SendTo, Paswd)
             ' Port 587 with EnableSsl uses STARTTLS submission.
             SmtpServer.Port = 587
-            SmtpServer.Host = GetSMDT(SendTo)
+            SmtpServer.Host = Clsmain.GetSMDT(SendTo)
             SmtpServer.EnableSsl = True
             message.From = New MailAddress(SendTo, AddEmailA, System.Text.Encoding.UTF8)
             ' The message goes to the same account that sends it, using that account's login.
@@ -61,19 +61,19 @@ Partial Public Class FrmPromissoryVouchers
             End If
 
 
-            MsgSub += "<table border=1 bgcolor=oldlace   ><tr> <th align=Center  > اسم الفرع </th>" + "<th align=Center > " & GetEnter4("BranchsAndWarehouse", "BWBrWaName", "BWCode", ModAccounting.BranchID) & " </th></tr>"
+            MsgSub += "<table border=1 bgcolor=oldlace   ><tr> <th align=Center  > اسم الفرع </th>" + "<th align=Center > " & Clsmain.GetEnter4("BranchsAndWarehouse", "BWBrWaName", "BWCode", ModAccounting.BranchID) & " </th></tr>"
             MsgSub = MsgSub + "<tr><td align=Center> رقم السند </td>"
             MsgSub = MsgSub + "<td align=Center>" + TxtEntryNo.Text + "</td>"
             MsgSub = MsgSub + "<tr><td align=Center> تاريخ السند </td>"
             MsgSub = MsgSub + "<td align=Center>" + DTInvoice.Text + "  " + TxtTime.Text + "</td>"
             MsgSub = MsgSub + "<tr><td align=Center> اسم الحساب </td>"
-            MsgSub += "<td align=Center>" & GetEnter4("TreeAccount", "AccName", "AccID", TxtAccountNo.Text) & "</td>"
+            MsgSub += "<td align=Center>" & Clsmain.GetEnter4("TreeAccount", "AccName", "AccID", TxtAccountNo.Text) & "</td>"
 
 
             MsgSub = MsgSub + "<tr><td align=Center> التفاصيل </td>"
             MsgSub = MsgSub + "<td align=Center>" + TxtNote.Text + "</td>"
             MsgSub = MsgSub + "<tr><td align=Center> مبلغ السند </td>"
-            MsgSub += "<td align=Center>" & GetDis(Val(TxtNet.Text)) & "</td>"
+            MsgSub += "<td align=Center>" & Clsmain.GetDis(Val(TxtNet.Text)) & "</td>"
             MsgSub = MsgSub + "<tr><td align=Center> عدد الاقساط </td>"
             MsgSub = MsgSub + "<td align=Center>" & Val(TxtInstallNo.Text) & "</td>"
             MsgSub = MsgSub + "<tr><td align=Center> بداية الاستحقاق </td>"
@@ -103,28 +103,28 @@ Partial Public Class FrmPromissoryVouchers
             Dim MS As String = ""
             Dim MobileT As String = ""
             If X = False Then
-                MSType = GetEnter6("MainDataDefault", "TypeSMSAuto", "AddSMSAuto", "True", "MDDCode", Frm)
+                MSType = Clsmain.GetEnter6("MainDataDefault", "TypeSMSAuto", "AddSMSAuto", "True", "MDDCode", Frm)
             ElseIf X = True Then
-                MSType = GetEnter6("MainDataDefault", "TypeSMSAuto", "UpdateSMSAuto", "True", "MDDCode", Frm)
+                MSType = Clsmain.GetEnter6("MainDataDefault", "TypeSMSAuto", "UpdateSMSAuto", "True", "MDDCode", Frm)
             End If
 
             ' MSType 0 sends nothing, 1 sends to the customer's mobile in this branch, and 2 sends
             ' to the branch mobile. Any other value leaves MobileT empty, so nothing is sent.
             If Val(MSType) = 0 Then Exit Function
             If Val(MSType) = 1 Then
-                MobileT = GetEnter6("ProviderCustomers", "Mobile", "AccID", TxtAccountNo.Text, "BranchID", ModAccounting.BranchID)
+                MobileT = Clsmain.GetEnter6("ProviderCustomers", "Mobile", "AccID", TxtAccountNo.Text, "BranchID", ModAccounting.BranchID)
 
             ElseIf Val(MSType) = 2 Then
-                MobileT = GetEnter6("BranchsAndWarehouse", "BWMobile", "BWType", "0", "BWCode", ModAccounting.BranchID)
+                MobileT = Clsmain.GetEnter6("BranchsAndWarehouse", "BWMobile", "BWType", "0", "BWCode", ModAccounting.BranchID)
 
             End If
             If Not MobileT = "" Then
                 If X = False Then
-                    MS = "إضافة سند أمر :" & vbCrLf & GetEnter4("TreeAccount", "AccName", "AccID", TxtAccountNo.Text) & vbCrLf & " مبلغ السند " & TxtNet.Text & " " & ModAccounting.CurrCode & vbCrLf & " عدد الأقساط " & Val(TxtInstallNo.Text)
+                    MS = "إضافة سند أمر :" & vbCrLf & Clsmain.GetEnter4("TreeAccount", "AccName", "AccID", TxtAccountNo.Text) & vbCrLf & " مبلغ السند " & TxtNet.Text & " " & ModAccounting.CurrCode & vbCrLf & " عدد الأقساط " & Val(TxtInstallNo.Text)
                 ElseIf X = True Then
-                    MS = "تعديل سند أمر :" & vbCrLf & GetEnter4("TreeAccount", "AccName", "AccID", TxtAccountNo.Text) & vbCrLf & " مبلغ السند " & TxtNet.Text & " " & ModAccounting.CurrCode & vbCrLf & " عدد الأقساط " & Val(TxtInstallNo.Text)
+                    MS = "تعديل سند أمر :" & vbCrLf & Clsmain.GetEnter4("TreeAccount", "AccName", "AccID", TxtAccountNo.Text) & vbCrLf & " مبلغ السند " & TxtNet.Text & " " & ModAccounting.CurrCode & vbCrLf & " عدد الأقساط " & Val(TxtInstallNo.Text)
                 End If
-                Clsmain.SendMobile(CheckMobileCustomer(MobileT), MS, "C")
+                Clsmain.SendMobile(Clsmain.CheckMobileCustomer(MobileT), MS, "C")
             End If
         Catch ex As Exception
 
@@ -139,7 +139,7 @@ Partial Public Class FrmPromissoryVouchers
     End Sub
     Private Sub BTNEDITRECORD()
         If TxtEntryNo.Text = "" Then
-            MessageBox.Show(GetMsg("SelectEditDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectEditDocN"), Clsmain.GetMsg("HeaderRepN"))
             Exit Sub
         End If
         ' The grid and payment count must be refreshed before the check below. Editing is refused
@@ -148,10 +148,10 @@ Partial Public Class FrmPromissoryVouchers
         FillGridAdju()
         CountInstallPayment()
         If Not Val(LblPayCountNo.Text) = 0 Then
-            MessageBox.Show(GetMsg("DeletePromissTransfer"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("DeletePromissTransfer"), Clsmain.GetMsg("HeaderRepN"))
             Exit Sub
         End If
-        If Not HasPermission(PermissionString, 581) Then
+        If Not ClsPer.HasPermission(PermissionString, 581) Then
             ' Without permission 581, a PIN confirmation is required, and P = 0 cancels the edit.
             Dim frmConfirm As New Classes.FrmConfimPasswordPIN
             frmConfirm.ShowDialog()
@@ -171,15 +171,15 @@ Partial Public Class FrmPromissoryVouchers
     Public Function Validations() As Boolean
         Validations = True
         If Not IsNumeric(TxtEntryNo.Text) Then
-            MessageBox.Show(GetMsg("SelectDocNoN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SelectDocNoN"), Clsmain.GetMsg("HeaderRepN"))
             TxtEntryNo.Focus()
             Return False
         ElseIf TxtAccountNo.Text.Trim = "" Then
-            MessageBox.Show(GetMsg("TxtAccountNameN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("TxtAccountNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtAccountNo.Focus()
             Return False
         ElseIf Val(TxtNet.Text) <= 0 Then
-            MessageBox.Show(GetMsg("AddAmounDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("AddAmounDocN"), Clsmain.GetMsg("HeaderRepN"))
             TxtNet.Focus()
             Return False
         End If
@@ -190,9 +190,9 @@ Partial Public Class FrmPromissoryVouchers
             Return False
         Else
             '''''''''''''''''''Compare Date ''''''''''''''''''
-            If DTInvoice.Text > GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", ModAccounting.FinancialID) _
-            Or DTInvoice.Text < GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", ModAccounting.FinancialID) Then
-                MessageBox.Show(GetMsg("DateNotInYearN"), GetMsg("HeaderRepN"))
+            If DTInvoice.Text > Clsmain.GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", ModAccounting.FinancialID) _
+            Or DTInvoice.Text < Clsmain.GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", ModAccounting.FinancialID) Then
+                MessageBox.Show(Clsmain.GetMsg("DateNotInYearN"), Clsmain.GetMsg("HeaderRepN"))
                 DTInvoice.Focus()
                 Return False
             End If
@@ -200,7 +200,7 @@ Partial Public Class FrmPromissoryVouchers
         ' The installment total must equal the voucher net amount exactly, after Val on both
         ' sides.
         If Not Val(SUMTotal()) = Val(TxtNet.Text) Then
-            MessageBox.Show(GetMsg("NoeEqelPormissory"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("NoeEqelPormissory"), Clsmain.GetMsg("HeaderRepN"))
             Return False
         End If
         ' The duplicate check runs only while the entry number is editable, meaning a new voucher.
@@ -209,9 +209,9 @@ Partial Public Class FrmPromissoryVouchers
         If Not TxtEntryNo.ReadOnly Then
 
 
-            If GetCount9("AllVouchers", "FrmValueVoucher", 3, "BranchID", ModAccounting.BranchID, "FinancialID", ModAccounting.FinancialID, "VoucherCode", TxtEntryNo.Text) = "0" Then
+            If Clsmain.GetCount9("AllVouchers", "FrmValueVoucher", 3, "BranchID", ModAccounting.BranchID, "FinancialID", ModAccounting.FinancialID, "VoucherCode", TxtEntryNo.Text) = "0" Then
             Else
-                MessageBox.Show(GetMsg("NoFoundDocN"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("NoFoundDocN"), Clsmain.GetMsg("HeaderRepN"))
                 TxtEntryNo.Focus()
                 Return False
 
@@ -227,7 +227,7 @@ Partial Public Class FrmPromissoryVouchers
     Private Sub BTNUNDORECORD()
 
         Dim i As String
-        i = MessageBox.Show(GetMsg("UndoDocNo"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        i = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
         Select Case i
             ' Leaves edit mode and reloads the last record, discarding unsaved changes.
             Case vbYes
@@ -281,13 +281,13 @@ Partial Public Class FrmPromissoryVouchers
             Dim frm = New Reports.FrmMainReport
             If currentLanguage = "ar-Sa" Then
                 ' The amount in words is for the installment amount, not the voucher total.
-                frm.GetValue3(16, tafketArb(GetDisNo(LetterNet), CurrName, PartCurr), 0)
+                frm.GetValue3(16, Clsmain.tafketArb(Clsmain.GetDisNo(LetterNet), CurrName, PartCurr), 0)
             ElseIf currentLanguage = "en-Us" Then
-                frm.GetValue3(16, tafketEng(GetDisNo(LetterNet), CurrName, PartCurr), 0)
+                frm.GetValue3(16, Clsmain.tafketEng(Clsmain.GetDisNo(LetterNet), CurrName, PartCurr), 0)
             End If
 
             frm.Show()
-            UpdateCopayVoNo(TxtEntryNo.Text, ModAccounting.BranchID, "3")
+            Clsmain.UpdateCopayVoNo(TxtEntryNo.Text, ModAccounting.BranchID, "3")
 
         Catch ex As Exception
 
@@ -319,7 +319,7 @@ Partial Public Class FrmPromissoryVouchers
             ' Without permission 792, printing is allowed once, because the copy number is always
             ' above 0 at this point. An exception earlier in the method also leaves Print
             ' disabled.
-            If Not HasPermission(PermissionString, 792) Then
+            If Not ClsPer.HasPermission(PermissionString, 792) Then
                 If Val(LblCopyNo.Text) > 0 Then BtnPrint.Enabled = False
             End If
         Catch ex As Exception
@@ -372,9 +372,9 @@ Partial Public Class FrmPromissoryVouchers
         ' stay shown.
         Try
             If currentLanguage = "ar-Sa" Then
-                LblLetterAmount.Text = tafketArb(GetDisNo(TxtNet.Text), CurrName, PartCurr)
+                LblLetterAmount.Text = Clsmain.tafketArb(Clsmain.GetDisNo(TxtNet.Text), CurrName, PartCurr)
             ElseIf currentLanguage = "en-Us" Then
-                LblLetterAmount.Text = tafketEng(GetDisNo(TxtNet.Text), CurrName, PartCurr)
+                LblLetterAmount.Text = Clsmain.tafketEng(Clsmain.GetDisNo(TxtNet.Text), CurrName, PartCurr)
             End If
 
         Catch ex As Exception
@@ -436,18 +436,18 @@ Partial Public Class FrmPromissoryVouchers
                     Dim R As Integer = DGVINVOICE.CurrentCell.RowIndex
                     A = R.ToString
                     FillGridAdju()
-                    DGVINVOICE.CurrentCell = DGVINVOICE.Item(9, A)
+                    DGVINVOICE.CurrentCell = DGVINVOICE.Item(9, CInt(A))
                     ' Receipt entry is offered only for installments whose PromissoryStats is
                     ' "False". It passes the voucher number and the installment's CheckNo.
                     If DGVINVOICE.CurrentRow.Cells("PromissoryStats").Value.ToString = "False" Then
                         Dim i As String
-                        i = MessageBox.Show(GetMsg("TransferPromiss"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                        i = MessageBox.Show(Clsmain.GetMsg("TransferPromiss"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
                         Select Case i
                             Case vbYes
                                 Dim frm As New FrmReceiptVouchers
 
-                                If Not GetSizeWForm("Vou") = "0" Then
-                                    frm.Width = GetSizeWForm("Vou")
+                                If Not Clsmain.GetSizeWForm("Vou") = "0" Then
+                                    frm.Width = Clsmain.GetSizeWForm("Vou")
                                 End If
                                 frm.PromID = TxtEntryNo.Text
                                 frm.DocPromID = DGVINVOICE.CurrentRow.Cells("CheckNo").Value.ToString

@@ -339,7 +339,7 @@ Partial Public Class FrmReceiptVouchers
 
     End Sub
 
-    Private Sub CmbNameSalesman_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbNameSalesman_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbNameSalesman.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter

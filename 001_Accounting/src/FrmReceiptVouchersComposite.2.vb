@@ -80,7 +80,7 @@ Partial Public Class FrmReceiptVouchersComposite
 #End Region
 
 
-    Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
         BTNEDITRECORD()
     End Sub
 
@@ -97,12 +97,12 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
     End Sub
 
-    Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
         BTNUNDORECORD()
 
     End Sub
 
-    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
         Me.Close()
     End Sub
 
@@ -117,11 +117,11 @@ Partial Public Class FrmReceiptVouchersComposite
         Me.Close()
         f.Show()
     End Sub
-    Private Sub BtnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFind.Click
         BTNFINDRECORD()
     End Sub
 
-    Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
         BTNPRINTED()
     End Sub
 
@@ -183,23 +183,23 @@ Partial Public Class FrmReceiptVouchersComposite
     End Function
 
 
-    Private Sub TxtEntryNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtEntryNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtEntryNo.KeyDown
         ' Suppressing Enter here keeps it out of the control; the matching KeyUp handler moves the
         ' focus.
         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 
-    Private Sub TxtAdjuNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TxtAdjuNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtEntryNo.KeyPress, TxtCheckNo.KeyPress
         ' Only digits, Enter (13), Backspace (8) and character 0 get through; every other key is
         ' swallowed.
         If Not Asc(e.KeyChar) = 13 AndAlso Not Asc(e.KeyChar) = 0 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not IsNumeric(e.KeyChar) Then e.Handled = True
     End Sub
 
-    Private Sub CmbAccountName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbAccountName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbAccountNameTo.KeyDown
         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 
-    Private Sub CmbAccountName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbAccountName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbAccountNameTo.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -214,7 +214,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub TxtEntryNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtEntryNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtEntryNo.KeyUp
         ' When the date picker is disabled, Enter jumps past it straight to the account number.
         If DTInvoice.Enabled = False Then
             On Error Resume Next
@@ -232,11 +232,11 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
     End Sub
 
-    Private Sub TxtNet_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtNet_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNet.KeyDown
         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 
-    Private Sub TxtNet_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TxtNet_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtNet.TextChanged
         Try
             If currentLanguage = "ar-Sa" Then
                 ' Writes the net amount out in words in the current language. Any error is
@@ -250,11 +250,11 @@ Partial Public Class FrmReceiptVouchersComposite
 
     End Sub
 
-    Private Sub TxtNote_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtNote_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNote.KeyDown
         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 
-    Private Sub TxtNote_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtNote_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNote.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -268,11 +268,11 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub CmbType_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbType_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbType.KeyDown
         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 
-    Private Sub CmbTypeCard_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbTypeCard_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbTypeCard.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -280,7 +280,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub CmbTypeCard_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbTypeCard_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbTypeCard.SelectionChangeCommitted
         ShowComm()
     End Sub
 
@@ -331,7 +331,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Try
     End Sub
 
-    Private Sub CmbType_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbType_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbType.KeyUp
         On Error Resume Next
         ' Types 2 and 3 continue to the bank combo, and type 4 continues to the card type with the
         ' card reset to 0. Every other type goes to the description.
@@ -356,7 +356,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
     End Sub
 
-    Private Sub CmbType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbType.SelectedIndexChanged
         Try
             ' Any type other than 4 hides the card panel and zeroes both the card and the
             ' commission, so no commission is left over from an earlier card choice.
@@ -382,10 +382,10 @@ Partial Public Class FrmReceiptVouchersComposite
         End Try
     End Sub
 
-    Private Sub TxtEntryNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtEntryNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtEntryNo.TextChanged
     End Sub
 
-    Private Sub CmbAccountName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbAccountName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbAccountNameTo.SelectedIndexChanged
         Try
             ' The balance is refreshed only while Save is enabled, so browsing records does not
             ' trigger balance lookups.
@@ -397,7 +397,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Try
     End Sub
 
-    Private Sub CmbBank_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbBank_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbBank.KeyUp
         ' Type 3 skips the check number and check date fields.
         If CmbType.SelectedValue = 3 Then
             On Error Resume Next
@@ -414,10 +414,10 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
     End Sub
 
-    Private Sub CmbBank_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbBank_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbBank.SelectedIndexChanged
     End Sub
 
-    Private Sub TxtCheckNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtCheckNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtCheckNo.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -425,7 +425,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub BtnNew_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub BtnNew_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BtnNew.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -433,12 +433,12 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub BtnNew_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub BtnNew_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BtnNew.MouseClick
         TxtEntryNo.Focus()
         TxtEntryNo.SelectAll()
     End Sub
 
-    Private Sub TxtID_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtID_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtID.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -446,7 +446,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub CmbCostCenter_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbCostCenter_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbCostCenter.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -461,7 +461,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub BtnBrowseAcc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBrowseAcc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowseAcc.Click
         Dim f As New BasicData.FrmSearchData
         f.Frm = "1"
         f.ShowDialog()

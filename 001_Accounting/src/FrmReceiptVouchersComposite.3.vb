@@ -6,7 +6,7 @@ Partial Public Class FrmReceiptVouchersComposite
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub DGVINVOICE_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGVINVOICE_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellClick
         Try
 
 
@@ -24,7 +24,7 @@ Partial Public Class FrmReceiptVouchersComposite
                 ' Deleting is only offered while BtnSave is enabled. Without it a click on the
                 ' Delete column does nothing.
                 If BtnSave.Enabled = True Then
-                    str = MessageBox.Show(GetMsg("DeleteAccN"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, _
+                    str = MessageBox.Show(Clsmain.GetMsg("DeleteAccN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, _
                                 MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
                     If str = vbYes Then
                         DGVINVOICE.Rows.RemoveAt(DeleteROW)
@@ -45,9 +45,9 @@ Partial Public Class FrmReceiptVouchersComposite
                 ' The account name column follows the current language. Any other language leaves
                 ' the combo text unchanged.
                 If currentLanguage = "ar-Sa" Then
-                    CmbAccountNameFrom.Text = GetEnter4("TreeAccount", "AccName", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString)
+                    CmbAccountNameFrom.Text = Clsmain.GetEnter4("TreeAccount", "AccName", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString)
                 ElseIf currentLanguage = "en-Us" Then
-                    CmbAccountNameFrom.Text = GetEnter4("TreeAccount", "AccNameEng", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString)
+                    CmbAccountNameFrom.Text = Clsmain.GetEnter4("TreeAccount", "AccNameEng", "AccID", DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString)
                 End If
 
                 TxtAccountNo.Text = DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString
@@ -98,7 +98,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Try
     End Sub
 
-    Private Sub DGVINVOICE_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DGVINVOICE_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGVINVOICE.DataError
         Try
         Catch ex As Exception
             ex.ToString()
@@ -109,7 +109,7 @@ Partial Public Class FrmReceiptVouchersComposite
     ''' Every data row is renumbered from 1 on each add, skipping the new-row placeholder, so S
     ''' always runs 1..n.
     ''' </summary>
-    Private Sub DGVINVOICE_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs)
+    Private Sub DGVINVOICE_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DGVINVOICE.RowsAdded
         Try
             Dim I As Integer = 1
             For Each row As System.Windows.Forms.DataGridViewRow In DGVINVOICE.Rows
@@ -123,13 +123,13 @@ Partial Public Class FrmReceiptVouchersComposite
         End Try
     End Sub
 
-    Private Sub DGVINVOICE_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs)
+    Private Sub DGVINVOICE_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DGVINVOICE.RowPostPaint
         Try
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub DGVINVOICE_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DGVINVOICE_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellContentClick
 
     End Sub
     ''' <summary>
@@ -140,20 +140,20 @@ Partial Public Class FrmReceiptVouchersComposite
         ValidationsData = True
 
         If TxtAccountNo.Text.Trim = "" Then
-            MessageBox.Show(GetMsg("TxtAccountNameN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("TxtAccountNameN"), Clsmain.GetMsg("HeaderRepN"))
             TxtAccountNo.Focus()
             ValidationsData = False
             Exit Function
 
         ElseIf TxtAccountNo.Text = CmbAccountNameTo.SelectedValue Then
-            MessageBox.Show(GetMsg("SameAccN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("SameAccN"), Clsmain.GetMsg("HeaderRepN"))
             TxtAccountNo.Focus()
             ValidationsData = False
             Exit Function
 
         ElseIf (CmbType.SelectedValue = 2) Then
             If TxtCheckNo.Text = "" Then
-                MessageBox.Show(GetMsg("AddCheckN"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("AddCheckN"), Clsmain.GetMsg("HeaderRepN"))
                 TxtCheckNo.Focus()
                 ValidationsData = False
                 Exit Function
@@ -163,7 +163,7 @@ Partial Public Class FrmReceiptVouchersComposite
 
             ' "/  /" is the date mask's text when no date has been typed.
             If DtCheck.Text.Trim = "/  /" Then
-                MessageBox.Show(GetMsg("AddCheckDateN"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("AddCheckDateN"), Clsmain.GetMsg("HeaderRepN"))
                 DtCheck.Focus()
                 ValidationsData = False
                 Exit Function
@@ -172,7 +172,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
         ' The amount is rounded before the test, so 0.004 becomes 0 and is rejected.
         If Math.Round(Val(TxtAmount.Text), 2) <= 0 Then
-            MessageBox.Show(GetMsg("AddAmounDocN"), GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("AddAmounDocN"), Clsmain.GetMsg("HeaderRepN"))
             TxtAmount.Focus()
             ValidationsData = False
         End If
@@ -191,7 +191,7 @@ Partial Public Class FrmReceiptVouchersComposite
         Next
         ' It is rounded to 2 places before formatting. Example: 100.5 + 49.25 shows 149.75.
         TxtNet.Text = Math.Round(Val(TxtNet.Text), 2)
-        TxtNet.Text = GetDis(Val(TxtNet.Text))
+        TxtNet.Text = Clsmain.GetDis(Val(TxtNet.Text))
 
 
     End Sub
@@ -225,7 +225,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Try
     End Function
 
-    Private Sub BtnAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddItem.Click
         Dim DocRow As Integer
         DocRow = 0
         Try
@@ -306,7 +306,7 @@ Partial Public Class FrmReceiptVouchersComposite
         TxtDocPromissoryID.Text = 0
     End Sub
 
-    Private Sub CmbAccountNameFrom_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbAccountNameFrom_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbAccountNameFrom.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -326,13 +326,13 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub CmbAccountNameFrom_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CmbAccountNameFrom_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbAccountNameFrom.Leave
         BtnBrowseInvoice.Visible = True
         DataGridView2.Visible = False
 
     End Sub
 
-    Private Sub CmbAccountNameFrom_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbAccountNameFrom_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbAccountNameFrom.SelectedIndexChanged
         Try
 
             TxtAccountNo.Text = CmbAccountNameFrom.SelectedValue
@@ -344,7 +344,7 @@ Partial Public Class FrmReceiptVouchersComposite
 
     End Sub
 
-    Private Sub BtnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse.Click
         Dim FrmSearch As New BasicData.FrmSearchData
         FrmSearch.Frm = "2"
         FrmSearch.ShowDialog()
@@ -355,17 +355,17 @@ Partial Public Class FrmReceiptVouchersComposite
     End Sub
 
 
-    Private Sub BtnRepuet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnRepuet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRepuet.Click
 
         NEWRECORD1()
     End Sub
 
-    Private Sub TxtNote_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtNote_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtNote.TextChanged
 
 
     End Sub
 
-    Private Sub TxtAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TxtAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtAmount.KeyPress, TxtNetTax.KeyPress, TxtPerTax.KeyPress
         ' Only digits, '.' and backspace (8) are accepted. A second '.' is not blocked, and Val
         ' reads only up to it.
         If Asc(e.KeyChar) >= Asc("0") And Asc(e.KeyChar) <= Asc("9") Then
@@ -377,7 +377,7 @@ Partial Public Class FrmReceiptVouchersComposite
         e.Handled = True
     End Sub
 
-    Private Sub TxtAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtAmount.KeyUp
         On Error Resume Next
 
         Select Case e.KeyCode
@@ -409,17 +409,17 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub TxtAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtAmount.TextChanged
 
 
     End Sub
 
 
-    Private Sub TxtCheckNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtCheckNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtCheckNo.TextChanged
 
     End Sub
 
-    Private Sub TxtNoteDescriptions_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtNoteDescriptions_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNoteDescriptions.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -434,10 +434,10 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub TxtNoteDescriptions_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtNoteDescriptions_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtNoteDescriptions.TextChanged
 
     End Sub
-    Private Sub TxtAccountNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtAccountNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtAccountNo.KeyUp
         On Error Resume Next
 
         Select Case e.KeyCode
@@ -447,12 +447,12 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub TxtAccountNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtAccountNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtAccountNo.TextChanged
 
 
     End Sub
 
-    Private Sub BtmBrowseInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtmBrowseInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowseInvoice.Click
 
 
         ' Visibility toggles, but the invoice list is refilled on every click.
@@ -464,7 +464,7 @@ Partial Public Class FrmReceiptVouchersComposite
         FillGridInvoice(TxtAccountNo.Text)
     End Sub
 
-    Private Sub DataGridView2_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView2_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
         Try
             TxtInvoceNo.Text = DataGridView2.CurrentRow.Cells("InvoiceID").Value
             ' The amount defaults to the invoice's outstanding balance.
@@ -517,7 +517,7 @@ Partial Public Class FrmReceiptVouchersComposite
 
     End Function
 
-    Private Sub DataGridView2_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs)
+    Private Sub DataGridView2_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView2.RowsAdded
         Dim I As Integer = 1
         For Each row As System.Windows.Forms.DataGridViewRow In DataGridView2.Rows
             If row.IsNewRow = False Then
@@ -552,7 +552,7 @@ Partial Public Class FrmReceiptVouchersComposite
         DataGridView2.DataSource = Tb1
 
         'FILL INVOICE FROM AllInvoice
-        If AccID = GetEnter4("MainAccCompany", "AccountID", "AccountValue", "19") Then
+        If AccID = Clsmain.GetEnter4("MainAccCompany", "AccountID", "AccountValue", "19") Then
 
 
             Dim Payment1 As String = "isnull((Select sum(VoucherAmount) from ViewAllVouchers_VouchersDetails where  InvoiceNo=ViewAllInvoice.InvoiceID and FrmValueVoucher=2 and BranchID=ViewAllInvoice.BranchID and FinancialID=ViewAllInvoice.FinancialID And TypeDoc=1),0)"
@@ -575,7 +575,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
     End Sub
 
-    Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
 
     End Sub
 End Class

@@ -1,7 +1,7 @@
 Partial Public Class FrmReceiptVouchersComposite
     Inherits System.Windows.Forms.Form
 
-    Private Sub DataGridView2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGridView2_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView2.DataError
         Try
 
         Catch ex As Exception
@@ -13,11 +13,11 @@ Partial Public Class FrmReceiptVouchersComposite
         ' number and date.
         If CmbNameSalesman.SelectedValue = 0 Then TxtSalesmanNo.Enabled = False : DTSalesman.Enabled = False Else TxtSalesmanNo.Enabled = True : DTSalesman.Enabled = True
     End Sub
-    Private Sub CmbNameSalesman_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CmbNameSalesman_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbNameSalesman.SelectedIndexChanged
         If BtnSave.Enabled = True Then SalesManEnab()
     End Sub
 
-    Private Sub TxtInvoceNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtInvoceNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtInvoceNo.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter, Keys.Down
@@ -25,15 +25,15 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub TxtInvoceNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TxtInvoceNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtInvoceNo.TextChanged
 
     End Sub
 
-    Private Sub TxtSalesmanNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TxtSalesmanNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtSalesmanNo.TextChanged
 
     End Sub
 
-    Private Sub BtnArchive_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnArchive_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnArchive.Click
         BTNARCHIVERECORED()
     End Sub
     Sub BTNARCHIVERECORED()
@@ -45,7 +45,7 @@ Partial Public Class FrmReceiptVouchersComposite
             v.ShowDialog()
         End If
     End Sub
-    Private Sub TxtNetTax_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TxtNetTax_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNetTax.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
 
@@ -54,7 +54,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End Select
     End Sub
 
-    Private Sub TxtNetTax_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TxtNetTax_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtAmount.TextChanged, TxtPerTax.TextChanged
         ' Values are recalculated only while BtnSave is enabled.
         If BtnSave.Enabled = True Then
             ' A rate above 100 is reset to 0 before the share is worked out, so the share then
@@ -69,7 +69,7 @@ Partial Public Class FrmReceiptVouchersComposite
             TxtNetTax.Text = Math.Round(Val(Per), 2)
         End If
     End Sub
-    Private Sub ChAddTax_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ChAddTax_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChAddTax.CheckedChanged
         If BtnSave.Enabled = True Then
             ' Unchecking always sets the rate to 0.
             If ChAddTax.Checked = True Then TxtPerTax.Text = Val(PerAm) Else TxtPerTax.Text = 0
@@ -84,7 +84,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
     End Sub
 
-    Private Sub LblPorNo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LblPorNo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LblPorNo.Click
         ' "0" means no linked promissory voucher, so nothing opens.
         If LblPorNo.Text = "0" Then
             Exit Sub
@@ -103,7 +103,7 @@ Partial Public Class FrmReceiptVouchersComposite
         End If
     End Sub
 
-    Private Sub BtnBrowseGaid_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnBrowseGaid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnBrowseGaid.Click
         LblGaidNo_Click(sender, e)
     End Sub
 End Class
