@@ -160,4 +160,15 @@ Partial Public Class FrmPermissionsUsers
     ''' NullReferenceException.
     ''' </summary>
     Dim strArr As String()
+    ''' <summary>
+    ''' Set when the user starts editing the shown user (BTNUPDATERECORD).
+    ''' </summary>
+    Dim Editing As Boolean = False
+    ''' <summary>
+    ''' The NameButton code a user record's change is logged under in AllTransUser (0 add, 1 edit,
+    ''' 2 delete); DELETEDRECORD logs the delete with Users.
+    ''' </summary>
+    Enum ControlsType
+        Users = 2
+    End Enum
 End Class

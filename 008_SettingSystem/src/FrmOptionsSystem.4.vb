@@ -13,7 +13,7 @@ Partial Public Class FrmOptionsSystem
         Dim STR As String
         ' The count comes back as text and is compared with "0". Any other string, including an
         ' empty one, takes the UPDATE path.
-        STR = MaxAccount("Select Count(*) from SettingSystem")
+        STR = Clsmain.MaxAccount("Select Count(*) from SettingSystem")
         Dim CONSTRING As SqlConnection
         Dim cmd As SqlCommand
         CONSTRING = New SqlConnection
@@ -244,15 +244,15 @@ Partial Public Class FrmOptionsSystem
                 ' their own connection, so the two writes are not one transaction.
                 UPDATERECORDPOST()
                 CangeLang()
-                MessageBox.Show(GetMsg("SaveSettingN"), GetMsg("HeaderRepN"))
+                MessageBox.Show(Clsmain.GetMsg("SaveSettingN"), Clsmain.GetMsg("HeaderRepN"))
                 ' Language index 0 maps to "ar-Sa" and any other index maps to "en-Us", so the
                 ' item order in DULanguege must match.
                 If DULanguege.SelectedIndex = 0 Then
-                    SetCommCurrentUserVar(GetApplicationName(), "Lang", "ar-Sa")
+                    Clsmain.SetCommCurrentUserVar(Clsmain.GetApplicationName(), "Lang", "ar-Sa")
                 Else
-                    SetCommCurrentUserVar(GetApplicationName(), "Lang", "en-Us")
+                    Clsmain.SetCommCurrentUserVar(Clsmain.GetApplicationName(), "Lang", "en-Us")
                 End If
-                SetCommCurrentUserVar(GetApplicationName(), "DBAttandance", ListBoxNameDataBase.Text)
+                Clsmain.SetCommCurrentUserVar(Clsmain.GetApplicationName(), "DBAttandance", ListBoxNameDataBase.Text)
                 ' The report type is saved as its index, written as text.
                 Clsmain.SaveSetting(CStr(CmbTypeReport.SelectedIndex))
             End If
