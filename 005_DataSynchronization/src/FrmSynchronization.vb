@@ -50,7 +50,7 @@ Public Class FrmSynchronization
                 Me.txtwebpasswordurl.Text = dr("WebSyncUrl_Password").ToString
                 If dr("Manual").ToString = 1 Then
                     Me.RBManual.Checked = True
-                ElseIf dr("Manual").ToString = 2 Then
+                ElseIf dr("Manual").ToString = 3 Then
                     Me.RbExitRep.Checked = True
                 ElseIf dr("Manual").ToString = 0 Then
                     Me.RbNotSy.Checked = True

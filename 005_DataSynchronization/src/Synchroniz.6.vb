@@ -154,7 +154,7 @@ Partial Public Class Synchroniz
                 cmd.Parameters(35).Value = Tb1.Tables("AllInvoices").Rows(0).Item("EmployeeID").ToString
                 cmd.Parameters.Add("@PostionID", SqlDbType.Int).Direction = ParameterDirection.Input
                 cmd.Parameters(36).Value = Tb1.Tables("AllInvoices").Rows(0).Item("PostionID").ToString
-                cmd.Parameters.Add("@DeliveryID ", SqlDbType.Int).Direction = ParameterDirection.Input
+                cmd.Parameters.Add("@DeliveryID", SqlDbType.Int).Direction = ParameterDirection.Input
                 cmd.Parameters(37).Value = Tb1.Tables("AllInvoices").Rows(0).Item("DeliveryID").ToString
                 cmd.Parameters.Add("@PointActive", SqlDbType.Int).Direction = ParameterDirection.Input
                 cmd.Parameters(38).Value = Tb1.Tables("AllInvoices").Rows(0).Item("PointActive").ToString

@@ -10,6 +10,7 @@ Public Class FrmMain
     Public Sub New()
         Text = "ERP"
         IsMdiContainer = True
+        Size = New Size(1200, 850)
         WindowState = FormWindowState.Maximized
         MainMenuStrip = MainMenu
         Controls.Add(MainMenu)

@@ -25,6 +25,7 @@ Public Class Session
     Public TxId As Long
     Public LastIdentity As Object
     Public RowCount As Long
+    Public ErrorNo As Integer
     Public ReadOnly Temps As New Dictionary(Of String, TableInfo)(StringComparer.OrdinalIgnoreCase)
     Private TempNo As Integer
 
@@ -75,6 +76,7 @@ Public Class Ctx
     Public ErrorMsg As String
     Public ErrorNo As Integer
     Public ProcName As String = ""
+    Public TryDepth As Integer
     Public ReadOnly Drops As New List(Of TableInfo)
     Public ReadOnly Property Db As Db
         Get
@@ -98,10 +100,24 @@ Public Module Engine
     Private Sub Run(script As TSqlScript, c As Ctx)
         For Each b In script.Batches
             For Each st In b.Statements
-                Exec(st, c)
+                ExecOne(st, c)
                 If c.Returned Then Return
             Next
         Next
+    End Sub
+
+    ''' <summary>One statement. As in SQL Server, a constraint violation ends only its statement
+    ''' (the error goes to the client and the batch goes on); other errors end the batch.</summary>
+    Private Sub ExecOne(st As TSqlStatement, c As Ctx)
+        Try
+            Exec(st, c)
+            c.S.ErrorNo = 0
+        Catch ex As SqlError When c.TryDepth = 0 AndAlso (ex.Number = 2627 OrElse ex.Number = 2601 OrElse ex.Number = 547 OrElse ex.Number = 515 OrElse ex.Number = 8152)
+            c.S.ErrorNo = ex.Number
+            If c.Silent Then Throw
+            c.Out.Message(True, ex.Number, ex.State, ex.Severity, ex.Message, c.ProcName)
+            c.Out.Done(If(c.InProc, TokenWriter.DoneInProc, TokenWriter.DoneToken), TokenWriter.DoneMore Or TokenWriter.DoneError, 0, 0)
+        End Try
     End Sub
 
     Private Sub Cleanup(c As Ctx)
@@ -338,7 +354,7 @@ Public Module Engine
     Public Sub ExecList(l As StatementList, c As Ctx)
         If l Is Nothing Then Return
         For Each st In l.Statements
-            Exec(st, c)
+            ExecOne(st, c)
             If c.Returned OrElse c.BreakLoop OrElse c.ContinueLoop Then Exit For
         Next
     End Sub
@@ -447,8 +463,11 @@ Public Module Engine
             Case TypeOf st Is TryCatchStatement
                 Dim tc = DirectCast(st, TryCatchStatement)
                 Try
+                    c.TryDepth += 1
                     ExecList(tc.TryStatements, c)
+                    c.TryDepth -= 1
                 Catch ex As SqlError
+                    c.TryDepth -= 1
                     c.ErrorMsg = ex.Message : c.ErrorNo = ex.Number
                     ExecList(tc.CatchStatements, c)
                 End Try

@@ -193,7 +193,7 @@ Public Class TokenWriter
                 Dim d = ToDbl(v)
                 If v Is Nothing OrElse Not d.HasValue Then B(0) : Return
                 Dim m = CLng(Math.Round(CDec(d.Value) * 10000D, MidpointRounding.AwayFromZero))
-                If t.Name = "smallmoney" Then B(4) : I32(CInt(m)) Else B(8) : I32(CInt(m >> 32)) : I32(CInt(m And &HFFFFFFFFL))
+                If t.Name = "smallmoney" Then B(4) : I32(CInt(m)) Else B(8) : I32(CInt(m >> 32)) : Bytes(BitConverter.GetBytes(CUInt(m And &HFFFFFFFFL)))
             Case "decimal", "numeric"
                 Dim d = ToDbl(v)
                 If v Is Nothing OrElse Not d.HasValue Then B(0) : Return
@@ -581,7 +581,7 @@ Public Class TdsConnection
                 Return FmtDT(New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(raw, 0)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(raw, 4) / 0.3)))
             Case "smalldatetime"
                 Return FmtDT(New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(raw, 0)).AddMinutes(BitConverter.ToUInt16(raw, 2)))
-            Case "date" : Return DateTime.MinValue.AddDays(raw(0) Or raw(1) << 8 Or raw(2) << 16).ToString("yyyy-MM-dd", Inv)
+            Case "date" : Return DateTime.MinValue.AddDays(CInt(raw(0)) Or CInt(raw(1)) << 8 Or CInt(raw(2)) << 16).ToString("yyyy-MM-dd", Inv)
             Case "time", "datetime2", "datetimeoffset"
                 Dim tl = If(ti.T.Scale <= 2, 3, If(ti.T.Scale <= 4, 4, 5))
                 Dim units = 0L
@@ -590,7 +590,7 @@ Public Class TdsConnection
                 Next
                 Dim ts = TimeSpan.FromTicks(units * CLng(Math.Pow(10, 7 - ti.T.Scale)))
                 If ti.T.Name = "time" Then Return (DateTime.MinValue + ts).ToString("HH:mm:ss", Inv)
-                Return FmtDT(DateTime.MinValue.AddDays(raw(tl) Or raw(tl + 1) << 8 Or raw(tl + 2) << 16) + ts)
+                Return FmtDT(DateTime.MinValue.AddDays(CInt(raw(tl)) Or CInt(raw(tl + 1)) << 8 Or CInt(raw(tl + 2)) << 16) + ts)
             Case "uniqueidentifier" : Return New Guid(raw).ToString().ToUpperInvariant()
             Case "varbinary", "binary", "image" : Return raw
             Case Else

@@ -194,7 +194,8 @@ Public Class Tr
                     Case "@@IDENTITY" : t = New SqlT("numeric", 0, 38, 0) : Return Param("@@identity", Function() s.LastIdentity)
                     Case "@@ROWCOUNT" : t = New SqlT("int") : Return Param("@@rowcount", Function() s.RowCount)
                     Case "@@TRANCOUNT" : t = New SqlT("int") : Return Param("@@trancount", Function() CLng(s.TranCount))
-                    Case "@@ERROR", "@@FETCH_STATUS" : t = New SqlT("int") : Return "0"
+                    Case "@@ERROR" : t = New SqlT("int") : Return Param("@@error", Function() CLng(s.ErrorNo))
+                    Case "@@FETCH_STATUS" : t = New SqlT("int") : Return "-1"
                     Case "@@SPID" : t = New SqlT("smallint") : Return s.Id.ToString()
                     Case "@@DATEFIRST" : t = New SqlT("tinyint") : Return "7"
                     Case "@@VERSION" : t = New SqlT("nvarchar", 300) : Return Lit("Microsoft SQL Server 2019 (stand-in over SQLite)")
