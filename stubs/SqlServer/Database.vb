@@ -10,6 +10,8 @@ Public Class ColInfo
     Public IsKey As Boolean
     Public IsIdentity As Boolean
     Public NotNull As Boolean
+    Public BaseTable As String       ' for a view's column: the table and column it shows
+    Public BaseCol As String
 End Class
 
 Public Class TableInfo
@@ -204,7 +206,7 @@ Public Class Db
 
     Public Sub Open()
         L = New Lite(Path)
-        L.Exec("CREATE TABLE IF NOT EXISTS __tsql_cols (tbl TEXT COLLATE NOCASE, ord INT, col TEXT, type TEXT, pk INT, ident INT, nn INT, isview INT);" &
+        L.Exec("CREATE TABLE IF NOT EXISTS __tsql_cols (tbl TEXT COLLATE NOCASE, ord INT, col TEXT, type TEXT, pk INT, ident INT, nn INT, isview INT, btbl TEXT, bcol TEXT);" &
                "CREATE TABLE IF NOT EXISTS __tsql_modules (name TEXT COLLATE NOCASE PRIMARY KEY, kind TEXT, def TEXT)")
         Tables.Clear() : Modules.Clear()
         BuiltIns.Register(Me)
@@ -227,17 +229,18 @@ Public Class Db
         Dim t As TableInfo = Nothing
         If Tables.TryGetValue(name, t) Then Return t
         Dim rows As New List(Of Object())
-        L.Run("SELECT col, type, pk, ident, nn, isview FROM __tsql_cols WHERE tbl = @t ORDER BY ord", Function(n) name, rows)
+        L.Run("SELECT col, type, pk, ident, nn, isview, btbl, bcol FROM __tsql_cols WHERE tbl = @t ORDER BY ord", Function(n) name, rows)
         If rows.Count = 0 Then
             Dim real = L.Scalar("SELECT name FROM sqlite_master WHERE type IN ('table','view') AND name = @t COLLATE NOCASE", Function(n) name)
             If real Is Nothing Then Return Nothing
-            L.Run("SELECT name, type, pk, 0, ""notnull"", 0 FROM pragma_table_info(@t)", Function(n) real, rows)
+            L.Run("SELECT name, type, pk, 0, ""notnull"", 0, NULL, NULL FROM pragma_table_info(@t)", Function(n) real, rows)
             name = CStr(real)
         End If
         t = New TableInfo With {.Name = name, .SqlName = Q(name), .IsView = rows.Count > 0 AndAlso CLng(If(rows(0)(5), 0L)) = 1}
         For Each r In rows
             t.Cols.Add(New ColInfo With {.Name = CStr(r(0)), .Type = If(SqlT.Parse(CStr(If(r(1), ""))), New SqlT("nvarchar", 4000)),
-                                          .IsKey = CLng(If(r(2), 0L)) <> 0, .IsIdentity = CLng(If(r(3), 0L)) <> 0, .NotNull = CLng(If(r(4), 0L)) <> 0})
+                                          .IsKey = CLng(If(r(2), 0L)) <> 0, .IsIdentity = CLng(If(r(3), 0L)) <> 0, .NotNull = CLng(If(r(4), 0L)) <> 0,
+                                          .BaseTable = CStr(r(6)), .BaseCol = CStr(r(7))})
         Next
         Tables(name) = t
         Return t
@@ -250,9 +253,8 @@ Public Class Db
             Dim cc = c
             i += 1
             Dim ord = i
-            L.Run("INSERT INTO __tsql_cols VALUES (@t, @o, @c, @y, @p, @i, @n, @v)",
-                  Function(n) If(n = "@t", CObj(t.Name), If(n = "@o", CObj(CLng(ord)), If(n = "@c", CObj(cc.Name), If(n = "@y", CObj(cc.Type.ToString()),
-                               If(n = "@p", CObj(If(cc.IsKey, 1L, 0L)), If(n = "@i", CObj(If(cc.IsIdentity, 1L, 0L)), If(n = "@n", CObj(If(cc.NotNull, 1L, 0L)), CObj(If(t.IsView, 1L, 0L))))))))))
+            Dim vals As Object() = {t.Name, CLng(ord), cc.Name, cc.Type.ToString(), If(cc.IsKey, 1L, 0L), If(cc.IsIdentity, 1L, 0L), If(cc.NotNull, 1L, 0L), If(t.IsView, 1L, 0L), cc.BaseTable, cc.BaseCol}
+            L.Run("INSERT INTO __tsql_cols VALUES (@v0, @v1, @v2, @v3, @v4, @v5, @v6, @v7, @v8, @v9)", Function(n) vals(CInt(n.Substring(2))))
         Next
     End Sub
 

@@ -978,7 +978,8 @@ Public Module Engine
         Dim ti As New TableInfo With {.Name = name, .SqlName = Db.Q(name), .IsView = True}
         For i = 0 To qo.Cols.Count - 1
             Dim oc = qo.Cols(i)
-            ti.Cols.Add(New ColInfo With {.Name = If(oc.Name = "", "c" & i, oc.Name), .Type = If(oc.Type, New SqlT("int")), .NotNull = oc.NotNull})
+            ti.Cols.Add(New ColInfo With {.Name = If(oc.Name = "", "c" & i, oc.Name), .Type = If(oc.Type, New SqlT("int")), .NotNull = oc.NotNull,
+                                          .BaseTable = oc.BaseTable?.Name, .BaseCol = oc.BaseCol})
         Next
         c.Db.SaveTable(ti)
     End Sub

@@ -600,10 +600,17 @@ Public Class Tr
         Return " ORDER BY " & String.Join(", ", parts)
     End Function
 
+    ''' <summary>A result column that shows a table's column; through a view, the column of the view's table.</summary>
     Private Function ColOf(it As ScopeItem, ci As ColInfo, name As String) As OutCol
         Dim baseT = If(it.Table.IsView OrElse it.Table.SqlName.StartsWith("("), Nothing, it.Table)
-        Return New OutCol With {.Name = name, .Type = ci.Type, .BaseTable = baseT, .BaseCol = If(baseT Is Nothing, Nothing, ci.Name),
-                                .IsKey = ci.IsKey AndAlso baseT IsNot Nothing, .IsIdentity = ci.IsIdentity, .NotNull = ci.NotNull}
+        Dim baseC = ci
+        If it.Table.IsView AndAlso ci.BaseTable IsNot Nothing Then
+            baseT = C.Db.GetTable(ci.BaseTable)
+            baseC = baseT?.Col(ci.BaseCol)
+            If baseC Is Nothing Then baseT = Nothing : baseC = ci
+        End If
+        Return New OutCol With {.Name = name, .Type = ci.Type, .BaseTable = baseT, .BaseCol = If(baseT Is Nothing, Nothing, baseC.Name),
+                                .IsKey = baseC.IsKey AndAlso baseT IsNot Nothing, .IsIdentity = baseC.IsIdentity, .NotNull = ci.NotNull}
     End Function
 
     Private Function Spec(qs As QuerySpecification, outer As Scope, names As IList(Of String)) As QueryOut

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 ''' Logs a test in as the program's start does, on a fresh database of the SQL Server stand-in.
 ''' </summary>
 Public Module TestSession
-    Public Const Server As String = "Data Source=127.0.0.1,14330;User ID=sa;Password=sa"
+    Public ReadOnly Server As String = "Data Source=127.0.0.1," & If(Environment.GetEnvironmentVariable("ERP_SQL_PORT"), "14330") & ";User ID=sa;Password=sa"
 
     ''' <summary>
     ''' Sets every part's session for the seeded administrator on a new database and returns its
