@@ -6,6 +6,7 @@ Public Class FrmMain
     Friend WithEvents MainMenu As New MenuStrip
     Private Clsmain As New Classes.ClsClasses
     Private LoggedIn As Boolean = False
+    Public ReadOnly Login As New FrmLogin
 
     Public Sub New()
         Text = "ERP"
@@ -134,12 +135,10 @@ Public Class FrmMain
     End Sub
 
     Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Using Login As New FrmLogin
-            If Login.ShowDialog() <> DialogResult.OK Then
-                Close()
-                Return
-            End If
-        End Using
+        If Login.ShowDialog() <> DialogResult.OK Then
+            Close()
+            Return
+        End If
         LoggedIn = True
         Clsmain.SaveAllTransfer("تسجيل دخول", -1, 0, UserLoginID, BranchID)
     End Sub

@@ -194,7 +194,7 @@ End Class
 Public Class Db
     Public Name As String
     Public Path As String
-    Public L As Lite
+    Public Conn As Lite
     Public Offline As Boolean
     Public TxOwners As New HashSet(Of Session)
     Private ReadOnly Tables As New Dictionary(Of String, TableInfo)(StringComparer.OrdinalIgnoreCase)
@@ -204,8 +204,16 @@ Public Class Db
         Me.Name = name : Me.Path = path
     End Sub
 
+    ''' <summary>The SQLite connection; an error when the database is offline.</summary>
+    Public ReadOnly Property L As Lite
+        Get
+            If Conn Is Nothing Then Throw New SqlError(942, "Database '" & Name & "' cannot be opened because it is offline.", 14)
+            Return Conn
+        End Get
+    End Property
+
     Public Sub Open()
-        L = New Lite(Path)
+        Conn = New Lite(Path)
         L.Exec("CREATE TABLE IF NOT EXISTS __tsql_cols (tbl TEXT COLLATE NOCASE, ord INT, col TEXT, type TEXT, pk INT, ident INT, nn INT, isview INT, btbl TEXT, bcol TEXT);" &
                "CREATE TABLE IF NOT EXISTS __tsql_modules (name TEXT COLLATE NOCASE PRIMARY KEY, kind TEXT, def TEXT)")
         Tables.Clear() : Modules.Clear()
@@ -220,7 +228,7 @@ Public Class Db
     End Sub
 
     Public Sub Close()
-        L?.Close() : L = Nothing
+        Conn?.Close() : Conn = Nothing
         TxOwners.Clear()
     End Sub
 
@@ -342,6 +350,13 @@ Public Module Server
         Return d
     End Function
 
+    ''' <summary>The database object now serving that name (a restore replaces it), offline or not.</summary>
+    Public Function Live(d As Db) As Db
+        Dim x As Db = Nothing
+        If d IsNot Nothing AndAlso Dbs.TryGetValue(d.Name, x) Then Return x
+        Return d
+    End Function
+
     ''' <summary>Makes a database from database/schema.sql. The first one is built by running the
     ''' script; it is kept as a template and copied for the next ones.</summary>
     Public Function CreateDb(name As String) As String
@@ -378,7 +393,7 @@ Public Module Server
         Dim d As Db = Nothing
         If Not Exists(name) Then Throw New SqlError(5011, "User does not have permission to alter database '" & name & "', the database does not exist, or the database is not in a state that allows access checks.", 14)
         If Not Dbs.TryGetValue(name, d) Then d = GetDb(name)
-        If off Then d.Close() Else If d.L Is Nothing Then d.Open()
+        If off Then d.Close() Else If d.Conn Is Nothing Then d.Open()
         d.Offline = off
     End Sub
 

@@ -45,7 +45,7 @@ Public Class Session
         If Not keepTx AndAlso TranCount > 0 Then Engine.TxRollback(Me, w)
         For Each t In Temps.Values
             Try
-                t.Home.L?.Exec("DROP TABLE IF EXISTS " & t.SqlName)
+                t.Home.Conn?.Exec("DROP TABLE IF EXISTS " & t.SqlName)
             Catch
             End Try
         Next
@@ -123,7 +123,7 @@ Public Module Engine
     Private Sub Cleanup(c As Ctx)
         For Each t In c.Drops
             Try
-                t.Home.L?.Exec("DROP TABLE IF EXISTS " & t.SqlName)
+                t.Home.Conn?.Exec("DROP TABLE IF EXISTS " & t.SqlName)
             Catch
             End Try
         Next
@@ -337,7 +337,7 @@ Public Module Engine
         Dim tr As New Tr(c)
         Dim t As SqlT = Nothing
         Dim sql = "SELECT " & tr.Expr(e, Nothing, t)
-        Return (c.Db.L.Scalar(sql, tr.Getter()), t)
+        Return (If(c.Db.Conn, Server.GetDb("master").L).Scalar(sql, tr.Getter()), t)
     End Function
 
     Public Function EvalPred(b As BooleanExpression, c As Ctx) As Boolean
@@ -948,7 +948,7 @@ Public Module Engine
         Next
         If sqlName Is Nothing Then Return ti
         Dim ident = ti.Identity
-        Dim rowid = ident IsNot Nothing AndAlso (pk.Count = 0 OrElse (pk.Count = 1 AndAlso String.Equals(pk(0), ident.Name, StringComparison.OrdinalIgnoreCase)))
+        Dim rowid = ident IsNot Nothing AndAlso incr = 1 AndAlso (pk.Count = 0 OrElse (pk.Count = 1 AndAlso String.Equals(pk(0), ident.Name, StringComparison.OrdinalIgnoreCase)))
         Dim parts = ti.Cols.Select(Function(ci) ColumnDdl(c, ci, rowid AndAlso ci Is ident, DefaultOf(c, def, ci))).ToList()
         If pk.Count > 0 AndAlso Not rowid Then parts.Add("PRIMARY KEY (" & String.Join(", ", pk.Select(AddressOf Db.Q)) & ")")
         For Each u In uniques
@@ -1055,7 +1055,7 @@ Public Module Engine
     Public Sub TxRollback(s As Session, w As TokenWriter)
         If s.TranCount = 0 Then Throw New SqlError(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.")
         Dim d = s.Db
-        If d.L IsNot Nothing AndAlso Not AutoCommit(d) Then d.L.Exec("ROLLBACK")
+        If d.Conn IsNot Nothing AndAlso Not AutoCommit(d) Then d.L.Exec("ROLLBACK")
         For Each o In d.TxOwners
             o.TranCount = 0
         Next

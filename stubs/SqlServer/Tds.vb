@@ -288,6 +288,7 @@ Public Class TdsConnection
                     Case 1, 3, 14
                         SyncLock Server.Lock
                             Engine.Current = S
+                            S.Db = Server.Live(S.Db)
                             If (msg.Item2 And &H18) <> 0 Then S.Reset((msg.Item2 And &H10) <> 0, w)
                             Try
                                 If msg.Item1 = 1 Then
@@ -300,6 +301,11 @@ Public Class TdsConnection
                                 End If
                             Catch ex As SqlError
                                 w.Message(True, ex.Number, ex.State, ex.Severity, ex.Message)
+                                w.Done(TokenWriter.DoneToken, TokenWriter.DoneError, 0, 0)
+                            Catch ex As Exception When Not TypeOf ex Is IOException
+                                Console.Error.WriteLine("request failed: " & ex.ToString())
+                                w = New TokenWriter
+                                w.Message(True, 50000, 1, 16, "SQL Server stand-in: " & ex.Message)
                                 w.Done(TokenWriter.DoneToken, TokenWriter.DoneError, 0, 0)
                             End Try
                         End SyncLock

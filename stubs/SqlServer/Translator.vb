@@ -678,7 +678,11 @@ Public Class Tr
         Dim having = If(qs.HavingClause Is Nothing, "", " HAVING " & Pred(qs.HavingClause.SearchCondition, sc))
         Dim order = OrderBy(qs.OrderByClause, sc)
         Dim limit = ""
-        If qs.TopRowFilter IsNot Nothing Then limit = " LIMIT " & Expr(qs.TopRowFilter.Expression, sc, Nothing)
+        If qs.TopRowFilter IsNot Nothing AndAlso Not qs.TopRowFilter.Percent Then limit = " LIMIT " & Expr(qs.TopRowFilter.Expression, sc, Nothing)
+        If qs.TopRowFilter IsNot Nothing AndAlso qs.TopRowFilter.Percent Then
+            Dim pct = Expr(qs.TopRowFilter.Expression, sc, Nothing)
+            If pct <> "100" Then limit = " LIMIT (SELECT CAST((count(*) * " & pct & " + 99) / 100 AS INTEGER)" & from & If(qs.WhereClause?.SearchCondition Is Nothing, "", " WHERE " & Pred(qs.WhereClause.SearchCondition, sc)) & ")"
+        End If
         If qs.OffsetClause IsNot Nothing Then
             limit = " LIMIT " & If(qs.OffsetClause.FetchExpression Is Nothing, "-1", Expr(qs.OffsetClause.FetchExpression, sc, Nothing)) & " OFFSET " & Expr(qs.OffsetClause.OffsetExpression, sc, Nothing)
         End If

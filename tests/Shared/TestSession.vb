@@ -10,9 +10,16 @@ Public Module TestSession
     ''' connection string.
     ''' </summary>
     Public Function Login(Optional ByVal Language As String = "en-Us") As String
-        Dim ConString As String = Server & ";Initial Catalog=T" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim ConString As String = NewDatabase()
         SettingSystem.ModStart.SetSession(ConString, SettingSystem.ModStart.CheckLogin(ConString, "admin", "123"), "1", "1", Language)
         Return ConString
+    End Function
+
+    ''' <summary>
+    ''' The connection string of a new database, which the stand-in makes from database/schema.sql.
+    ''' </summary>
+    Public Function NewDatabase() As String
+        Return Server & ";Initial Catalog=T" & Guid.NewGuid().ToString("N").Substring(0, 12)
     End Function
 
     ''' <summary>

@@ -1,0 +1,57 @@
+Imports BasicData
+Imports Xunit
+
+''' <summary>
+''' The lookup forms of 002, each opened as the main window does: each saves two records, edits
+''' the first, deletes the second and refuses a record with an empty name.
+''' </summary>
+Public Class LookupTests
+
+    ''' <summary>
+    ''' Drives one lookup form as a user does. Open opens the form (again, when a save closed it);
+    ''' the names go into each box of NameBoxes; Prepare fills what else the form asks for.
+    ''' </summary>
+    Private Sub SaveEditDelete(Con As String, Open As Func(Of Form), Table As String, Key As String, NameColumn As String, NameBoxes As String(), Optional Prepare As Action(Of Form) = Nothing)
+        Dim Where As String = " from " & Table & " where " & NameColumn & " like 'Lookup %'"
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As Form = Nothing
+            Dim Ctl = Function(Name As String) F.Controls.Find(Name, True)(0)
+            Dim Click = Sub(Name As String)
+                            CType(Ctl(Name), Button).PerformClick() : Application.DoEvents()
+                        End Sub
+            Dim Reopen = Sub()
+                             If F Is Nothing OrElse F.IsDisposed OrElse Not F.Visible Then F = Open() : F.Show() : Application.DoEvents()
+                         End Sub
+            Dim Fill = Sub(Name As String)
+                           For Each Box In NameBoxes : Ctl(Box).Text = Name : Next
+                           If Prepare IsNot Nothing Then Prepare(F)
+                       End Sub
+            Dim Pick = Sub(Name As String)
+                           Reopen()
+                           CType(Ctl("LisBSearch"), ListBox).SelectedValue = Scalar(Con, "select " & Key & " from " & Table & " where " & NameColumn & " = '" & Name & "'")
+                           Application.DoEvents()
+                       End Sub
+            For Each Name In {"Lookup A", "Lookup B"}
+                Reopen() : Click("BtnNew") : Fill(Name) : Click("BtnSave")
+            Next
+            Assert.Equal(2, CInt(Scalar(Con, "select count(*)" & Where)))
+            Assert.Empty(Boxes.Texts)
+
+            Pick("Lookup A") : Click("BtnEdit") : Fill("Lookup A2") : Click("BtnSave")
+            Assert.Equal("Lookup A2", Scalar(Con, "select min(" & NameColumn & ")" & Where))
+            Pick("Lookup B") : Click("BtnDelete")
+            Assert.Equal(1, CInt(Scalar(Con, "select count(*)" & Where)))
+
+            Dim Rows = Scalar(Con, "select count(*) from " & Table), Shown = Boxes.Texts.Count
+            Reopen() : Click("BtnNew") : Fill("") : Click("BtnSave")
+            Assert.Equal(Shown + 1, Boxes.Texts.Count)
+            Assert.Equal(Rows, Scalar(Con, "select count(*) from " & Table))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Countries()
+        SaveEditDelete(TestSession.Login(), Function() New FrmCountries, "Country", "CountryID", "CConNameEng", {"TxtNameCountA", "TxtNameCountE"})
+    End Sub
+End Class
