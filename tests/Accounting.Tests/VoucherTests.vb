@@ -8,7 +8,7 @@ Public Class VoucherTests
     <Fact>
     Public Sub ReceiptVoucher()
         Dim Con = TestSession.Login()
-        AddHandler AppDomain.CurrentDomain.FirstChanceException, Sub(o, e) IO.File.AppendAllText("/tmp/fce.log", "FCE: " & e.Exception.GetType().Name & ": " & e.Exception.Message & " @ " & New Diagnostics.StackTrace(1, False).ToString().Split(Chr(10)).Skip(1).Take(4).Aggregate(Function(a, b) a & " / " & b.Trim()) & vbLf)
+        AddHandler AppDomain.CurrentDomain.FirstChanceException, Sub(o, e) IO.File.AppendAllText("/tmp/fce.log", "FCE: " & e.Exception.ToString() & vbLf)
         Using Boxes As New MessageBoxes(DialogResult.Yes)
             Dim F As New Accounting.FrmReceiptVouchers
             F.Show()
@@ -18,6 +18,7 @@ Public Class VoucherTests
             F.TxtNet.Text = "150"
             F.TxtNote.Text = "first"
             F.CmbCostCenter.SelectedIndex = 0
+            IO.File.AppendAllText("/tmp/fce.log", "STATE: save=" & F.BtnSave.Enabled & " id=" & F.TxtID.Text & " no=" & F.TxtEntryNo.Text & " acc=" & F.TxtAccountNo.Text & " from=" & Convert.ToString(F.CmbAccountName.SelectedValue) & " type=" & Convert.ToString(F.CmbType.SelectedValue) & vbLf)
             F.BtnSave.PerformClick()
             Application.DoEvents()
             IO.File.AppendAllText("/tmp/fce.log", "BOXES: " & String.Join("|", Boxes.Texts) & vbLf)

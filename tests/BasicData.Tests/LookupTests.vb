@@ -54,4 +54,48 @@ Public Class LookupTests
     Public Sub Countries()
         SaveEditDelete(TestSession.Login(), Function() New FrmCountries, "Country", "CountryID", "CConNameEng", {"TxtNameCountA", "TxtNameCountE"})
     End Sub
+    <Fact>
+    Public Sub Branches()
+        SaveEditDelete(TestSession.Login(), Function() New FrmBranches, "BranchsAndWarehouse", "BWCode", "BWBrWaNameEng", {"TxtBranchNameArb", "TxtBranchNameEng"})
+    End Sub
+
+    <Fact>
+    Public Sub BanksCash()
+        SaveEditDelete(TestSession.Login(), Function() New FrmBanksCash, "MainData", "MDCode", "MNameEng", {"TxtCashArb", "TxtCashEng"})
+    End Sub
+
+    <Fact>
+    Public Sub GroupsAsset()
+        SaveEditDelete(TestSession.Login(), Function() New FrmGroupsAsset, "MainData", "MDCode", "MNameEng", {"TxtUnitArb", "TxtUnitEng"})
+    End Sub
+
+    <Fact>
+    Public Sub Citys()
+        SaveEditDelete(TestSession.Login(), Function() New FrmCitys, "Cities", "CityID", "CityNameEng", {"TxtNameCountA", "TxtNameCountE"})
+    End Sub
+
+    <Fact>
+    Public Sub Department()
+        SaveEditDelete(TestSession.Login(), Function() New FrmDepartment, "Departments", "DepartmentID", "DepartmentNameE", {"TxtNameArb", "TxtNameEng"})
+    End Sub
+
+    <Fact>
+    Public Sub JobsNoEmp()
+        SaveEditDelete(TestSession.Login(), Function() New FrmJobsNoEmp, "Job", "JobID", "JobNameE", {"TxtNameArb", "TxtNameEng"})
+    End Sub
+
+    <Fact>
+    Public Sub EmpStatus()
+        SaveEditDelete(TestSession.Login(), Function() New FrmEmpStatus, "EmpStatus", "StTypeID", "StTypeNameE", {"TxtNameArb", "TxtNameEng"})
+    End Sub
+
+    <Fact>
+    Public Sub Professions()
+        SaveEditDelete(TestSession.Login(), Function() New FrmProfessions, "Professions", "IDProfessions", "NameProfessionsE", {"TxtNameArb", "TxtNameEng"})
+    End Sub
+
+    <Fact>
+    Public Sub Qualification()
+        SaveEditDelete(TestSession.Login(), Function() New FrmQualification, "Qualifications", "QualificationID", "QualificationNameE", {"TxtNameArb", "TxtNameEng"})
+    End Sub
 End Class

@@ -1,0 +1,63 @@
+Imports Xunit
+Imports Xunit.Abstractions
+
+Public Class ProbeTests
+    Private ReadOnly Out As ITestOutputHelper
+    Public Sub New(o As ITestOutputHelper)
+        Out = o
+    End Sub
+
+    <Fact>
+    Public Sub ProbeAll()
+        Dim Names = Environment.GetEnvironmentVariable("PROBE_FORMS").Split(","c)
+        Dim Con = TestSession.Login()
+        Dim Log As New Text.StringBuilder
+        Dim Handler As EventHandler(Of Runtime.ExceptionServices.FirstChanceExceptionEventArgs) =
+            Sub(s, e)
+                Dim m = e.Exception.GetType().Name & ": " & e.Exception.Message
+                If m.Length > 300 Then m = m.Substring(0, 300)
+                Log.AppendLine("   FCE " & m.Replace(vbLf, " "))
+            End Sub
+        AddHandler AppDomain.CurrentDomain.FirstChanceException, Handler
+        Try
+            Throw New Exception("selfcheck")
+        Catch
+        End Try
+        For Each N In Names
+            Log.AppendLine("== " & N)
+            Using Boxes As New MessageBoxes(DialogResult.No)
+                Try
+                    Dim T = GetType(Accounting.FrmAccountLedger).Assembly.GetType("Accounting." & N, True, True)
+                    Dim F As Form = Activator.CreateInstance(T)
+                    F.Show()
+                    Application.DoEvents()
+                    For Each B In {"BtnShow", "BtnPrint"}
+                        Dim C = F.Controls.Find(B, True)
+                        If C.Length > 0 Then
+                            Log.AppendLine(" click " & B)
+                            CType(C(0), Object).PerformClick()
+                            Application.DoEvents()
+                            For Each G In F.Controls.Find("DGVINVOICE", True).Concat(F.Controls.Find("DataGridView1", True))
+                                Log.AppendLine("  grid " & G.Name & " rows " & CType(G, DataGridView).Rows.Count)
+                            Next
+                        End If
+                    Next
+                    For Each Fm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        If Fm.GetType().Name = "FrmMainReport" Then
+                            Dim V = Fm.Controls.Find("CrystalReportViewer1", True)(0)
+                            Dim D As Object = CType(V, Object).ReportSource
+                            Log.AppendLine("  report " & D.FileName & " ds " & If(D.DataSource Is Nothing, "nothing", String.Join(",", CType(D.DataSource, DataSet).Tables.Cast(Of DataTable).Select(Function(x) x.TableName & ":" & x.Rows.Count))))
+                            Fm.Close()
+                        End If
+                    Next
+                    F.Close()
+                Catch ex As Exception
+                    Log.AppendLine(" EX " & ex.ToString())
+                End Try
+                Log.AppendLine(" boxes: " & String.Join(" | ", Boxes.Texts))
+            End Using
+        Next
+        RemoveHandler AppDomain.CurrentDomain.FirstChanceException, Handler
+        IO.File.WriteAllText("/tmp/probe/out.txt", Log.ToString())
+    End Sub
+End Class
