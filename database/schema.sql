@@ -359,7 +359,7 @@ FROM TrialBal r INNER JOIN TreeAccount t ON t.AccID = r.AccID
 GO
 CREATE VIEW ViewGaidEntry AS
 SELECT g.MoveID, g.MoveCode, g.MoveCode AS EntNo, g.BranchID, g.FinancialID, g.DateGr, g.DateHi, g.TimeGa, g.MoveGaidType, g.Done, g.UserID,
-  g.DebitGaid, g.CreditGaid, u.UserName, d.MDDName, d.MDDNameEng, b.BWBrWaName AS BranchName
+  g.DebitGaid, g.CreditGaid, u.UserName, d.MDDName, d.MDDNameEng, b.BWBrWaName AS BranchName, b.BwCodeID AS BranchCode
 FROM MoveGaid g LEFT JOIN UsersData u ON u.UserID = g.UserID
   LEFT JOIN MainDataDefault d ON d.MDDFrmValue = 5 AND d.MDDValueNo = g.MoveGaidType
   LEFT JOIN BranchsAndWarehouse b ON b.BWCode = g.BranchID AND b.BWType = 0

@@ -20,7 +20,7 @@ Partial Public Class FrmPermissionsUsers
             ' The branch must be selected before the permission string is read, because it is
             ' looked up by BranchID.
             Sup = Clsmain.GetEnter4("UsersData", "TypeUser", "UserID", UserLoginID)
-            Me.CmbBranchName.SelectedValue = BranchID
+            Me.CmbBranchName.SelectedValue = CInt(BranchID)
             Call SearhUser()
             '_______________________User Permission Logic____________________________________'
             PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)

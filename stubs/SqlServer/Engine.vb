@@ -115,6 +115,7 @@ Public Module Engine
         Catch ex As SqlError When c.TryDepth = 0 AndAlso (ex.Number = 2627 OrElse ex.Number = 2601 OrElse ex.Number = 547 OrElse ex.Number = 515 OrElse ex.Number = 8152)
             c.S.ErrorNo = ex.Number
             If c.Silent Then Throw
+            LogError(ex, Tr.TextOf(st))
             c.Out.Message(True, ex.Number, ex.State, ex.Severity, ex.Message, c.ProcName)
             c.Out.Done(If(c.InProc, TokenWriter.DoneInProc, TokenWriter.DoneToken), TokenWriter.DoneMore Or TokenWriter.DoneError, 0, 0)
         End Try
@@ -136,6 +137,7 @@ Public Module Engine
             Run(Parse(text), c)
             w.Done(TokenWriter.DoneToken, 0, 0, 0)
         Catch ex As SqlError
+            LogError(ex, text)
             w.Message(True, ex.Number, ex.State, ex.Severity, ex.Message)
             w.Done(TokenWriter.DoneToken, TokenWriter.DoneError, 0, 0)
         Finally
@@ -143,11 +145,19 @@ Public Module Engine
         End Try
     End Sub
 
+    ''' <summary>Each error sent to a client is also written to stderr, with what caused it.</summary>
+    Public Sub LogError(ex As SqlError, what As String)
+        what = Text.RegularExpressions.Regex.Replace(If(what, ""), "\s+", " ").Trim()
+        If what.Length > 400 Then what = what.Substring(0, 400) & "…"
+        Console.Error.WriteLine("error " & ex.Number & ": " & ex.Message & " | " & what)
+    End Sub
+
     Public Sub ExecRpc(s As Session, name As String, ps As List(Of RpcParam), w As TokenWriter, more As Boolean)
         Dim status = 0, failed = False
         Try
             status = CallProc(s, w, name, ps, Nothing)
         Catch ex As SqlError
+            LogError(ex, name & " " & If(ps.Count > 0 AndAlso String.IsNullOrEmpty(ps(0).Name), CStr(TryCast(ps(0).Value, String)), ""))
             w.Message(True, ex.Number, ex.State, ex.Severity, ex.Message, name)
             failed = True
         End Try
@@ -604,7 +614,7 @@ Public Module Engine
     ' ------------------------------------------------------------------ queries and data changes
 
     Private Sub ExecSelect(ss As SelectStatement, c As Ctx)
-        Dim tr As New Tr(c) With {.Browse = c.S.Browse}
+        Dim tr As New Tr(c) With {.Browse = c.S.Browse AndAlso TypeOf ss.QueryExpression Is QuerySpecification}
         Dim w = tr.With_(ss.WithCtesAndXmlNamespaces)
         Dim qo = tr.Query(ss.QueryExpression, Nothing)
         Dim sql = w & qo.Sql
@@ -669,6 +679,8 @@ Public Module Engine
         Dim t = col.Type
         If (t.Name = "int" OrElse t.Name = "smallint" OrElse t.Name = "tinyint") AndAlso vals.Any(Function(v) TypeOf v Is Long AndAlso Math.Abs(CLng(v)) > Integer.MaxValue) Then
             col.Type = New SqlT("bigint")
+        ElseIf (t.Name = "decimal" OrElse t.Name = "numeric") AndAlso t.Prec < 38 AndAlso vals.Any(Function(v) Math.Abs(If(ToDbl(v), 0)) >= Math.Pow(10, t.Prec - t.Scale)) Then
+            col.Type = New SqlT("decimal", 0, 38, t.Scale)
         ElseIf t.IsStr AndAlso Not t.IsLong Then
             Dim m = vals.Select(Function(v) If(ToText(v, Nothing), "").Length).DefaultIfEmpty(0).Max()
             If m > t.Len Then col.Type = New SqlT("nvarchar", If(m > 4000, -1, m))

@@ -620,7 +620,7 @@ Public Class TdsConnection
             RU16()
             Dim ps As New List(Of RpcParam)
             While Pos < Data.Length AndAlso Data(Pos) <> &H80 AndAlso Data(Pos) <> &HFF AndAlso Data(Pos) <> &HFE
-                Dim p As New RpcParam With {.Name = RBVar()}
+                Dim p As New RpcParam With {.Name = RBVar().TrimEnd()}
                 Dim st = RB()
                 p.IsOutput = (st And 1) <> 0 : p.IsDefault = (st And 2) <> 0
                 Dim ti = ReadTypeInfo()

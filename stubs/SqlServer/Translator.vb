@@ -27,6 +27,7 @@ Public Class Tr
     Private ReadOnly Ctes As New Dictionary(Of String, TableInfo)(StringComparer.OrdinalIgnoreCase)
     Public Browse As Boolean
     Private Aggregates As Integer
+    Private SpecDepth As Integer
 
     Public Sub New(c As Ctx)
         Me.C = c
@@ -614,6 +615,15 @@ Public Class Tr
     End Function
 
     Private Function Spec(qs As QuerySpecification, outer As Scope, names As IList(Of String)) As QueryOut
+        SpecDepth += 1
+        Try
+            Return Spec1(qs, outer, names)
+        Finally
+            SpecDepth -= 1
+        End Try
+    End Function
+
+    Private Function Spec1(qs As QuerySpecification, outer As Scope, names As IList(Of String)) As QueryOut
         Dim sc As New Scope With {.Parent = outer}
         Dim from = ""
         If qs.FromClause IsNot Nothing Then from = " FROM " & String.Join(", ", qs.FromClause.TableReferences.Select(Function(r) TableRef(r, sc)))
@@ -687,7 +697,7 @@ Public Class Tr
             limit = " LIMIT " & If(qs.OffsetClause.FetchExpression Is Nothing, "-1", Expr(qs.OffsetClause.FetchExpression, sc, Nothing)) & " OFFSET " & Expr(qs.OffsetClause.OffsetExpression, sc, Nothing)
         End If
         Dim distinct = qs.UniqueRowFilter = UniqueRowFilter.Distinct
-        If Browse AndAlso outer Is Nothing AndAlso Not distinct AndAlso group = "" AndAlso Aggregates = aggBefore Then
+        If Browse AndAlso SpecDepth = 1 AndAlso outer Is Nothing AndAlso Not distinct AndAlso group = "" AndAlso Aggregates = aggBefore Then
             For Each it In sc.Items
                 If it.Table.IsView OrElse it.Table.SqlName.StartsWith("(") Then Continue For
                 For Each k In it.Table.Cols.Where(Function(c) c.IsKey)

@@ -37,6 +37,12 @@ Public Class ProbeTests
                             Log.AppendLine(" click " & B)
                             CType(C(0), Object).PerformClick()
                             Application.DoEvents()
+                            For Each Fi In F.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public)
+                                If Fi.FieldType Is GetType(SqlClient.SqlDataAdapter) AndAlso Fi.GetValue(F) IsNot Nothing Then
+                                    Dim Q As String = CType(Fi.GetValue(F), SqlClient.SqlDataAdapter).SelectCommand.CommandText
+                                    Log.AppendLine("  sql " & Fi.Name & ": " & If(Q.Length > 600, "…" & Q.Substring(Q.Length - 600), Q))
+                                End If
+                            Next
                             For Each G In F.Controls.Find("DGVINVOICE", True).Concat(F.Controls.Find("DataGridView1", True))
                                 Log.AppendLine("  grid " & G.Name & " rows " & CType(G, DataGridView).Rows.Count)
                             Next
@@ -58,6 +64,6 @@ Public Class ProbeTests
             End Using
         Next
         RemoveHandler AppDomain.CurrentDomain.FirstChanceException, Handler
-        IO.File.WriteAllText("/tmp/probe/out.txt", Log.ToString())
+        IO.File.WriteAllText("/tmp/acc14342/out.txt", Log.ToString())
     End Sub
 End Class

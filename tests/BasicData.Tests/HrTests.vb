@@ -1,0 +1,213 @@
+Imports System.Data.SqlClient
+Imports BasicData
+Imports Xunit
+
+''' <summary>
+''' The HR forms of 002: each saves an order for an employee; the payroll, attendance, monthly
+''' status and map forms show what the employee has.
+''' </summary>
+Public Class HrTests
+    Private Const Emp As String = "101"
+
+    ''' <summary>
+    ''' One employee of branch 1 and department 1, at work (status 1), as the employee card saves
+    ''' it (no employee form is part of the program).
+    ''' </summary>
+    Private Function LoginWithEmployee() As String
+        Dim Con = TestSession.Login()
+        Using cn As New SqlConnection(Con)
+            cn.Open()
+            Dim cmd As New SqlCommand("Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,HireDate,Passwords) Values (@EmployeeCode,@EmployeeNameA,@EmployeenameE,1,1,1,1,@HireDate,@Passwords)", cn)
+            cmd.Parameters.AddWithValue("@EmployeeCode", Emp)
+            cmd.Parameters.AddWithValue("@EmployeeNameA", "موظف أول")
+            cmd.Parameters.AddWithValue("@EmployeenameE", "First Employee")
+            cmd.Parameters.AddWithValue("@HireDate", "2020/01/01")
+            cmd.Parameters.AddWithValue("@Passwords", "4321")
+            cmd.ExecuteNonQuery()
+        End Using
+        Return Con
+    End Function
+
+    Private Sub Run(Con As String, Sql As String, ParamArray Values() As Object)
+        Using cn As New SqlConnection(Con)
+            cn.Open()
+            Dim cmd As New SqlCommand(Sql, cn)
+            For i As Integer = 0 To Values.Length - 1
+                cmd.Parameters.AddWithValue("@P" & i, Values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Loans()
+        Dim Con = LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmLoans : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.TxtAmount.Text = "1000" : F.TxtInsNo.Text = "2"
+            Assert.Equal(2, F.DataGridView2.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal(1000D, CDec(Scalar(Con, "select InstallmentAmount from Loans where EmployeeCode='101'")))
+            Assert.Equal(2, CInt(Scalar(Con, "select count(*) from LoansDetails where EmployeeCode='101'")))
+            Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BounsOrder()
+        Dim Con = LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmBounsOrder : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.CmTypeLeave.SelectedValue = "1" : F.TxtAmount.Text = "300"
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal(300D, CDec(Scalar(Con, "select BonusAmount from BonusOrder where EmployeeCode='101' and BonusType=1")))
+            Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DiscounOrder()
+        Dim Con = LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmDiscounOrder : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.CmTypeLeave.SelectedValue = "2" : F.TxtAmount.Text = "200"
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal(200D, CDec(Scalar(Con, "select DeductionAmount from DeductionOrder where EmployeeCode='101' and DeductionType=2")))
+            Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            F.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The employee picks himself, gives his password and asks for leave from the 3rd to the 5th
+    ''' of this month.
+    ''' </summary>
+    Private Sub AskLeave()
+        Dim F As New FrmLeaveForms : F.Show() : Application.DoEvents()
+        F.CmbEmpNo.SelectedValue = Emp : F.TxtPasswordNo.Text = "4321" : Application.DoEvents()
+        F.BtnNew.PerformClick()
+        Dim First As New Date(Now.Year, Now.Month, 1)
+        F.DTLeaveStart.Value = First.AddDays(2) : F.DTPLeaveEnd.Value = First.AddDays(4)
+        F.CmbTypeExit.SelectedValue = "1"
+        F.BtnSave.PerformClick() : Application.DoEvents()
+        Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LeaveForms()
+        Dim Con = LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            AskLeave()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal(3.0, CDbl(Scalar(Con, "select CountDayLeave from LeaveOrder where EmployeeCode='101' and TypeLeaveID=1")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitForms()
+        Dim Con = LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmExitForms : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : F.TxtPasswordNo.Text = "4321" : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.DTLeaveStart.Value = Today.AddHours(9) : F.DTPLeaveEnd.Value = Today.AddHours(10.5)
+            F.CmbTypeExit.SelectedIndex = 1
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal(90, CInt(Scalar(Con, "select NoMinutes from PermissionExit where EmployeeCode='101' and PermissionType=1")))
+            Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoansForms()
+        Dim Con = LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmLoansForms : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : F.TxtPasswordNo.Text = "4321" : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.TxtAmount.Text = "600" : F.TxtInsNo.Text = "3"
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal(600D, CDec(Scalar(Con, "select InstallmentAmount from LoansForms where EmployeeCode='101' and InstallmentIn=3")))
+            Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PayrollSettingMontly()
+        Dim Con = LoginWithEmployee()
+        ' The employee's contract, as the contracts card saves it.
+        Run(Con, "Insert into Contracts (ContractID,EmployeeCode,BasicSalary,HousingAllow) Values (1,@P0,3000,500)", Emp)
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
+            Assert.Equal("1", F.TxtCountNo.Text) : Assert.Equal("0", F.TxtPostNo.Text)
+            F.BtnPost.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal("1", F.TxtPostNo.Text)
+            Assert.Equal(3500.0, CDbl(Scalar(Con, "select TotalPay from PayRoll where EmployeeCode='101' and PayRollDate like '" & Now.ToString("yyyy/MM") & "/%'")))
+            F.BtnDelete.PerformClick() : Application.DoEvents()
+            Assert.Equal(0, CInt(Scalar(Con, "select count(*) from PayRoll")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReportAttendanceAutomated()
+        Dim Con = LoginWithEmployee()
+        ' Two punches of the clock today, as the attendance import stores them.
+        Dim Day As String = Today.ToString("yyyy/MM/dd")
+        Run(Con, "Insert into AttendanceEmployessAutomated (EmployeeCode,DateInsert,TimeInsert,Type) Values (@P0,@P1,'08:05:00',0),(@P0,@P1,'16:10:00',1)", Emp, Day)
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmReportAttendanceAutomated : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : F.DtOrderFrom.Value = Today : F.DtOrderTo.Value = Today
+            F.BtnDetails.PerformClick() : Application.DoEvents()
+            Dim Row = F.DataGridView1.Rows(0)
+            Assert.Equal("08:05:00", Row.Cells("Incom1").Value.ToString)
+            Assert.Equal("16:10:00", Row.Cells("Outcom1").Value.ToString)
+            F.BtnEdit.PerformClick() : F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Single(Boxes.Texts)
+            Assert.Equal(485, CInt(Scalar(Con, "select AveLeat from AttendanceEmployessPeriod where EmployeeCode='101' and TypePeriod=1")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StatusLeaveMonths()
+        Dim Con = LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            AskLeave()
+            Dim F As New FrmStatusLeaveMonths : F.Show() : Application.DoEvents()
+            Dim Row = F.DGData.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("EmployeeCode").Value.ToString = Emp)
+            Assert.Equal({"!", "!", "@", "@", "@", "!"}.Select(Function(v, i) If(v = "!", Row.Cells("Day" & (i + 1)).Value.ToString, v)), Enumerable.Range(1, 6).Select(Function(d) Row.Cells("Day" & d).Value.ToString))
+            Assert.NotEqual("@", Row.Cells("Day6").Value.ToString)
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmployessMap()
+        Dim Con = LoginWithEmployee()
+        Run(Con, "Insert into Departments (DepartmentID,DepartmentNameA,DepartmentNameE) Values (1,@P0,@P1)", "المبيعات", "Sales")
+        Dim F As New FrmEmployessMap : F.Show() : Application.DoEvents()
+        Dim Card = CType(F.Panel1.Controls.Find(Emp, False).Single(), Button)
+        Card.PerformClick() : Application.DoEvents()
+        Dim Employee = Application.OpenForms.OfType(Of FrmEmployee).Single()
+        Assert.Equal(Emp & " - First Employee", Employee.Text)
+        Employee.Close() : F.Close()
+    End Sub
+End Class
