@@ -116,7 +116,7 @@ GO
 -- ===================================================================== accounts and journal
 CREATE TABLE TreeAccount (ID int IDENTITY(1,1) PRIMARY KEY, AccID nvarchar(50), AccName nvarchar(200), AccNameEng nvarchar(200),
   MainFinalAccount int DEFAULT 0, MaxBalance money DEFAULT 0, MainAccountNo nvarchar(50), AccPeriod nvarchar(50), MainOrSub int DEFAULT 1,
-  LevelAccount int DEFAULT 1, TaxNo nvarchar(50), TypeCash int DEFAULT 0, JoinCostCenter bit DEFAULT 0)
+  LevelAccount int DEFAULT 1, TaxNo nvarchar(50) DEFAULT '', TypeCash int DEFAULT 0, JoinCostCenter bit DEFAULT 0)
 GO
 CREATE TABLE AccountBalance (ID int IDENTITY(1,1) PRIMARY KEY, AccID nvarchar(50), FinancialID int, BranchID int, StartDebit money DEFAULT 0,
   StartCredit money DEFAULT 0, BalanceDebit money DEFAULT 0, BalanceCredit money DEFAULT 0, MainAccountNo nvarchar(50), VirualBalance money DEFAULT 0)
@@ -253,7 +253,7 @@ CREATE TABLE CarsData (NoID int PRIMARY KEY, PlantNo nvarchar(50), TypeCar nvarc
 GO
 
 -- ===================================================================== HR
-CREATE TABLE Departments (DepartmentID int PRIMARY KEY, DepartmentNameA nvarchar(200), DepartmentNameE nvarchar(200), ManagerCode nvarchar(50))
+CREATE TABLE Departments (ID int IDENTITY(1,1), DepartmentID int PRIMARY KEY, DepartmentNameA nvarchar(200), DepartmentNameE nvarchar(200), ManagerCode nvarchar(50))
 GO
 CREATE TABLE Job (JobID int PRIMARY KEY, JobNameA nvarchar(200), JobNameE nvarchar(200), JobDescription nvarchar(max))
 GO
@@ -423,7 +423,8 @@ FROM FxiedAssetsDetails d INNER JOIN FxiedAssets a ON a.AssetID = d.AssetID
 GO
 CREATE VIEW View_ExpenssInvoice AS
 SELECT e.ID, e.InvoiceCode, e.InvoiceID, e.InvNo, e.BranchID, e.FinancialID, e.TypeFrm, e.DateGr, e.AccID, e.Amount, e.TaxAmountExp, e.TaxNo,
-  e.PayType, e.Notes, t.AccName, t.AccNameEng, t.AccName AS AccExpName, t.AccNameEng AS AccExpNameEng, i.PrCuID, p.PCName, p.PCNameEng
+  e.PayType, e.Notes, t.AccName, t.AccNameEng, t.AccName AS AccExpName, t.AccNameEng AS AccExpNameEng, i.PrCuID, p.PCName, p.PCNameEng,
+  i.CostCenterID
 FROM ExpensesPurchase_Sales e LEFT JOIN TreeAccount t ON t.AccID = e.AccID
   LEFT JOIN AllInvoices i ON i.InvoiceCode = e.InvoiceCode
   LEFT JOIN ProviderCustomers p ON p.ProviderCustomerCode = i.PrCuID AND p.BranchID = i.BranchID AND p.FrmValueCust = CASE WHEN e.TypeFrm = 9 THEN 0 ELSE 1 END
@@ -441,7 +442,7 @@ SELECT i.InID, i.InvoiceCode, i.InvoiceID, i.CashierID, i.BranchID, i.PrCuID, i.
   ISNULL(y.AmountVBank, 0) AS AmountVBank, y.CheckNo, y.CheckDate, y.AddressSales, y.AddressCustomer, y.CardNoCustomer,
   ISNULL(y.PaymentAmount, 0) AS PaymentAmount, ISNULL(y.RemainAmount, 0) AS RemainAmount, ISNULL(y.ChangeAmount, 0) AS ChangeAmount,
   ISNULL(y.PointAmount, 0) AS PointAmount, ISNULL(y.ComissCard, 0) AS ComissCard, ISNULL(y.RoundAmount, 0) AS RoundAmount,
-  m.MDCode, m.MName, m.MAccID, ISNULL(y.AmountCash, 0) + ISNULL(y.AmountVBank, 0) AS Amount, 0 AS ReturnAmountCash,
+  m.MDCode, m.MName, m.MNameEng, m.MAccID, p.PCType, ISNULL(y.AmountCash, 0) + ISNULL(y.AmountVBank, 0) AS Amount, 0 AS ReturnAmountCash,
   (SELECT ISNULL(SUM(x.Quantity), 0) FROM AllInvoicesDetails x WHERE x.InvoiceCode = i.InvoiceCode) AS Quantity
 FROM AllInvoices i
   LEFT JOIN ProviderCustomers p ON p.ProviderCustomerCode = i.PrCuID AND p.BranchID = i.BranchID AND p.FrmValueCust = CASE WHEN i.FrmValue IN (12, 13) THEN 1 ELSE 0 END
@@ -997,15 +998,15 @@ BEGIN
   RETURN 0
 END
 GO
--- LeaveDayStatus: an employee's state on one day for LeaveMonthly: 3 on leave, 1 present (a punch), 4 weekly day off, 2 absent.
+-- LeaveDayStatus: an employee's state on one day for LeaveMonthly: 3 on leave, 1 present (a punch), 4 weekly day off, 2 absent; text, since FrmStatusLeaveMonths writes its marks over the codes in the grid.
 CREATE FUNCTION dbo.LeaveDayStatus (@EmployeeCode nvarchar(50), @Day nvarchar(50))
-RETURNS int
+RETURNS nvarchar(10)
 AS
 BEGIN
-  IF EXISTS (SELECT 1 FROM LeaveOrder WHERE EmployeeCode = @EmployeeCode AND @Day >= LeaveStart AND @Day <= LeaveEnd) RETURN 3
-  IF EXISTS (SELECT 1 FROM AttendanceEmployessAutomated WHERE EmployeeCode = @EmployeeCode AND DateInsert = @Day) RETURN 1
-  IF EXISTS (SELECT 1 FROM LeaveDays WHERE Status = 1 AND DayValue = DATEPART(dw, CONVERT(date, @Day))) RETURN 4
-  RETURN 2
+  IF EXISTS (SELECT 1 FROM LeaveOrder WHERE EmployeeCode = @EmployeeCode AND @Day >= LeaveStart AND @Day <= LeaveEnd) RETURN N'3'
+  IF EXISTS (SELECT 1 FROM AttendanceEmployessAutomated WHERE EmployeeCode = @EmployeeCode AND DateInsert = @Day) RETURN N'1'
+  IF EXISTS (SELECT 1 FROM LeaveDays WHERE Status = 1 AND DayValue = DATEPART(dw, CONVERT(date, @Day))) RETURN N'4'
+  RETURN N'2'
 END
 GO
 -- LeaveMonthly: one row an employee of a branch (and department) with the state of each day of the month @DateRes
@@ -1022,37 +1023,37 @@ BEGIN
   SELECT e.EmployeeCode, e.EmployeeNameA, e.EmployeenameE AS EmployeeNameE, e.EmployeeNameA AS EmpName, e.DepartmentID AS DepID,
     j.JobNameA AS Job, n.CConNameArb AS Nation, s.StTypeNameA AS NameStats, e.HireDate AS ArrivalDate,
     (SELECT MAX(o.LeaveStart) FROM LeaveOrder o WHERE o.EmployeeCode = e.EmployeeCode) AS LeveDate, 0 AS Owed,
-    CASE WHEN 1 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '01') ELSE 0 END AS Day1,
-    CASE WHEN 2 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '02') ELSE 0 END AS Day2,
-    CASE WHEN 3 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '03') ELSE 0 END AS Day3,
-    CASE WHEN 4 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '04') ELSE 0 END AS Day4,
-    CASE WHEN 5 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '05') ELSE 0 END AS Day5,
-    CASE WHEN 6 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '06') ELSE 0 END AS Day6,
-    CASE WHEN 7 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '07') ELSE 0 END AS Day7,
-    CASE WHEN 8 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '08') ELSE 0 END AS Day8,
-    CASE WHEN 9 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '09') ELSE 0 END AS Day9,
-    CASE WHEN 10 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '10') ELSE 0 END AS Day10,
-    CASE WHEN 11 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '11') ELSE 0 END AS Day11,
-    CASE WHEN 12 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '12') ELSE 0 END AS Day12,
-    CASE WHEN 13 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '13') ELSE 0 END AS Day13,
-    CASE WHEN 14 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '14') ELSE 0 END AS Day14,
-    CASE WHEN 15 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '15') ELSE 0 END AS Day15,
-    CASE WHEN 16 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '16') ELSE 0 END AS Day16,
-    CASE WHEN 17 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '17') ELSE 0 END AS Day17,
-    CASE WHEN 18 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '18') ELSE 0 END AS Day18,
-    CASE WHEN 19 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '19') ELSE 0 END AS Day19,
-    CASE WHEN 20 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '20') ELSE 0 END AS Day20,
-    CASE WHEN 21 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '21') ELSE 0 END AS Day21,
-    CASE WHEN 22 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '22') ELSE 0 END AS Day22,
-    CASE WHEN 23 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '23') ELSE 0 END AS Day23,
-    CASE WHEN 24 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '24') ELSE 0 END AS Day24,
-    CASE WHEN 25 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '25') ELSE 0 END AS Day25,
-    CASE WHEN 26 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '26') ELSE 0 END AS Day26,
-    CASE WHEN 27 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '27') ELSE 0 END AS Day27,
-    CASE WHEN 28 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '28') ELSE 0 END AS Day28,
-    CASE WHEN 29 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '29') ELSE 0 END AS Day29,
-    CASE WHEN 30 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '30') ELSE 0 END AS Day30,
-    CASE WHEN 31 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '31') ELSE 0 END AS Day31
+    CASE WHEN 1 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '01') ELSE N'0' END AS Day1,
+    CASE WHEN 2 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '02') ELSE N'0' END AS Day2,
+    CASE WHEN 3 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '03') ELSE N'0' END AS Day3,
+    CASE WHEN 4 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '04') ELSE N'0' END AS Day4,
+    CASE WHEN 5 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '05') ELSE N'0' END AS Day5,
+    CASE WHEN 6 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '06') ELSE N'0' END AS Day6,
+    CASE WHEN 7 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '07') ELSE N'0' END AS Day7,
+    CASE WHEN 8 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '08') ELSE N'0' END AS Day8,
+    CASE WHEN 9 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '09') ELSE N'0' END AS Day9,
+    CASE WHEN 10 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '10') ELSE N'0' END AS Day10,
+    CASE WHEN 11 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '11') ELSE N'0' END AS Day11,
+    CASE WHEN 12 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '12') ELSE N'0' END AS Day12,
+    CASE WHEN 13 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '13') ELSE N'0' END AS Day13,
+    CASE WHEN 14 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '14') ELSE N'0' END AS Day14,
+    CASE WHEN 15 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '15') ELSE N'0' END AS Day15,
+    CASE WHEN 16 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '16') ELSE N'0' END AS Day16,
+    CASE WHEN 17 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '17') ELSE N'0' END AS Day17,
+    CASE WHEN 18 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '18') ELSE N'0' END AS Day18,
+    CASE WHEN 19 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '19') ELSE N'0' END AS Day19,
+    CASE WHEN 20 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '20') ELSE N'0' END AS Day20,
+    CASE WHEN 21 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '21') ELSE N'0' END AS Day21,
+    CASE WHEN 22 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '22') ELSE N'0' END AS Day22,
+    CASE WHEN 23 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '23') ELSE N'0' END AS Day23,
+    CASE WHEN 24 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '24') ELSE N'0' END AS Day24,
+    CASE WHEN 25 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '25') ELSE N'0' END AS Day25,
+    CASE WHEN 26 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '26') ELSE N'0' END AS Day26,
+    CASE WHEN 27 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '27') ELSE N'0' END AS Day27,
+    CASE WHEN 28 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '28') ELSE N'0' END AS Day28,
+    CASE WHEN 29 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '29') ELSE N'0' END AS Day29,
+    CASE WHEN 30 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '30') ELSE N'0' END AS Day30,
+    CASE WHEN 31 <= @N THEN dbo.LeaveDayStatus(e.EmployeeCode, @Pre + '31') ELSE N'0' END AS Day31
   FROM EmployeesDetails e LEFT JOIN Job j ON j.JobID = e.JObID LEFT JOIN Country n ON n.CountryID = e.Nationality
     LEFT JOIN EmpStatus s ON s.StTypeID = e.Status
   WHERE (ISNULL(@BranchID, 0) = 0 OR e.BranchID = @BranchID) AND (ISNULL(@DepID, 0) = 0 OR e.DepartmentID = @DepID)

@@ -15,8 +15,10 @@ Partial Public Class ClsClasses
             Dim tabl As New DataTable
             ' The query must return at least three columns in this order: code, Arabic name,
             ' English name. Only the name column for the current language is filled; the other
-            ' stays empty.
-            tabl.Columns.Add(ds.Tables("codes").Columns(0).ColumnName)
+            ' stays empty. Mono's ListControl finds a SelectedValue only among values of its own
+            ' type: the header row keeps its number (the forms set SelectedValue = 0 or -1) and the
+            ' codes their text (set from text: BranchID, a search's NOR).
+            tabl.Columns.Add(ds.Tables("codes").Columns(0).ColumnName, GetType(Object))
             tabl.Columns.Add(ds.Tables("codes").Columns(1).ColumnName)
             tabl.Columns.Add(ds.Tables("codes").Columns(2).ColumnName)
             Dim dr2 As DataRow
@@ -100,7 +102,7 @@ Partial Public Class ClsClasses
             Dim row As DataRow
             For Each row In ds.Tables("Codes").Rows
                 dr2 = tabl.NewRow
-                dr2(ds.Tables("codes").Columns(0).ColumnName) = row(ds.Tables("codes").Columns(0).ColumnName)
+                dr2(ds.Tables("codes").Columns(0).ColumnName) = row(ds.Tables("codes").Columns(0).ColumnName).ToString
                 If currentLanguage = "ar-Sa" Then
                     dr2(ds.Tables("codes").Columns(1).ColumnName) = row(ds.Tables("codes").Columns(1).ColumnName)
 

@@ -230,7 +230,7 @@ Partial Public Class Synchroniz
                 Cmd.Parameters(6).Value = Tb1.Tables("Users").Rows(0).Item("Notes").ToString
                 Cmd.Parameters(7).Value = Val(Tb1.Tables("Users").Rows(0).Item("TypeUser").ToString)
                 Cmd.Parameters(8).Value = Val(Tb1.Tables("Users").Rows(0).Item("MinuteWait").ToString)
-                Cmd.Parameters(9).Value = Val(Tb1.Tables("Users").Rows(0).Item("UserDocPassword").ToString)
+                Cmd.Parameters(9).Value = Tb1.Tables("Users").Rows(0).Item("UserDocPassword").ToString
                 Row = Cmd.ExecuteNonQuery()
             End If
             ' ExecuteNonQuery returns the procedure's affected-row count. If the procedure sets

@@ -110,10 +110,12 @@ Public Class FrmCalEvent
                 End With
             End While
             Clsmain.DBOperation()
-            P.Close()
         Catch ex As Exception
 
         End Try
+        ' Closed after the Try, so an empty start date (the form opens with none) doesn't leave the
+        ' wait window on top.
+        P.Close()
     End Sub
     Public Function GetNotes(ByVal DyNo As String, ByVal Dt As String, _
     ByVal LblType As Object) As Boolean

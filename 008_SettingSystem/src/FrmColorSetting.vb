@@ -83,6 +83,8 @@ Public Class FrmColorSetting
             sqlda1.Fill(dataset1, "SettingColor")
             ' Binding the table raises RowsAdded, which colors the swatch cells.
             Me.DataGridView1.DataSource = dataset1.Tables(0)
+            ' Mono's grid raises no RowsAdded for a bound table, so the swatches are colored here.
+            DataGridView1_RowsAdded(DataGridView1, Nothing)
             sqlda1.Dispose()
             sqlConnect.Close()
 
@@ -145,7 +147,7 @@ Public Class FrmColorSetting
                     If row.Cells("NameColor").Value.ToString <> "" Then
                         row.Cells("NameColorShow").Style.BackColor = cc.ConvertFromString(row.Cells("NameColor").Value.ToString)
                     Else
-                        row.Cells("NameColorShow").Style.BackColor = cc.ConvertFromString("224; 224; 224")
+                        row.Cells("NameColorShow").Style.BackColor = Color.FromArgb(224, 224, 224)
                     End If
                 End If
             Next
@@ -161,7 +163,9 @@ Public Class FrmColorSetting
         For Each row As DataGridViewRow In Me.DataGridView1.Rows
             If Not row.IsNewRow Then
                 Dim cc As New ColorConverter()
-                row.Cells("NameColor").Value = "224; 224; 224"
+                ' The converter writes the gray with the machine's list separator ("224; 224; 224" on
+                ' Arabic Windows), so the text reads back on any machine.
+                row.Cells("NameColor").Value = cc.ConvertToString(Color.FromArgb(224, 224, 224))
                 row.Cells("NameColorShow").Style.BackColor = cc.ConvertFromString(row.Cells("NameColor").Value.ToString)
             End If
         Next

@@ -425,9 +425,12 @@ Public Module Server
         Dbs(name) = d
     End Sub
 
+    ''' <summary>A backup file on this host; a relative path is in the default backup folder
+    ''' (DATA_FOLDER/Backup), as SQL Server keeps it in its own.</summary>
     Public Function HostPath(p As String) As String
         p = p.Replace("\"c, "/"c)
         If p.Length >= 2 AndAlso p(1) = ":"c AndAlso Char.IsLetter(p(0)) Then p = p.Substring(2)
+        If Not IO.Path.IsPathRooted(p) Then p = IO.Path.Combine(Directory.CreateDirectory(IO.Path.Combine(DataDir, "Backup")).FullName, p)
         Return p
     End Function
 End Module

@@ -645,7 +645,11 @@ Public Class Tr
                 Case TypeOf el Is SelectScalarExpression
                     Dim se = DirectCast(el, SelectScalarExpression)
                     Dim t As SqlT = Nothing, it As ScopeItem = Nothing, ci As ColInfo = Nothing
-                    Dim cr = TryCast(se.Expression, ColumnReferenceExpression)
+                    Dim inner = se.Expression
+                    While TypeOf inner Is ParenthesisExpression
+                        inner = DirectCast(inner, ParenthesisExpression).Expression     ' (col) is still the column
+                    End While
+                    Dim cr = TryCast(inner, ColumnReferenceExpression)
                     Dim sql As String
                     If cr IsNot Nothing AndAlso cr.ColumnType <> ColumnType.Wildcard AndAlso cr.MultiPartIdentifier IsNot Nothing Then
                         sql = Column(cr.MultiPartIdentifier.Identifiers, sc, t, it, ci)

@@ -7,6 +7,19 @@ Public Class ProbeTests
         Out = o
     End Sub
 
+    Shared Sub DumpCombos(C As Control, Log As Text.StringBuilder)
+        For Each X As Control In C.Controls
+            If TypeOf X Is ComboBox Then
+                Dim B = CType(X, ComboBox)
+                Log.AppendLine("  combo " & B.Name & " n=" & B.Items.Count & " idx=" & B.SelectedIndex & " val=" & If(B.SelectedValue Is Nothing, "Nothing", B.SelectedValue.GetType().Name & ":" & B.SelectedValue.ToString()) & " text=" & B.Text)
+            ElseIf X.HasChildren AndAlso Not TypeOf X Is DataGridView Then
+                DumpCombos(X, Log)
+            ElseIf TypeOf X Is TextBox OrElse TypeOf X Is MaskedTextBox OrElse TypeOf X Is DateTimePicker Then
+                Log.AppendLine("  text " & X.Name & "=" & X.Text)
+            End If
+        Next
+    End Sub
+
     <Fact>
     Public Sub ProbeAll()
         Dim Names = Environment.GetEnvironmentVariable("PROBE_FORMS").Split(","c)
@@ -31,6 +44,7 @@ Public Class ProbeTests
                     Dim F As Form = Activator.CreateInstance(T)
                     F.Show()
                     Application.DoEvents()
+                    DumpCombos(F, Log)
                     For Each B In {"BtnShow", "BtnPrint"}
                         Dim C = F.Controls.Find(B, True)
                         If C.Length > 0 Then
@@ -65,5 +79,26 @@ Public Class ProbeTests
         Next
         RemoveHandler AppDomain.CurrentDomain.FirstChanceException, Handler
         IO.File.WriteAllText("/tmp/acc14342/out.txt", Log.ToString())
+    End Sub
+End Class
+Public Class ProbeCombo
+    <Fact>
+    Public Sub ComboSel()
+        Dim F As New Form
+        Dim C As New ComboBox
+        F.Controls.Add(C)
+        F.Show()
+        Dim T As New DataTable
+        T.Columns.Add("A") : T.Columns.Add("B")
+        T.Rows.Add("0", "zero") : T.Rows.Add("5", "five")
+        C.DisplayMember = "B" : C.ValueMember = "A" : C.DataSource = T
+        C.SelectedValue = 5
+        Dim r1 = C.SelectedIndex
+        C.SelectedValue = "5"
+        Dim r2 = C.SelectedIndex
+        C.SelectedValue = 0
+        Dim r3 = C.SelectedIndex
+        IO.File.WriteAllText("/tmp/acc14342/combo.txt", r1 & " " & r2 & " " & r3 & " " & If(C.SelectedValue Is Nothing, "nothing", C.SelectedValue.ToString()))
+        F.Close()
     End Sub
 End Class

@@ -10,8 +10,16 @@ Public Class VoucherTests
     Friend Shared Function LoginPosting() As String
         Dim Con = TestSession.Login()
         TestSession.Scalar(Con, "update MainDataDefault set PostAuto='True' where MDDFrmValue=4")
+        ' The user's fixed cost centre (UserDataPermission.CostCenterID, 0: none), which the start does not set yet.
+        Accounting.ModAccounting.CostCenterPosID = "0"
+        Accounting.ModAccounting.SalesmanPosID = "0"
         Return Con
     End Function
+
+    ''' <summary>A customer (FrmValueCust 0) of the branch whose account is 1103.</summary>
+    Friend Shared Sub AddCustomer(ByVal Con As String)
+        TestSession.Scalar(Con, "insert into ProviderCustomers (ProviderCustomerID, ProviderCustomerCode, BranchID, PCName, PCNameEng, AccID, FrmValueCust) values (1, 1, 1, N'Customer', N'Customer', N'1103', 0)")
+    End Sub
 
     ''' <summary>The journal lines of a document: "account:debit:credit" in account order.</summary>
     Friend Shared Function Journal(ByVal Con As String, ByVal GaneralType As Integer, Optional ByVal DocNo As String = "1") As String
@@ -20,6 +28,16 @@ Public Class VoucherTests
         Ad.Fill(Tb)
         Return String.Join(" ", Tb.Rows.Cast(Of DataRow).Select(Function(R) R(0) & ":" & CDec(R(1)).ToString("0.##") & ":" & CDec(R(2)).ToString("0.##")))
     End Function
+
+    ''' <summary>
+    ''' Picks the "None" entry (first) of lists filled by ClsClasses.filldataset. The forms select their entries with
+    ''' SelectedValue = 0 or = "0"; .NET converts the value to the column's type, Mono's ListControl (Equals) does not.
+    ''' </summary>
+    Friend Shared Sub SelectNone(ByVal ParamArray Lists() As ComboBox)
+        For Each L In Lists
+            L.SelectedIndex = 0
+        Next
+    End Sub
 
     Friend Shared Function Msg(ByVal Key As String) As String
         Return New Classes.ClsClasses().GetMsg(Key)
@@ -33,7 +51,7 @@ Public Class VoucherTests
             F.Show()
             Application.DoEvents()
             F.BtnNew.PerformClick()
-            F.CmbCostCenter.SelectedIndex = 0
+            SelectNone(F.CmbCostCenter, F.CmbTypeCard)
             F.TxtNet.Text = "150"
             F.BtnSave.PerformClick()
             Assert.Equal(Msg("TxtAccountNameN"), Boxes.Texts.Last())
@@ -52,6 +70,7 @@ Public Class VoucherTests
             Assert.Equal("1103", F.TxtAccountNo.Text)
             Assert.Equal("150", F.TxtNet.Text)
             F.BtnEdit.PerformClick()
+            SelectNone(F.CmbCostCenter)
             F.TxtNet.Text = "200"
             F.BtnSave.PerformClick()
             Assert.Equal(200D, CDec(TestSession.Scalar(Con, "select VoucherAmount from AllVouchersDetails")))
@@ -71,15 +90,13 @@ Public Class VoucherTests
             F.Show()
             Application.DoEvents()
             F.BtnNew.PerformClick()
-            IO.File.AppendAllText("/tmp/fce.log", "cc=" & F.CmbCostCenter.SelectedIndex & " card=" & F.CmbTypeCard.SelectedIndex & " sal=" & F.CmbNameSalesman.SelectedIndex & " type=" & F.CmbType.SelectedIndex & vbLf)
+            SelectNone(F.CmbCostCenter, F.CmbTypeCard)
             F.TxtAmount.Text = "100"
             F.BtnAddItem.PerformClick()
             Assert.Equal(Msg("TxtAccountNameN"), Boxes.Texts.Last())
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "1103", "100")
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "4101", "50")
-            IO.File.AppendAllText("/tmp/fce.log", "rows=" & F.DGVINVOICE.Rows.Count & " net=" & F.TxtNet.Text & " to=" & Convert.ToString(F.CmbAccountNameTo.SelectedValue) & " no=" & F.TxtEntryNo.Text & vbLf)
             F.BtnSave.PerformClick()
-            IO.File.AppendAllText("/tmp/fce.log", "boxes=" & String.Join("|", Boxes.Texts) & vbLf)
             Assert.Equal(150D, CDec(TestSession.Scalar(Con, "select VoucherTotal from AllVouchers where FrmValueVoucher=1 and FromAccID='1101'")))
             Assert.Equal("1101:150:0 1103:0:100 4101:0:50", Journal(Con, 15))
             F.Close()
@@ -90,6 +107,7 @@ Public Class VoucherTests
             Application.DoEvents()
             Assert.Equal(2, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
             F.BtnEdit.PerformClick()
+            SelectNone(F.CmbCostCenter, F.CmbTypeCard)
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "5101", "25")
             F.BtnSave.PerformClick()
             Assert.Equal(3L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails"))
@@ -101,10 +119,220 @@ Public Class VoucherTests
         End Using
     End Sub
 
-    ''' <summary>Adds a line as a user does: picks the account, types the amount, clicks the add button.</summary>
+    ''' <summary>
+    ''' Adds a line as a user does: picks the account, types the amount, clicks the add button. The forms clear the
+    ''' account list with Text = "", which leaves Mono's selection in place (.NET: none), so it is cleared first.
+    ''' </summary>
     Private Shared Sub AddLine(ByVal Account As ComboBox, ByVal Amount As TextBox, ByVal Add As Button, ByVal AccID As String, ByVal Value As String)
+        Account.SelectedIndex = -1
         Account.SelectedValue = AccID
         Amount.Text = Value
         Add.PerformClick()
     End Sub
+
+    <Fact>
+    Public Sub PaymentVoucherWithTax()
+        Dim Con = LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmPaymentVouchers
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            SelectNone(F.CmbCostCenter)
+            F.TxtAccountNo.Text = "5101"
+            F.BtnSave.PerformClick()
+            Assert.Equal(Msg("AddAmounDocN"), Boxes.Texts.Last())
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
+            F.TxtNet.Text = "115"
+            F.ChAddTax.Checked = True
+            F.TxtPerTax.Text = "15"
+            F.BtnSave.PerformClick()
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from AllVouchers where FrmValueVoucher=0 and VoucherCode=1 and FromAccID='1101' and VoucherTotal=115"))
+            Assert.Equal("1101:0:115 2102:15:0 5101:100:0", Journal(Con, 14))
+            F.Close()
+
+            F = New Accounting.FrmPaymentVouchers
+            F.GetTypeAddj("0", "1")
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal("5101", F.TxtAccountNo.Text)
+            Assert.True(F.ChAddTax.Checked)
+            F.BtnEdit.PerformClick()
+            SelectNone(F.CmbCostCenter)
+            F.TxtNet.Text = "230"
+            F.BtnSave.PerformClick()
+            Assert.Equal("1101:0:230 2102:30:0 5101:200:0", Journal(Con, 14))
+            F.BtnDelete.PerformClick()
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
+            Assert.Equal("", Journal(Con, 14))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PaymentVoucherComposite()
+        Dim Con = LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmPaymentVouchersComposite
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            SelectNone(F.CmbCostCenter)
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "5101", "")
+            Assert.Equal(Msg("AddAmounDocN"), Boxes.Texts.Last())
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "5101", "70")
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "2101", "30")
+            F.BtnSave.PerformClick()
+            Assert.Equal(100D, CDec(TestSession.Scalar(Con, "select VoucherTotal from AllVouchers where FrmValueVoucher=0 and FromAccID='1101'")))
+            Assert.Equal("1101:0:100 2101:30:0 5101:70:0", Journal(Con, 14))
+            F.Close()
+
+            F = New Accounting.FrmPaymentVouchersComposite
+            F.GetTypeAddj("0", "1")
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal(2, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+            F.BtnEdit.PerformClick()
+            SelectNone(F.CmbCostCenter)
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "1103", "20")
+            F.BtnSave.PerformClick()
+            Assert.Equal("1101:0:120 1103:20:0 2101:30:0 5101:70:0", Journal(Con, 14))
+            F.BtnDelete.PerformClick()
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails"))
+            Assert.Equal("", Journal(Con, 14))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DiscountVoucherNeedsTheDiscountAccount()
+        Dim Con = LoginPosting()
+        AddCustomer(Con)
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmDiscountVouchers
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            SelectNone(F.CmbCostCenter)
+            F.TxtNet.Text = "40"
+            F.BtnSave.PerformClick()
+            Assert.Equal(Msg("TxtAccountNameN"), Boxes.Texts.Last())
+            F.TxtAccountNo.Text = "1103"
+            F.BtnSave.PerformClick()
+            Assert.Equal(Msg("DiscoutCuN"), Boxes.Texts.Last())
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
+            TestSession.Scalar(Con, "update MainAccCompany set AccountID='5101' where AccountValue=17")
+            F.BtnSave.PerformClick()
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from AllVouchers v inner join AllVouchersDetails d on d.VoucherID=v.VoucherID where v.FrmValueVoucher=2 and d.TypeDoc=1 and d.VoucherAmount=40"))
+            Assert.Equal("1103:0:40 5101:40:0", Journal(Con, 17))
+            F.Close()
+
+            F = New Accounting.FrmDiscountVouchers
+            F.GetTypeAddj("0", "1")
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal("1103", F.TxtAccountNo.Text)
+            F.BtnEdit.PerformClick()
+            SelectNone(F.CmbCostCenter)
+            F.TxtNet.Text = "45"
+            F.BtnSave.PerformClick()
+            Assert.Equal("1103:0:45 5101:45:0", Journal(Con, 17))
+            F.BtnDelete.PerformClick()
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
+            Assert.Equal("", Journal(Con, 17))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BankDeposit()
+        Dim Con = LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmBankDeposits
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.CmbAccountNameTo.SelectedValue = "1102"
+            F.TxtAmount.Text = "100"
+            F.BtnAddItem.PerformClick()
+            Assert.Equal(Msg("TxtAccountNameN"), Boxes.Texts.Last())
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "1101", "100")
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "1103", "50")
+            F.BtnSave.PerformClick()
+            Assert.Equal(150D, CDec(TestSession.Scalar(Con, "select VoucherTotal from AllVouchers where FrmValueVoucher=4 and FromAccID='1102'")))
+            Assert.Equal("1101:0:100 1102:150:0 1103:0:50", Journal(Con, 37))
+            F.Close()
+
+            F = New Accounting.FrmBankDeposits
+            F.GetTypeAddj("0", "1")
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal(2, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+            F.BtnEdit.PerformClick()
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "4101", "10")
+            F.BtnSave.PerformClick()
+            Assert.Equal("1101:0:100 1102:160:0 1103:0:50 4101:0:10", Journal(Con, 37))
+            F.BtnDelete.PerformClick()
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails"))
+            Assert.Equal("", Journal(Con, 37))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PromissoryNoteInstalmentsAndTheirReceipt()
+        Dim Con = LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmPromissoryVouchers
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.TxtNet.Text = "300"
+            F.BtnSave.PerformClick()
+            Assert.Equal(Msg("TxtAccountNameN"), Boxes.Texts.Last())
+            F.TxtAccountNo.Text = "1103"
+            F.TxtInstallNo.Text = "2"
+            F.BtnSave.PerformClick()
+            Assert.Equal("150 150", Amounts(Con, 3))
+            F.Close()
+
+            F = New Accounting.FrmPromissoryVouchers
+            F.GetTypeAddj("0", "1")
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal("1103", F.TxtAccountNo.Text)
+            F.BtnEdit.PerformClick()
+            F.TxtInstallNo.Text = "3"
+            F.BtnSave.PerformClick()
+            Assert.Equal("100 100 100", Amounts(Con, 3))
+
+            ' A receipt taken from the first instalment marks it paid; a paid note can be neither edited nor deleted.
+            Dim R As New Accounting.FrmReceiptVouchers
+            R.PromID = "1"
+            R.DocPromID = "1"
+            R.Show()
+            Application.DoEvents()
+            SelectNone(R.CmbCostCenter, R.CmbTypeCard)
+            R.BtnSave.PerformClick()
+            Assert.Equal("1101:100:0 1103:0:100", Journal(Con, 15))
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where PromissoryStats=1 and DocPromissoryID=1"))
+            F.BtnDelete.PerformClick()
+            Assert.Equal(Msg("DeletePromissTransfer"), Boxes.Texts.Last())
+            Assert.Equal(3L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where VoucherID=1"))
+
+            R.BtnDelete.PerformClick()
+            R.Close()
+            F.BtnDelete.PerformClick()
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
+            F.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The line amounts of the vouchers of one kind, in line order.</summary>
+    Private Shared Function Amounts(ByVal Con As String, ByVal Kind As Integer) As String
+        Dim Tb As New DataTable
+        Dim Ad As New SqlClient.SqlDataAdapter("select d.VoucherAmount from AllVouchersDetails d inner join AllVouchers v on v.VoucherID=d.VoucherID where v.FrmValueVoucher=" & Kind & " order by d.ID", Con)
+        Ad.Fill(Tb)
+        Return String.Join(" ", Tb.Rows.Cast(Of DataRow).Select(Function(Row) CDec(Row(0)).ToString("0.##")))
+    End Function
 End Class

@@ -28,6 +28,16 @@ Public Class HrTests
         Return Con
     End Function
 
+    ''' <summary>
+    ''' The report document of the viewer a print opened (the Crystal stand-in keeps its file and data).
+    ''' </summary>
+    Private Function Report() As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Dim Viewer = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single(Function(v) Not v.IsDisposed)
+        Dim Doc = CType(GetType(Reports.FrmMainReport).GetField("Report", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Viewer), CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Viewer.Close()
+        Return Doc
+    End Function
+
     Private Sub Run(Con As String, Sql As String, ParamArray Values() As Object)
         Using cn As New SqlConnection(Con)
             cn.Open()
@@ -64,11 +74,21 @@ Public Class HrTests
             Dim F As New FrmBounsOrder : F.Show() : Application.DoEvents()
             F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
             F.BtnNew.PerformClick()
-            F.CmTypeLeave.SelectedValue = "1" : F.TxtAmount.Text = "300"
+            F.CmTypeLeave.SelectedIndex = 1 : F.TxtAmount.Text = "300"
             F.BtnSave.PerformClick() : Application.DoEvents()
             Assert.Empty(Boxes.Texts)
             Assert.Equal(300D, CDec(Scalar(Con, "select BonusAmount from BonusOrder where EmployeeCode='101' and BonusType=1")))
             Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ' Print: the options dialog keeps its first choice (this order); the preview is not printed.
+            Boxes.Answer = DialogResult.No
+            Console.WriteLine("DBG3 en=" & F.BtnPrint.Enabled & " vis=" & F.BtnPrint.Visible & " cs=" & F.BtnPrint.CanSelect)
+            Using New DialogAnswer(Of FrmOptionsPrintSearch)(Sub(D) D.BtnPrint.PerformClick())
+                F.BtnPrint.PerformClick() : Application.DoEvents()
+            End Using
+            Console.WriteLine("DBG2 " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & ":" & x.IsDisposed & ":" & x.Visible)) & " texts=" & String.Join("|", Boxes.Texts))
+            Dim Doc = Report()
+            Assert.EndsWith("RbtBounsOrderEng.rpt", Doc.FileName)
+            Assert.Equal(300D, CDec(CType(Doc.DataSource, DataSet).Tables("ViewBouns").Rows.Cast(Of DataRow).Single()("BonusAmount")))
             F.Close()
         End Using
     End Sub
@@ -80,7 +100,7 @@ Public Class HrTests
             Dim F As New FrmDiscounOrder : F.Show() : Application.DoEvents()
             F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
             F.BtnNew.PerformClick()
-            F.CmTypeLeave.SelectedValue = "2" : F.TxtAmount.Text = "200"
+            F.CmTypeLeave.SelectedIndex = 2 : F.TxtAmount.Text = "200"
             F.BtnSave.PerformClick() : Application.DoEvents()
             Assert.Empty(Boxes.Texts)
             Assert.Equal(200D, CDec(Scalar(Con, "select DeductionAmount from DeductionOrder where EmployeeCode='101' and DeductionType=2")))
@@ -99,7 +119,7 @@ Public Class HrTests
         F.BtnNew.PerformClick()
         Dim First As New Date(Now.Year, Now.Month, 1)
         F.DTLeaveStart.Value = First.AddDays(2) : F.DTPLeaveEnd.Value = First.AddDays(4)
-        F.CmbTypeExit.SelectedValue = "1"
+        F.CmbTypeExit.SelectedIndex = 1
         F.BtnSave.PerformClick() : Application.DoEvents()
         Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         F.Close()
@@ -160,6 +180,12 @@ Public Class HrTests
             Assert.Empty(Boxes.Texts)
             Assert.Equal("1", F.TxtPostNo.Text)
             Assert.Equal(3500.0, CDbl(Scalar(Con, "select TotalPay from PayRoll where EmployeeCode='101' and PayRollDate like '" & Now.ToString("yyyy/MM") & "/%'")))
+            ' Print opens the month's payroll statement.
+            F.Btnprint.PerformClick() : Application.DoEvents()
+            Dim Statement = Application.OpenForms.OfType(Of FrmPayrollStatments).Single()
+            Console.WriteLine("DBG [" & Statement.DTPPay.Text & "] b=" & Convert.ToString(Statement.CmbBranchName.SelectedValue) & " rows=" & Statement.DGData.Rows.Count)
+            Assert.Equal(Emp, Statement.DGData.Rows(0).Cells("EmployeeCode").Value.ToString)
+            Statement.Close()
             F.BtnDelete.PerformClick() : Application.DoEvents()
             Assert.Equal(0, CInt(Scalar(Con, "select count(*) from PayRoll")))
             F.Close()
@@ -193,8 +219,8 @@ Public Class HrTests
             AskLeave()
             Dim F As New FrmStatusLeaveMonths : F.Show() : Application.DoEvents()
             Dim Row = F.DGData.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("EmployeeCode").Value.ToString = Emp)
-            Assert.Equal({"!", "!", "@", "@", "@", "!"}.Select(Function(v, i) If(v = "!", Row.Cells("Day" & (i + 1)).Value.ToString, v)), Enumerable.Range(1, 6).Select(Function(d) Row.Cells("Day" & d).Value.ToString))
-            Assert.NotEqual("@", Row.Cells("Day6").Value.ToString)
+            Assert.Equal({"@", "@", "@"}, {3, 4, 5}.Select(Function(d) Row.Cells("Day" & d).Value.ToString))
+            Assert.DoesNotContain("@", {2, 6}.Select(Function(d) Row.Cells("Day" & d).Value.ToString))
             F.Close()
         End Using
     End Sub

@@ -7,6 +7,19 @@ Imports Xunit
 ''' </summary>
 Public Class FilesManagerTests
 
+    Private Shared Sub Execute(ByVal Con As String, ByVal Sql As String)
+        Using cn As New SqlClient.SqlConnection(Con)
+            cn.Open()
+            Call New SqlClient.SqlCommand(Sql, cn).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function NewFolder() As String
+        Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "fm" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        IO.Directory.CreateDirectory(Folder)
+        Return Folder
+    End Function
+
     <Fact>
     Public Sub UserAddedWithPermissionsLogsInWithThem()
         Dim Con = TestSession.Login()
@@ -34,5 +47,243 @@ Public Class FilesManagerTests
         Assert.True(Per.HasPermission(ModFilesvb.PermissionString, 91))
         Assert.True(Per.HasPermission(ModFilesvb.PermissionString, 94))
         Assert.False(Per.HasPermission(ModFilesvb.PermissionString, 817))
+    End Sub
+
+    <Fact>
+    Public Sub UserWhosePasswordIsNotConfirmedIsRefused()
+        Dim Con = TestSession.Login()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmPermissionsUsers
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.TxtUserArb.Text = "clerk"
+            F.TxtPassword.Text = "pw1"
+            F.TxtConfirmPassword.Text = "pw2"
+            F.BtnSave.PerformClick()
+            Application.DoEvents()
+            Assert.True(F.BtnSave.Enabled)
+            F.Close()
+            Assert.Single(Boxes.Texts)
+        End Using
+        Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from UsersData where UserName='clerk'")))
+    End Sub
+
+    <Fact>
+    Public Sub GroupAddedEditedAndDeleted()
+        Dim Con = TestSession.Login()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New FrmUsersGroups
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.TxtUserGEng.Text = "Cashiers"
+            F.TreeView1.Nodes.Find("Node30", True)(0).Checked = True
+            F.BtnSave.PerformClick()
+            Application.DoEvents()
+            Dim No = TestSession.Scalar(Con, "select GroupUserNo from UsersGroups where GroupUserNameEng='Cashiers'").ToString
+            Dim Per = TestSession.Scalar(Con, "select PermssisonString from UsersGroups where GroupUserNo=" & No).ToString
+            Assert.Equal("1111", Per.Substring(816, 4))
+            Assert.Equal("0", Per.Substring(90, 1))
+            Assert.Equal("Cashiers", F.TxtUserGArb.Text)
+            Assert.Equal(1, F.LisBSearch.Items.Count)
+
+            F.BtnEdit.PerformClick()
+            F.TxtUserGEng.Text = "Tellers"
+            F.BtnSave.PerformClick()
+            Assert.Equal("Tellers", TestSession.Scalar(Con, "select GroupUserNameEng from UsersGroups where GroupUserNo=" & No))
+
+            F.BtnDelete.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from UsersGroups")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackupRestoredOverAChangedDatabase()
+        Dim Con = TestSession.Login()
+        Dim Folder = NewFolder()
+        Try
+            Using Boxes As New MessageBoxes()
+                Dim F As New FrmBackupRestor
+                F.Show()
+                Application.DoEvents()
+                F.TxtPathBackup.Text = Folder
+                F.BtnBackup.PerformClick()
+                Dim Bak = IO.Directory.GetFiles(Folder, ModFilesvb.DBName & "_*.bak")
+                Assert.Single(Bak)
+
+                Execute(Con, "insert into Country (CountryID, CConNameArb, CConNameEng) values (99, N'x', N'Atlantis')")
+                Execute(Con, "delete from UsersData")
+                F.TxtPathRestore.Text = Bak(0)
+                F.BtnRestore.PerformClick()
+                F.Close()
+                Assert.Empty(Boxes.Texts)
+            End Using
+            Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from Country where CountryID=99")))
+            Assert.Equal("1000", SettingSystem.ModStart.CheckLogin(Con, "admin", "123"))
+        Finally
+            IO.Directory.Delete(Folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NewFinancialYearOpensWithTheBalancesCarried()
+        Dim Con = TestSession.Login()
+        ' The year: cash 100 brought forward + 300 moved; capital 100; sales 500 and expenses 200,
+        ' a profit of 300 that goes to the capital (the profit account).
+        Execute(Con, "update MainAccCompany set AccountID=N'3101' where AccountValue=27; " &
+                     "insert into MainAccCompany (AccountValue, AccountID) select 27, N'3101' where not exists (select 1 from MainAccCompany where AccountValue=27)")
+        Execute(Con, "update AccountBalance set StartDebit=100, BalanceDebit=300 where AccID='1101'; " &
+                     "update AccountBalance set StartCredit=100 where AccID='3101'; " &
+                     "update AccountBalance set BalanceCredit=500 where AccID='4101'; " &
+                     "update AccountBalance set BalanceDebit=200 where AccID='5101'; " &
+                     "insert into Quantity (WareHouseID, ItemID, BranchID, QuantityAv, QuantityIn) values (2, N'7', 1, 5, 2); " &
+                     "insert into MoveGaid (MoveID, MoveCode, BranchID, FinancialID) values (1, 1, 1, 1)")
+        Dim NewDB = ModFilesvb.DBName & "y2"
+        Try
+            Using Boxes As New MessageBoxes()
+                Dim F As New FrmStartCloseFinancialYearInformation
+                F.Show()
+                Application.DoEvents()
+                Assert.True(F.ChProfit.Checked)
+                F.TxtFinicialName.Text = NewDB
+                F.DTFrom.Value = New Date(2025, 1, 1)
+                F.BtnOk.PerformClick()
+                Application.DoEvents()
+                Assert.Empty(Boxes.Texts)
+            End Using
+            Dim NewCon As New SqlClient.SqlConnectionStringBuilder(Con) With {.InitialCatalog = NewDB}
+            Dim Net = Function(Acc As String) CDec(TestSession.Scalar(NewCon.ConnectionString,
+                "select StartDebit-StartCredit from AccountBalance where BalanceDebit=0 and BalanceCredit=0 and AccID='" & Acc & "'"))
+            Assert.Equal(400D, Net("1101"))
+            Assert.Equal(-400D, Net("3101"))
+            Assert.Equal(0D, Net("4101"))
+            Assert.Equal(0D, Net("5101"))
+            Assert.Equal(5.0, CDbl(TestSession.Scalar(NewCon.ConnectionString, "select QuantityIn from Quantity")))
+            Assert.Equal(0, CInt(TestSession.Scalar(NewCon.ConnectionString, "select count(*) from MoveGaid")))
+            Assert.Equal(ModFilesvb.DFN, TestSession.Scalar(NewCon.ConnectionString, "select BeginingFYGr from FinancialYear where FinancialID=1"))
+            ' This year's database is left as it was.
+            Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
+            Assert.Equal(300D, CDec(TestSession.Scalar(Con, "select BalanceDebit from AccountBalance where AccID='1101'")))
+        Finally
+            ' The copy's backup file, which the stand-in writes beside itself (its working folder).
+            Dim Root = AppDomain.CurrentDomain.BaseDirectory
+            While Root IsNot Nothing AndAlso Not IO.File.Exists(IO.Path.Combine(Root, "ERP.sln"))
+                Root = IO.Path.GetDirectoryName(Root.TrimEnd(IO.Path.DirectorySeparatorChar))
+            End While
+            If Root IsNot Nothing Then IO.File.Delete(IO.Path.Combine(Root, ModFilesvb.DBName & "_" & NewDB & ".bak"))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NewFinancialYearUnderAnExistingDatabaseNameIsRefused()
+        TestSession.Login()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmStartCloseFinancialYearInformation
+            F.Show()
+            Application.DoEvents()
+            F.TxtFinicialName.Text = ModFilesvb.DBName
+            F.BtnOk.PerformClick()
+            Application.DoEvents()
+            Assert.True(F.Visible)
+            Assert.Single(Boxes.Texts)
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BulkUpdates()
+        Dim Con = TestSession.Login()
+        Execute(Con, "insert into Quantity (WareHouseID, ItemID, BranchID, QuantityAv, QuantityIn) values (2, N'7', 1, 5, 2); " &
+                     "insert into UnitsItems (ItemID, UnitID, BranchID, UnitSalesPrice, UnitPriceAverage, UnitPriceCost) values (N'7', 1, 1, 9, 10, 8), (N'8', 1, 1, 9, 20, 8); " &
+                     "update AccountBalance set StartDebit=100 where AccID='1101'; " &
+                     "insert into MoveGaid (MoveID, MoveCode, BranchID, FinancialID) values (5, 40, 1, 1), (6, 30, 1, 1)")
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New FrmUpdateSetting
+            F.Show()
+            Application.DoEvents()
+            F.BtnRunZeroQty.PerformClick()
+            Assert.Equal(0.0, CDbl(TestSession.Scalar(Con, "select QuantityIn from Quantity")))
+            F.BtnRunZeroBal.PerformClick()
+            Assert.Equal(0D, CDec(TestSession.Scalar(Con, "select StartDebit from AccountBalance where AccID='1101'")))
+            F.TxtPerProfit.Text = "20"
+            F.BtnRunProfitPrice.PerformClick()
+            Assert.Equal(24D, CDec(TestSession.Scalar(Con, "select UnitSalesPrice from UnitsItems where ItemID='8'")))
+            F.CmbPrice.SelectedIndex = 2
+            F.BtnRunZeroPrice.PerformClick()
+            Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from UnitsItems where UnitPriceCost<>0 or UnitSalesPrice=0")))
+            F.TxtBarcodeNo.Text = "5000"
+            F.BtnRunBarcodeNo.PerformClick()
+            Assert.Equal("5001", TestSession.Scalar(Con, "select UnitBarcode from UnitsItems where ItemID='8'"))
+            F.TxtSearilNo.Text = "1"
+            F.BtnRunGaidNo.PerformClick()
+            Assert.Equal(1, CInt(TestSession.Scalar(Con, "select MoveCode from MoveGaid where MoveID=6")))
+            Assert.Equal(2, CInt(TestSession.Scalar(Con, "select MoveCode from MoveGaid where MoveID=5")))
+            F.CmbTypeDoc.SelectedIndex = 0
+            F.BtnDelGaid.PerformClick()
+            Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttendancePunchesImportedFromAFile()
+        Dim Con = TestSession.Login()
+        Execute(Con, "insert into EmployeesDetails (EmployeeCode, EmployeeNameA) values (N'15', N'Ali')")
+        ' The punches go to this database unless the settings name another (DBAttandance).
+        Dim Cls As New ClsClasses
+        Cls.SetCommCurrentUserVar(Cls.GetApplicationName(), "DBAttandance", "")
+        Dim File = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(File, {"15 2024/03/10 08:01:00 1", "15 2024/03/10 16:30:00 1", "22 2024/04/02 08:00:00 1"})
+        Try
+            Using Boxes As New MessageBoxes()
+                Dim F As New FrmAttendanceNotes
+                F.Show()
+                Application.DoEvents()
+                F.DtOrderFrom.Text = "2024/03/01"
+                F.DtOrderTo.Text = "2024/03/31"
+                F.TxtPath.Text = File
+                F.ReadFileSql()
+                Assert.Equal(2, F.DataGridView1.RowCount)
+                Assert.Equal("Ali", F.DataGridView1.Item("EmployeeNameA", 0).Value)
+                Assert.Single(Boxes.Texts)
+                ' The clock stand-in finds no device: nothing is read from it.
+                F.BtnReadItem.Enabled = True
+                F.TxtIPAddress.Text = "10.0.0.9"
+                F.BtnReadItem.PerformClick()
+                Application.DoEvents()
+                F.Close()
+            End Using
+            Assert.Equal(2, CInt(TestSession.Scalar(Con, "select count(*) from AttendanceEmployessAutomated where EmployeeCode='15' and DateInsert='2024/03/10'")))
+            Assert.Equal(2, CInt(TestSession.Scalar(Con, "select count(*) from AttendanceEmployessAutomated")))
+            Assert.Equal("16:30:00", TestSession.Scalar(Con, "select max(TimeInsert) from AttendanceEmployessAutomated"))
+        Finally
+            IO.File.Delete(File)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DocumentsPurged()
+        Dim Con = TestSession.Login()
+        Execute(Con, "insert into AllInvoices (InvoiceCode, InvoiceID, BranchID, FinancialID, FrmValue, NetInv, DateGr) values (11, 1, 1, 1, 9, 115, N'2024/03/10'), (12, 1, 1, 1, 12, 50, N'2024/03/10'); " &
+                     "insert into AllInvoicesDetails (InvoiceCode) values (11), (12); " &
+                     "insert into MoveGaid (MoveID, MoveCode, BranchID, FinancialID) values (7, 1, 1, 1); " &
+                     "insert into MoveGaidDetails (MovementID, AccID, DocNo, GaneralType, DebitLocal) values (7, N'1101', N'1', 9, 115), (7, N'4101', N'1', 9, 0)")
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New FrmReportOfDeleteDoc
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal(1, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+            F.BtnDelete.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(0, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+            F.Close()
+        End Using
+        Assert.Equal("12", TestSession.Scalar(Con, "select InvoiceCode from AllInvoices").ToString)
+        Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from AllInvoicesDetails")))
+        Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
+        Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaidDetails")))
     End Sub
 End Class

@@ -12,6 +12,11 @@ Public Class MainReportTests
         Return CType(Owner.Controls.Find(Name, True).Single(), T)
     End Function
 
+    ''' <summary>The viewers open (Mono keeps a form closed in its Load among the open forms, disposed).</summary>
+    Private Shared Function Viewers() As List(Of Reports.FrmMainReport)
+        Return Application.OpenForms.OfType(Of Reports.FrmMainReport).Where(Function(v) Not v.IsDisposed).ToList()
+    End Function
+
     Private Shared Function Document(ByVal Viewer As Reports.FrmMainReport) As ReportDocument
         Return CType(GetType(Reports.FrmMainReport).GetField("Report", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Viewer), ReportDocument)
     End Function
@@ -54,7 +59,7 @@ Public Class MainReportTests
             Application.DoEvents()
             Assert.Single(Boxes.Texts)
         End Using
-        Dim Viewer = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+        Dim Viewer = Viewers().Single()
         Dim Doc = Document(Viewer)
         Assert.EndsWith("ReportOfDetialsMovementEntryEng.rpt", Doc.FileName)
         Dim Data = CType(Doc.DataSource, DataSet)
@@ -72,11 +77,14 @@ Public Class MainReportTests
         Viewer.Close()
 
         ' Answering yes prints the report once and closes the viewer.
-        Using Boxes As New MessageBoxes(DialogResult.Yes)
-            Find(Of Button)(F, "BtnPrint").PerformClick()
-            Application.DoEvents()
-        End Using
-        Assert.Empty(Application.OpenForms.OfType(Of Reports.FrmMainReport))
+        Dim Printed = PrintLines(Sub()
+                                     Using Boxes As New MessageBoxes(DialogResult.Yes)
+                                         Find(Of Button)(F, "BtnPrint").PerformClick()
+                                         Application.DoEvents()
+                                     End Using
+                                 End Sub)
+        Assert.Contains("printed 1 copy of 'ReportOfDetialsMovementEntryEng.rpt'", Printed.Single())
+        Assert.Empty(Viewers())
         F.Close()
     End Sub
 
@@ -91,23 +99,31 @@ Public Class MainReportTests
         End Sub
     End Class
 
+    ''' <summary>The prints the stand-in records while Act runs.</summary>
+    Private Shared Function PrintLines(ByVal Act As Action) As List(Of String)
+        Dim Log As New PrintLog
+        Trace.Listeners.Add(Log)
+        Try
+            Act()
+        Finally
+            Trace.Listeners.Remove(Log)
+        End Try
+        Return Log.Lines.Where(Function(l) l.StartsWith("Crystal Reports stand-in: printed")).ToList()
+    End Function
+
     <Fact>
     Public Sub PrintingEachEntryPrintsAtOnceWithTheEntrysLines()
         LoginWithTwoEntries()
         Dim F = OpenEntriesOfFebruary()
-        Dim Log As New PrintLog
-        Trace.Listeners.Add(Log)
-        Try
-            Using Boxes As New MessageBoxes(DialogResult.Yes)
-                Find(Of Button)(F, "BtnPrintMult").PerformClick()
-                Application.DoEvents()
-                Assert.Empty(Boxes.Texts)
-            End Using
-        Finally
-            Trace.Listeners.Remove(Log)
-        End Try
-        Assert.Equal(2, Log.Lines.Where(Function(l) l.Contains("printed 1 copy of 'MovementGaidEng.rpt'")).Count())
-        Assert.Empty(Application.OpenForms.OfType(Of Reports.FrmMainReport))
+        Dim Printed = PrintLines(Sub()
+                                     Using Boxes As New MessageBoxes(DialogResult.Yes)
+                                         Find(Of Button)(F, "BtnPrintMult").PerformClick()
+                                         Application.DoEvents()
+                                         Assert.Empty(Boxes.Texts)
+                                     End Using
+                                 End Sub)
+        Assert.Equal(2, Printed.Where(Function(l) l.Contains("printed 1 copy of 'MovementGaidEng.rpt'")).Count())
+        Assert.Empty(Viewers())
         ' The viewer ran the entry's query: the last print holds the two lines of entry 2.
         Dim Lines = Reports.ModReports.DSB.Tables("ViewMovementsEntry").Rows
         Assert.Equal(2, Lines.Count)

@@ -79,7 +79,8 @@ Public Class SettingsTests
         Assert.True(F.DataGridView1.Rows.Count > 0)
         F.BtnDefualt.PerformClick()
         F.Close()
-        Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from SettingColor where NameColor <> '224; 224; 224'")))
+        Dim Gray As String = New ColorConverter().ConvertToString(Color.FromArgb(224, 224, 224))
+        Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from SettingColor where NameColor <> '" & Gray & "'")))
 
         Dim G = Open(Of FrmColorSetting)()
         Assert.Equal(Color.FromArgb(224, 224, 224).ToArgb(), G.DataGridView1.Rows(0).Cells("NameColorShow").Style.BackColor.ToArgb())
@@ -123,16 +124,18 @@ Public Class SettingsTests
         F.TxtPassword.Text = "pw"
         F.DUCalendar.SelectedIndex = 1
         F.DGVPOST.Rows(0).Cells("AddSMSAuto").Value = True
-        F.DGVPOST.Rows(0).Cells("CmbType").Value = F.CmbType.Items.Count
+        F.DGVPOST.Rows(0).Cells("CmbType").Value = 1
         F.BtnOk.PerformClick()
         Assert.True(F.IsDisposed)
         Assert.Equal(1, CInt(TestSession.Scalar(Con, "select TypeID from SMSSettings where UserName='shopuser'")))
         Assert.True(CBool(TestSession.Scalar(Con, "select AddSMSAuto from MainDataDefault where MDDCode=" & Code)))
+        Assert.Equal(1, CInt(TestSession.Scalar(Con, "select TypeSMSAuto from MainDataDefault where MDDCode=" & Code)))
 
         Dim G = Open(Of FrmSMS_Email_Task)()
         Assert.Equal("shopuser", G.TxtUserName.Text)
         Assert.Equal(1, G.DUCalendar.SelectedIndex)
         Assert.True(CBool(G.DGVPOST.Rows(0).Cells("AddSMSAuto").Value))
+        Assert.Equal(1, CInt(G.DGVPOST.Rows(0).Cells("CmbType").Value))
         G.Close()
     End Sub
 
@@ -164,7 +167,11 @@ Public Class SettingsTests
     Public Sub EventAddedToTheCalendarShownInItsMonth()
         Dim Con As String = TestSession.Login()
         Dim F = Open(Of FrmCalEvent)()
-        Dim Day As String = Format(Date.Today.AddDays(3), "yyyy/MM/dd")
+        Assert.Empty(Application.OpenForms.OfType(Of Classes.FrmPleaseWait)())
+        Dim First As New Date(Date.Today.Year, Date.Today.Month, 1)
+        Dim Day As String = Format(First.AddDays(14), "yyyy/MM/dd")
+        F.DTFrom.Text = Format(First, "yyyy/MM/dd")
+        F.BtnShow.PerformClick()
         Dim Box As TextBox = F.Panel2.Controls.OfType(Of TextBox).Single(Function(T) T.Name = Day)
         ' The day's editor opens as a modal dialog: a timer fills it in and closes it.
         Dim Fill As New Timer With {.Interval = 50}
@@ -204,22 +211,34 @@ Public Class SettingsTests
         Assert.True(F.IsDisposed)
     End Sub
 
+    ''' <summary>
+    ''' Under the test host Mono's settings provider doesn't read this assembly's .config (App.config),
+    ''' so the service address is taken from it here, as the program takes it from its own.
+    ''' </summary>
+    Private Shared Sub UseConfiguredServiceAddress()
+        Const Name As String = "SettingSystem_org_dyndns_lanmebex_Service"
+        Dim Section = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/SettingSystem.My.MySettings"), Configuration.ClientSettingsSection)
+        SettingSystem.My.MySettings.Default(Name) = Section.Settings.Get(Name).Value.ValueXml.InnerText
+    End Sub
+
     <Fact>
     Public Sub ActivationRefused()
         TestSession.Login()
+        UseConfiguredServiceAddress()
+        Dim Cls As New Classes.ClsClasses
         Dim F = Open(Of FrmRegisteration)()
-        Dim NotActive As String = F.LblPActive.Text
+        Assert.Equal(Cls.GetMsg("VerNotActiveN"), F.LblPActive.Text)
         Using Boxes As New MessageBoxes(DialogResult.OK)
             F.TxtInvoiceNo.Text = "1001"
             F.DateInvoice.Text = "2024/01/15"
             F.MaskProductNo.Text = "ABCDE-FGHIJ-KLMNO-PQRST"
             F.BtnReOnline.PerformClick()
-            Assert.Equal({New Classes.ClsClasses().GetMsg("EnterKeyN")}, Boxes.Texts)
+            Assert.Equal({Cls.GetMsg("EnterKeyN")}, Boxes.Texts)
         End Using
         Assert.False(F.IsDisposed)
         F.Close()
         Dim G = Open(Of FrmRegisteration)()
-        Assert.Equal(NotActive, G.LblPActive.Text)
+        Assert.Equal(Cls.GetMsg("VerNotActiveN"), G.LblPActive.Text)
         Assert.True(G.BtnReOnline.Enabled)
         G.Close()
     End Sub

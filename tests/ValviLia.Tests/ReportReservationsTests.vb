@@ -63,7 +63,7 @@ Public Class ReportReservationsTests
             Application.DoEvents()
             Assert.Single(Boxes.Texts)
         End Using
-        Dim Rep = Application.OpenForms.OfType(Of Reports.FrmMainReport).Single()
+        Dim Rep = Application.OpenForms.OfType(Of Reports.FrmMainReport).Where(Function(v) Not v.IsDisposed).Single()
         Dim Doc = CType(GetType(Reports.FrmMainReport).GetField("Report", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Rep), CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Assert.EndsWith("MovementMainChart.rpt", Doc.FileName)
         Dim Months = CType(Doc.DataSource, DataSet).Tables("ViewMovementsItems")

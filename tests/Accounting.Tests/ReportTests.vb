@@ -1,0 +1,270 @@
+Imports System.Data.SqlClient
+Imports Xunit
+
+''' <summary>
+''' The books the reports read, written as the voucher and journal forms write them (the vouchers' tables and their
+''' posted journal lines), the balances rebuilt as FrmReportMentenChartAccount rebuilds them, and what a print hands
+''' to FrmMainReport.
+''' </summary>
+Friend Module Books
+    Public Const From As String = "2024/03/01", Till As String = "2024/03/31"
+
+    ''' <summary>A statement with its values as @p0, @p1 …</summary>
+    Sub Exec(ByVal Con As String, ByVal Sql As String, ByVal ParamArray Values() As Object)
+        Using Cn As New SqlConnection(Con)
+            Cn.Open()
+            Dim Cmd As New SqlCommand(Sql, Cn)
+            For i = 0 To Values.Length - 1
+                Cmd.Parameters.AddWithValue("@p" & i, Values(i))
+            Next
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>A posted journal entry; each line is account, debit, credit, cost centre.</summary>
+    Sub Journal(ByVal Con As String, ByVal MoveID As Integer, ByVal GaneralType As Integer, ByVal DocNo As String, ByVal DateGr As String, ByVal ParamArray Lines()() As Object)
+        Dim Total = Lines.Sum(Function(L) CDec(L(1)))
+        Exec(Con, "insert into MoveGaid (MoveID,MoveCode,BranchID,TimeGa,DateGr,DateHi,MoveGaidType,Done,UserID,DebitGaid,CreditGaid,FinancialID) values (@p0,@p0,1,'10:00:00',@p1,'',1,1,1000,@p2,@p2,1)", MoveID, DateGr, Total)
+        For Each L In Lines
+            Exec(Con, "insert into MoveGaidDetails (MovementID,AccID,DocNo,DateGr,DateHi,Details,DebitLocal,CreditLocal,GaneralType,CostCenterID) values (@p0,@p1,@p2,@p3,'',@p4,@p5,@p6,@p7,@p8)",
+                 MoveID, L(0), DocNo, DateGr, "Entry " & DocNo, L(1), L(2), GaneralType, L(3))
+        Next
+    End Sub
+
+    ''' <summary>A voucher of a kind (FrmValueVoucher: 0 payment, 1 receipt, 2 discount, 3 promissory, 4 bank deposit) with one line.</summary>
+    Sub Voucher(ByVal Con As String, ByVal VoucherID As Integer, ByVal Kind As Integer, ByVal Code As Integer, ByVal DateGr As String, ByVal FromAcc As String, ByVal ToAcc As String, ByVal Amount As Decimal,
+                Optional ByVal TypeDoc As Integer = 0, Optional ByVal CostCenter As Integer = 0, Optional ByVal BankID As Integer = 0, Optional ByVal CheckNo As String = "", Optional ByVal StatsPay As Integer = 0)
+        Exec(Con, "insert into AllVouchers (VoucherID,VoucherCode,BranchID,UserID,FrmValueVoucher,DateGr,DateHi,DateVoucher,FromAccID,VoucherDetails,Done,VoucherTotal,RefDocNo,RefDocDate,FinancialID,SalesManCode) values (@p0,@p1,1,1000,@p2,@p3,'',@p3,@p4,@p5,1,@p6,'',@p3,1,0)",
+             VoucherID, Code, Kind, DateGr, FromAcc, "Voucher " & Code, Amount)
+        Exec(Con, "insert into AllVouchersDetails (VoucherID,ToAccID,VoucherDescriptions,VoucherAmount,TypeDoc,CostCenterID,BankID,CheckNo,CheckDate,StatsPay) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9)",
+             VoucherID, ToAcc, "Line " & Code, Amount, TypeDoc, CostCenter, BankID, CheckNo, DateGr, StatsPay)
+    End Sub
+
+    ''' <summary>
+    ''' March: a receipt of 150 from the customers into the cash box (cost centre 3), a payment of 40 of general
+    ''' expenses (cost centre 3), a journal entry of 500 capital into the bank, a cheque of 300 paid to the suppliers,
+    ''' a discount of 10 allowed to the customers, a deposit of 100 from the bank into the cash box (under collection),
+    ''' a promissory note of 100 from the customers in two instalments; April: a receipt of 70.
+    ''' </summary>
+    Sub Seed(ByVal Con As String)
+        Voucher(Con, 1, 1, 1, "2024/03/10", "1101", "1103", 150, CostCenter:=3)
+        Journal(Con, 1, 15, "1", "2024/03/10", {"1103", 0, 150, 3}, {"1101", 150, 0, 0})
+        Voucher(Con, 2, 0, 1, "2024/03/12", "1101", "5101", 40, CostCenter:=3)
+        Journal(Con, 2, 14, "1", "2024/03/12", {"5101", 40, 0, 3}, {"1101", 0, 40, 0})
+        Journal(Con, 3, 16, "3", "2024/03/15", {"1102", 500, 0, 0}, {"3101", 0, 500, 0})
+        Voucher(Con, 8, 0, 2, "2024/03/25", "1102", "2101", 300, TypeDoc:=2, BankID:=2, CheckNo:="555")
+        Journal(Con, 5, 14, "2", "2024/03/25", {"2101", 300, 0, 0}, {"1102", 0, 300, 0})
+        Voucher(Con, 5, 2, 1, "2024/03/20", "", "1103", 10, TypeDoc:=1)
+        Voucher(Con, 6, 4, 1, "2024/03/22", "1102", "1101", 100, StatsPay:=1)
+        Voucher(Con, 7, 3, 1, "2024/03/05", "1103", "1103", 60, CheckNo:="1")
+        Exec(Con, "insert into AllVouchersDetails (VoucherID,ToAccID,VoucherAmount,CheckNo,CheckDate,PromissoryStats) values (7,'1103',40,'2','2024/05/05',1)")
+        Exec(Con, "update AllVouchers set VoucherTotal=100, RefDocDate='2024/06/05' where VoucherID=7")
+        Voucher(Con, 4, 1, 2, "2024/04/20", "1101", "1103", 70)
+        Journal(Con, 4, 15, "2", "2024/04/20", {"1103", 0, 70, 0}, {"1101", 70, 0, 0})
+    End Sub
+
+    ''' <summary>Runs the rebuild of balances (FrmReportMentenChartAccount) and waits for it to close itself.</summary>
+    Sub Rebuild()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmReportMentenChartAccount
+            F.Show()
+            Dim Until = Now.AddSeconds(60)
+            While Not F.IsDisposed AndAlso Now < Until
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            End While
+            Assert.True(F.IsDisposed, "the rebuild did not finish")
+        End Using
+    End Sub
+
+    ''' <summary>Logs in with the books seeded and the balances rebuilt.</summary>
+    Function Open() As String
+        Dim Con = TestSession.Login()
+        ' The user's fixed cost centre and salesman (UserDataPermission, 0: none), which the start does not set yet.
+        Accounting.ModAccounting.CostCenterPosID = "0"
+        Accounting.ModAccounting.SalesmanPosID = "0"
+        Seed(Con)
+        Return Con
+    End Function
+
+    ''' <summary>Shows a report form with the dates of March.</summary>
+    Function Show(Of T As {Form, New})(Optional ByVal Dates As Boolean = True) As T
+        Dim F As New T
+        F.Show()
+        Application.DoEvents()
+        If Dates Then
+            Ctl(F, "DTFrom").Text = From
+            Ctl(F, "DTTo").Text = Till
+        End If
+        Return F
+    End Function
+
+    Function Dump(Con As String, Sql As String) As String
+        Dim T As New DataTable
+        Call New SqlDataAdapter(Sql, Con).Fill(T)
+        Return String.Join(" ; ", T.Rows.Cast(Of DataRow).Select(Function(R) String.Join(",", R.ItemArray.Select(Function(x) Cell(x)))))
+    End Function
+
+    Function ColName(Con As String, Sql As String) As String
+        Using Cn As New SqlConnection(Con)
+            Cn.Open()
+            Dim C As New SqlCommand(Sql, Cn)
+            C.Parameters.AddWithValue("@AccID", "1101")
+            Dim R = C.ExecuteReader()
+            R.Read()
+            Return R.GetName(0) & "=" & R(0).ToString
+        End Using
+    End Function
+
+    Function Ctl(ByVal F As Form, ByVal Name As String) As Object
+        Return F.Controls.Find(Name, True).First()
+    End Function
+
+    ''' <summary>The grid's rows as "cell|cell|…" of the named columns.</summary>
+    Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()
+        Dim Index = Columns.Select(Function(C) Grid.Columns.Cast(Of DataGridViewColumn).First(Function(G) G.DataPropertyName = C OrElse G.Name = C).Index).ToArray()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow).Select(Function(R) String.Join("|", Index.Select(Function(I) Cell(R.Cells(I).Value)))).ToArray()
+    End Function
+
+    Function Cell(ByVal V As Object) As String
+        If V Is Nothing OrElse IsDBNull(V) Then Return ""
+        If TypeOf V Is Decimal OrElse TypeOf V Is Double OrElse TypeOf V Is Single Then Return CDec(V).ToString("0.##", Globalization.CultureInfo.InvariantCulture)
+        Return V.ToString()
+    End Function
+
+    ''' <summary>
+    ''' Clicks the print button, answers No to FrmMainReport's "print now?" so it stays open as a preview, and returns
+    ''' the report file and the rows of the named table that it was handed.
+    ''' </summary>
+    Function Print(ByVal F As Form, ByVal Table As String, Optional ByVal Button As String = "BtnPrint") As Tuple(Of String, DataTable)
+        Using Boxes As New MessageBoxes(DialogResult.No)
+            CType(Ctl(F, Button), Button).PerformClick()
+            Application.DoEvents()
+        End Using
+        Dim Main = Application.OpenForms.Cast(Of Form).Last(Function(X) TypeOf X Is Reports.FrmMainReport)
+        Dim Doc As Object = CType(Main.Controls.Find("CrystalReportViewer1", True).First(), Object).ReportSource
+        Dim Result = Tuple.Create(IO.Path.GetFileName(CStr(Doc.FileName).Replace("\", "/")), CType(Doc.DataSource, DataSet).Tables(Table))
+        Main.Close()
+        Return Result
+    End Function
+End Module
+
+''' <summary>One test a report: rows and totals between two dates, and the print handed to FrmMainReport.</summary>
+Public Class ReportTests
+
+    <Fact>
+    Public Sub GeneralLedger()
+        Open()
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmAccountLedger)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|Assets|0|650|490|160", "2|Liabilities|0|300|0|300", "3|Equity|0|0|500|-500", "4|Revenues|0|0|0|0", "5|Expenses|0|40|0|40", "=====|=====|0|0|0|0", "|Total|0|990|990|0"},
+                     Rows(F.DGVINVOICE, "AccID", "AccName", "StartDebit", "BalanceDebit", "BalanceCredit", "Bal"))
+        Dim P = Print(F, "ViewChartOfAccount")
+        Assert.Equal("CardAccountLedgerEng.rpt", P.Item1)
+        Assert.Equal(7, P.Item2.Rows.Count)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptVouchers()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfVouchersReceipt)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/10|Cash box|1103|Customers|150", "0|=======|==========|=========|================|0", "||||Total|150"},
+                     Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "ToAccID", "AccName", "VoucherTotal"))
+        Dim P = Print(F, "ViewAllVouchers")
+        Assert.Equal("ReportOfPaymentVouchersEng.rpt", P.Item1)
+        Assert.Equal(3, P.Item2.Rows.Count)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptVouchersByLine()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfVouchersReceiptComposite)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/10|Cash box|1103|Customers|Line 1|150", "||||||0", "|||||Total|150"},
+                     Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "ToAccID", "AccName", "VoucherDetails", "VoucherTotal"))
+        Assert.Equal(3, Print(F, "ViewAllVouchers").Item2.Rows.Count)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PaymentVouchers()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfVouchersPayment)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/12|Cash box|5101|General expenses|40", "2|2024/03/25|Bank|2101|Suppliers|300", "0|=======|==========|=========|================|0", "||||Total|340"},
+                     Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "ToAccID", "AccName", "VoucherTotal"))
+        Assert.Equal(4, Print(F, "ViewAllVouchers").Item2.Rows.Count)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PaymentVouchersByLine()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfVouchersPaymentComposite)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/12|5101|General expenses|40", "2|2024/03/25|2101|Suppliers|300", "||||0", "|||Total|340"},
+                     Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "ToAccID", "AccName", "VoucherTotal"))
+        Assert.Equal(4, Print(F, "ViewAllVouchers").Item2.Rows.Count)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DiscountVouchers()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfVouchersDiscount)()
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/20|1103|Customers|10", "||||0", "|||Total|10"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "ToAccID", "AccName", "VoucherTotal"))
+        Assert.Equal(3, Print(F, "ViewAllVouchers").Item2.Rows.Count)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PromissoryNotes()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfVouchersPromissory)()
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/05|2024/06/05|Customers|100", "|||0", "|||Total|100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "RefDocDate", "AccName", "VoucherTotal"))
+        Assert.Equal("ReportOfPromissoryVouchersEng.rpt", Print(F, "ViewAllVouchers").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PromissoryInstalments()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfVouchersPromissoryInstall)()
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/05|2024/03/05|60", "1|2024/03/05|2024/05/05|40", "|||0", "|||100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "RefDocDate", "VoucherTotal"))
+        Assert.Equal("ReportOfPromissoryVouchersInstallEng.rpt", Print(F, "ViewAllVouchers").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BankDeposits()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfDopsitBankComposite)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/22|Bank|Cash box|Under collection|100", "|||||0", "|||||100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "AccName", "MDDName", "VoucherTotal"))
+        Assert.Equal("ReportOfBankDepositsEng.rpt", Print(F, "ViewAllVouchers").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Cheques()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfChecks)()
+        F.BtnShow.PerformClick()
+        Assert.Equal({"2|555|2024/03/25|Bank|Suppliers|300", "||========|========|========|0", "||||Total|300"}, Rows(F.DGVINVOICE, "VoucherCode", "CheckNo", "DateGr", "FromAccount", "AccName", "VoucherTotal"))
+        Assert.Equal("ReportOfCheckVouchersEng.rpt", Print(F, "Table1").Item1)
+        F.Close()
+    End Sub
+End Class

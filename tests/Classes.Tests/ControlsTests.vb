@@ -1,0 +1,133 @@
+Imports System.Data.SqlClient
+Imports Classes
+Imports Xunit
+
+''' <summary>
+''' 003's shared controls inside the forms that hold them, and the database members of ClsClasses those
+''' forms call.
+''' </summary>
+Public Class ControlsTests
+
+    Private Shared Function Find(Of T As Control)(ByVal Owner As Control, ByVal Name As String) As T
+        Return CType(Owner.Controls.Find(Name, True).Single(), T)
+    End Function
+
+    Private Shared Sub Execute(ByVal Con As String, ByVal Sql As String)
+        Using Cn As New SqlConnection(Con)
+            Cn.Open()
+            Call New SqlCommand(Sql, Cn).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>Raises a control's KeyUp or Leave as the user's key or focus change does.</summary>
+    Private Shared Sub Raise(ByVal Target As Control, ByVal OnEvent As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {e})
+    End Sub
+
+    Private Shared Function Listed(ByVal List As ListBox) As String()
+        Return List.Items.Cast(Of DataRowView).Select(Function(r) r("AccID").ToString & " " & r("AccName").ToString).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub AccountPickerListsThePostingAccountsOfTheBranchAndPicksOne()
+        Dim Con = TestSession.Login()
+        ' A posting account with no balance row in the branch: not listed.
+        Execute(Con, "INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainFinalAccount, MainAccountNo, MainOrSub, LevelAccount) VALUES ('1104', N'عهدة', N'Petty cash', 0, '11', 1, 3)")
+        Dim F As New Accounting.FrmReportOfVouchersReceipt
+        F.Show()
+        Application.DoEvents()
+        Dim Acc = Find(Of UserAccount)(F, "CmbNameCustomers")
+
+        ' "as" is in Assets and Current assets (main accounts), Petty cash (not in the branch) and Cash box.
+        Acc.TxtSearchItem.Text = "as"
+        Assert.Equal({"1101 Cash box"}, Listed(Acc.LisBSearch))
+        Assert.Equal(313, Acc.Height)
+
+        Acc.LisBSearch.SelectedIndex = 0
+        Raise(Acc.LisBSearch, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("1101", Acc.TxtValue.Text)
+        Assert.Equal("Cash box", Acc.Text)
+        Assert.Equal(25, Acc.Height)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DateBoxKeepsTheFormsTextAndItsValue()
+        TestSession.Login()
+        Dim F As New Accounting.FrmReportOfVouchersReceipt
+        F.Show()
+        Application.DoEvents()
+        Dim DTTo = Find(Of NullableDateTimePicker1)(F, "DTTo")
+
+        ' Empty: no value, and the text the forms compare with "/  /" to leave the dates out of a search.
+        Assert.Null(DTTo.Value)
+        Assert.Equal("/  /", DTTo.Text.Trim)
+        DTTo.Text = "2024/3/5"
+        Assert.Equal("2024/03/05", DTTo.Text)
+        Assert.Equal(New Date(2024, 3, 5), DTTo.Value.Value)
+        DTTo.Value = New Date(2024, 12, 31)
+        Assert.Equal("2024/12/31", DTTo.Text)
+        DTTo.Text = "2024/13/40"
+        Assert.Null(DTTo.Value)
+        Assert.Equal("/  /", DTTo.Text.Trim)
+        ' The form's own start date is a whole date too.
+        Assert.True(Find(Of NullableDateTimePicker1)(F, "DTFrom").Value.HasValue)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BranchPickerStartsOnTheSessionBranchAndTakesSeveral()
+        Dim Con = TestSession.Login()
+        Execute(Con, "INSERT INTO BranchsAndWarehouse (BWCode, BwCodeID, BWBrWaName, BWBrWaNameEng, BWType, BWAddress, BWVatNo) VALUES (3, '3', N'فرع', N'North branch', 0, '', '')")
+        Dim F As New Accounting.FrmAccountLedger
+        F.Show()
+        Application.DoEvents()
+        Dim Br = Find(Of UserBranches)(F, "CmbBranch")
+
+        ' The branches only (the warehouse is left out), the session's one chosen.
+        Assert.Equal(2, Br.CKBBranches.Items.Count)
+        Assert.Equal("1", Br.Text)
+        Assert.Equal("Main branch", Br.TxtSearchItem.Text)
+        Assert.Equal({0}, Br.CKBBranches.CheckedIndices.Cast(Of Integer).ToArray())
+
+        Br.BtnSelectAll.PerformClick()
+        Assert.Equal("1,3", Br.Text)
+        Assert.Equal("Several branches", Br.TxtSearchItem.Text)
+        Br.BtnUnSelect.PerformClick()
+        Assert.Equal("", Br.Text)
+        Assert.Equal("Select a branch", Br.TxtSearchItem.Text)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PostedReceiptShowsItsAccountAndItsJournalEntry()
+        Dim Con = TestSession.Login()
+        Execute(Con, "INSERT INTO AllVouchers (VoucherID, VoucherCode, BranchID, UserID, FrmValueVoucher, DateGr, DateVoucher, FromAccID, VoucherDetails, VoucherTotal, FinancialID, RefDocNo, RefDocDate) " &
+                "VALUES (1, 1, 1, 1000, 1, '2024/02/10', '10:00', '1101', N'Payment on account', 300, 1, '', '')")
+        Execute(Con, "INSERT INTO AllVouchersDetails (VoucherID, ToAccID, VoucherDescriptions, VoucherAmount, TypeDoc) VALUES (1, '1103', N'Payment on account', 300, 1)")
+        ' Posted as entry 7 (document type 15, receipt vouchers).
+        Execute(Con, "INSERT INTO MoveGaid (MoveID, MoveCode, BranchID, DateGr, MoveGaidType, Done, UserID, DebitGaid, CreditGaid, FinancialID) VALUES (4, 7, 1, '2024/02/10', 1, 0, 1000, 300, 300, 1)")
+        Execute(Con, "INSERT INTO MoveGaidDetails (MovementID, AccID, DocNo, DateGr, DebitLocal, CreditLocal, GaneralType) VALUES (4, '1101', '1', '2024/02/10', 300, 0, 15), (4, '1103', '1', '2024/02/10', 0, 300, 15)")
+
+        Dim F As New Accounting.FrmReceiptVouchers
+        F.Show()
+        Application.DoEvents()
+        ' ClsClasses.DocmentPost finds the entry that holds the voucher.
+        Assert.Equal("7", Find(Of Label)(F, "LblGaidNo").Text)
+        Assert.True(Find(Of Button)(F, "BtnBrowseGaid").Enabled)
+
+        ' The account box (UserControl2) holds the number and shows its name.
+        Dim Acc = Find(Of UserControl2)(F, "TxtAccountNo")
+        Assert.Equal("1103", Acc.Text)
+        Assert.Equal("Customers", Acc.TxtSearchItem.Text)
+        ' A typed number is named when the box is left; a main account's number is refused.
+        Acc.TxtValue.Text = "1101"
+        Raise(Acc.TxtValue, "OnLeave", EventArgs.Empty)
+        Assert.Equal("Cash box", Acc.TxtSearchItem.Text)
+        Acc.TxtValue.Text = "11"
+        Raise(Acc.TxtValue, "OnLeave", EventArgs.Empty)
+        Assert.Equal("", Acc.TxtValue.Text)
+        Assert.Equal("", Acc.TxtSearchItem.Text)
+        F.Close()
+    End Sub
+End Class
