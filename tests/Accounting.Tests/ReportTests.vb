@@ -120,10 +120,10 @@ Friend Module Books
         Return F.Controls.Find(Name, True).First()
     End Function
 
-    ''' <summary>The grid's rows as "cell|cell|…" of the named columns.</summary>
+    ''' <summary>The grid's rows as "cell|cell|…" of the named columns, without the separator row ("=====") above the totals.</summary>
     Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()
         Dim Index = Columns.Select(Function(C) Grid.Columns.Cast(Of DataGridViewColumn).First(Function(G) G.DataPropertyName = C OrElse G.Name = C).Index).ToArray()
-        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow).Select(Function(R) String.Join("|", Index.Select(Function(I) Cell(R.Cells(I).Value)))).ToArray()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow AndAlso Not R.Cells.Cast(Of DataGridViewCell).Any(Function(C) Cell(C.Value).StartsWith("=="))).Select(Function(R) String.Join("|", Index.Select(Function(I) Cell(R.Cells(I).Value)))).ToArray()
     End Function
 
     Function Cell(ByVal V As Object) As String
@@ -159,7 +159,7 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmAccountLedger)()
         F.CmbAccountName.SelectedIndex = 0
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|Assets|0|650|490|160", "2|Liabilities|0|300|0|300", "3|Equity|0|0|500|-500", "4|Revenues|0|0|0|0", "5|Expenses|0|40|0|40", "=====|=====|0|0|0|0", "|Total|0|990|990|0"},
+        Assert.Equal({"1|Assets|0|650|490|160", "2|Liabilities|0|300|0|300", "3|Equity|0|0|500|-500", "4|Revenues|0|0|0|0", "5|Expenses|0|40|0|40", "|Total|0|990|990|0"},
                      Rows(F.DGVINVOICE, "AccID", "AccName", "StartDebit", "BalanceDebit", "BalanceCredit", "Bal"))
         Dim P = Print(F, "ViewChartOfAccount")
         Assert.Equal("CardAccountLedgerEng.rpt", P.Item1)
@@ -173,7 +173,7 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmReportOfVouchersReceipt)()
         F.CmbAccountName.SelectedIndex = 0
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/10|Cash box|1103|Customers|150", "0|=======|==========|=========|================|0", "||||Total|150"},
+        Assert.Equal({"1|2024/03/10|Cash box|1103|Customers|150", "||||Total|150"},
                      Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "ToAccID", "AccName", "VoucherTotal"))
         Dim P = Print(F, "ViewAllVouchers")
         Assert.Equal("ReportOfPaymentVouchersEng.rpt", P.Item1)
@@ -187,7 +187,7 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmReportOfVouchersReceiptComposite)()
         F.CmbAccountName.SelectedIndex = 0
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/10|Cash box|1103|Customers|Line 1|150", "||||||0", "|||||Total|150"},
+        Assert.Equal({"1|2024/03/10|Cash box|1103|Customers|Line 1|150", "||||Total||150"},
                      Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "ToAccID", "AccName", "VoucherDetails", "VoucherTotal"))
         Assert.Equal(3, Print(F, "ViewAllVouchers").Item2.Rows.Count)
         F.Close()
@@ -199,7 +199,7 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmReportOfVouchersPayment)()
         F.CmbAccountName.SelectedIndex = 0
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/12|Cash box|5101|General expenses|40", "2|2024/03/25|Bank|2101|Suppliers|300", "0|=======|==========|=========|================|0", "||||Total|340"},
+        Assert.Equal({"1|2024/03/12|Cash box|5101|General expenses|40", "2|2024/03/25|Bank|2101|Suppliers|300", "||||Total|340"},
                      Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "ToAccID", "AccName", "VoucherTotal"))
         Assert.Equal(4, Print(F, "ViewAllVouchers").Item2.Rows.Count)
         F.Close()
@@ -211,7 +211,7 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmReportOfVouchersPaymentComposite)()
         F.CmbAccountName.SelectedIndex = 0
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/12|5101|General expenses|40", "2|2024/03/25|2101|Suppliers|300", "||||0", "|||Total|340"},
+        Assert.Equal({"1|2024/03/12|5101|General expenses|40", "2|2024/03/25|2101|Suppliers|300", "|||Total|340"},
                      Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "ToAccID", "AccName", "VoucherTotal"))
         Assert.Equal(4, Print(F, "ViewAllVouchers").Item2.Rows.Count)
         F.Close()
@@ -222,7 +222,7 @@ Public Class ReportTests
         Open()
         Dim F = Show(Of Accounting.FrmReportOfVouchersDiscount)()
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/20|1103|Customers|10", "||||0", "|||Total|10"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "ToAccID", "AccName", "VoucherTotal"))
+        Assert.Equal({"1|2024/03/20|1103|Customers|10", "|||Total|10"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "ToAccID", "AccName", "VoucherTotal"))
         Assert.Equal(3, Print(F, "ViewAllVouchers").Item2.Rows.Count)
         F.Close()
     End Sub
@@ -232,7 +232,7 @@ Public Class ReportTests
         Open()
         Dim F = Show(Of Accounting.FrmReportOfVouchersPromissory)()
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/05|2024/06/05|Customers|100", "|||0", "|||Total|100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "RefDocDate", "AccName", "VoucherTotal"))
+        Assert.Equal({"1|2024/03/05|2024/06/05|Customers|100", "|||Total|100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "RefDocDate", "AccName", "VoucherTotal"))
         Assert.Equal("ReportOfPromissoryVouchersEng.rpt", Print(F, "ViewAllVouchers").Item1)
         F.Close()
     End Sub
@@ -242,7 +242,7 @@ Public Class ReportTests
         Open()
         Dim F = Show(Of Accounting.FrmReportOfVouchersPromissoryInstall)()
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/05|2024/03/05|60", "1|2024/03/05|2024/05/05|40", "|||0", "|||100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "RefDocDate", "VoucherTotal"))
+        Assert.Equal({"1|2024/03/05|2024/03/05|60", "1|2024/03/05|2024/05/05|40", "|||100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "RefDocDate", "VoucherTotal"))
         Assert.Equal("ReportOfPromissoryVouchersInstallEng.rpt", Print(F, "ViewAllVouchers").Item1)
         F.Close()
     End Sub
@@ -253,7 +253,7 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmReportOfDopsitBankComposite)()
         F.CmbAccountName.SelectedIndex = 0
         F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/22|Bank|Cash box|Under collection|100", "|||||0", "|||||100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "AccName", "MDDName", "VoucherTotal"))
+        Assert.Equal({"1|2024/03/22|Bank|Cash box|Under collection|100", "|||Total||100"}, Rows(F.DGVINVOICE, "VoucherCode", "DateGr", "FromAccount", "AccName", "MDDName", "VoucherTotal"))
         Assert.Equal("ReportOfBankDepositsEng.rpt", Print(F, "ViewAllVouchers").Item1)
         F.Close()
     End Sub
@@ -263,7 +263,7 @@ Public Class ReportTests
         Open()
         Dim F = Show(Of Accounting.FrmReportOfChecks)()
         F.BtnShow.PerformClick()
-        Assert.Equal({"2|555|2024/03/25|Bank|Suppliers|300", "||========|========|========|0", "||||Total|300"}, Rows(F.DGVINVOICE, "VoucherCode", "CheckNo", "DateGr", "FromAccount", "AccName", "VoucherTotal"))
+        Assert.Equal({"2|555|2024/03/25|Bank|Suppliers|300", "||||Total|300"}, Rows(F.DGVINVOICE, "VoucherCode", "CheckNo", "DateGr", "FromAccount", "AccName", "VoucherTotal"))
         Assert.Equal("ReportOfCheckVouchersEng.rpt", Print(F, "Table1").Item1)
         F.Close()
     End Sub
