@@ -395,7 +395,7 @@ SELECT x.ID, v.VoucherID, v.VoucherCode, v.VoucherCode AS VouNo, v.BranchID, v.U
   v.SalesManCode, x.ToAccID, x.VoucherDescriptions, x.VoucherAmount, x.TypeDoc, x.InvoiceNo, x.CostCenterID, x.BankID, x.CheckNo, x.CheckDate,
   x.PerTaxExp, x.TaxAmountExp, x.TaxNo, x.PromissoryID, x.DocPromissoryID, x.PromissoryStats, x.BankCardTypeID, x.ComissCard, x.StatsPay,
   f.AccName AS FromAccount, f.AccNameEng AS FromAccountEng, o.AccName AS ToAccount, o.AccNameEng AS ToAccountEng,
-  o.AccName AS AccName, o.AccNameEng AS AccNameEng, u.UserName, b.BWBrWaName AS BranchName, b.BWBrWaNameEng AS BranchNameEng,
+  o.AccName AS AccName, o.AccNameEng AS AccNameEng, u.UserName, b.BWBrWaName AS BranchName, b.BWBrWaNameEng AS BranchNameEng, b.BwCodeID AS BranchCode,
   d.MDDCode, d.MDDFrmValue, d.MDDName, d.MDDNameEng, c.MFrmValue, c.MName AS CostCenterName, c.MNameEng AS CostCenterNameEng,
   s.SalName, s.SalNameEng, k.MDCode AS FundID
 FROM AllVouchersDetails x INNER JOIN AllVouchers v ON v.VoucherID = x.VoucherID
@@ -424,8 +424,9 @@ GO
 CREATE VIEW View_ExpenssInvoice AS
 SELECT e.ID, e.InvoiceCode, e.InvoiceID, e.InvNo, e.BranchID, e.FinancialID, e.TypeFrm, e.DateGr, e.AccID, e.Amount, e.TaxAmountExp, e.TaxNo,
   e.PayType, e.Notes, t.AccName, t.AccNameEng, t.AccName AS AccExpName, t.AccNameEng AS AccExpNameEng, i.PrCuID, p.PCName, p.PCNameEng,
-  i.CostCenterID
+  i.CostCenterID, b.BwCodeID AS BranchCode
 FROM ExpensesPurchase_Sales e LEFT JOIN TreeAccount t ON t.AccID = e.AccID
+  LEFT JOIN BranchsAndWarehouse b ON b.BWCode = e.BranchID AND b.BWType = 0
   LEFT JOIN AllInvoices i ON i.InvoiceCode = e.InvoiceCode
   LEFT JOIN ProviderCustomers p ON p.ProviderCustomerCode = i.PrCuID AND p.BranchID = i.BranchID AND p.FrmValueCust = CASE WHEN e.TypeFrm = 9 THEN 0 ELSE 1 END
 GO
@@ -460,7 +461,7 @@ SELECT x.ID, x.InvoiceCode, x.ItemID, x.UnitID, x.WarehouseID, x.Quantity, x.Qua
   i.CopyNo, i.OrderPurchase, i.BookMark, i.CashierID, i.QrCode, it.ItemName, it.ItemNameEng, it.ItemName AS ItemNameSp,
   it.ItemNameEng AS ItemNameSpEng, it.MDCodeGroup, it.StatsTax, un.MName AS Unit, un.MNameEng AS UnitEng, w.BWBrWaName AS Warehouse,
   w.BWBrWaNameEng AS WarehouseEng, b.BWBrWaName AS BranchName, b.BWBrWaName AS BranchNameTo, b.BWBrWaNameEng AS BranchNameToEng,
-  b.BWVatNo AS BranchTax, p.PCName, p.PCNameEng, p.PCType, p.TaxNo, p.PCAddress, p.Mobile AS MobileCu, s.SalName, s.SalNameEng,
+  b.BWVatNo AS BranchTax, b.BwCodeID AS BranchCode, p.PCName, p.PCNameEng, p.PCType, p.TaxNo, p.PCAddress, p.Mobile AS MobileCu, s.SalName, s.SalNameEng,
   u.UserName, cs.MName AS cashierName, cs.MNameEng AS cashierNameEng
 FROM AllInvoicesDetails x INNER JOIN AllInvoices i ON i.InvoiceCode = x.InvoiceCode
   LEFT JOIN Items it ON it.ItemID = x.ItemID LEFT JOIN MainData un ON un.MDCode = x.UnitID

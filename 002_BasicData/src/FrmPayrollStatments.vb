@@ -22,7 +22,8 @@ Public Class FrmPayrollStatments
             Else
                 Clsmain.FILLCOMBOBOX6("BranchsAndWarehouse", "BWBrWaNameEng", "BWCode", "BWType", "0", CmbBranchName)
             End If
-            CmbBranchName.SelectedValue = BranchID
+            ' The list's values are the numeric branch codes, so the session's code is matched as a number.
+            CmbBranchName.SelectedValue = CInt(BranchID)
         Catch ex As Exception
         End Try
         FillGridSearch()

@@ -98,7 +98,23 @@ Public Class ProbeCombo
         Dim r2 = C.SelectedIndex
         C.SelectedValue = 0
         Dim r3 = C.SelectedIndex
-        IO.File.WriteAllText("/tmp/acc14342/combo.txt", r1 & " " & r2 & " " & r3 & " " & If(C.SelectedValue Is Nothing, "nothing", C.SelectedValue.ToString()))
+        Dim T2 As New DataTable
+        T2.Columns.Add("A", GetType(Integer)) : T2.Columns.Add("B")
+        T2.Rows.Add(0, "zero") : T2.Rows.Add(1, "one") : T2.Rows.Add(5, "five")
+        C.DataSource = T2
+        C.SelectedValue = "1"
+        Dim r4 = C.SelectedIndex
+        C.SelectedValue = 5
+        Dim r5 = C.SelectedIndex
+        C.SelectedValue = "0"
+        Dim r6 = C.SelectedIndex
+        C.DataSource = T
+        C.SelectedValue = 5
+        Dim r7 = C.SelectedIndex
+        C.SelectedValue = 0
+        Dim r8 = C.SelectedIndex
+        IO.File.WriteAllText("/tmp/acc14342/format.txt", "[" & Format("yyyy/MM/dd HH:mm", "2024/03/01" + " 00:00") & "]")
+        IO.File.WriteAllText("/tmp/acc14342/combo.txt", r1 & " " & r2 & " " & r3 & " | " & r4 & " " & r5 & " " & r6 & " | " & r7 & " " & r8)
         F.Close()
     End Sub
 End Class

@@ -63,6 +63,25 @@ Friend Module Books
         Journal(Con, 4, 15, "2", "2024/04/20", {"1103", 0, 70, 0}, {"1101", 70, 0, 0})
     End Sub
 
+    ''' <summary>
+    ''' Two cars as FrmFxiedAsset writes them, each with its depreciation of March; the second sold on 28 March for 500.
+    ''' </summary>
+    Sub SeedAssets(ByVal Con As String)
+        Exec(Con, "insert into TreeAccount (AccID,AccName,AccNameEng,MainFinalAccount,MainAccountNo,MainOrSub,LevelAccount) values ('1201',N'سيارات',N'Cars',0,'11',1,3),('1202',N'مجمع الإهلاك',N'Accumulated depreciation',0,'11',1,3),('5102',N'الإهلاك',N'Depreciation',1,'5',1,2)")
+        Exec(Con, "insert into FxiedAssets (AssetID,AssetCode,BranchID,ProviderName,AssetNo,PurchasePrice,PurchaseDate,DatestrartDep,PerDep,GroupNo,AccID,AccExID,AccDeID,UserID,CostCenterID,AssetStats,DateRemove,AmountRemove,Notes,Location) values " &
+             "(1,1,1,N'Dealer',N'A-1',1200,'2024/03/01','2024/03/01',10,0,'1201','5102','1202',1000,0,0,'',0,N'',N''),(2,2,1,N'Dealer',N'A-2',600,'2023/01/01','2023/01/01',10,0,'1201','5102','1202',1000,0,1,'2024/03/28',500,N'',N'')")
+        Exec(Con, "insert into FxiedAssetsDetails (AssetID,AssetNo,BranchID,FinancialID,FromDate,ToDate,AccAmount,SubAmountValue) values (1,1,1,1,'2024/03/01','2024/03/31',10,1),(2,2,1,1,'2024/03/01','2024/03/28',20,1)")
+    End Sub
+
+    ''' <summary>A sales invoice of 100 + 15 VAT to a customer and a cash purchase invoice of 200 + 30 VAT, in March.</summary>
+    Sub SeedInvoices(ByVal Con As String)
+        Exec(Con, "insert into ProviderCustomers (ProviderCustomerID,ProviderCustomerCode,BranchID,PCName,PCNameEng,FrmValueCust,PCType,AccID,TaxNo) values (1,1,1,N'Client',N'Client',0,0,'1103','300000000000003')")
+        Exec(Con, "insert into Items (ItemID,ItemName,ItemNameEng,StatsTax,TypeItems) values ('I1',N'Item',N'Item',1,0)")
+        Exec(Con, "insert into AllInvoices (InvoiceCode,InvoiceID,BranchID,PrCuID,UserID,FinancialID,DateGr,TimeIN,PayType,FrmValue,TotalInv,NetInv,TaxAmount,CostCenterID) values " &
+             "(1,1,1,1,1000,1,'2024/03/18','11:00',0,9,100,115,15,0),(2,1,1,0,1000,1,'2024/03/19','12:00',0,12,200,230,30,0)")
+        Exec(Con, "insert into AllInvoicesDetails (InvoiceCode,ItemID,Quantity,TotalDetails,NetDetails,TaxDetails,TaxPerItem) values (1,'I1',2,100,115,15,15),(2,'I1',4,200,230,30,15)")
+    End Sub
+
     ''' <summary>Runs the rebuild of balances (FrmReportMentenChartAccount) and waits for it to close itself.</summary>
     Sub Rebuild()
         Using Boxes As New MessageBoxes(DialogResult.Yes)
@@ -120,10 +139,10 @@ Friend Module Books
         Return F.Controls.Find(Name, True).First()
     End Function
 
-    ''' <summary>The grid's rows as "cell|cell|…" of the named columns, without the separator row ("=====") above the totals.</summary>
+    ''' <summary>The grid's rows as "cell|cell|…" of the named columns, without the separator row ("=====", "-----") above the totals.</summary>
     Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()
         Dim Index = Columns.Select(Function(C) Grid.Columns.Cast(Of DataGridViewColumn).First(Function(G) G.DataPropertyName = C OrElse G.Name = C).Index).ToArray()
-        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow AndAlso Not R.Cells.Cast(Of DataGridViewCell).Any(Function(C) Cell(C.Value).StartsWith("=="))).Select(Function(R) String.Join("|", Index.Select(Function(I) Cell(R.Cells(I).Value)))).ToArray()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow AndAlso Not R.Cells.Cast(Of DataGridViewCell).Any(Function(C) Cell(C.Value).StartsWith("==") OrElse Cell(C.Value).StartsWith("--"))).Select(Function(R) String.Join("|", Index.Select(Function(I) Cell(R.Cells(I).Value)))).ToArray()
     End Function
 
     Function Cell(ByVal V As Object) As String
@@ -265,6 +284,120 @@ Public Class ReportTests
         F.BtnShow.PerformClick()
         Assert.Equal({"2|555|2024/03/25|Bank|Suppliers|300", "||||Total|300"}, Rows(F.DGVINVOICE, "VoucherCode", "CheckNo", "DateGr", "FromAccount", "AccName", "VoucherTotal"))
         Assert.Equal("ReportOfCheckVouchersEng.rpt", Print(F, "Table1").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DayBook()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfBookDayMovementsGaid)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Dim Shown = Rows(F.DGVINVOICE, "AccID", "DateGrD", "DebitLocal", "CreditLocal")
+        Assert.Equal(9, Shown.Length)
+        Assert.Contains("1102|2024/03/15|500|0", Shown)
+        Assert.DoesNotContain("1101|2024/04/20|70|0", Shown)
+        Assert.Equal("||990|990", Shown.Last())
+        Dim P = Print(F, "ViewMovementsEntry")
+        Assert.Equal("ReportOfMovementEntryEng.rpt", P.Item1)
+        Assert.Equal(10, P.Item2.Rows.Count)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub JournalEntries()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfMovementsGaid)()
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/10|150|150", "2|2024/03/12|40|40", "3|2024/03/15|500|500", "5|2024/03/25|300|300", "||990|"}, Rows(F.DGVINVOICE, "MoveCode", "DateGr", "DebitGaid", "CreditGaid"))
+        Assert.Equal("ReportOfDetialsMovementEntryEng.rpt", Print(F, "ViewGaidEntry").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SearchJournalEntries()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfSearchGaid)()
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/10|150", "2|2024/03/12|40", "3|2024/03/15|500", "5|2024/03/25|300"}, Rows(F.DGVINVOICE, "MoveCode", "DateGr", "DebitGaid"))
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CostCentreBalances()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfBalanceCostCenter)()
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|General cost center|0|40|150|110", "|Total|0|40|150|110"}, Rows(F.DGVINVOICE, "AccNo", "AccName", "OpenB", "Debit", "Credit", "Bal"))
+        Assert.Equal("ReportBalanceCostCenterAllEng.rpt", Print(F, "ViewBalanceCostCenter").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CostCentreMovements()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfMovementCostCenter)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.CmbCostCenter.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1103|Customers|0|0|150|150", "5101|General expenses|0|40|0|-40", "|Closing balance|0|40|150|110"}, Rows(F.DGVINVOICE, "AccNo", "AccName", "OpenB", "Debit", "Credit", "Bal"))
+        Assert.Equal("ReportBalanceCostCenterEng.rpt", Print(F, "ViewBalanceCostCenter").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FixedAssets()
+        SeedAssets(Open())
+        Dim F = Show(Of Accounting.FrmReportOfFexidAssets)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|Cars|A-1|2024/03/01|1200"}, Rows(F.DGVINVOICE, "AssetCode", "AccName", "AssetNo", "PurchaseDate", "PurchasePrice").Take(1))
+        Assert.Equal("RptFxiedAssetEng.rpt", Print(F, "View_FexidAsstes").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AssetDepreciation()
+        SeedAssets(Open())
+        Dim F = Show(Of Accounting.FrmReportOfDeprationFexidAssets)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|Cars|1200|10|10|1190", "2|Cars|600|20|20|580", "|Total|1800|30|30|1770"}, Rows(F.DGVINVOICE, "AssetCode", "AccName", "PurchasePrice", "DepPeriod", "DepCurrent", "BookingNet"))
+        Assert.Equal("RptFxiedAssetDeprationEng.rpt", Print(F, "View_FexidAsstesDep").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AssetDisposals()
+        SeedAssets(Open())
+        Dim F = Show(Of Accounting.FrmReportOfDeprationFexidAssetsRemove)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"2|Cars|600|2024/03/28|20|580|500|-80", "|Total|600||20|580|500|-80"}, Rows(F.DGVINVOICE, "AssetCode", "AccName", "PurchasePrice", "DateRemove", "DepCurrent", "BookingNet", "AmountRemove", "DeProfit"))
+        Assert.Equal("RptFxiedAssetRemoveEng.rpt", Print(F, "View_FexidAsstesDep").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VatMovements()
+        SeedInvoices(Open())
+        Dim F = Show(Of Accounting.FrmReportOfMovementTax)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|2024/03/18|Sales invoice|Client|100|15", "1|2024/03/19|Purchase invoice||200|30"}, Rows(F.DGVINVOICE, "InvoiceID", "DateGr", "TypeDoc", "PCName", "TotalInv", "TaxAmount").Take(2))
+        Assert.Equal("ReportOfMovementTaxEng.rpt", Print(F, "ViewAllInvoice").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VatReturn()
+        SeedInvoices(Open())
+        Dim F = Show(Of Accounting.FrmReportTaxBook)()
+        F.BtnShow.PerformClick()
+        Dim Shown = Rows(F.DGVINVOICE, "DebitLocal", "DocNo")
+        Assert.Equal("100|15", Shown(0))
+        Assert.Equal("-15", Rows(F.DGVINVOICE, "DocNo").Last())
+        Assert.Equal("TaxBookDayEng.rpt", Print(F, "CashBook").Item1)
         F.Close()
     End Sub
 End Class

@@ -10,21 +10,13 @@ Public Class HrTests
     Private Const Emp As String = "101"
 
     ''' <summary>
-    ''' One employee of branch 1 and department 1, at work (status 1), as the employee card saves
-    ''' it (no employee form is part of the program).
+    ''' Logs in and adds one employee of branch 1 and department 1, at work (status 1), with the
+    ''' password the request forms ask for, as an employee entry form would (the program has none).
     ''' </summary>
     Private Function LoginWithEmployee() As String
         Dim Con = TestSession.Login()
-        Using cn As New SqlConnection(Con)
-            cn.Open()
-            Dim cmd As New SqlCommand("Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,HireDate,Passwords) Values (@EmployeeCode,@EmployeeNameA,@EmployeenameE,1,1,1,1,@HireDate,@Passwords)", cn)
-            cmd.Parameters.AddWithValue("@EmployeeCode", Emp)
-            cmd.Parameters.AddWithValue("@EmployeeNameA", "موظف أول")
-            cmd.Parameters.AddWithValue("@EmployeenameE", "First Employee")
-            cmd.Parameters.AddWithValue("@HireDate", "2020/01/01")
-            cmd.Parameters.AddWithValue("@Passwords", "4321")
-            cmd.ExecuteNonQuery()
-        End Using
+        Run(Con, "Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,HireDate,Passwords) Values (@P0,@P1,@P2,1,1,1,1,@P3,@P4)",
+            Emp, "موظف أول", "First Employee", "2020/01/01", "4321")
         Return Con
     End Function
 
@@ -79,16 +71,34 @@ Public Class HrTests
             Assert.Empty(Boxes.Texts)
             Assert.Equal(300D, CDec(Scalar(Con, "select BonusAmount from BonusOrder where EmployeeCode='101' and BonusType=1")))
             Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-            ' Print: the options dialog keeps its first choice (this order); the preview is not printed.
+            ' Print the employee's orders (the options dialog's second choice); the preview is not printed.
             Boxes.Answer = DialogResult.No
-            Console.WriteLine("DBG3 en=" & F.BtnPrint.Enabled & " vis=" & F.BtnPrint.Visible & " cs=" & F.BtnPrint.CanSelect)
-            Using New DialogAnswer(Of FrmOptionsPrintSearch)(Sub(D) D.BtnPrint.PerformClick())
+            Using New DialogAnswer(Of FrmOptionsPrintSearch)(Sub(D)
+                                                                 D.CmbTypeReport.SelectedIndex = 1
+                                                                 D.BtnPrint.PerformClick()
+                                                             End Sub)
                 F.BtnPrint.PerformClick() : Application.DoEvents()
             End Using
-            Console.WriteLine("DBG2 " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & ":" & x.IsDisposed & ":" & x.Visible)) & " texts=" & String.Join("|", Boxes.Texts))
             Dim Doc = Report()
             Assert.EndsWith("RbtBounsOrderEng.rpt", Doc.FileName)
             Assert.Equal(300D, CDec(CType(Doc.DataSource, DataSet).Tables("ViewBouns").Rows.Cast(Of DataRow).Single()("BonusAmount")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BonusForAMonthAlreadyPaidIsRefused()
+        Dim Con = LoginWithEmployee()
+        ' This month's payslip of the employee is already posted.
+        Run(Con, "Insert into PayRoll (EmployeeCode,PayRollDate) Values (@P0,@P1)", Emp, Now.ToString("yyyy/MM/") & Date.DaysInMonth(Now.Year, Now.Month))
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmBounsOrder : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.CmTypeLeave.SelectedIndex = 1 : F.TxtAmount.Text = "300" : F.ChkLeave.Checked = True
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Single(Boxes.Texts)
+            Assert.Equal(0, CInt(Scalar(Con, "select count(*) from BonusOrder")))
             F.Close()
         End Using
     End Sub
@@ -183,7 +193,6 @@ Public Class HrTests
             ' Print opens the month's payroll statement.
             F.Btnprint.PerformClick() : Application.DoEvents()
             Dim Statement = Application.OpenForms.OfType(Of FrmPayrollStatments).Single()
-            Console.WriteLine("DBG [" & Statement.DTPPay.Text & "] b=" & Convert.ToString(Statement.CmbBranchName.SelectedValue) & " rows=" & Statement.DGData.Rows.Count)
             Assert.Equal(Emp, Statement.DGData.Rows(0).Cells("EmployeeCode").Value.ToString)
             Statement.Close()
             F.BtnDelete.PerformClick() : Application.DoEvents()

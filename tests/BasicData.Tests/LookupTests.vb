@@ -9,9 +9,9 @@ Public Class LookupTests
 
     ''' <summary>
     ''' Drives one lookup form as a user does. Open opens the form (again, when a save closed it);
-    ''' the names go into each box of NameBoxes; Prepare fills what else the form asks for.
+    ''' the names go into each box of NameBoxes.
     ''' </summary>
-    Private Sub SaveEditDelete(Con As String, Open As Func(Of Form), Table As String, Key As String, NameColumn As String, NameBoxes As String(), Optional Prepare As Action(Of Form) = Nothing)
+    Private Sub SaveEditDelete(Con As String, Open As Func(Of Form), Table As String, Key As String, NameColumn As String, NameBoxes As String())
         Dim Where As String = " from " & Table & " where " & NameColumn & " like 'Lookup %'"
         Using Boxes As New MessageBoxes(DialogResult.Yes)
             Dim F As Form = Nothing
@@ -24,7 +24,6 @@ Public Class LookupTests
                          End Sub
             Dim Fill = Sub(Name As String)
                            For Each Box In NameBoxes : Ctl(Box).Text = Name : Next
-                           If Prepare IsNot Nothing Then Prepare(F)
                        End Sub
             Dim Pick = Sub(Name As String)
                            Reopen()
