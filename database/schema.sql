@@ -119,7 +119,8 @@ CREATE TABLE TreeAccount (ID int IDENTITY(1,1) PRIMARY KEY, AccID nvarchar(50), 
   LevelAccount int DEFAULT 1, TaxNo nvarchar(50) DEFAULT '', TypeCash int DEFAULT 0, JoinCostCenter bit DEFAULT 0)
 GO
 CREATE TABLE AccountBalance (ID int IDENTITY(1,1) PRIMARY KEY, AccID nvarchar(50), FinancialID int, BranchID int, StartDebit money DEFAULT 0,
-  StartCredit money DEFAULT 0, BalanceDebit money DEFAULT 0, BalanceCredit money DEFAULT 0, MainAccountNo nvarchar(50), VirualBalance money DEFAULT 0)
+  StartCredit money DEFAULT 0, BalanceDebit money DEFAULT 0, BalanceCredit money DEFAULT 0, MainAccountNo nvarchar(50), VirualBalance money DEFAULT 0,
+  UNIQUE (AccID, FinancialID, BranchID))
 GO
 CREATE TABLE TrialBal (ID int IDENTITY(1,1) PRIMARY KEY, BranchID int, FinancialID int, AccID nvarchar(50), DateGr nvarchar(50),
   Debit money DEFAULT 0, Credit money DEFAULT 0, CostCenterID int DEFAULT 0)
@@ -1130,6 +1131,7 @@ INSERT INTO MainDataDefault (MDDFrmValue, MDDValueNo, MDDName, MDDNameEng) VALUE
 (1, 5, N'حساب آخر', N'Other account'),
 (2, 0, N'الميزانية العمومية', N'Balance sheet'),
 (2, 1, N'الأرباح والخسائر', N'Profit and loss'),
+(2, 3, N'الميزانية والأرباح والخسائر', N'Balance sheet and profit and loss'),
 (2, 2, N'المتاجرة', N'Trading'),
 (4, 1, N'تسوية إضافة', N'Stock adjustment (add)'),
 (4, 2, N'تسوية عجز', N'Stock adjustment (deduct)'),

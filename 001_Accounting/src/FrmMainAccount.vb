@@ -137,6 +137,8 @@ Public Class FrmMainAccount
     Private Sub DataGridView1_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
         If xR = 1 Then
             Try
+                ' Cleared before the rows are synchronised: Mono raises CellValueChanged for each value set here.
+                xR = 0
                 For Each row As DataGridViewRow In DataGridView1.Rows
                     If Not row.IsNewRow Then
                         If e.ColumnIndex = DataGridView1.Columns.Item("AccountID").Index.ToString Then
@@ -147,7 +149,6 @@ Public Class FrmMainAccount
                         End If
                     End If
                 Next
-                xR = 0
             Catch ex As Exception
             End Try
         End If

@@ -338,7 +338,8 @@ Public Class FrmOpeningBalance
     Private Sub DGVINVOICE_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellValueChanged
 
         Try
-            If BtnSave.Enabled = True Then
+            ' Mono raises CellValueChanged again for the mark's own (unchanged) value, so the mark column is skipped.
+            If BtnSave.Enabled = True AndAlso e.ColumnIndex <> DGVINVOICE.Columns("E").Index Then
                 DGVINVOICE.CurrentRow.Cells("E").Value = 1
             End If
 

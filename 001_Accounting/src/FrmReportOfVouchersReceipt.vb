@@ -392,7 +392,7 @@ Public Class FrmReportOfVouchersReceipt
         Select Case e.KeyCode
             Case Keys.ControlKey
                 Dim F As New FrmSearchData
-                F.Frm = "16"
+                F.Frm = "26"
                 F.ShowDialog()
                 If F.NOR <> "0" Then
                     CmbNameSalesman.SelectedValue = F.NOR

@@ -390,7 +390,7 @@ Public Class FrmReportOfVouchersReceiptComposite
         Select Case e.KeyCode
             Case Keys.ControlKey
                 Dim FSearch As New FrmSearchData
-                FSearch.Frm = "16"
+                FSearch.Frm = "26"
                 FSearch.ShowDialog()
                 If FSearch.NOR <> "0" Then
                     CmbNameSalesman.SelectedValue = FSearch.NOR

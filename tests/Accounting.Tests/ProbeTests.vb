@@ -118,3 +118,32 @@ Public Class ProbeCombo
         F.Close()
     End Sub
 End Class
+Public Class ProbeGrid
+    <Fact>
+    Public Sub GridSame()
+        Dim F As New Form
+        Dim G As New DataGridView
+        F.Controls.Add(G)
+        F.Show()
+        Dim T As New DataTable
+        T.Columns.Add("E", GetType(Integer)) : T.Columns.Add("S")
+        T.Rows.Add(0, "a") : T.Rows.Add(0, "b")
+        G.DataSource = T
+        Application.DoEvents()
+        Dim N As Integer = 0
+        AddHandler G.CellValueChanged, Sub(s, e) N += 1
+        G.Rows(0).Cells("E").Value = 1
+        Dim a = N
+        G.Rows(0).Cells("E").Value = 1
+        Dim b = N
+        G.Rows(0).Cells("S").Value = "a2"
+        Dim c = N
+        G.CurrentCell = G.Rows(1).Cells("S")
+        G.BeginEdit(True)
+        G.EditingControl.Text = "zz"
+        G.EndEdit()
+        Dim d = N
+        IO.File.WriteAllText("/tmp/acc14342/grid.txt", a & " " & b & " " & c & " " & d & " " & T.Rows(1)("S"))
+        F.Close()
+    End Sub
+End Class

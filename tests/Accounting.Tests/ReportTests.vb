@@ -142,7 +142,18 @@ Friend Module Books
     ''' <summary>The grid's rows as "cell|cell|…" of the named columns, without the separator row ("=====", "-----") above the totals.</summary>
     Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()
         Dim Index = Columns.Select(Function(C) Grid.Columns.Cast(Of DataGridViewColumn).First(Function(G) G.DataPropertyName = C OrElse G.Name = C).Index).ToArray()
-        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow AndAlso Not R.Cells.Cast(Of DataGridViewCell).Any(Function(C) Cell(C.Value).StartsWith("==") OrElse Cell(C.Value).StartsWith("--"))).Select(Function(R) String.Join("|", Index.Select(Function(I) Cell(R.Cells(I).Value)))).ToArray()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow AndAlso Not Separator(R)).Select(Function(R) String.Join("|", Index.Select(Function(I) Cell(R.Cells(I).Value)))).ToArray()
+    End Function
+
+    ''' <summary>A row of "=====" or "-----" marks and numbers only, with no name in it.</summary>
+    Function Separator(ByVal R As DataGridViewRow) As Boolean
+        Dim Texts = R.Cells.Cast(Of DataGridViewCell).Select(Function(C) Cell(C.Value)).ToList()
+        Return Texts.Any(Function(T) T.Length >= 3 AndAlso T.All(Function(Ch) Ch = "="c OrElse Ch = "-"c)) AndAlso Not Texts.Any(Function(T) T.Any(Function(Ch) Char.IsLetter(Ch)))
+    End Function
+
+    Function Peek(ByVal Name As String, ByVal R As String()) As String()
+        IO.File.WriteAllText("/tmp/acc14342/peek-" & Name & ".txt", String.Join(vbLf, R))
+        Return R
     End Function
 
     Function Cell(ByVal V As Object) As String
@@ -398,6 +409,114 @@ Public Class ReportTests
         Assert.Equal("100|15", Shown(0))
         Assert.Equal("-15", Rows(F.DGVINVOICE, "DocNo").Last())
         Assert.Equal("TaxBookDayEng.rpt", Print(F, "CashBook").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SalesmanLookupListsSalesmen()
+        Dim Con = Open()
+        Exec(Con, "insert into SalesManInfo (SalesManCode,BranchID,SalName,SalNameEng) values (5,1,N'علي',N'Ali')")
+        Dim F = Show(Of Accounting.FrmReportOfVouchersReceipt)()
+        F.CmbAccountName.SelectedIndex = 0
+        ' Ctrl on the salesman list opens the lookup (FrmSearchData); the user takes its first entry.
+        Dim Listed As String() = Nothing
+        Dim Lookup As New Timer With {.Interval = 50}
+        AddHandler Lookup.Tick, Sub()
+                                    Dim S = Application.OpenForms.OfType(Of BasicData.FrmSearchData).FirstOrDefault(Function(X) X.Visible)
+                                    If S Is Nothing Then Exit Sub
+                                    Lookup.Stop()
+                                    Dim Grid = CType(S.Controls.Find("DGVINVOICE", True).First(), DataGridView)
+                                    Listed = Rows(Grid, "Na")
+                                    Grid.CurrentCell = Grid.Rows(0).Cells(0)
+                                    GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New KeyEventArgs(Keys.Enter)})
+                                End Sub
+        Lookup.Start()
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.CmbNameSalesman, {New KeyEventArgs(Keys.ControlKey)})
+        Lookup.Dispose()
+        Assert.Equal({"Ali"}, Listed)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TrialBalance()
+        Open()
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmReviewsBalanceAccount)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|0|0|650|490|160", "2|0|0|300|0|300", "3|0|0|0|500|-500", "4|0|0|0|0|0", "5|0|0|40|0|40", "|0|0|990|990|0"},
+                     Rows(F.DGVINVOICE, "AccID", "SDebit", "SCredit", "Debit", "Credit", "DebitCurr"))
+        Assert.Equal("ReivewBalanceEng.rpt", Print(F, "ViewReivewBalance").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TrialBalanceOfBalances()
+        Open()
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmReviewsBalanceAccountBalance)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|0|0|160|0|160", "2|0|0|300|0|300", "3|0|0|0|500|-500", "4|0|0|0|0|0", "5|0|0|40|0|40", "|0|0|500|500|0"},
+                     Rows(F.DGVINVOICE, "AccID", "SDebit", "SCredit", "Debit", "Credit", "DebitCurr"))
+        Assert.Equal("ReivewBalanceEng.rpt", Print(F, "ViewReivewBalance").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GeneralLedgerWithEntries()
+        Open()
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmAccountLedgerDetails)()
+        F.CmbAccountName.SelectedIndex = 0
+        F.CmbLevel.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Dim Shown = Rows(F.DGVINVOICE, "AccID", "DocNo", "BalanceDebit", "BalanceCredit", "Bal")
+        Dim At = Array.IndexOf(Shown, "1101||150|40|110")
+        Assert.Equal({"1101||150|40|110", "ــــــــــ|1|150|0|150", "ــــــــــ|1|0|40|-40", "1102||500|300|200"}, Shown.Skip(At).Take(4))
+        Assert.Equal("||990|990|0", Shown.Last())
+        Assert.Equal("CardAccountLedgerDetailsEng.rpt", Print(F, "ViewChartOfAccount").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ChartWithBalances()
+        Open()
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmMainChartAccount)(False)
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1|Assets|720|560|160", "2|Liabilities|300|0|300", "3|Equity|0|500|-500", "4|Revenues|0|0|0", "5|Expenses|40|0|40", "|Total|1060|1060|0"},
+                     Rows(F.DGVINVOICE, "AccID", "AccName", "Debit", "Credit", "Balance"))
+        Assert.Equal("CardAccountBalanceEng.rpt", Print(F, "ViewChartOfAccount").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CashAndBankBalances()
+        Open()
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmAccountFundBalance)(False)
+        F.DTTo.Text = Till
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1102|Bank|0|500|300|200", "1101|Cash box|0|150|40|110", "|Total|0|650|340|310"},
+                     Rows(F.DGVINVOICE, "AccID", "AccName", "StartBalance", "BalanceDebit", "BalanceCredit", "CurrentBalance"))
+        Assert.Equal("CardAccountFundsBankEng.rpt", Print(F, "ViewChartOfAccount").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CashFlowStatement()
+        Dim Con = Open()
+        Exec(Con, "update TreeAccount set TypeCash=1 where AccID in ('1103','2101','5101')")
+        Exec(Con, "update TreeAccount set TypeCash=3 where AccID='3101'")
+        Exec(Con, "update TreeAccount set TypeCash=4 where AccID in ('1101','1102')")
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmStatementFlowCash)()
+        F.CmbLevel.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Peek("flow", Rows(F.DGVINVOICE, "AccID", "AccName", "SDebit", "SCredit", "DebitCurr", "TypeCash"))
+        Assert.Equal("StatmentFlowCashEng.rpt", Print(F, "ViewReivewBalance").Item1)
         F.Close()
     End Sub
 End Class
