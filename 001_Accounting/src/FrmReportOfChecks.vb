@@ -241,7 +241,8 @@ Public Class FrmReportOfChecks
             ' ToTable copies the rows in sorted order. The separator and total rows that ADDTotal
             ' appends after this therefore stay at the bottom and are never sorted in among the
             ' data.
-            TbN = view.ToTable
+            ' Named as the source table (as .NET's ToTable names it; Mono names it Table1), so the print finds its rows.
+            TbN = view.ToTable("ViewAllVouchers")
             DGVINVOICE.DataSource = TbN
             ADDTotal()
             ' Moves the current cell to the last row, the total row, so the grid scrolls to the

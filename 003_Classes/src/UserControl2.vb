@@ -17,7 +17,9 @@ Public Class UserControl2
     ''' </summary>
     Public Overrides Property Text() As String
         Get
-            If ModClasses.currentLanguage = "ar-Sa" Then
+            If ReadingCreateParams Then
+                ' Read for the window's caption: the name box stays as typed.
+            ElseIf ModClasses.currentLanguage = "ar-Sa" Then
                 TxtSearchItem.Text = Cl.GetEnter4("TreeAccount", "AccName", "AccID", TxtValue.Text)
             ElseIf ModClasses.currentLanguage = "en-Us" Then
                 TxtSearchItem.Text = Cl.GetEnter4("TreeAccount", "AccNameEng", "AccID", TxtValue.Text)
@@ -35,6 +37,21 @@ Public Class UserControl2
             TxtValue.Text = value
 
         End Set
+    End Property
+    Private ReadingCreateParams As Boolean = False
+    ''' <summary>
+    ''' Mono reads CreateParams, and with it Text, whenever the control's bounds change (the list
+    ''' opening as the user types); that read must not refresh the name box over the typed search.
+    ''' </summary>
+    Protected Overrides ReadOnly Property CreateParams As CreateParams
+        Get
+            ReadingCreateParams = True
+            Try
+                Return MyBase.CreateParams
+            Finally
+                ReadingCreateParams = False
+            End Try
+        End Get
     End Property
 #End Region
 

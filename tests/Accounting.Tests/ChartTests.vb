@@ -200,4 +200,21 @@ Public Class ChartTests
         Assert.Equal("40,0", Dump(Con, "select BalanceDebit,BalanceCredit from AccountBalance where AccID='5' and BranchID=1"))
         Assert.Equal("True,True,False", Dump(Con, "select Done from AllVouchers where VoucherID in (1,2,5) order by VoucherID").Replace(" ; ", ","))
     End Sub
+
+    <Fact>
+    Public Sub PrintOptionsChosenOrCancelled()
+        TestSession.Login()
+        Dim F As New Accounting.FrmOptionsPrint
+        F.Show()
+        Application.DoEvents()
+        F.CmbType.SelectedIndex = 1
+        F.BtnPrint.PerformClick()
+        Assert.Equal("( سند نسخة )", F.TypePrint)
+        Assert.True(F.IsDisposed)
+        F = New Accounting.FrmOptionsPrint
+        F.Show()
+        Application.DoEvents()
+        F.BtnUndo.PerformClick()
+        Assert.Equal("", F.TypePrint)
+    End Sub
 End Class

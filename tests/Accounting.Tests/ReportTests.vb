@@ -96,7 +96,7 @@ Friend Module Books
         End Using
     End Sub
 
-    ''' <summary>Logs in with the books seeded and the balances rebuilt.</summary>
+    ''' <summary>Logs in with the books of March and April seeded.</summary>
     Function Open() As String
         Dim Con = TestSession.Login()
         ' The user's fixed cost centre and salesman (UserDataPermission, 0: none), which the start does not set yet.
@@ -118,21 +118,11 @@ Friend Module Books
         Return F
     End Function
 
-    Function Dump(Con As String, Sql As String) As String
+    ''' <summary>The rows of a query as "cell,cell ; cell,cell".</summary>
+    Function Dump(ByVal Con As String, ByVal Sql As String) As String
         Dim T As New DataTable
         Call New SqlDataAdapter(Sql, Con).Fill(T)
         Return String.Join(" ; ", T.Rows.Cast(Of DataRow).Select(Function(R) String.Join(",", R.ItemArray.Select(Function(x) Cell(x)))))
-    End Function
-
-    Function ColName(Con As String, Sql As String) As String
-        Using Cn As New SqlConnection(Con)
-            Cn.Open()
-            Dim C As New SqlCommand(Sql, Cn)
-            C.Parameters.AddWithValue("@AccID", "1101")
-            Dim R = C.ExecuteReader()
-            R.Read()
-            Return R.GetName(0) & "=" & R(0).ToString
-        End Using
     End Function
 
     Function Ctl(ByVal F As Form, ByVal Name As String) As Object
@@ -151,11 +141,6 @@ Friend Module Books
         Return Texts.Any(Function(T) T.Length >= 3 AndAlso T.All(Function(Ch) Ch = "="c OrElse Ch = "-"c)) AndAlso Not Texts.Any(Function(T) T.Any(Function(Ch) Char.IsLetter(Ch)))
     End Function
 
-    Function Peek(ByVal Name As String, ByVal R As String()) As String()
-        IO.File.WriteAllText("/tmp/acc14342/peek-" & Name & ".txt", String.Join(vbLf, R))
-        Return R
-    End Function
-
     Function Cell(ByVal V As Object) As String
         If V Is Nothing OrElse IsDBNull(V) Then Return ""
         If TypeOf V Is Decimal OrElse TypeOf V Is Double OrElse TypeOf V Is Single Then Return CDec(V).ToString("0.##", Globalization.CultureInfo.InvariantCulture)
@@ -164,7 +149,7 @@ Friend Module Books
 
     ''' <summary>
     ''' Clicks the print button, answers No to FrmMainReport's "print now?" so it stays open as a preview, and returns
-    ''' the report file and the rows of the named table that it was handed.
+    ''' the report file and the named table (with rows) that it was handed.
     ''' </summary>
     Function Print(ByVal F As Form, ByVal Table As String, Optional ByVal Button As String = "BtnPrint") As Tuple(Of String, DataTable)
         Using Boxes As New MessageBoxes(DialogResult.No)
@@ -175,6 +160,7 @@ Friend Module Books
         Dim Doc As Object = CType(Main.Controls.Find("CrystalReportViewer1", True).First(), Object).ReportSource
         Dim Result = Tuple.Create(IO.Path.GetFileName(CStr(Doc.FileName).Replace("\", "/")), CType(Doc.DataSource, DataSet).Tables(Table))
         Main.Close()
+        Assert.NotEmpty(Result.Item2.Rows)
         Return Result
     End Function
 End Module
@@ -294,7 +280,7 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmReportOfChecks)()
         F.BtnShow.PerformClick()
         Assert.Equal({"2|555|2024/03/25|Bank|Suppliers|300", "||||Total|300"}, Rows(F.DGVINVOICE, "VoucherCode", "CheckNo", "DateGr", "FromAccount", "AccName", "VoucherTotal"))
-        Assert.Equal("ReportOfCheckVouchersEng.rpt", Print(F, "Table1").Item1)
+        Assert.Equal("ReportOfCheckVouchersEng.rpt", Print(F, "ViewAllVouchers").Item1)
         F.Close()
     End Sub
 
@@ -515,8 +501,69 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmStatementFlowCash)()
         F.CmbLevel.SelectedIndex = 0
         F.BtnShow.PerformClick()
-        Peek("flow", Rows(F.DGVINVOICE, "AccID", "AccName", "SDebit", "SCredit", "DebitCurr", "TypeCash"))
+        Dim Shown = Rows(F.DGVINVOICE, "AccID", "AccName", "DebitCurr", "TypeCash")
+        Assert.Contains("1103|Customers|150|1", Shown)
+        Assert.Contains("|Net cash flow from operating activities|-190|11", Shown)
+        Assert.Contains("|Net cash flow from financing activities|500|11", Shown)
+        Assert.Contains("|Net cash flow|310|13", Shown)
         Assert.Equal("StatmentFlowCashEng.rpt", Print(F, "ViewReivewBalance").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeAccounts()
+        Dim Con = Open()
+        Exec(Con, "insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,Mobile,BranchID,AccIDDe) values ('7',N'أحمد',N'Ahmed','0500000000',1,'1103')")
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmReportAccountEmployment)(False)
+        F.DTTo.Text = Till
+        F.CmbNameEmp.SelectedIndex = 0
+        F.BtnShow.PerformClick()
+        Assert.Equal({"1103|Customers|0500000000|0|0|150|-150", "|Total||0|0|150|-150"}, Rows(F.DGVINVOICE, "AccID", "AccName", "Mobile", "StartBalance", "BalanceDebit", "BalanceCredit", "CurrentBalance"))
+        Assert.Equal("CardAccountEmpEng.rpt", Print(F, "ViewChartOfAccountEmp").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BalancesAtAGlance()
+        Dim Con = Open()
+        Exec(Con, "insert into ProviderCustomers (ProviderCustomerID,ProviderCustomerCode,BranchID,PCName,PCNameEng,FrmValueCust,AccID) values (1,1,1,N'عميل',N'Client',0,'1103'),(2,2,1,N'مورد',N'Supplier',1,'2101')")
+        Rebuild()
+        Dim F As New Accounting.FrmAccountFlowChartBalance
+        F.Show()
+        Application.DoEvents()
+        Assert.Equal({"1103|Customers|-220", "|Total|-220"}, Rows(F.DGVINVOICECUS, "AccIDc", "AccNamec", "CurrentBalancec"))
+        Assert.Equal({"2101|Suppliers|300", "|Total|300"}, Rows(F.DGVINVOICEPRO, "AccIDp", "AccNamep", "CurrentBalancep"))
+        Assert.Equal({"1102|Bank|200", "1101|Cash box|180", "|Total|380"}, Rows(F.DGVINVOICFUND, "AccIDf", "AccNamef", "CurrentBalancef"))
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MonthlyBalances()
+        Open()
+        Rebuild()
+        Dim F = Show(Of Accounting.FrmMovementsBalance)()
+        F.DTTo.Text = "2024/04/30"
+        F.CmbAccountName.Text = "1101"
+        F.BtnShow.PerformClick()
+        Assert.Equal({"-|2024/02/29|0|0|0|0", "2024/03/01|2024/03/31|150|40|110|110", "2024/04/01|2024/04/30|70|0|70|180", "|Total|220|40|180|180"},
+                     Rows(F.DGVINVOICE, "FromDate", "ToDate", "DeB", "CrB", "MoB", "ToB"))
+        Assert.Equal("MovementBalanceEng.rpt", Print(F, "MovementBalance").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StatementOfAccount()
+        Open()
+        Dim F As New Accounting.FrmReportOfStatmentAccount With {.AccNID = "1101", .BrID = "1"}
+        F.Show()
+        Application.DoEvents()
+        F.DTFrom.Value = New Date(2024, 3, 11)
+        F.DTTo.Value = New Date(2024, 4, 30)
+        F.BtnShow.PerformClick()
+        Assert.Equal({"||Opening Balance|150|0|150", "2024/03/12|1|Entry 1|0|40|110", "2024/04/20|2|Entry 2|70|0|180", "||Total|220|40|180"},
+                     Rows(F.DGVINVOICE, "DateGrD", "DocNo", "Details", "DebitLocal", "CreditLocal", "Bal"))
+        Assert.Equal("StatmentBalanceEng.rpt", Print(F, "ViewStatmentsBalance").Item1)
         F.Close()
     End Sub
 End Class

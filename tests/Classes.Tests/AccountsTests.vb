@@ -46,6 +46,10 @@ Public Class AccountsTests
         Dim F As New Accounting.FrmOpeningBalance
         F.Show()
         Application.DoEvents()
+        ' The user picks the branch.
+        Dim Branch = Find(Of ComboBox)(F, "CmbBranchName")
+        Branch.SelectedIndex = 0
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Branch, {EventArgs.Empty})
         Dim Grid = Find(Of DataGridView)(F, "DGVINVOICE")
         Dim SetDebit = Sub(AccID As String, Amount As Double)
                            Find(Of Button)(F, "BtnEdit").PerformClick()

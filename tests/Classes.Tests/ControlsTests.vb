@@ -52,6 +52,48 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
+    Public Sub CustomerPickerListsTheBranchsCustomersAndCashCustomers()
+        Dim Con = TestSession.Login()
+        Execute(Con, "INSERT INTO ProviderCustomers (ProviderCustomerID, ProviderCustomerCode, BranchID, PCName, AccID) VALUES (5, 5, 1, N'Ahmed Trading', '1103'), (6, 6, 3, N'Ahmed North', '1103')")
+        Execute(Con, "INSERT INTO AllInvoices (InvoiceCode, BranchID, FinancialID, DateGr, NetInv, FrmValue, CustomerName, PrCuID) VALUES (1, 1, 1, '2024/01/15', 10, 9, N'Ahmed walk-in', 0), (2, 1, 1, '2024/01/16', 10, 9, N'Ahmed Trading', 5)")
+        Dim F As New Accounting.FrmReportOfVouchersDiscount
+        F.Show()
+        Application.DoEvents()
+        Dim Cus = Find(Of UserCusProv)(F, "TxtCusProv")
+
+        ' The branch's customers, then the cash customers named on its invoices (number 0).
+        Cus.TxtSearchItem.Text = "ahmed"
+        Assert.Equal({"5 Ahmed Trading", "0 Ahmed walk-in"}, Cus.LisBSearch.Items.Cast(Of DataRowView).Select(Function(r) r("PrCuID").ToString & " " & r("CustomerName").ToString).ToArray())
+        Cus.LisBSearch.SelectedIndex = 0
+        Raise(Cus.LisBSearch, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("5", Cus.TxtValue.Text)
+        Assert.Equal("Ahmed Trading", Cus.Text)
+        Assert.Equal(25, Cus.Height)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MovementAccountBoxNamesAnyAccountOfTheChart()
+        TestSession.Login()
+        Dim F As New Accounting.FrmMovementsBalance
+        F.Show()
+        Application.DoEvents()
+        Dim Acc = Find(Of UserControl3)(F, "CmbAccountName")
+        ' Unlike a voucher's account box, a main account is taken too; a number not in the chart is not.
+        Acc.TxtValue.Text = "11"
+        Raise(Acc.TxtValue, "OnLeave", EventArgs.Empty)
+        Assert.Equal("Current assets", Acc.TxtSearchItem.Text)
+        Assert.Equal("11", Acc.Text)
+        Acc.TxtValue.Text = "99"
+        Raise(Acc.TxtValue, "OnLeave", EventArgs.Empty)
+        Assert.Equal("", Acc.Text)
+        ' Its list offers the posting accounts.
+        Acc.TxtSearchItem.Text = "as"
+        Assert.Equal({"1101 Cash box"}, Listed(Acc.LisBSearch))
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub DateBoxKeepsTheFormsTextAndItsValue()
         TestSession.Login()
         Dim F As New Accounting.FrmReportOfVouchersReceipt
@@ -120,6 +162,9 @@ Public Class ControlsTests
         Dim Acc = Find(Of UserControl2)(F, "TxtAccountNo")
         Assert.Equal("1103", Acc.Text)
         Assert.Equal("Customers", Acc.TxtSearchItem.Text)
+        ' Typing a name lists the posting accounts that hold it.
+        Acc.TxtSearchItem.Text = "cash"
+        Assert.Equal({"1101 Cash box"}, Listed(Acc.LisBSearch))
         ' A typed number is named when the box is left; a main account's number is refused.
         Acc.TxtValue.Text = "1101"
         Raise(Acc.TxtValue, "OnLeave", EventArgs.Empty)

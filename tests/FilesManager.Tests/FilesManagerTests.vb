@@ -142,39 +142,30 @@ Public Class FilesManagerTests
                      "insert into Quantity (WareHouseID, ItemID, BranchID, QuantityAv, QuantityIn) values (2, N'7', 1, 5, 2); " &
                      "insert into MoveGaid (MoveID, MoveCode, BranchID, FinancialID) values (1, 1, 1, 1)")
         Dim NewDB = ModFilesvb.DBName & "y2"
-        Try
-            Using Boxes As New MessageBoxes()
-                Dim F As New FrmStartCloseFinancialYearInformation
-                F.Show()
-                Application.DoEvents()
-                Assert.True(F.ChProfit.Checked)
-                F.TxtFinicialName.Text = NewDB
-                F.DTFrom.Value = New Date(2025, 1, 1)
-                F.BtnOk.PerformClick()
-                Application.DoEvents()
-                Assert.Empty(Boxes.Texts)
-            End Using
-            Dim NewCon As New SqlClient.SqlConnectionStringBuilder(Con) With {.InitialCatalog = NewDB}
-            Dim Net = Function(Acc As String) CDec(TestSession.Scalar(NewCon.ConnectionString,
-                "select StartDebit-StartCredit from AccountBalance where BalanceDebit=0 and BalanceCredit=0 and AccID='" & Acc & "'"))
-            Assert.Equal(400D, Net("1101"))
-            Assert.Equal(-400D, Net("3101"))
-            Assert.Equal(0D, Net("4101"))
-            Assert.Equal(0D, Net("5101"))
-            Assert.Equal(5.0, CDbl(TestSession.Scalar(NewCon.ConnectionString, "select QuantityIn from Quantity")))
-            Assert.Equal(0, CInt(TestSession.Scalar(NewCon.ConnectionString, "select count(*) from MoveGaid")))
-            Assert.Equal(ModFilesvb.DFN, TestSession.Scalar(NewCon.ConnectionString, "select BeginingFYGr from FinancialYear where FinancialID=1"))
-            ' This year's database is left as it was.
-            Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
-            Assert.Equal(300D, CDec(TestSession.Scalar(Con, "select BalanceDebit from AccountBalance where AccID='1101'")))
-        Finally
-            ' The copy's backup file, which the stand-in writes beside itself (its working folder).
-            Dim Root = AppDomain.CurrentDomain.BaseDirectory
-            While Root IsNot Nothing AndAlso Not IO.File.Exists(IO.Path.Combine(Root, "ERP.sln"))
-                Root = IO.Path.GetDirectoryName(Root.TrimEnd(IO.Path.DirectorySeparatorChar))
-            End While
-            If Root IsNot Nothing Then IO.File.Delete(IO.Path.Combine(Root, ModFilesvb.DBName & "_" & NewDB & ".bak"))
-        End Try
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmStartCloseFinancialYearInformation
+            F.Show()
+            Application.DoEvents()
+            Assert.True(F.ChProfit.Checked)
+            F.TxtFinicialName.Text = NewDB
+            F.DTFrom.Value = New Date(2025, 1, 1)
+            F.BtnOk.PerformClick()
+            Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+        End Using
+        Dim NewCon As New SqlClient.SqlConnectionStringBuilder(Con) With {.InitialCatalog = NewDB}
+        Dim Net = Function(Acc As String) CDec(TestSession.Scalar(NewCon.ConnectionString,
+            "select StartDebit-StartCredit from AccountBalance where BalanceDebit=0 and BalanceCredit=0 and AccID='" & Acc & "'"))
+        Assert.Equal(400D, Net("1101"))
+        Assert.Equal(-400D, Net("3101"))
+        Assert.Equal(0D, Net("4101"))
+        Assert.Equal(0D, Net("5101"))
+        Assert.Equal(5.0, CDbl(TestSession.Scalar(NewCon.ConnectionString, "select QuantityIn from Quantity")))
+        Assert.Equal(0, CInt(TestSession.Scalar(NewCon.ConnectionString, "select count(*) from MoveGaid")))
+        Assert.Equal(ModFilesvb.DFN, TestSession.Scalar(NewCon.ConnectionString, "select BeginingFYGr from FinancialYear where FinancialID=1"))
+        ' This year's database is left as it was.
+        Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
+        Assert.Equal(300D, CDec(TestSession.Scalar(Con, "select BalanceDebit from AccountBalance where AccID='1101'")))
     End Sub
 
     <Fact>
