@@ -30,7 +30,11 @@ Public Class GridDateCell
     Inherits DataGridViewTextBoxCell
 
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
-        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' Mono's text box cell would put its own text box in as the grid's editing control; there
+        ' the base cell's setup is only a check, so the date picker is left in place.
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        End If
         Dim Ctl As GridDateEditingControl = CType(DataGridView.EditingControl, GridDateEditingControl)
         Dim D As Date
         If Date.TryParse(If(Value, "").ToString, CultureInfo.InvariantCulture, DateTimeStyles.None, D) Then

@@ -76,12 +76,20 @@ Public Class JournalTests
                            "(1, '1101', '7', '" & Today & "', 60, 0, 15), (1, '1103', '7', '" & Today & "', 0, 60, 15), (2, '5101', '0', '" & Today & "', 10, 0, 16), (2, '1101', '0', '" & Today & "', 0, 10, 16)")
         Using Boxes As New MessageBoxes(DialogResult.Yes), Pick As New Timer With {.Interval = 50}
             ' The search dialog of entries: the user picks entry 2 and clicks its transfer button.
+            Dim Shown As Boolean = False
             AddHandler Pick.Tick, Sub()
                                       Dim S = Application.OpenForms.OfType(Of Accounting.FrmReportOfSearchGaid).FirstOrDefault()
-                                      If S Is Nothing OrElse Not S.Visible OrElse S.DGVINVOICE.Rows.Count < 2 Then Exit Sub
-                                      Pick.Stop()
-                                      S.DGVINVOICE.CurrentCell = S.DGVINVOICE.Rows.Cast(Of DataGridViewRow).First(Function(R) CStr(R.Cells("MoveCode").Value) = "2").Cells("MoveCode")
-                                      S.BtnTransfer.PerformClick()
+                                      If S Is Nothing OrElse Not S.Visible Then Exit Sub
+                                      If Not Shown Then
+                                          VoucherTests.SelectNone(S.CmbGaidType, S.CmbDoc)
+                                          S.DTTo.Text = Today
+                                          S.BtnShow.PerformClick()
+                                          Shown = True
+                                      ElseIf S.DGVINVOICE.Rows.Count > 1 Then
+                                          Pick.Stop()
+                                          S.DGVINVOICE.CurrentCell = S.DGVINVOICE.Rows.Cast(Of DataGridViewRow).First(Function(R) CStr(R.Cells("MoveCode").Value) = "2").Cells("MoveCode")
+                                          S.BtnTransfer.PerformClick()
+                                      End If
                                   End Sub
             Pick.Start()
             Dim F As New Accounting.FrmMovementsEntry

@@ -94,6 +94,34 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
+    Public Sub InstalmentDateIsPickedInTheGridAsText()
+        TestSession.Login()
+        Dim F As New Accounting.FrmPromissoryVouchers
+        F.Show()
+        Application.DoEvents()
+        Find(Of Button)(F, "BtnNew").PerformClick()
+        ' Three notes of a net 300 starting on 2024/05/20: one row each, a month apart.
+        Find(Of Control)(F, "DtStartInstall").Text = "2024/05/20"
+        Find(Of TextBox)(F, "TxtNet").Text = "300"
+        Find(Of TextBox)(F, "TxtInstallNo").Text = "3"
+        Dim Grid = Find(Of DataGridView)(F, "DGVINVOICE")
+        Assert.IsType(Of GridDateControl)(Grid.Columns("CheckDate"))
+        Assert.Equal({"2024/05/20", "2024/06/20", "2024/07/20"}, Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("CheckDate").Value)).ToArray())
+        ' Editing a date cell opens the date picker on the cell's date; the picked date goes back as text.
+        Dim Cell = Grid.Rows(0).Cells("CheckDate")
+        Grid.CurrentCell = Cell
+        Assert.True(Grid.BeginEdit(True))
+        Dim Picker = Assert.IsType(Of GridDateEditingControl)(Grid.EditingControl)
+        Assert.Equal(New Date(2024, 5, 20), Picker.Value.Date)
+        Picker.Value = New Date(2024, 6, 30)
+        Assert.True(Grid.EndEdit())
+        Assert.Equal("2024/06/30", Cell.Value)
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DateBoxKeepsTheFormsTextAndItsValue()
         TestSession.Login()
         Dim F As New Accounting.FrmReportOfVouchersReceipt
@@ -173,6 +201,79 @@ Public Class ControlsTests
         Raise(Acc.TxtValue, "OnLeave", EventArgs.Empty)
         Assert.Equal("", Acc.TxtValue.Text)
         Assert.Equal("", Acc.TxtSearchItem.Text)
+        F.Close()
+    End Sub
+
+    ''' <summary>Answers the supervisor PIN dialog with the given entries, one each time it shows ("" closes it).</summary>
+    Private Class PinAnswers
+        Implements IDisposable
+        Private WithEvents Tick As New Timer With {.Interval = 30}
+        Private ReadOnly Entries As Queue(Of String)
+        Private Busy As Boolean
+
+        Public Sub New(ParamArray Entries() As String)
+            Me.Entries = New Queue(Of String)(Entries)
+            Tick.Start()
+        End Sub
+
+        Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
+            If Busy OrElse Entries.Count = 0 Then Return
+            If Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible) Then Return
+            Dim Pin = Application.OpenForms.OfType(Of FrmConfimPasswordPIN).FirstOrDefault(Function(f) f.Visible AndAlso Not f.IsDisposed)
+            If Pin Is Nothing Then Return
+            Busy = True
+            Dim Entry = Entries.Dequeue()
+            If Entry = "" Then
+                Pin.BtnExit.PerformClick()
+            Else
+                Pin.TxtPIN.Text = Entry
+                Pin.BtnOk.PerformClick()
+            End If
+            Busy = False
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Tick.Stop()
+            Tick.Dispose()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub SupervisorPinLetsAUserWithoutTheRightEdit()
+        Dim Con = TestSession.Login()
+        ' The user loses permission 581; user 1001 holds it, with the document password 4321.
+        Dim Rights = CStr(TestSession.Scalar(Con, "select PermssisonString from UserDataPermission where UserID=1000"))
+        Using Cn As New SqlConnection(Con)
+            Cn.Open()
+            Dim Cmd As New SqlCommand("UPDATE UserDataPermission SET PermssisonString=@Less WHERE UserID=1000; " &
+                                      "INSERT INTO UsersData (UserID, UserName, UserPassword, UserDocPassword) VALUES (1001, N'supervisor', @Pin, @Pin); " &
+                                      "INSERT INTO UserDataPermission (UserID, BranchID, PermssisonString) VALUES (1001, 1, @All)", Cn)
+            Cmd.Parameters.AddWithValue("@Less", Rights.Substring(0, 580) & "0" & Rights.Substring(581))
+            Cmd.Parameters.AddWithValue("@All", Rights)
+            Cmd.Parameters.AddWithValue("@Pin", Encr_Descr_Class.Encrypt("4321"))
+            Cmd.ExecuteNonQuery()
+        End Using
+        Dim F As New Accounting.FrmOpeningBalance
+        F.Show()
+        Application.DoEvents()
+        Dim Branch = Find(Of ComboBox)(F, "CmbBranchName")
+        Branch.SelectedIndex = 0
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Branch, {EventArgs.Empty})
+
+        ' Closed without a PIN: no editing.
+        Dim Debit = Find(Of DataGridView)(F, "DGVINVOICE").Columns("StartDebit")
+        Using Pins As New PinAnswers("")
+            Find(Of Button)(F, "BtnEdit").PerformClick()
+        End Using
+        Assert.True(Find(Of Button)(F, "BtnEdit").Enabled)
+        Assert.True(Debit.ReadOnly)
+        ' A wrong PIN is refused with a message; the supervisor's opens the editing.
+        Using Boxes As New MessageBoxes(DialogResult.OK), Pins As New PinAnswers("1111", "4321")
+            Find(Of Button)(F, "BtnEdit").PerformClick()
+            Assert.Equal({"The PIN is not correct."}, Boxes.Texts)
+        End Using
+        Assert.False(Find(Of Button)(F, "BtnEdit").Enabled)
+        Assert.False(Debit.ReadOnly)
         F.Close()
     End Sub
 End Class
