@@ -75,19 +75,21 @@ Public Class JournalTests
         TestSession.Scalar(Con, "insert into MoveGaidDetails (MovementID, AccID, DocNo, DateGr, DebitLocal, CreditLocal, GaneralType) values " &
                            "(1, '1101', '7', '" & Today & "', 60, 0, 15), (1, '1103', '7', '" & Today & "', 0, 60, 15), (2, '5101', '0', '" & Today & "', 10, 0, 16), (2, '1101', '0', '" & Today & "', 0, 10, 16)")
         Using Boxes As New MessageBoxes(DialogResult.Yes), Pick As New Timer With {.Interval = 50}
-            ' The search dialog of entries: the user picks entry 2 and clicks its transfer button.
-            Dim Shown As Boolean = False
+            ' The search dialog of entries: the user shows every kind of entry up to today, picks entry 2 and clicks transfer.
+            Dim Searched As Boolean = False
             AddHandler Pick.Tick, Sub()
                                       Dim S = Application.OpenForms.OfType(Of Accounting.FrmReportOfSearchGaid).FirstOrDefault()
-                                      If S Is Nothing OrElse Not S.Visible Then Exit Sub
-                                      If Not Shown Then
+                                      ' Mono runs this timer before the dialog's Shown (its first search) is raised.
+                                      If S Is Nothing OrElse S.DGVINVOICE.DataSource Is Nothing Then Exit Sub
+                                      If Not Searched Then
                                           VoucherTests.SelectNone(S.CmbGaidType, S.CmbDoc)
                                           S.DTTo.Text = Today
                                           S.BtnShow.PerformClick()
-                                          Shown = True
+                                          Searched = True
                                       ElseIf S.DGVINVOICE.Rows.Count > 1 Then
                                           Pick.Stop()
-                                          S.DGVINVOICE.CurrentCell = S.DGVINVOICE.Rows.Cast(Of DataGridViewRow).First(Function(R) CStr(R.Cells("MoveCode").Value) = "2").Cells("MoveCode")
+                                          Dim Row = S.DGVINVOICE.Rows.Cast(Of DataGridViewRow).First(Function(R) CStr(R.Cells("MoveCode").Value) = "2")
+                                          S.DGVINVOICE.CurrentCell = Row.Cells("MoveCode")
                                           S.BtnTransfer.PerformClick()
                                       End If
                                   End Sub

@@ -1,0 +1,107 @@
+Imports Xunit
+
+''' <summary>
+''' FrmFxiedAsset (asset card, depreciation schedule, additions) and FrmFxiedAssetRemove (disposal or sale).
+''' </summary>
+Public Class AssetTests
+
+    ''' <summary>A new asset card as a user fills it: price 1200, 50 % a year, straight line, by month, from today.</summary>
+    Private Shared Sub NewAsset(ByVal F As Accounting.FrmFxiedAsset, ByVal AccID As String)
+        F.BtnNew.PerformClick()
+        VoucherTests.SelectNone(F.CmbCostCenter, F.CmbAssetGroup)
+        F.TxtPrice.Text = "1200"
+        F.TxtPer.Text = "50"
+        F.TxtAccountNo.Text = AccID
+        F.TxtAccountExNo.Text = "5101"
+        F.TxtAccountDeNo.Text = "2101"
+    End Sub
+
+    <Fact>
+    Public Sub AssetCardWithAnAddition()
+        Dim Con = VoucherTests.LoginPosting()
+        TestSession.Scalar(Con, "update MainDataDefault set PostAuto='False' where MDDFrmValue=4 and MDDValueNo=21")
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmFxiedAsset
+            F.Show()
+            Application.DoEvents()
+            NewAsset(F, "")
+            F.BtnSave.PerformClick()
+            Assert.Equal(VoucherTests.Msg("SelectNameN"), Boxes.Texts.Last())
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
+            F.TxtAccountNo.Text = "1103"
+            F.BtnSave.PerformClick()
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets where AssetCode=1 and AccID='1103' and PurchasePrice=1200"))
+            Assert.Equal("24 1200", Schedule(Con))
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from MoveGaidDetails"))
+            F.Close()
+
+            ' Opened again it shows the last asset.
+            F = New Accounting.FrmFxiedAsset
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal("1103", F.TxtAccountNo.Text)
+            Assert.Equal(24, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+            F.BtnEdit.PerformClick()
+            VoucherTests.SelectNone(F.CmbCostCenter, F.CmbAssetGroup)
+            F.TabControl1.SelectedTab = F.TabPage2
+            F.TxtNoteAdded.Text = "Extension"
+            F.TxtAddAmount.Text = "600"
+            F.DateFixedAdd.Text = F.DtStart.Text
+            F.BtnAddWare.PerformClick()
+            F.BtnSave.PerformClick()
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssetsAdded where PriceAdded=600"))
+            Assert.Equal("24 1800", Schedule(Con))
+
+            F.BtnDelete.PerformClick()
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PostedAssetIsSoldNotDeleted()
+        Dim Con = VoucherTests.LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmFxiedAsset
+            F.Show()
+            Application.DoEvents()
+            NewAsset(F, "1103")
+            F.BtnSave.PerformClick()
+            ' Every period of the year is posted to one entry: expense debited, accumulated depreciation credited.
+            Assert.Equal(1200D, CDec(TestSession.Scalar(Con, "select sum(DebitLocal) from MoveGaidDetails where GaneralType=21 and AccID='5101'")))
+            Assert.Equal(1200D, CDec(TestSession.Scalar(Con, "select sum(CreditLocal) from MoveGaidDetails where GaneralType=21 and AccID='2101'")))
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(distinct MovementID) from MoveGaidDetails where GaneralType=21"))
+            F.BtnDelete.PerformClick()
+            Assert.Equal(VoucherTests.Msg("NotDeletPost"), Boxes.Texts.Last())
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
+
+            ' Sold today for 1000 (no period has ended yet): cash 1000 and a loss of 200 against the cost of 1200.
+            F.BtnFinised.PerformClick()
+            Dim R = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
+            Application.DoEvents()
+            R.DTRemove.Text = F.DtStart.Text
+            R.TxtAccountNo.Text = "1101"
+            R.TxtAccountProfitNo.Text = "4101"
+            R.TxtAmountRemove.Text = "1000"
+            R.BtnSave.PerformClick()
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets where AssetStats=1 and AmountRemove=1000"))
+            Assert.Equal("1101:1000:0 1103:0:1200 4101:200:0", VoucherTests.Journal(Con, 22))
+
+            ' The disposal is reversed from the same form.
+            F.BtnFinised.PerformClick()
+            R = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
+            Application.DoEvents()
+            R.BtnDelete.PerformClick()
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets where AssetStats=0"))
+            Assert.Equal("", VoucherTests.Journal(Con, 22))
+            R.Close()
+            F.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The depreciation schedule of the asset: "periods total".</summary>
+    Private Shared Function Schedule(ByVal Con As String) As String
+        Return TestSession.Scalar(Con, "select count(*) from FxiedAssetsDetails where AssetID=1").ToString & " " &
+            CDec(TestSession.Scalar(Con, "select sum(AccAmount) from FxiedAssetsDetails where AssetID=1")).ToString("0.##")
+    End Function
+End Class
