@@ -36,12 +36,20 @@ Module ModStart
         Dim csb As New SqlConnectionStringBuilder(ConString)
         Dim Typ As String = If(csb.IntegratedSecurity, "0", "1")
         Dim Per As String = "", UserName As String = ""
+        Dim Pos() As String = {"0", "0", "0", "0"}
         Using con As New SqlConnection(ConString)
             con.Open()
-            Dim cmd As New SqlCommand("Select PermssisonString from UserDataPermission where UserID=@UserID and BranchID=@BranchID", con)
+            Dim cmd As New SqlCommand("Select PermssisonString,CostCenterID,SalesmanID,WareHouseID,CashierID from UserDataPermission where UserID=@UserID and BranchID=@BranchID", con)
             cmd.Parameters.AddWithValue("@UserID", UserID)
             cmd.Parameters.AddWithValue("@BranchID", Branch)
-            Per = If(cmd.ExecuteScalar(), "").ToString
+            Using dr = cmd.ExecuteReader()
+                If dr.Read() Then
+                    Per = dr(0).ToString
+                    For i As Integer = 0 To 3
+                        Pos(i) = If(IsDBNull(dr(i + 1)), "0", dr(i + 1).ToString)
+                    Next
+                End If
+            End Using
             cmd.CommandText = "Select UserName from UsersData where UserID=@UserID"
             UserName = If(cmd.ExecuteScalar(), "").ToString
         End Using
@@ -63,6 +71,8 @@ Module ModStart
         Accounting.ModAccounting.DBName = csb.InitialCatalog : Accounting.ModAccounting.DbPath = csb.DataSource
         Accounting.ModAccounting.AppTyp = Typ : Accounting.ModAccounting.UserIdRemote = csb.UserID
         Accounting.ModAccounting.UserPasswordRemote = csb.Password : Accounting.ModAccounting.UserNameEnter = UserName
+        Accounting.ModAccounting.CostCenterPosID = Pos(0) : Accounting.ModAccounting.SalesmanPosID = Pos(1)
+        Accounting.ModAccounting.WarehousePosID = Pos(2) : Accounting.ModAccounting.CashierPosID = Pos(3)
 
         Data_Synchronization.ModData_Syn.SqlConstring = ConString : Data_Synchronization.ModData_Syn.BranchID = Branch
         Data_Synchronization.ModData_Syn.UserLoginID = UserID : Data_Synchronization.ModData_Syn.FinancialID = Financial

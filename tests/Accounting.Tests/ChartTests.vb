@@ -44,12 +44,9 @@ Public Class ChartTests
         Pick(F.CmbBranchName, 0)
         F.CmbAccountName.SelectedIndex = 0
         F.BtnEdit.PerformClick()
-        IO.File.WriteAllText("/tmp/acc14342/dbg.txt", String.Join(vbLf, Rows(F.DGVINVOICE, "AccID", "StartDebit", "StartCredit", "E")))
         Enter(F.DGVINVOICE, "1101", "StartDebit", "1000")
         Enter(F.DGVINVOICE, "3101", "StartCredit", "1000")
-        IO.File.AppendAllText("/tmp/acc14342/dbg.txt", vbLf & "after" & vbLf & String.Join(vbLf, Rows(F.DGVINVOICE, "AccID", "StartDebit", "StartCredit", "E")))
         F.BtnSave.PerformClick()
-        IO.File.AppendAllText("/tmp/acc14342/dbg.txt", vbLf & "saved" & vbLf & Dump(Con, "select AccID,StartDebit,StartCredit from AccountBalance"))
         Assert.Equal("1000,0", Balance(Con, "1101"))
         Assert.Equal("1000,0", Balance(Con, "11"))
         Assert.Equal("1000,0", Balance(Con, "1"))

@@ -106,4 +106,33 @@ Public Class JournalTests
             F.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AccountAddedFromTheJournalEntry()
+        Dim Con = VoucherTests.LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes), Drive As New Timer With {.Interval = 50}
+            ' The chart dialog: a main account chosen, saved first without a name (refused), then with one.
+            AddHandler Drive.Tick, Sub()
+                                       Dim D = Application.OpenForms.OfType(Of Accounting.FrmChartAccount).FirstOrDefault()
+                                       If D Is Nothing OrElse Not D.Visible OrElse D.TreeViewAccount.Nodes.Find("11", True).Length = 0 Then Exit Sub
+                                       Drive.Stop()
+                                       D.TreeViewAccount.SelectedNode = D.TreeViewAccount.Nodes.Find("11", True)(0)
+                                       D.BtnSave.PerformClick()
+                                       D.TxtNameArb.Text = "Petty cash"
+                                       D.BtnSave.PerformClick()
+                                       D.BtnExit.PerformClick()
+                                   End Sub
+            Drive.Start()
+            Dim F As New Accounting.FrmMovementsEntry
+            F.Show()
+            Application.DoEvents()
+            F.FrmAddAcc.PerformClick()
+            Assert.Equal({VoucherTests.Msg("TxtAccountNameN")}, Boxes.Texts.ToArray())
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from TreeAccount where AccID='1104' and MainAccountNo='11' and MainOrSub=1 and AccNameEng='Petty cash'"))
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from AccountBalance where AccID='1104' and BranchID=1 and FinancialID=1"))
+            F.CmbAccountName.SelectedValue = "1104"
+            Assert.Equal("Petty cash", F.CmbAccountName.Text)
+            F.Close()
+        End Using
+    End Sub
 End Class

@@ -44,6 +44,7 @@ Public Class StartTests
         Assert.Equal("1", Accounting.ModAccounting.BranchID)
         Assert.Equal("en-Us", Classes.ModClasses.currentLanguage)
         Assert.Equal("1", ModSetting.AppTyp)
+        Assert.Equal("0", Accounting.ModAccounting.CostCenterPosID)
         Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from AllTransUser where TypeForm=-1 and NameButton=0 and UserID=1000")))
 
         Dim Branches = Main.MainMenu.Items.OfType(Of ToolStripMenuItem).First(Function(m) m.Text = "Basic data").DropDownItems.OfType(Of ToolStripItem).First(Function(i) i.Text = "Branches")
