@@ -6,7 +6,10 @@ Imports Xunit
 ''' </summary>
 Public Class JournalTests
 
-    ''' <summary>Adds an entry line as a user does: account, debit or credit, add.</summary>
+    ''' <summary>
+    ''' Adds an entry line as a user does: account, debit or credit, add. The form clears the account list with
+    ''' Text = "", which leaves Mono's selection in place (.NET: none), so it is cleared first.
+    ''' </summary>
     Private Shared Sub AddLine(ByVal F As Accounting.FrmMovementsEntry, ByVal AccID As String, ByVal Debit As String, ByVal Credit As String)
         F.CmbAccountName.SelectedIndex = -1
         F.CmbAccountName.SelectedValue = AccID
@@ -46,7 +49,6 @@ Public Class JournalTests
             VoucherTests.SelectNone(F.CmbCostCenter)
             AddLine(F, "1103", "20", "")
             AddLine(F, "4101", "", "20")
-            F.ChPost.Checked = False
             F.BtnSave.PerformClick()
             Assert.Equal("1101:0:100 1103:20:0 4101:0:20 5101:100:0", VoucherTests.Journal(Con, 16, "0"))
             Assert.Equal(120D, CDec(TestSession.Scalar(Con, "select DebitGaid from MoveGaid")))
