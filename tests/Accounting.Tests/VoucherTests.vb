@@ -10,10 +10,6 @@ Public Class VoucherTests
     Friend Shared Function LoginPosting() As String
         Dim Con = TestSession.Login()
         TestSession.Scalar(Con, "update MainDataDefault set PostAuto='True' where MDDFrmValue=4")
-        ' The user's fixed cost centre and salesman (UserDataPermission.CostCenterID, SalesmanID; 0: none), which the
-        ' start does not set yet ("" locks the cost centre list empty, and saving is refused).
-        Accounting.ModAccounting.CostCenterPosID = "0"
-        Accounting.ModAccounting.SalesmanPosID = "0"
         Return Con
     End Function
 
