@@ -90,7 +90,7 @@ Public Class FrmOpeningBalance
             Clsmain.FILLCOMBOBOX6("BranchsAndWarehouse", "BWBrWaNameEng", "BWCode", "BWType", "0", CmbBranchName)
 
         End If
-        CmbBranchName.SelectedValue = BranchID
+        CmbBranchName.SelectedValue = CInt(BranchID)
 
     End Sub
 
