@@ -18,8 +18,8 @@ Public Class FrmColorSetting
 #Region "EVENTS"
 
     Private Sub FrmColorSetting_FormClosed(ByVal sender As Object, _
-                                           ByVal e As System.Windows.Forms.FormClosedEventArgs) _
-                                           Handles Me.FormClosed
+                                           ByVal e As System.Windows.Forms.FormClosingEventArgs) _
+                                           Handles Me.FormClosing
 
         ' Every close saves every row, including a close by Escape. A reset or picked color is
         ' only stored here.

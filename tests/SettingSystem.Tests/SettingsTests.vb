@@ -75,7 +75,9 @@ Public Class SettingsTests
     <Fact>
     Public Sub ColoursResetAndSavedOnClose()
         Dim Con As String = TestSession.Login()
-        Dim F = Open(Of FrmColorSetting)()
+        ' Opened as the main window opens it: an MDI child.
+        Dim Main As New Form With {.IsMdiContainer = True} : Main.Show()
+        Dim F As New FrmColorSetting With {.MdiParent = Main} : F.Show() : Application.DoEvents()
         Assert.True(F.DataGridView1.Rows.Count > 0)
         F.BtnDefualt.PerformClick()
         F.Close()
@@ -85,6 +87,7 @@ Public Class SettingsTests
         Dim G = Open(Of FrmColorSetting)()
         Assert.Equal(Color.FromArgb(224, 224, 224).ToArgb(), G.DataGridView1.Rows(0).Cells("NameColorShow").Style.BackColor.ToArgb())
         G.Close()
+        Main.Close()
     End Sub
 
     <Fact>
