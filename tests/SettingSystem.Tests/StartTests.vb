@@ -47,9 +47,13 @@ Public Class StartTests
         Assert.Equal("0", Accounting.ModAccounting.CostCenterPosID)
         Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from AllTransUser where TypeForm=-1 and NameButton=0 and UserID=1000")))
 
-        Dim Branches = Main.MainMenu.Items.OfType(Of ToolStripMenuItem).First(Function(m) m.Text = "Basic data").DropDownItems.OfType(Of ToolStripItem).First(Function(i) i.Text = "Branches")
-        Branches.PerformClick()
-        Assert.IsType(Of BasicData.FrmBranches)(Main.MdiChildren.Single())
+        Dim Item = Function(Menu As String, Title As String) Main.MainMenu.Items.OfType(Of ToolStripMenuItem).First(Function(m) m.Text = Menu).DropDownItems.OfType(Of ToolStripItem).FirstOrDefault(Function(i) i.Text = Title)
+        Item("Basic data", "Branches").PerformClick()
+        Item("Basic data", "Cost centre tree").PerformClick()
+        Item("Settings", "Cheque print list").PerformClick()
+        Assert.Equal({GetType(BasicData.FrmBranches), GetType(BasicData.FrmTreeCostCenter), GetType(FrmReportPrintCheck)}, Main.MdiChildren.Select(Function(c) c.GetType()))
+        ' The disposal opens from the asset card only.
+        Assert.Null(Item("Accounting", "Fixed asset disposal"))
 
         Main.Close()
         Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from AllTransUser where TypeForm=-1 and NameButton=2 and UserID=1000")))
