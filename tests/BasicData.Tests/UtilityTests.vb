@@ -44,6 +44,7 @@ Public Class UtilityTests
         F.BtnFind.PerformClick() : Application.DoEvents()
         Dim Row = RowOf(F.D2, "TypeName1", New Classes.ClsClasses().GetMsg("CashierRecord"))
         Assert.Equal({"1", "0", "0"}, {"AddRow1", "EditRow1", "DeleteRow1"}.Select(Function(c) Row.Cells(c).Value.ToString))
+        Assert.Equal("To send", F.D2.Parent.Text)
         F.Close()
     End Sub
 
