@@ -55,7 +55,17 @@ Namespace BarChart
         Public ReadOnly Property Description As New CDescriptionProperty
         Public ReadOnly Property Items As New HBarItems
         Public Property SizingMode As BarSizingMode = BarSizingMode.Normal
+        Private Source As Object
+        ''' <summary>Setting it redraws the chart.</summary>
         Public Property DataSource As Object
+            Get
+                Return Source
+            End Get
+            Set(value As Object)
+                Source = value
+                Invalidate()
+            End Set
+        End Property
 
         Public Sub New()
             DoubleBuffered = True

@@ -51,9 +51,13 @@ Public Class ReportReservationsTests
         Assert.Equal(350.0, Bars.Sum(Function(b) b.Value))
         Assert.Contains("Sales (total)", Chart.Description.Text)
 
-        ' The count of sales invoices, the first report type.
+        ' The count of sales invoices, the first report type: the whole chart redraws, with its title.
+        Dim Painted As String = ""
+        AddHandler Chart.Paint, Sub(s, e) If e.ClipRectangle = Chart.ClientRectangle Then Painted = Chart.Description.Text
         F.CmbTypeReport.SelectedIndex = 0
         Find(Of Button)(F, "BtnRun").PerformClick()
+        Application.DoEvents()
+        Assert.Equal(Chart.Description.Text, Painted)
         Assert.Equal({2.0, 0, 1}, Chart.Bars().Take(3).Select(Function(b) b.Value).ToArray())
 
         ' The print hands FrmMainReport the twelve months of the chosen figure, and asks whether to print.
