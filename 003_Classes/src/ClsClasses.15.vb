@@ -39,7 +39,7 @@ Partial Public Class ClsClasses
         {"CostCenterRecord", "Cost centers record"},
         {"Credit", "Credit"},
         {"CustomerRecord", "Customers record"},
-        {"DataBaseN", "The database has been created."},
+        {"DataBaseN", "A database with this name already exists."},
         {"DateFixedAdd", "The addition date cannot be before the asset's start date."},
         {"DateNotInYearN", "The date is not within the current financial year."},
         {"DebitCreditAmountN", "Please enter a debit or a credit amount."},

@@ -179,7 +179,7 @@ Public Class FilesManagerTests
             F.BtnOk.PerformClick()
             Application.DoEvents()
             Assert.True(F.Visible)
-            Assert.Single(Boxes.Texts)
+            Assert.Contains("already exists", Boxes.Texts.Single())
             F.Close()
         End Using
     End Sub
