@@ -63,6 +63,14 @@ Public Class ChartTests
         Assert.Equal("1000,0", Balance(Con, "1101"))
         Assert.Equal("CardAccountStartBalanceEng.rpt", Print(F, "ViewChartOfAccount").Item1)
         F.Close()
+
+        ' Reopened, the form is in view mode: it lists the saved balances and saves only after Edit.
+        F = New Accounting.FrmOpeningBalance
+        F.Show()
+        Application.DoEvents()
+        Assert.Contains("1|Assets|1000|0", Rows(F.DGVINVOICE, "AccID", "AccName", "StartDebit", "StartCredit"))
+        Assert.False(F.BtnSave.Enabled)
+        F.Close()
     End Sub
 
     <Fact>
