@@ -25,7 +25,7 @@ Public Class FrmStatementFlowCash
         Dim Sql As String
         Sql = "SELECT Distinct LevelAccount,LevelAccount,LevelAccount FROM TreeAccount where LevelAccount<>0"
         Clsmain.filldataset(CmbLevel, Tb, Sql, "11")
-        CmbLevel.SelectedIndex = 1
+        CmbLevel.SelectedIndex = 0
     End Sub
     Sub FillCostCenter()
         Dim Tb As New DataSet
@@ -386,7 +386,7 @@ Public Class FrmStatementFlowCash
                 DR("SDebit") = 0
                 DR("SCredit") = 0
 
-                DR("DebitCurr") = Math.Round(Val(SUMTotal(0, "DebitCurr", 14) - SUMTotal(0, "DebitCurr", 12)), 2)
+                DR("DebitCurr") = Math.Round(Val(SUMTotal(0, "DebitCurr", 14) - SUMTotal(0, "SCredit", 12)), 2)
                 If Val(DR("DebitCurr")) = 0 Then
                     DR("AccName") = Clsmain.GetMsg("FlowCashOk")
 

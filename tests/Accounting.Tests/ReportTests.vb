@@ -497,15 +497,17 @@ Public Class ReportTests
         Exec(Con, "update TreeAccount set TypeCash=1 where AccID in ('1103','2101','5101')")
         Exec(Con, "update TreeAccount set TypeCash=3 where AccID='3101'")
         Exec(Con, "update TreeAccount set TypeCash=4 where AccID in ('1101','1102')")
+        Exec(Con, "update AccountBalance set StartDebit=1000 where AccID='1101'; update AccountBalance set StartCredit=1000 where AccID='3101'")
         Rebuild()
         Dim F = Show(Of Accounting.FrmStatementFlowCash)()
-        F.CmbLevel.SelectedIndex = 0
         F.BtnShow.PerformClick()
         Dim Shown = Rows(F.DGVINVOICE, "AccID", "AccName", "DebitCurr", "TypeCash")
         Assert.Contains("1103|Customers|150|1", Shown)
         Assert.Contains("|Net cash flow from operating activities|-190|11", Shown)
         Assert.Contains("|Net cash flow from financing activities|500|11", Shown)
         Assert.Contains("|Net cash flow|310|13", Shown)
+        Assert.Contains("|Cash at the end of the period|1310|14", Shown)
+        Assert.Contains("|The statement balances|0|", Shown)
         Assert.Equal("StatmentFlowCashEng.rpt", Print(F, "ViewReivewBalance").Item1)
         F.Close()
     End Sub
