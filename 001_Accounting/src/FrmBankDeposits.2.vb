@@ -236,7 +236,7 @@ Partial Public Class FrmBankDeposits
 
                 TxtNet.Text = Clsmain.GetDis(Val(rd("VoucherTotal").ToString))
                 DTInvoice.Text = rd("DateGr").ToString
-                CmbNameSalesman.SelectedValue = rd("SalesManCode").ToString
+                CmbNameSalesman.SelectedValue = If(rd("SalesManCode").ToString = "0", 0, rd("SalesManCode").ToString)
                 LblCopyNo.Text = Val(rd("PrintCopyNo").ToString)
 
                 UserOldNo = rd("UserID").ToString
@@ -278,7 +278,7 @@ Partial Public Class FrmBankDeposits
 
             ' The amount is shown rounded to 2 decimals.
             TxtAmount.Text = System.Math.Round(Val(Tb.Rows(0)("VoucherAmount").ToString), 2)
-            CmbTypeStats.SelectedValue = Tb.Rows(0)("StatsPay").ToString
+            CmbTypeStats.SelectedValue = CInt(Tb.Rows(0)("StatsPay").ToString)
             If Tb.Rows(0)("BankID").ToString <> "" Then
                 CmbBank.SelectedIndex = Tb.Rows(0)("BankID").ToString
             End If

@@ -288,7 +288,7 @@ Partial Public Class FrmBankDeposits
                 End If
 
 
-                CmbAccountNameTo.SelectedValue = RD
+                CmbAccountNameTo.SelectedValue = CStr(RD)
 
 
         End Select
@@ -485,7 +485,7 @@ Partial Public Class FrmBankDeposits
                 TxtNoteDescriptions.Text = DGVINVOICE.CurrentRow.Cells("VoucherDescriptions").Value.ToString()
 
                 DtCheck.Text = DGVINVOICE.CurrentRow.Cells("CheckDate").Value.ToString()
-                CmbTypeStats.SelectedValue = DGVINVOICE.CurrentRow.Cells("StatsPay").Value.ToString()
+                CmbTypeStats.SelectedValue = CInt(DGVINVOICE.CurrentRow.Cells("StatsPay").Value.ToString())
                 ' BankID is applied as a list position, not as a value, so it depends on the bank
                 ' list order.
                 CmbBank.SelectedIndex = DGVINVOICE.CurrentRow.Cells("BankID").Value.ToString()

@@ -252,7 +252,7 @@ Partial Public Class FrmDiscountVouchers
                 DTInvoice.Text = dr("DateGr").ToString
                 TxtSalesmanNo.Text = dr("RefDocNo").ToString
                 DTSalesman.Text = dr("RefDocDate").ToString
-                CmbNameSalesman.SelectedValue = dr("SalesManCode").ToString
+                CmbNameSalesman.SelectedValue = If(dr("SalesManCode").ToString = "0", 0, dr("SalesManCode").ToString)
 
 
                 LblCopyNo.Text = Val(dr("PrintCopyNo").ToString)
@@ -307,7 +307,7 @@ Partial Public Class FrmDiscountVouchers
 
             End If
             TxtTaxNo.Text = dtDetails.Rows(0)("TaxNo").ToString
-            CmbCostCenter.SelectedValue = dtDetails.Rows(0)("CostCenterID").ToString
+            CmbCostCenter.SelectedValue = If(dtDetails.Rows(0)("CostCenterID").ToString = "0", 0, dtDetails.Rows(0)("CostCenterID").ToString)
             GetBalanceAcc()
 
         End If

@@ -314,7 +314,7 @@ Partial Public Class FrmDiscountVouchers
                 If Sa = "" Then
                     CmbNameSalesman.SelectedValue = 0
                 Else
-                    CmbNameSalesman.SelectedValue = Sa
+                    CmbNameSalesman.SelectedValue = If(Sa = "0", 0, Sa)
                 End If
 
             End If
@@ -504,7 +504,7 @@ Partial Public Class FrmDiscountVouchers
             If Dr1.Read Then
                 ' Only a FrmValue 9 invoice of the current branch and year is read. If none is
                 ' found, the fields keep their values.
-                CmbNameSalesman.SelectedValue = Dr1("SalesManCode").ToString
+                CmbNameSalesman.SelectedValue = If(Dr1("SalesManCode").ToString = "0", 0, Dr1("SalesManCode").ToString)
                 TxtSalesmanNo.Text = Dr1("ProvInvNo").ToString
                 DTSalesman.Text = Dr1("ProvInvDate").ToString
             End If

@@ -73,7 +73,7 @@ Partial Public Class FrmDiscountVouchers
         Dim Frm As New FrmSearchData
         Frm.Frm = "1"
         Frm.ShowDialog()
-        CmbCostCenter.SelectedValue = Frm.NOR
+        CmbCostCenter.SelectedValue = If(Frm.NOR = "0", 0, Frm.NOR)
         CmbCostCenter.Focus()
     End Sub
 

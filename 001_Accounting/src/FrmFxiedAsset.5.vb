@@ -362,8 +362,8 @@ Partial Public Class FrmFxiedAsset
                 TxtPrice.Text = Math.Round(Val(Dr("PurchasePrice").ToString), 2)
                 CmbTypeDep.SelectedIndex = Val(Dr("DepType").ToString)
                 CmbType.SelectedIndex = Val(Dr("DepTypeGaid").ToString)
-                CmbAssetGroup.SelectedValue = Val(Dr("GroupNo").ToString)
-                CmbCostCenter.SelectedValue = Val(Dr("CostCenterID").ToString)
+                CmbAssetGroup.SelectedValue = If(Val(Dr("GroupNo").ToString) = 0, 0, Dr("GroupNo").ToString)
+                CmbCostCenter.SelectedValue = If(Val(Dr("CostCenterID").ToString) = 0, 0, Dr("CostCenterID").ToString)
                 DtStart.Text = Dr("DatestrartDep").ToString
                 DTPurchase.Text = Dr("PurchaseDate").ToString
                 TxtNotes.Text = Dr("Notes").ToString
@@ -469,7 +469,7 @@ Partial Public Class FrmFxiedAsset
         ' A pending adjuR selects that asset once and is then cleared, so later openings start at
         ' the last record.
         If adjuR <> "" Then
-            LisNo.SelectedValue = adjuR
+            LisNo.SelectedValue = CInt(adjuR)
             GetAccShow()
             adjuR = ""
         End If

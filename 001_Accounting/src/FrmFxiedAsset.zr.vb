@@ -42,7 +42,7 @@ Partial Public Class FrmFxiedAsset
         Frm.Frm = "1"
         Frm.ShowDialog()
         ' Unlike the Ctrl-key path, this assigns NOR without checking for "0".
-        CmbCostCenter.SelectedValue = Frm.NOR
+        CmbCostCenter.SelectedValue = If(Frm.NOR = "0", 0, Frm.NOR)
         CmbCostCenter.Focus()
     End Sub
 
@@ -86,7 +86,7 @@ Partial Public Class FrmFxiedAsset
                 ' This local Tb hides the form-level DataSet used by FillDateDetails.
                 Dim Tb As New DataSet
                 Clsmain.filldataset(CmbAssetGroup, Tb, "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=11", "2")
-                CmbAssetGroup.SelectedValue = NumberBanck
+                CmbAssetGroup.SelectedValue = If(NumberBanck = 0, 0, CStr(NumberBanck))
         End Select
     End Sub
 

@@ -205,7 +205,7 @@ Partial Public Class FrmMovementsEntry
 
                 TxtTime.Text = dr.Item("TimeGa").ToString
 
-                CmbGaidType.SelectedValue = dr.Item("MoveGaidType").ToString
+                CmbGaidType.SelectedValue = CInt(dr.Item("MoveGaidType").ToString)
                 TxtDebitNet.Text = Clsmain.GetDis(Val(dr.Item("DebitGaid").ToString))
                 TxtCreditNet.Text = Clsmain.GetDis(Val(dr.Item("CreditGaid").ToString))
                 ' Rounded to three decimals, so debit 100.5 and credit 40.25 give 60.25.
@@ -394,7 +394,7 @@ Partial Public Class FrmMovementsEntry
                     TxtNote.Text = DGVINVOICE.CurrentRow.Cells("Details").Value.ToString
                     DTDocNo.Text = DGVINVOICE.CurrentRow.Cells("DateGr").Value.ToString
                     TxtGT.Text = DGVINVOICE.CurrentRow.Cells("GaneralType").Value.ToString
-                    CmbCostCenter.SelectedValue = DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString
+                    CmbCostCenter.SelectedValue = If(DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString = "0", 0, DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString)
                 End If
             End If
         Catch ex As Exception

@@ -152,7 +152,7 @@ Partial Public Class FrmMovementsEntry
         fr.Frm = "1"
         fr.ShowDialog()
         ' NOR is assigned even if the search was closed without a choice.
-        CmbCostCenter.SelectedValue = fr.NOR
+        CmbCostCenter.SelectedValue = If(fr.NOR = "0", 0, fr.NOR)
         CmbCostCenter.Focus()
     End Sub
 

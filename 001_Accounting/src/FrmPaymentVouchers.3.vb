@@ -189,7 +189,7 @@ Partial Public Class FrmPaymentVouchers
             TxtNet.Text = Math.Round(Val(DT.Rows(0).Item("VoucherAmount").ToString), 2)
             TxtNetTax.Text = Math.Round(Val(DT.Rows(0).Item("TaxAmountExp").ToString), 2)
             TxtPerTax.Text = Math.Round(Val(DT.Rows(0).Item("PerTaxExp").ToString), 2)
-            CmbType.SelectedValue = DT.Rows(0).Item("TypeDoc").ToString
+            CmbType.SelectedValue = CInt(DT.Rows(0).Item("TypeDoc").ToString)
 
             If DT.Rows(0).Item("BankID").ToString <> "" Then
                 CmbBank.SelectedIndex = DT.Rows(0).Item("BankID").ToString
@@ -198,7 +198,7 @@ Partial Public Class FrmPaymentVouchers
             DtCheck.Text = DT.Rows(0).Item("CheckDate").ToString
             TxtInvoceNo.Text = DT.Rows(0).Item("InvoiceNo").ToString
 
-            CmbCostCenter.SelectedValue = DT.Rows(0).Item("CostCenterID").ToString
+            CmbCostCenter.SelectedValue = If(DT.Rows(0).Item("CostCenterID").ToString = "0", 0, DT.Rows(0).Item("CostCenterID").ToString)
 
             ' The tax check box is derived from the stored tax amount, not saved on its own.
             If Val(TxtNetTax.Text) > 0 Then

@@ -61,7 +61,7 @@ Partial Public Class FrmPaymentVouchers
                 Dim Fsh As New BasicData.FrmSearchData
                 Fsh.Frm = "1"
                 Fsh.ShowDialog()
-                CmbCostCenter.SelectedValue = Fsh.NOR
+                CmbCostCenter.SelectedValue = If(Fsh.NOR = "0", 0, Fsh.NOR)
         End Select
 
     End Sub
@@ -70,7 +70,7 @@ Partial Public Class FrmPaymentVouchers
         Dim Fsh As New BasicData.FrmSearchData
         Fsh.Frm = "1"
         Fsh.ShowDialog()
-        CmbCostCenter.SelectedValue = Fsh.NOR
+        CmbCostCenter.SelectedValue = If(Fsh.NOR = "0", 0, Fsh.NOR)
         CmbCostCenter.Focus()
 
     End Sub

@@ -267,13 +267,13 @@ Partial Public Class FrmPaymentVouchersComposite
             End If
             ' Math.Round uses round-half-to-even here, so 12.125 shows as 12.12.
             TxtAmount.Text = Math.Round(Val(Tb.Rows(0).Item("VoucherAmount").ToString()), 2)
-            CmbType.SelectedValue = Tb.Rows(0).Item("TypeDoc").ToString()
+            CmbType.SelectedValue = CInt(Tb.Rows(0).Item("TypeDoc").ToString())
             If Tb.Rows(0).Item("BankID").ToString() <> "" Then
                 CmbBank.SelectedIndex = Tb.Rows(0).Item("BankID").ToString()
             End If
             TxtCheckNo.Text = Tb.Rows(0).Item("CheckNo").ToString()
             DtCheck.Text = Tb.Rows(0).Item("CheckDate").ToString()
-            CmbCostCenter.SelectedValue = Tb.Rows(0).Item("CostCenterID").ToString()
+            CmbCostCenter.SelectedValue = If(Tb.Rows(0).Item("CostCenterID").ToString() = "0", 0, Tb.Rows(0).Item("CostCenterID").ToString())
             TxtNoteDescriptions.Text = Tb.Rows(0).Item("VoucherDescriptions").ToString()
 
             TxtInvoceNo.Text = Tb.Rows(0).Item("InvoiceNo").ToString()

@@ -297,7 +297,7 @@ Partial Public Class FrmPaymentVouchersComposite
                 Dim Frm As New FrmSearchData
                 Frm.Frm = "1"
                 Frm.ShowDialog()
-                CmbCostCenter.SelectedValue = Frm.NOR
+                CmbCostCenter.SelectedValue = If(Frm.NOR = "0", 0, Frm.NOR)
         End Select
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class FrmPaymentVouchersComposite
         Dim Frm As New FrmSearchData
         Frm.Frm = "1"
         Frm.ShowDialog()
-        CmbCostCenter.SelectedValue = Frm.NOR
+        CmbCostCenter.SelectedValue = If(Frm.NOR = "0", 0, Frm.NOR)
         CmbCostCenter.Focus()
     End Sub
     Private Sub MoveRow(ByVal i As Integer)
@@ -352,8 +352,8 @@ Partial Public Class FrmPaymentVouchersComposite
                 TxtCheckNo.Text = DGVINVOICE.CurrentRow.Cells("CheckNo").Value.ToString()
                 TxtNoteDescriptions.Text = DGVINVOICE.CurrentRow.Cells("VoucherDescriptions").Value.ToString()
                 DtCheck.Text = DGVINVOICE.CurrentRow.Cells("CheckDate").Value.ToString()
-                CmbCostCenter.SelectedValue = (DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString)
-                CmbType.SelectedValue = (DGVINVOICE.CurrentRow.Cells("TypeDoc").Value.ToString)
+                CmbCostCenter.SelectedValue = If(DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString = "0", 0, DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString)
+                CmbType.SelectedValue = CInt(DGVINVOICE.CurrentRow.Cells("TypeDoc").Value.ToString)
                 ' BankID is stored and restored as the bank combo's list position, not its
                 ' SelectedValue. The bank list must keep the same order between saving a line and
                 ' loading it again. This line must follow the CmbType assignment, because a type

@@ -252,7 +252,7 @@ Partial Public Class FrmReceiptVouchers
                 ' Called after both account combos are set, because the balance is read from
                 ' CmbAccountNameD.
                 FromAccountBalance()
-                CmbNameSalesman.SelectedValue = Readers("SalesManCode").ToString
+                CmbNameSalesman.SelectedValue = If(Readers("SalesManCode").ToString = "0", 0, Readers("SalesManCode").ToString)
                 TxtSalesmanNo.Text = Readers("RefDocNo").ToString
                 DTSalesman.Text = Readers("RefDocDate").ToString
                 TxtNote.Text = Readers("VoucherDetails").ToString
@@ -309,14 +309,14 @@ Partial Public Class FrmReceiptVouchers
             TxtNet.Text = Math.Round(Val(Rst.Rows(0)("VoucherAmount").ToString), 2)
             TxtNetTax.Text = Math.Round(Val(Rst.Rows(0)("TaxAmountExp").ToString), 2)
             TxtPerTax.Text = Math.Round(Val(Rst.Rows(0)("PerTaxExp").ToString), 2)
-            CmbType.SelectedValue = Rst.Rows(0)("TypeDoc").ToString
+            CmbType.SelectedValue = CInt(Rst.Rows(0)("TypeDoc").ToString)
             If Rst.Rows(0)("BankID").ToString <> "" Then
                 CmbBank.SelectedIndex = Rst.Rows(0)("BankID").ToString
             End If
             TxtCheckNo.Text = Rst.Rows(0)("CheckNo").ToString
             DtCheck.Text = Rst.Rows(0)("CheckDate").ToString
             TxtInvoceNo.Text = Rst.Rows(0)("InvoiceNo").ToString
-            CmbCostCenter.SelectedValue = Rst.Rows(0)("CostCenterID").ToString
+            CmbCostCenter.SelectedValue = If(Rst.Rows(0)("CostCenterID").ToString = "0", 0, Rst.Rows(0)("CostCenterID").ToString)
 
             ' The tax checkbox is not stored. It is derived from the tax amount, so a zero tax
             ' amount leaves it unchecked.
@@ -328,7 +328,7 @@ Partial Public Class FrmReceiptVouchers
             TxtTaxNo.Text = Rst.Rows(0)("TaxNo").ToString
             TxtPromissoryID.Text = Rst.Rows(0)("PromissoryID").ToString
             TxtDocPromissoryID.Text = Rst.Rows(0)("DocPromissoryID").ToString
-            CmbTypeCard.SelectedValue = Val(Rst.Rows(0)("BankCardTypeID").ToString)
+            CmbTypeCard.SelectedValue = If(Val(Rst.Rows(0)("BankCardTypeID").ToString) = 0, 0, Rst.Rows(0)("BankCardTypeID").ToString)
             TxtCommAmount.Text = Math.Round(Val(Rst.Rows(0)("ComissCard").ToString), 2)
             GetBalanceAcc()
         End If

@@ -87,7 +87,7 @@ Partial Public Class FrmReceiptVouchers
                     If CostID = "" Then
                         CmbNameSalesman.SelectedValue = 0
                     Else
-                        CmbNameSalesman.SelectedValue = CostID
+                        CmbNameSalesman.SelectedValue = If(CostID = "0", 0, CostID)
                     End If
                 End If
 
@@ -257,7 +257,7 @@ Partial Public Class FrmReceiptVouchers
                 ElseIf currentLanguage = "en-Us" Then
                     Clsmain.FILLCOMBOBOX8("MainData", "MNameEng", "MAccID", "MFrmValue", "0", "MBranchID", BranchID, CmbAccountName)
                 End If
-                CmbAccountName.SelectedValue = slct
+                CmbAccountName.SelectedValue = CStr(slct)
         End Select
     End Sub
 
@@ -476,7 +476,7 @@ Partial Public Class FrmReceiptVouchers
             Cmd.Parameters.AddWithValue("@InvID", If(InvID, ""))
             Dim Dr As SqlDataReader = Cmd.ExecuteReader
             If Dr.Read Then
-                CmbNameSalesman.SelectedValue = Dr("SalesManCode").ToString
+                CmbNameSalesman.SelectedValue = If(Dr("SalesManCode").ToString = "0", 0, Dr("SalesManCode").ToString)
                 TxtSalesmanNo.Text = Dr("ProvInvNo").ToString
                 DTSalesman.Text = Dr("ProvInvDate").ToString
             End If
@@ -529,7 +529,7 @@ Partial Public Class FrmReceiptVouchers
                 Dim Frm As New BasicData.FrmSearchData
                 Frm.Frm = "1"
                 Frm.ShowDialog()
-                CmbCostCenter.SelectedValue = Frm.NOR
+                CmbCostCenter.SelectedValue = If(Frm.NOR = "0", 0, Frm.NOR)
         End Select
     End Sub
 
@@ -537,7 +537,7 @@ Partial Public Class FrmReceiptVouchers
         Dim Frm As New BasicData.FrmSearchData
         Frm.Frm = "1"
         Frm.ShowDialog()
-        CmbCostCenter.SelectedValue = Frm.NOR
+        CmbCostCenter.SelectedValue = If(Frm.NOR = "0", 0, Frm.NOR)
         CmbCostCenter.Focus()
     End Sub
 

@@ -457,7 +457,7 @@ Partial Public Class FrmReceiptVouchersComposite
                 f.ShowDialog()
                 ' The search result is assigned even when nothing was picked, unlike the account
                 ' search.
-                CmbCostCenter.SelectedValue = f.NOR
+                CmbCostCenter.SelectedValue = If(f.NOR = "0", 0, f.NOR)
         End Select
     End Sub
 
@@ -465,7 +465,7 @@ Partial Public Class FrmReceiptVouchersComposite
         Dim f As New BasicData.FrmSearchData
         f.Frm = "1"
         f.ShowDialog()
-        CmbCostCenter.SelectedValue = f.NOR
+        CmbCostCenter.SelectedValue = If(f.NOR = "0", 0, f.NOR)
         CmbCostCenter.Focus()
     End Sub
 

@@ -55,8 +55,8 @@ Partial Public Class FrmReceiptVouchersComposite
                 TxtCheckNo.Text = DGVINVOICE.CurrentRow.Cells("CheckNo").Value.ToString
                 TxtNoteDescriptions.Text = DGVINVOICE.CurrentRow.Cells("VoucherDescriptions").Value.ToString
                 DtCheck.Text = DGVINVOICE.CurrentRow.Cells("CheckDate").Value.ToString
-                CmbCostCenter.SelectedValue = DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString
-                CmbType.SelectedValue = DGVINVOICE.CurrentRow.Cells("TypeDoc").Value.ToString
+                CmbCostCenter.SelectedValue = If(DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString = "0", 0, DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString)
+                CmbType.SelectedValue = CInt(DGVINVOICE.CurrentRow.Cells("TypeDoc").Value.ToString)
                 ' BankID holds the combo's position, not a key. Adding and editing also store
                 ' SelectedIndex, so the list order must not change while lines exist.
                 CmbBank.SelectedIndex = DGVINVOICE.CurrentRow.Cells("BankID").Value.ToString
@@ -65,7 +65,7 @@ Partial Public Class FrmReceiptVouchersComposite
                 TxtNetTax.Text = Math.Round(Val(DGVINVOICE.CurrentRow.Cells("TaxAmountExp").Value.ToString), 2)
                 TxtPromissoryID.Text = DGVINVOICE.CurrentRow.Cells("PromissoryID").Value.ToString
                 TxtDocPromissoryID.Text = DGVINVOICE.CurrentRow.Cells("DocPromissoryID").Value.ToString
-                CmbTypeCard.SelectedValue = DGVINVOICE.CurrentRow.Cells("BankCardTypeID").Value.ToString
+                CmbTypeCard.SelectedValue = If(DGVINVOICE.CurrentRow.Cells("BankCardTypeID").Value.ToString = "0", 0, DGVINVOICE.CurrentRow.Cells("BankCardTypeID").Value.ToString)
                 TxtCommAmount.Text = Math.Round(Val(DGVINVOICE.CurrentRow.Cells("ComissCard").Value.ToString), 2)
                 'Balance Account 
                 BalanceAccountTo(DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString)
@@ -504,7 +504,7 @@ Partial Public Class FrmReceiptVouchersComposite
             Dr2 = cmd4.ExecuteReader
             If Dr2.Read Then
 
-                CmbNameSalesman.SelectedValue = Dr2("SalesManCode").ToString
+                CmbNameSalesman.SelectedValue = If(Dr2("SalesManCode").ToString = "0", 0, Dr2("SalesManCode").ToString)
 
                 TxtSalesmanNo.Text = Dr2("ProvInvNo").ToString
                 DTSalesman.Text = Dr2("ProvInvDate").ToString

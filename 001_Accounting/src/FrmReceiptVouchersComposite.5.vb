@@ -204,7 +204,7 @@ Partial Public Class FrmReceiptVouchersComposite
                 TxtNote.Text = DR("VoucherDetails").ToString
                 TxtNet.Text = Clsmain.GetDis(Val(DR("VoucherTotal").ToString()))
                 DTInvoice.Text = DR("DateGr").ToString
-                CmbNameSalesman.SelectedValue = DR("SalesManCode").ToString
+                CmbNameSalesman.SelectedValue = If(DR("SalesManCode").ToString = "0", 0, DR("SalesManCode").ToString)
                 TxtSalesmanNo.Text = DR("RefDocNo").ToString
                 DTSalesman.Text = DR("RefDocDate").ToString
                 LblCopyNo.Text = Val(DR("PrintCopyNo").ToString())
@@ -241,13 +241,13 @@ Partial Public Class FrmReceiptVouchersComposite
                 CmbAccountNameFrom.Text = Clsmain.GetEnter4("TreeAccount", "AccNameEng", "AccID", Tb.Rows(0)("ToAccID").ToString())
             End If
             TxtAmount.Text = Math.Round(Val(Tb.Rows(0)("VoucherAmount").ToString()), 2)
-            CmbType.SelectedValue = Tb.Rows(0)("TypeDoc").ToString()
+            CmbType.SelectedValue = CInt(Tb.Rows(0)("TypeDoc").ToString())
             If Tb.Rows(0)("BankID").ToString() <> "" Then
                 CmbBank.SelectedIndex = Tb.Rows(0)("BankID").ToString()
             End If
             TxtCheckNo.Text = Tb.Rows(0)("CheckNo").ToString()
             DtCheck.Text = Tb.Rows(0)("CheckDate").ToString()
-            CmbCostCenter.SelectedValue = Tb.Rows(0)("CostCenterID").ToString()
+            CmbCostCenter.SelectedValue = If(Tb.Rows(0)("CostCenterID").ToString() = "0", 0, Tb.Rows(0)("CostCenterID").ToString())
             TxtNoteDescriptions.Text = Tb.Rows(0)("VoucherDescriptions").ToString()
             TxtInvoceNo.Text = Tb.Rows(0)("InvoiceNo").ToString()
             TxtNetTax.Text = Math.Round(Val(Tb.Rows(0)("TaxAmountExp").ToString()), 2)
@@ -256,7 +256,7 @@ Partial Public Class FrmReceiptVouchersComposite
             TxtDocPromissoryID.Text = Val(Tb.Rows(0)("DocPromissoryID").ToString())
             LblPorNo.Text = Val(Tb.Rows(0)("PromissoryID").ToString())
             LblDocPorNo.Text = Val(Tb.Rows(0)("DocPromissoryID").ToString())
-            CmbTypeCard.SelectedValue = Val(Tb.Rows(0)("BankCardTypeID").ToString())
+            CmbTypeCard.SelectedValue = If(Val(Tb.Rows(0)("BankCardTypeID").ToString()) = 0, 0, Tb.Rows(0)("BankCardTypeID").ToString())
             TxtCommAmount.Text = Math.Round(Val(Tb.Rows(0)("ComissCard").ToString()), 2)
             If Val(TxtNetTax.Text) > 0 Then
                 ChAddTax.Checked = True

@@ -21,7 +21,7 @@ Public Class FrmReportOfMovementCostCenter
             CmbCostCenter.Enabled = False
             CmbCostCenter.SelectedValue = CostCenterPosID
         Else
-            CmbCostCenter.SelectedValue = CostID
+            CmbCostCenter.SelectedValue = If(CostID = "0", 0, CostID)
         End If
     End Sub
     ''' <summary>
