@@ -42,7 +42,6 @@ Public Class AssetTests
             Assert.Equal("1103", F.TxtAccountNo.Text)
             Assert.Equal(24, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
             F.BtnEdit.PerformClick()
-            VoucherTests.SelectNone(F.CmbCostCenter, F.CmbAssetGroup)
             F.TabControl1.SelectedTab = F.TabPage2
             F.TxtNoteAdded.Text = "Extension"
             F.TxtAddAmount.Text = "600"

@@ -46,12 +46,11 @@ Public Class JournalTests
             F.BtnPost.PerformClick()
             Assert.Equal(False, TestSession.Scalar(Con, "select Done from MoveGaid"))
             F.BtnEdit.PerformClick()
-            VoucherTests.SelectNone(F.CmbCostCenter)
             AddLine(F, "1103", "20", "")
             AddLine(F, "4101", "", "20")
             F.BtnSave.PerformClick()
             Assert.Equal("1101:0:100 1103:20:0 4101:0:20 5101:100:0", VoucherTests.Journal(Con, 16, "0"))
-            Assert.Equal(120D, CDec(TestSession.Scalar(Con, "select DebitGaid from MoveGaid")))
+            Assert.Equal(120D, CDec(TestSession.Scalar(Con, "select DebitGaid from MoveGaid where MoveGaidType=3")))
 
             Boxes.Answer = DialogResult.No
             F.BtnPrint.PerformClick()

@@ -335,7 +335,6 @@ Public Class ReportTests
         Open()
         Dim F = Show(Of Accounting.FrmReportOfMovementCostCenter)()
         F.CmbAccountName.SelectedIndex = 0
-        F.CmbCostCenter.SelectedIndex = 0
         F.BtnShow.PerformClick()
         Assert.Equal({"1103|Customers|0|0|150|150", "5101|General expenses|0|40|0|-40", "|Closing balance|0|40|150|110"}, Rows(F.DGVINVOICE, "AccNo", "AccName", "OpenB", "Debit", "Credit", "Bal"))
         Assert.Equal("ReportBalanceCostCenterEng.rpt", Print(F, "ViewBalanceCostCenter").Item1)

@@ -48,7 +48,7 @@ Public Class VoucherTests
             F.Show()
             Application.DoEvents()
             F.BtnNew.PerformClick()
-            SelectNone(F.CmbCostCenter, F.CmbTypeCard)
+            F.CmbCostCenter.SelectedValue = "3"
             F.TxtNet.Text = "150"
             F.BtnSave.PerformClick()
             Assert.Equal(Msg("TxtAccountNameN"), Boxes.Texts.Last())
@@ -67,10 +67,9 @@ Public Class VoucherTests
             Assert.Equal("1103", F.TxtAccountNo.Text)
             Assert.Equal("150", F.TxtNet.Text)
             F.BtnEdit.PerformClick()
-            SelectNone(F.CmbCostCenter)
             F.TxtNet.Text = "200"
             F.BtnSave.PerformClick()
-            Assert.Equal(200D, CDec(TestSession.Scalar(Con, "select VoucherAmount from AllVouchersDetails")))
+            Assert.Equal(200D, CDec(TestSession.Scalar(Con, "select VoucherAmount from AllVouchersDetails where TypeDoc=1 and CostCenterID=3")))
             Assert.Equal("1101:200:0 1103:0:200", Journal(Con, 15))
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
@@ -104,10 +103,9 @@ Public Class VoucherTests
             Application.DoEvents()
             Assert.Equal(2, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
             F.BtnEdit.PerformClick()
-            SelectNone(F.CmbCostCenter, F.CmbTypeCard)
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "5101", "25")
             F.BtnSave.PerformClick()
-            Assert.Equal(3L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails"))
+            Assert.Equal(3L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where TypeDoc=1 and CostCenterID=0"))
             Assert.Equal("1101:175:0 1103:0:100 4101:0:50 5101:0:25", Journal(Con, 15))
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
@@ -125,6 +123,12 @@ Public Class VoucherTests
         Account.SelectedValue = AccID
         Amount.Text = Value
         Add.PerformClick()
+    End Sub
+
+    ''' <summary>Clicks a line of the document's grid, which loads it into the entry fields; the add button then rewrites it.</summary>
+    Private Shared Sub ClickLine(ByVal Grid As DataGridView, ByVal Row As Integer)
+        Grid.CurrentCell = Grid.Rows(Row).Cells("ToAccID")
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(Grid.CurrentCell.ColumnIndex, Row)})
     End Sub
 
     <Fact>
@@ -155,10 +159,10 @@ Public Class VoucherTests
             Assert.Equal("5101", F.TxtAccountNo.Text)
             Assert.True(F.ChAddTax.Checked)
             F.BtnEdit.PerformClick()
-            SelectNone(F.CmbCostCenter)
             F.TxtNet.Text = "230"
             F.BtnSave.PerformClick()
             Assert.Equal("1101:0:230 2102:30:0 5101:200:0", Journal(Con, 14))
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where TypeDoc=1 and CostCenterID=0"))
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
             Assert.Equal("", Journal(Con, 14))
@@ -190,10 +194,12 @@ Public Class VoucherTests
             Application.DoEvents()
             Assert.Equal(2, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
             F.BtnEdit.PerformClick()
-            SelectNone(F.CmbCostCenter)
+            ClickLine(F.DGVINVOICE, 0)
+            F.BtnAddItem.PerformClick()
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "1103", "20")
             F.BtnSave.PerformClick()
             Assert.Equal("1101:0:120 1103:20:0 2101:30:0 5101:70:0", Journal(Con, 14))
+            Assert.Equal(3L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where TypeDoc=1 and CostCenterID=0"))
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails"))
             Assert.Equal("", Journal(Con, 14))
@@ -230,7 +236,6 @@ Public Class VoucherTests
             Application.DoEvents()
             Assert.Equal("1103", F.TxtAccountNo.Text)
             F.BtnEdit.PerformClick()
-            SelectNone(F.CmbCostCenter)
             F.TxtNet.Text = "45"
             F.BtnSave.PerformClick()
             Assert.Equal("1103:0:45 5101:45:0", Journal(Con, 17))
@@ -266,9 +271,12 @@ Public Class VoucherTests
             Application.DoEvents()
             Assert.Equal(2, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
             F.BtnEdit.PerformClick()
+            ClickLine(F.DGVINVOICE, 0)
+            F.BtnAddItem.PerformClick()
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "4101", "10")
             F.BtnSave.PerformClick()
             Assert.Equal("1101:0:100 1102:160:0 1103:0:50 4101:0:10", Journal(Con, 37))
+            Assert.Equal(3L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where StatsPay=1"))
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails"))
             Assert.Equal("", Journal(Con, 37))
