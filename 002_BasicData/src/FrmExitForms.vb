@@ -225,7 +225,7 @@ Public Class FrmExitForms
     Private Sub CmbEmpName_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CmbEmpName.SelectionChangeCommitted
         Try
             If CmbEmpName.SelectedValue = "0" Then
-                CmbEmpNo.SelectedValue = "0"
+                CmbEmpNo.SelectedValue = 0
             End If
             If currentLanguage = "ar-Sa" Then
                 CmbEmpNo.Text = Clsmain.GetEnter4("EmployeesDetails", "EmployeeCode", "EmployeeNameA", CmbEmpName.Text)

@@ -551,7 +551,7 @@ Public Class FrmLoans
                 TxtInsNo.Text = Math.Round(Val(dr.Item("InstallmentIn").ToString()), 2)
                 TxtAmount.Text = Math.Round(Val(dr.Item("InstallmentAmount").ToString()), 2)
                 TxtNote.Text = dr.Item("Note").ToString()
-                DTADDMonth.Text = dr.Item("FromMonth").ToString
+                DTADDMonth.Value = dr.Item("FromMonth").ToString
                 ChkLeave.Checked = dr.Item("ChPaymentSalar").ToString
                 CmbAccountName.SelectedValue = dr.Item("AccFundID").ToString
                 If Val(TxtInsNo.Text) <> 0 Then

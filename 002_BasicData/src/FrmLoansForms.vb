@@ -511,7 +511,7 @@ Public Class FrmLoansForms
 
     Private Sub TxtNoMin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtInsNo.TextChanged
         Try
-            DTPLeaveEnd.Text = DateAdd("M", CInt(TxtInsNo.Text), DTLeaveStart.Text)
+            DTPLeaveEnd.Value = DateAdd("M", CInt(TxtInsNo.Text), DTLeaveStart.Text)
         Catch ex As Exception
 
         End Try
@@ -527,7 +527,7 @@ Public Class FrmLoansForms
 
     Private Sub TxtInsNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtInsNo.TextChanged, TxtAmount.TextChanged
         Try
-            DTPLeaveEnd.Text = DateAdd("M", CInt(TxtInsNo.Text), DTLeaveStart.Text)
+            DTPLeaveEnd.Value = DateAdd("M", CInt(TxtInsNo.Text), DTLeaveStart.Text)
             If Val(TxtInsNo.Text) <> 0 Then
                 TxtInseMonthly.Text = Math.Round(Val(TxtAmount.Text) / Val(TxtInsNo.Text), 2)
             Else

@@ -84,8 +84,8 @@ Public Class FrmStartCloseFinancialYearInformation
             ' same date a year on, so a start on the 1st of a month ends on the last day of the
             ' previous month. If the text cannot be parsed as a date, DTTo keeps its previous
             ' value.
-            DTTo.Text = DateAdd("m", 12, Me.DTFrom.Text)
-            DTTo.Text = DateAdd("D", -1, Me.DTTo.Text)
+            DTTo.Value = DateAdd("m", 12, Me.DTFrom.Text)
+            DTTo.Value = DateAdd("D", -1, Me.DTTo.Text)
         Catch ex As Exception
         End Try
     End Sub

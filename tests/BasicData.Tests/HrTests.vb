@@ -150,6 +150,9 @@ Public Class HrTests
         Dim Con = LoginWithEmployee()
         Using Boxes As New MessageBoxes()
             Dim F As New FrmExitForms : F.Show() : Application.DoEvents()
+            ' Choosing "Please select" among the names leaves the number list on "Please select" too.
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.CmbEmpName, {EventArgs.Empty})
+            Assert.Equal(0, F.CmbEmpNo.SelectedIndex)
             F.CmbEmpNo.SelectedValue = Emp : F.TxtPasswordNo.Text = "4321" : Application.DoEvents()
             F.BtnNew.PerformClick()
             F.DTLeaveStart.Value = Today.AddHours(9) : F.DTPLeaveEnd.Value = Today.AddHours(10.5)
@@ -170,10 +173,29 @@ Public Class HrTests
             F.CmbEmpNo.SelectedValue = Emp : F.TxtPasswordNo.Text = "4321" : Application.DoEvents()
             F.BtnNew.PerformClick()
             F.TxtAmount.Text = "600" : F.TxtInsNo.Text = "3"
+            Assert.Equal(Today.AddMonths(3).ToString("yyyy/MM"), F.DTPLeaveEnd.Text)
             F.BtnSave.PerformClick() : Application.DoEvents()
             Assert.Empty(Boxes.Texts)
             Assert.Equal(600D, CDec(Scalar(Con, "select InstallmentAmount from LoansForms where EmployeeCode='101' and InstallmentIn=3")))
             Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoanShownKeepsItsStartMonth()
+        LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmLoans : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            Dim No = F.TxtOrderNo.Text
+            F.DTADDMonth.Value = New Date(2031, 3, 1) : F.TxtAmount.Text = "1000" : F.TxtInsNo.Text = "2"
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            ' A new loan starts this month; showing the saved one again, then editing it, rebuilds its schedule from March 2031.
+            F.BtnNew.PerformClick() : F.ShowConData(No)
+            F.BtnEdit.PerformClick() : F.TxtInsNo.Text = "4"
+            Assert.Equal("2031/03", F.DataGridView2.Rows(0).Cells("MonthDate").Value.ToString)
             F.Close()
         End Using
     End Sub

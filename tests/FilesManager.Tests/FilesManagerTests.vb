@@ -163,6 +163,7 @@ Public Class FilesManagerTests
         Assert.Equal(5.0, CDbl(TestSession.Scalar(NewCon.ConnectionString, "select QuantityIn from Quantity")))
         Assert.Equal(0, CInt(TestSession.Scalar(NewCon.ConnectionString, "select count(*) from MoveGaid")))
         Assert.Equal(ModFilesvb.DFN, TestSession.Scalar(NewCon.ConnectionString, "select BeginingFYGr from FinancialYear where FinancialID=1"))
+        Assert.Equal("2025/12/31", TestSession.Scalar(NewCon.ConnectionString, "select EndingFYGr from FinancialYear where FinancialID=1"))
         ' This year's database is left as it was.
         Assert.Equal(1, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
         Assert.Equal(300D, CDec(TestSession.Scalar(Con, "select BalanceDebit from AccountBalance where AccID='1101'")))
