@@ -488,7 +488,7 @@ Public Class FrmBounsOrder
                 ' The amount is shown rounded to two decimals.
                 TxtAmount.Text = Math.Round(Val(drCustomer("BonusAmount").ToString()), 2)
                 TxtNote.Text = drCustomer("Note").ToString()
-                DTADDMonth.Text = drCustomer("AddBounsDate").ToString()
+                DTADDMonth.Value = drCustomer("AddBounsDate").ToString()
                 ' The bit column's text is read back as "True" or "False".
                 ChkLeave.Checked = CBool(drCustomer("ChekAdd").ToString())
             End If

@@ -357,7 +357,7 @@ Public Class FrmDiscounOrder
                 CmTypeLeave.SelectedValue = reder.Item("DeductionType").ToString
                 TxtAmount.Text = Math.Round(Val(reder.Item("DeductionAmount").ToString), 2)
                 TxtNote.Text = reder.Item("Note").ToString
-                DTADDMonth.Text = reder.Item("DeductionForDate").ToString
+                DTADDMonth.Value = reder.Item("DeductionForDate").ToString
             End If
             SetThisFormPermissions()
             ArchiveFiles()

@@ -74,7 +74,7 @@ Public Class FrmPayrollSettingMontly
                 Frm.ShowDialog()
                 ' NOR "0" means nothing was picked in the search form.
                 If Frm.NOR <> "0" Then
-                    CmbBranchName.SelectedValue = Frm.NOR
+                    CmbBranchName.SelectedValue = CInt(Frm.NOR)
                 End If
         End Select
     End Sub

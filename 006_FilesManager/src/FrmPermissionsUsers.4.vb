@@ -336,7 +336,7 @@ Partial Public Class FrmPermissionsUsers
                 CmbTransferBranch.SelectedValue = reader("BranchFromID").ToString()
                 WarehouseTransfer()
                 CmbTransferWarehouse.SelectedValue = reader("WarehouseFromID").ToString()
-                CmbGroupName.SelectedValue = Val(reader("UserGroupID").ToString())
+                CmbGroupName.SelectedValue = reader("UserGroupID").ToString()
 
             Else
                 TxtPermssisonString.Text = "000000000000000000000000000000000000000000000000000000000000000" & _
