@@ -329,14 +329,14 @@ Partial Public Class FrmPermissionsUsers
             If reader.Read Then
                 TxtPermssisonString.Text = CStr(GetLengthPer(reader("PermssisonString").ToString()))
                 PermissionStringAcc = reader("PermssisonStringAcc").ToString()
-                Me.CmbNameSalesman.SelectedValue = reader("SalesmanID").ToString()
-                CmbWarehouseNAme.SelectedValue = reader("WareHouseID").ToString()
-                CmbCostCenter.SelectedValue = reader("CostCenterID").ToString()
-                CmbFund.SelectedValue = reader("CashierID").ToString()
-                CmbTransferBranch.SelectedValue = reader("BranchFromID").ToString()
+                Me.CmbNameSalesman.SelectedValue = If(reader("SalesmanID").ToString() = "0", 0, reader("SalesmanID").ToString())
+                CmbWarehouseNAme.SelectedValue = If(reader("WareHouseID").ToString() = "0", 0, reader("WareHouseID").ToString())
+                CmbCostCenter.SelectedValue = If(reader("CostCenterID").ToString() = "0", 0, reader("CostCenterID").ToString())
+                CmbFund.SelectedValue = If(reader("CashierID").ToString() = "0", 0, reader("CashierID").ToString())
+                CmbTransferBranch.SelectedValue = If(reader("BranchFromID").ToString() = "0", 0, reader("BranchFromID").ToString())
                 WarehouseTransfer()
-                CmbTransferWarehouse.SelectedValue = reader("WarehouseFromID").ToString()
-                CmbGroupName.SelectedValue = reader("UserGroupID").ToString()
+                CmbTransferWarehouse.SelectedValue = If(reader("WarehouseFromID").ToString() = "0", 0, reader("WarehouseFromID").ToString())
+                CmbGroupName.SelectedValue = If(reader("UserGroupID").ToString() = "0", 0, reader("UserGroupID").ToString())
 
             Else
                 TxtPermssisonString.Text = "000000000000000000000000000000000000000000000000000000000000000" & _

@@ -428,7 +428,7 @@ Partial Public Class FrmPermissionsUsers
                 sql = $"SELECT SalesManCode,SalName,SalNameEng FROM SalesManInfo where BranchID={CmbBranchName.SelectedValue}"
 
                 Clsmain.filldataset(CmbNameSalesman, ds4, sql, "2")
-                CmbNameSalesman.SelectedValue = id
+                CmbNameSalesman.SelectedValue = If(id = 0, 0, CStr(id))
         End Select
 
 

@@ -523,8 +523,8 @@ Public Class FrmCalendarEvcent
             ' When no row matches, the fields keep their previous values.
             If dr.Read() Then
                 TxtID.Text = dr("ID").ToString
-                CmbEmpName.SelectedValue = dr("EmployeeCode").ToString
-                CmbCostCenter.SelectedValue = dr("CostCenterID").ToString
+                CmbEmpName.SelectedValue = If(dr("EmployeeCode").ToString = "0", 0, dr("EmployeeCode").ToString)
+                CmbCostCenter.SelectedValue = If(dr("CostCenterID").ToString = "0", 0, dr("CostCenterID").ToString)
                 DateEvent.Text = dr("EventDate").ToString
                 TimeEvent.Text = dr("EventTime").ToString
                 TxtTritel.Text = dr("EventTitel").ToString

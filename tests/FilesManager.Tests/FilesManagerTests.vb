@@ -216,6 +216,9 @@ Public Class FilesManagerTests
             F.CmbTypeDoc.SelectedIndex = 0
             F.BtnDelGaid.PerformClick()
             Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
+            F.DTFrom.Value = New Date(2026, 3, 1)
+            F.BtnDateSave.PerformClick()
+            Assert.Equal("2026/03/01", TestSession.Scalar(Con, "select DateEditSales from FinancialYear"))
             F.Close()
         End Using
     End Sub
