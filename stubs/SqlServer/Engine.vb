@@ -77,6 +77,7 @@ Public Class Ctx
     Public ErrorNo As Integer
     Public ProcName As String = ""
     Public TryDepth As Integer
+    Public Trigger As String           ' in a trigger's body: the table whose inserted and deleted it reads
     Public ReadOnly Drops As New List(Of TableInfo)
     Public ReadOnly Property Db As Db
         Get
@@ -519,6 +520,20 @@ Public Module Engine
                 Dim m As New ModuleDef With {.Name = name, .Kind = "FN", .Text = Tr.TextOf(st)}
                 c.Db.SaveModule(m)
                 RegisterFunction(c.Db, m)
+            Case TypeOf st Is TriggerStatementBody
+                Dim tg = DirectCast(st, TriggerStatementBody)
+                If tg.TriggerType = TriggerType.InsteadOf Then Throw Tr.NotSupported(st)
+                Dim ti = New Tr(c).LookupTable(tg.TriggerObject.Name)
+                For Each k In {"inserted", "deleted"}
+                    c.Db.L.Exec("CREATE TABLE IF NOT EXISTS " & Db.Q("__" & k & "_" & ti.Name) & " AS SELECT * FROM " & ti.SqlName & " WHERE 0")
+                    c.Db.SaveTable(New TableInfo With {.Name = "__" & k & "_" & ti.Name, .SqlName = Db.Q("__" & k & "_" & ti.Name), .Cols = ti.Cols})
+                Next
+                Dim cap = Function(k As String, r As String) "INSERT INTO " & Db.Q("__" & k & "_" & ti.Name) & " VALUES (" & String.Join(", ", ti.Cols.Select(Function(x) r & "." & Db.Q(x.Name))) & "); "
+                For Each a In tg.TriggerActions.Select(Function(x) x.TriggerActionType.ToString().ToUpperInvariant())
+                    c.Db.L.Exec("CREATE TRIGGER IF NOT EXISTS " & Db.Q("__" & a & "_" & ti.Name) & " AFTER " & a & " ON " & ti.SqlName & " BEGIN " &
+                                If(a = "INSERT", "", cap("deleted", "OLD")) & If(a = "DELETE", "", cap("inserted", "NEW")) & "END")
+                Next
+                c.Db.SaveModule(New ModuleDef With {.Name = "__trigger_" & ti.Name, .Kind = "TR", .Text = Tr.TextOf(st)})
             Case TypeOf st Is CreateTypeTableStatement
                 Dim tt = DirectCast(st, CreateTypeTableStatement)
                 c.Db.SaveModule(New ModuleDef With {.Name = tt.Name.BaseIdentifier.Value, .Kind = "TT", .Text = Tr.TextOf(st)})
@@ -755,6 +770,7 @@ Public Module Engine
             Case Else : Throw Tr.NotSupported(sp.InsertSource)
         End Select
         AfterInsert(ti, n, c)
+        Fire(ti, TriggerActionType.Insert, c)
         Done(c, &HC3, n)
     End Sub
 
@@ -828,6 +844,7 @@ Public Module Engine
             sql = w & "UPDATE " & ti.SqlName & " AS __u SET " & setSql & " WHERE __u.rowid IN (SELECT " & key & cond & ")"
         End If
         Dim n = c.Db.L.Run(sql, tr.Getter())
+        Fire(ti, TriggerActionType.Update, c)
         c.S.RowCount = n
         Done(c, &HC5, n)
     End Sub
@@ -848,8 +865,26 @@ Public Module Engine
             sql = w & "DELETE FROM " & it.Table.SqlName & " WHERE rowid IN (SELECT " & Db.Q(it.Alias) & ".rowid" & from & If(where = "", "", " WHERE " & where) & ")"
         End If
         Dim n = c.Db.L.Run(sql, tr.Getter())
+        Fire(it.Table, TriggerActionType.Delete, c)
         c.S.RowCount = n
         Done(c, &HC4, n)
+    End Sub
+
+    ''' <summary>After a change of a table that has an AFTER trigger for it: the trigger's body, reading the rows that the
+    ''' change captured (SQLite triggers copy them into __inserted_T and __deleted_T); a trigger does not fire itself.</summary>
+    Private Sub Fire(ti As TableInfo, action As TriggerActionType, c As Ctx)
+        Dim m = c.Db.GetModule("__trigger_" & ti.Name)
+        If m Is Nothing OrElse String.Equals(c.Trigger, ti.Name, StringComparison.OrdinalIgnoreCase) Then Return
+        Dim tg = DirectCast(ParsedModule(m), TriggerStatementBody)
+        Dim t As New Ctx With {.S = c.S, .Out = c.Out, .InProc = True, .Silent = True, .Trigger = ti.Name}
+        Dim keep = (c.S.RowCount, c.S.LastIdentity)
+        Try
+            If tg.TriggerActions.Any(Function(a) a.TriggerActionType = action) Then ExecList(tg.StatementList, t)
+        Finally
+            Cleanup(t)
+            c.Db.L.Exec("DELETE FROM " & Db.Q("__inserted_" & ti.Name) & "; DELETE FROM " & Db.Q("__deleted_" & ti.Name))
+            c.S.RowCount = keep.Item1 : c.S.LastIdentity = keep.Item2
+        End Try
     End Sub
 
     Private Sub ExecExecute(es As ExecuteStatement, c As Ctx, capture As List(Of Object()))

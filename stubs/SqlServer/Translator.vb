@@ -115,6 +115,7 @@ Public Class Tr
         If Eq(name, "sysdatabases") OrElse (Eq(schema, "sys") AndAlso Eq(name, "databases")) Then Return Engine.SysDatabases(C)
         If Eq(schema, "sys") AndAlso Eq(name, "database_files") Then Return Engine.SysFiles(C)
         If dbn Is Nothing AndAlso Ctes.ContainsKey(name) Then Return Ctes(name)
+        If C.Trigger IsNot Nothing AndAlso (Eq(name, "inserted") OrElse Eq(name, "deleted")) Then Return C.Db.GetTable("__" & name & "_" & C.Trigger)
         Dim d = C.Db
         If dbn IsNot Nothing AndAlso Not Eq(dbn, d.Name) Then d = Server.GetDb(dbn)
         Dim ti = d.GetTable(name)
