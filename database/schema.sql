@@ -837,6 +837,39 @@ BEGIN
   DELETE FROM MoveGaidDetails WHERE MovementID = @MoveID AND DocNo = @DocNo AND GaneralType = @GT
 END
 GO
+-- Balances follow the journal: when lines are added, changed or removed, the branch and year of those lines get again what
+-- Accounting / Rebuild balances (FrmReportMentenChartAccount) makes: the posted lines (Done) summed per account, date and cost
+-- centre into TrialBal, onto the account and each of its parent levels (TreeAccount.MainAccountNo up to 0), and their totals
+-- in AccountBalance.BalanceDebit/BalanceCredit (a missing row added with its parent's number).
+CREATE TRIGGER MoveGaidDetailsBalances ON MoveGaidDetails AFTER INSERT, UPDATE, DELETE
+AS
+BEGIN
+  DECLARE @k TABLE (BranchID int, FinancialID int)
+  DECLARE @m TABLE (BranchID int, FinancialID int, AccID nvarchar(50), DateGr nvarchar(50), CostCenterID int, Debit money, Credit money)
+  DECLARE @a TABLE (AccID nvarchar(50), Lvl nvarchar(50))
+  INSERT INTO @k SELECT DISTINCT BranchID, FinancialID FROM MoveGaid WHERE MoveID IN (SELECT MovementID FROM inserted UNION SELECT MovementID FROM deleted)
+  INSERT INTO @m SELECT e.BranchID, e.FinancialID, e.AccID, e.DateGrD, e.CostCenterID, SUM(e.DebitLocal), SUM(e.CreditLocal)
+  FROM ViewMovementsEntry e INNER JOIN @k k ON k.BranchID = e.BranchID AND k.FinancialID = e.FinancialID
+  WHERE e.Done = 1 GROUP BY e.BranchID, e.FinancialID, e.AccID, e.DateGrD, e.CostCenterID
+  INSERT INTO @a SELECT DISTINCT AccID, AccID FROM @m
+  WHILE @@ROWCOUNT > 0
+    INSERT INTO @a SELECT DISTINCT a.AccID, t.MainAccountNo FROM @a a INNER JOIN TreeAccount t ON t.AccID = a.Lvl
+    WHERE ISNULL(t.MainAccountNo, '0') NOT IN ('0', '') AND NOT EXISTS (SELECT 1 FROM @a b WHERE b.AccID = a.AccID AND b.Lvl = t.MainAccountNo)
+  DELETE FROM TrialBal WHERE EXISTS (SELECT 1 FROM @k k WHERE k.BranchID = TrialBal.BranchID AND k.FinancialID = TrialBal.FinancialID)
+  INSERT INTO TrialBal (BranchID, FinancialID, AccID, DateGr, Debit, Credit, CostCenterID)
+  SELECT m.BranchID, m.FinancialID, a.Lvl, m.DateGr, SUM(m.Debit), SUM(m.Credit), m.CostCenterID FROM @m m INNER JOIN @a a ON a.AccID = m.AccID
+  GROUP BY m.BranchID, m.FinancialID, a.Lvl, m.DateGr, m.CostCenterID
+  UPDATE AccountBalance SET
+    BalanceDebit = ISNULL((SELECT SUM(r.Debit) FROM TrialBal r WHERE r.AccID = AccountBalance.AccID AND r.BranchID = AccountBalance.BranchID AND r.FinancialID = AccountBalance.FinancialID), 0),
+    BalanceCredit = ISNULL((SELECT SUM(r.Credit) FROM TrialBal r WHERE r.AccID = AccountBalance.AccID AND r.BranchID = AccountBalance.BranchID AND r.FinancialID = AccountBalance.FinancialID), 0)
+  WHERE EXISTS (SELECT 1 FROM @k k WHERE k.BranchID = AccountBalance.BranchID AND k.FinancialID = AccountBalance.FinancialID)
+  INSERT INTO AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo)
+  SELECT r.AccID, r.FinancialID, r.BranchID, 0, 0, SUM(r.Debit), SUM(r.Credit), ISNULL((SELECT MIN(t.MainAccountNo) FROM TreeAccount t WHERE t.AccID = r.AccID), '0')
+  FROM TrialBal r INNER JOIN @k k ON k.BranchID = r.BranchID AND k.FinancialID = r.FinancialID
+  WHERE NOT EXISTS (SELECT 1 FROM AccountBalance b WHERE b.AccID = r.AccID AND b.BranchID = r.BranchID AND b.FinancialID = r.FinancialID)
+  GROUP BY r.AccID, r.FinancialID, r.BranchID
+END
+GO
 CREATE PROCEDURE Delete_CardAcc @AccID nvarchar(50), @FinancialID nvarchar(50) = NULL
 AS
 BEGIN

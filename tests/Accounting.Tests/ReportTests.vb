@@ -437,6 +437,39 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub BalancesFollowPostedVouchers()
+        Dim Con = VoucherTests.LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim V = Show(Of Accounting.FrmReceiptVouchers)(False)
+            For Each Amount In {"150", "70"}
+                V.BtnNew.PerformClick()
+                VoucherTests.SelectNone(V.CmbCostCenter, V.CmbTypeCard)
+                V.DTInvoice.Text = "2024/03/10"
+                V.TxtAccountNo.Text = "1103"
+                V.TxtNet.Text = Amount
+                V.BtnSave.PerformClick()
+            Next
+            V.Close()
+        End Using
+        Dim L = Show(Of Accounting.FrmAccountLedger)()
+        L.CmbAccountName.SelectedIndex = 0
+        L.BtnShow.PerformClick()
+        Assert.Equal("1|Assets|220|220", Rows(L.DGVINVOICE, "AccID", "AccName", "BalanceDebit", "BalanceCredit").First())
+        Dim T = Show(Of Accounting.FrmReviewsBalanceAccount)()
+        T.CmbAccountName.SelectedIndex = 0
+        T.BtnShow.PerformClick()
+        Assert.Equal("1|220|220", Rows(T.DGVINVOICE, "AccID", "Debit", "Credit").First())
+        Dim B = Show(Of Accounting.FrmAccountFundBalance)(False)
+        B.DTTo.Text = Till
+        B.BtnShow.PerformClick()
+        Assert.Equal("1101|220|0|220", Rows(B.DGVINVOICE, "AccID", "BalanceDebit", "BalanceCredit", "CurrentBalance").First())
+        Dim Books = Function() Dump(Con, "select AccID,DateGr,Debit,Credit,CostCenterID from TrialBal order by AccID") & " | " & Dump(Con, "select AccID,BalanceDebit,BalanceCredit,MainAccountNo from AccountBalance order by AccID")
+        Dim Kept = Books()
+        Rebuild()
+        Assert.Equal(Kept, Books())
+    End Sub
+
+    <Fact>
     Public Sub TrialBalanceOfBalances()
         Open()
         Rebuild()
