@@ -105,12 +105,12 @@ Public Class FrmPostDocumnets
             cmd = con.CreateCommand()
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "PostDocment"
-            ' The filter texts are passed as typed. Empty boxes and pickers send empty strings,
-            ' and the procedure decides what they mean.
+            ' The filter texts are passed as typed. Empty boxes and blank pickers ("/  /") send
+            ' empty strings, and the procedure decides what they mean.
             cmd.Parameters.AddWithValue("@FromNo", TxtFromNo.Text)
             cmd.Parameters.AddWithValue("@ToNo", TxtToNo.Text)
-            cmd.Parameters.AddWithValue("@FromDate", DTFrom.Text)
-            cmd.Parameters.AddWithValue("@ToDate", DTTo.Text)
+            cmd.Parameters.AddWithValue("@FromDate", If(DTFrom.Text.Trim = "/  /", "", DTFrom.Text))
+            cmd.Parameters.AddWithValue("@ToDate", If(DTTo.Text.Trim = "/  /", "", DTTo.Text))
             cmd.Parameters.AddWithValue("@BranchID", BranchID)
             cmd.Parameters.AddWithValue("@FileYear", FinancialID)
             cmd.Parameters.AddWithValue("@Frm", Selectedfrm)

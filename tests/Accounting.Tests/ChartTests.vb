@@ -69,10 +69,9 @@ Public Class ChartTests
     Public Sub DocumentPosted()
         Dim Con = TestSession.Login()
         Accounting.ModAccounting.CostCenterPosID = "0"
-        Voucher(Con, 1, 1, 1, "2024/03/10", "1101", "1103", 150)
-        Dim F = Show(Of Accounting.FrmPostDocumnets)()
-        F.BtnShow.PerformClick()
-        Assert.Equal({"1|2024/03/10|150|False"}, Rows(F.DGVINVOICE, "DocNo", "DateGr", "Net", "TypePost"))
+        Voucher(Con, 1, 1, 1, Now.ToString("yyyy/MM/dd"), "1101", "1103", 150)
+        Dim F = Show(Of Accounting.FrmPostDocumnets)(False)
+        Assert.Equal({"1|" & Now.ToString("yyyy/MM/dd") & "|150|False"}, Rows(F.DGVINVOICE, "DocNo", "DateGr", "Net", "TypePost"))
         F.BtnSelectAll.PerformClick()
         Using Boxes As New MessageBoxes(DialogResult.OK)
             F.BtnPost.PerformClick()
