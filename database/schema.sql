@@ -604,7 +604,7 @@ FROM AttendanceEmployessAutomated a LEFT JOIN EmployeesDetails e ON e.EmployeeCo
 GO
 CREATE VIEW ViewBouns AS
 SELECT o.BonusOrderNo, o.EmployeeCode, o.BonusOrderDate, o.BonusType, o.BonusAmount, o.Note, o.AddBounsDate, o.AccFundID, o.ChekAdd,
-  e.EmployeeNameA, e.EmployeenameE AS EmployeeNameE, e.BranchID, t.BonusTypeNameA, t.BonusTypeNameE
+  e.EmployeeNameA, e.EmployeenameE AS EmployeeNameE, e.BranchID, t.BonusTypeNameA, t.BonusTypeNameE, o.BonusType AS BonusTypeID
 FROM BonusOrder o LEFT JOIN EmployeesDetails e ON e.EmployeeCode = o.EmployeeCode LEFT JOIN BonusTypes t ON t.BonusTypeID = o.BonusType
 GO
 CREATE VIEW ViewDeducation AS

@@ -75,6 +75,7 @@ Public Class HrTests
             Boxes.Answer = DialogResult.No
             Using New DialogAnswer(Of FrmOptionsPrintSearch)(Sub(D)
                                                                  D.CmbTypeReport.SelectedIndex = 1
+                                                                 D.CmTypeLeave.SelectedIndex = 1
                                                                  D.BtnPrint.PerformClick()
                                                              End Sub)
                 F.BtnPrint.PerformClick() : Application.DoEvents()
