@@ -316,6 +316,15 @@ GO
 CREATE TABLE LoansDetails (ID int IDENTITY(1,1) PRIMARY KEY, IDLoan nvarchar(50), LoanOrderNo nvarchar(50), EmployeeCode nvarchar(50), FromMonth nvarchar(50),
   InstallmentAmount money DEFAULT 0, PaymentAm money DEFAULT 0, RemainAm money DEFAULT 0)
 GO
+-- A loan's instalments carry its number (FrmLoans writes it as IDLoan) as LoanOrderNo, and go with the loan when it is deleted.
+CREATE TRIGGER LoansDetailsLoanOrderNo ON LoansDetails AFTER INSERT
+AS
+  UPDATE LoansDetails SET LoanOrderNo = IDLoan WHERE ID IN (SELECT ID FROM inserted)
+GO
+CREATE TRIGGER LoansDelete ON Loans AFTER DELETE
+AS
+  DELETE FROM LoansDetails WHERE IDLoan IN (SELECT LoanOrderNo FROM deleted)
+GO
 CREATE TABLE LoansForms (LoanOrderNo nvarchar(50) PRIMARY KEY, EmployeeCode nvarchar(50), LoanOrderDate nvarchar(50), FromMonth nvarchar(50),
   InstallmentAmount money DEFAULT 0, Note nvarchar(max), InstallmentIn int DEFAULT 1, Done bit DEFAULT 0, LeaveOrderNo nvarchar(50))
 GO

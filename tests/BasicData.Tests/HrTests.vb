@@ -53,8 +53,12 @@ Public Class HrTests
             F.BtnSave.PerformClick() : Application.DoEvents()
             Assert.Empty(Boxes.Texts)
             Assert.Equal(1000D, CDec(Scalar(Con, "select InstallmentAmount from Loans where EmployeeCode='101'")))
-            Assert.Equal(2, CInt(Scalar(Con, "select count(*) from LoansDetails where EmployeeCode='101'")))
+            Assert.Equal(2, CInt(Scalar(Con, "select count(*) from LoansDetails where EmployeeCode='101' and LoanOrderNo='" & F.TxtOrderNo.Text & "'")))
             Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Dim Deducted = Function() CDec(Scalar(Con, "select dbo.PayrollDes('101','" & Now.ToString("yyyy/MM/dd") & "','',12)"))
+            Assert.Equal(500D, Deducted())
+            F.BtnDelete.PerformClick() : Application.DoEvents()
+            Assert.Equal(0D, Deducted())
             F.Close()
         End Using
     End Sub
