@@ -35,6 +35,7 @@ Public Class JournalTests
             F.BtnSave.PerformClick()
             Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from MoveGaid where MoveCode=1 and Done=1 and DebitGaid=100 and CreditGaid=100"))
             Assert.Equal("1101:0:100 5101:100:0", VoucherTests.Journal(Con, 16, "0"))
+            Assert.Equal("Daily entry", TestSession.Scalar(Con, "select MDDNameEng from ViewGaidEntry"))
             F.Close()
 
             ' The post button turns the posted entry back to unposted (and saves it).
