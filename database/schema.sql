@@ -316,6 +316,15 @@ GO
 CREATE TABLE LoansDetails (ID int IDENTITY(1,1) PRIMARY KEY, IDLoan nvarchar(50), LoanOrderNo nvarchar(50), EmployeeCode nvarchar(50), FromMonth nvarchar(50),
   InstallmentAmount money DEFAULT 0, PaymentAm money DEFAULT 0, RemainAm money DEFAULT 0)
 GO
+-- A loan's instalments carry its number (FrmLoans writes it as IDLoan) as LoanOrderNo, and go with the loan when it is deleted.
+CREATE TRIGGER LoansDetailsLoanOrderNo ON LoansDetails AFTER INSERT
+AS
+  UPDATE LoansDetails SET LoanOrderNo = IDLoan WHERE ID IN (SELECT ID FROM inserted)
+GO
+CREATE TRIGGER LoansDelete ON Loans AFTER DELETE
+AS
+  DELETE FROM LoansDetails WHERE IDLoan IN (SELECT LoanOrderNo FROM deleted)
+GO
 CREATE TABLE LoansForms (LoanOrderNo nvarchar(50) PRIMARY KEY, EmployeeCode nvarchar(50), LoanOrderDate nvarchar(50), FromMonth nvarchar(50),
   InstallmentAmount money DEFAULT 0, Note nvarchar(max), InstallmentIn int DEFAULT 1, Done bit DEFAULT 0, LeaveOrderNo nvarchar(50))
 GO
@@ -604,7 +613,7 @@ FROM AttendanceEmployessAutomated a LEFT JOIN EmployeesDetails e ON e.EmployeeCo
 GO
 CREATE VIEW ViewBouns AS
 SELECT o.BonusOrderNo, o.EmployeeCode, o.BonusOrderDate, o.BonusType, o.BonusAmount, o.Note, o.AddBounsDate, o.AccFundID, o.ChekAdd,
-  e.EmployeeNameA, e.EmployeenameE AS EmployeeNameE, e.BranchID, t.BonusTypeNameA, t.BonusTypeNameE
+  e.EmployeeNameA, e.EmployeenameE AS EmployeeNameE, e.BranchID, t.BonusTypeNameA, t.BonusTypeNameE, o.BonusType AS BonusTypeID
 FROM BonusOrder o LEFT JOIN EmployeesDetails e ON e.EmployeeCode = o.EmployeeCode LEFT JOIN BonusTypes t ON t.BonusTypeID = o.BonusType
 GO
 CREATE VIEW ViewDeducation AS
@@ -835,6 +844,39 @@ CREATE PROCEDURE Delete_MoveGaidDetail @MoveID int, @DocNo nvarchar(50), @GT int
 AS
 BEGIN
   DELETE FROM MoveGaidDetails WHERE MovementID = @MoveID AND DocNo = @DocNo AND GaneralType = @GT
+END
+GO
+-- Balances follow the journal: when lines are added, changed or removed, the branch and year of those lines get again what
+-- Accounting / Rebuild balances (FrmReportMentenChartAccount) makes: the posted lines (Done) summed per account, date and cost
+-- centre into TrialBal, onto the account and each of its parent levels (TreeAccount.MainAccountNo up to 0), and their totals
+-- in AccountBalance.BalanceDebit/BalanceCredit (a missing row added with its parent's number).
+CREATE TRIGGER MoveGaidDetailsBalances ON MoveGaidDetails AFTER INSERT, UPDATE, DELETE
+AS
+BEGIN
+  DECLARE @k TABLE (BranchID int, FinancialID int)
+  DECLARE @m TABLE (BranchID int, FinancialID int, AccID nvarchar(50), DateGr nvarchar(50), CostCenterID int, Debit money, Credit money)
+  DECLARE @a TABLE (AccID nvarchar(50), Lvl nvarchar(50))
+  INSERT INTO @k SELECT DISTINCT BranchID, FinancialID FROM MoveGaid WHERE MoveID IN (SELECT MovementID FROM inserted UNION SELECT MovementID FROM deleted)
+  INSERT INTO @m SELECT e.BranchID, e.FinancialID, e.AccID, e.DateGrD, e.CostCenterID, SUM(e.DebitLocal), SUM(e.CreditLocal)
+  FROM ViewMovementsEntry e INNER JOIN @k k ON k.BranchID = e.BranchID AND k.FinancialID = e.FinancialID
+  WHERE e.Done = 1 GROUP BY e.BranchID, e.FinancialID, e.AccID, e.DateGrD, e.CostCenterID
+  INSERT INTO @a SELECT DISTINCT AccID, AccID FROM @m
+  WHILE @@ROWCOUNT > 0
+    INSERT INTO @a SELECT DISTINCT a.AccID, t.MainAccountNo FROM @a a INNER JOIN TreeAccount t ON t.AccID = a.Lvl
+    WHERE ISNULL(t.MainAccountNo, '0') NOT IN ('0', '') AND NOT EXISTS (SELECT 1 FROM @a b WHERE b.AccID = a.AccID AND b.Lvl = t.MainAccountNo)
+  DELETE FROM TrialBal WHERE EXISTS (SELECT 1 FROM @k k WHERE k.BranchID = TrialBal.BranchID AND k.FinancialID = TrialBal.FinancialID)
+  INSERT INTO TrialBal (BranchID, FinancialID, AccID, DateGr, Debit, Credit, CostCenterID)
+  SELECT m.BranchID, m.FinancialID, a.Lvl, m.DateGr, SUM(m.Debit), SUM(m.Credit), m.CostCenterID FROM @m m INNER JOIN @a a ON a.AccID = m.AccID
+  GROUP BY m.BranchID, m.FinancialID, a.Lvl, m.DateGr, m.CostCenterID
+  UPDATE AccountBalance SET
+    BalanceDebit = ISNULL((SELECT SUM(r.Debit) FROM TrialBal r WHERE r.AccID = AccountBalance.AccID AND r.BranchID = AccountBalance.BranchID AND r.FinancialID = AccountBalance.FinancialID), 0),
+    BalanceCredit = ISNULL((SELECT SUM(r.Credit) FROM TrialBal r WHERE r.AccID = AccountBalance.AccID AND r.BranchID = AccountBalance.BranchID AND r.FinancialID = AccountBalance.FinancialID), 0)
+  WHERE EXISTS (SELECT 1 FROM @k k WHERE k.BranchID = AccountBalance.BranchID AND k.FinancialID = AccountBalance.FinancialID)
+  INSERT INTO AccountBalance (AccID, FinancialID, BranchID, StartDebit, StartCredit, BalanceDebit, BalanceCredit, MainAccountNo)
+  SELECT r.AccID, r.FinancialID, r.BranchID, 0, 0, SUM(r.Debit), SUM(r.Credit), ISNULL((SELECT MIN(t.MainAccountNo) FROM TreeAccount t WHERE t.AccID = r.AccID), '0')
+  FROM TrialBal r INNER JOIN @k k ON k.BranchID = r.BranchID AND k.FinancialID = r.FinancialID
+  WHERE NOT EXISTS (SELECT 1 FROM AccountBalance b WHERE b.AccID = r.AccID AND b.BranchID = r.BranchID AND b.FinancialID = r.FinancialID)
+  GROUP BY r.AccID, r.FinancialID, r.BranchID
 END
 GO
 CREATE PROCEDURE Delete_CardAcc @AccID nvarchar(50), @FinancialID nvarchar(50) = NULL
@@ -1159,8 +1201,9 @@ INSERT INTO MainDataDefault (MDDFrmValue, MDDValueNo, MDDName, MDDNameEng) VALUE
 (4, 31, N'مرتجع أمر شغل', N'Job order return'),
 (4, 35, N'سند أجل', N'Promissory note'),
 (4, 37, N'إيداع بنكي', N'Bank deposit'),
-(5, 1, N'قيد يومية', N'Daily entry'),
-(5, 2, N'قيد افتتاحي', N'Opening entry'),
+(5, 0, N'قيد آلي', N'Automatic entry'),
+(5, 1, N'قيد افتتاحي', N'Opening entry'),
+(5, 2, N'قيد يومية', N'Daily entry'),
 (5, 3, N'قيد إقفال', N'Closing entry'),
 (5, 4, N'قيد تسوية', N'Adjusting entry'),
 (10, 0, N'بدون', N'None'),
