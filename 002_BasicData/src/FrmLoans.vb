@@ -195,7 +195,7 @@ Public Class FrmLoans
         CheckLoansMonthly = ""
 
         For Each R As DataGridViewRow In DataGridView2.Rows
-            CheckLoansMonthly = QueryValue("Select FromMonth from  LoansDetails where FromMonth=@FromMonth and EmployeeCode=@EmployeeCode and LoanOrderNo<>@LoanOrderNo", New SqlParameter("@FromMonth", Convert.ToString(R.Cells("MonthDate").Value)), New SqlParameter("@EmployeeCode", CmbEmpNo.Text), New SqlParameter("@LoanOrderNo", TxtOrderNo.Text))
+            CheckLoansMonthly = QueryValue("Select FromMonth from  LoansDetails where LEFT(FromMonth,7)=@FromMonth and EmployeeCode=@EmployeeCode and LoanOrderNo<>@LoanOrderNo", New SqlParameter("@FromMonth", Convert.ToString(R.Cells("MonthDate").Value)), New SqlParameter("@EmployeeCode", CmbEmpNo.Text), New SqlParameter("@LoanOrderNo", TxtOrderNo.Text))
             If CheckLoansMonthly = "0" Then
             Else
                 CheckLoansMonthly = CheckLoansMonthly.Substring(0, 7)

@@ -57,6 +57,13 @@ Public Class HrTests
             Assert.Equal(1, F.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             Dim Deducted = Function() CDec(Scalar(Con, "select dbo.PayrollDes('101','" & Now.ToString("yyyy/MM/dd") & "','',12)"))
             Assert.Equal(500D, Deducted())
+            ' A second loan over the same months is refused.
+            F.BtnNew.PerformClick()
+            F.TxtAmount.Text = "1000" : F.TxtInsNo.Text = "2"
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Single(Boxes.Texts)
+            Assert.Equal(1, CInt(Scalar(Con, "select count(*) from Loans")))
+            F.BtnUndo.PerformClick()
             F.BtnDelete.PerformClick() : Application.DoEvents()
             Assert.Equal(0D, Deducted())
             F.Close()
