@@ -1223,21 +1223,21 @@ GO
 INSERT INTO MainAccCompanyHR (AccountValue, AccountID, NameValue, NameValueEng) VALUES (1, N'0', N'الرواتب', N'Salaries'),
 (2, N'0', N'السلف', N'Loans')
 GO
-INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainFinalAccount, MainAccountNo, MainOrSub, LevelAccount) VALUES
-(N'1', N'الأصول', N'Assets', 0, N'0', 0, 1),
-(N'11', N'الأصول المتداولة', N'Current assets', 0, N'1', 0, 2),
-(N'1101', N'الصندوق', N'Cash box', 0, N'11', 1, 3),
-(N'1102', N'البنك', N'Bank', 0, N'11', 1, 3),
-(N'1103', N'العملاء', N'Customers', 0, N'11', 1, 3),
-(N'2', N'الخصوم', N'Liabilities', 0, N'0', 0, 1),
-(N'2101', N'الموردون', N'Suppliers', 0, N'2', 1, 2),
-(N'2102', N'ضريبة القيمة المضافة', N'VAT', 0, N'2', 1, 2),
-(N'3', N'حقوق الملكية', N'Equity', 0, N'0', 0, 1),
-(N'3101', N'رأس المال', N'Capital', 0, N'3', 1, 2),
-(N'4', N'الإيرادات', N'Revenues', 1, N'0', 0, 1),
-(N'4101', N'المبيعات', N'Sales', 1, N'4', 1, 2),
-(N'5', N'المصروفات', N'Expenses', 1, N'0', 0, 1),
-(N'5101', N'مصروفات عامة', N'General expenses', 1, N'5', 1, 2)
+INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainFinalAccount, MainAccountNo, MainOrSub, LevelAccount, TypeCash) VALUES
+(N'1', N'الأصول', N'Assets', 0, N'0', 0, 1, 0),
+(N'11', N'الأصول المتداولة', N'Current assets', 0, N'1', 0, 2, 0),
+(N'1101', N'الصندوق', N'Cash box', 0, N'11', 1, 3, 4),
+(N'1102', N'البنك', N'Bank', 0, N'11', 1, 3, 4),
+(N'1103', N'العملاء', N'Customers', 0, N'11', 1, 3, 1),
+(N'2', N'الخصوم', N'Liabilities', 0, N'0', 0, 1, 0),
+(N'2101', N'الموردون', N'Suppliers', 0, N'2', 1, 2, 1),
+(N'2102', N'ضريبة القيمة المضافة', N'VAT', 0, N'2', 1, 2, 1),
+(N'3', N'حقوق الملكية', N'Equity', 0, N'0', 0, 1, 0),
+(N'3101', N'رأس المال', N'Capital', 0, N'3', 1, 2, 3),
+(N'4', N'الإيرادات', N'Revenues', 1, N'0', 0, 1, 0),
+(N'4101', N'المبيعات', N'Sales', 1, N'4', 1, 2, 1),
+(N'5', N'المصروفات', N'Expenses', 1, N'0', 0, 1, 0),
+(N'5101', N'مصروفات عامة', N'General expenses', 1, N'5', 1, 2, 1)
 GO
 INSERT INTO AccountBalance (AccID, BranchID, FinancialID, MainAccountNo) VALUES
 (N'1', 1, 1, N'0'),

@@ -526,9 +526,6 @@ Public Class ReportTests
     <Fact>
     Public Sub CashFlowStatement()
         Dim Con = Open()
-        Exec(Con, "update TreeAccount set TypeCash=1 where AccID in ('1103','2101','5101')")
-        Exec(Con, "update TreeAccount set TypeCash=3 where AccID='3101'")
-        Exec(Con, "update TreeAccount set TypeCash=4 where AccID in ('1101','1102')")
         Exec(Con, "update AccountBalance set StartDebit=1000 where AccID='1101'; update AccountBalance set StartCredit=1000 where AccID='3101'")
         Rebuild()
         Dim F = Show(Of Accounting.FrmStatementFlowCash)()
