@@ -51,7 +51,7 @@ Public Class JournalTests
             AddLine(F, "4101", "", "20")
             F.BtnSave.PerformClick()
             Assert.Equal("1101:0:100 1103:20:0 4101:0:20 5101:100:0", VoucherTests.Journal(Con, 16, "0"))
-            Assert.Equal(120D, CDec(TestSession.Scalar(Con, "select DebitGaid from MoveGaid where MoveGaidType=3")))
+            Assert.Equal(120D, CDec(TestSession.Scalar(Con, "select DebitGaid from MoveGaid where MoveGaidType=2")))
 
             Boxes.Answer = DialogResult.No
             F.BtnPrint.PerformClick()
