@@ -184,7 +184,7 @@ Partial Class FrmTransferAllData
         DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.D1.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
-        Me.D1.RowTemplate.Height = 20
+        Me.D1.RowTemplate.Height = 28
         Me.D1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         '
         'TypeName
@@ -268,7 +268,7 @@ Partial Class FrmTransferAllData
         DataGridViewCellStyle11.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.D2.RowHeadersDefaultCellStyle = DataGridViewCellStyle11
-        Me.D2.RowTemplate.Height = 20
+        Me.D2.RowTemplate.Height = 28
         Me.D2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         '
         'TypeName1
