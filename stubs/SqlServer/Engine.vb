@@ -876,10 +876,11 @@ Public Module Engine
         Dim m = c.Db.GetModule("__trigger_" & ti.Name)
         If m Is Nothing OrElse String.Equals(c.Trigger, ti.Name, StringComparison.OrdinalIgnoreCase) Then Return
         Dim tg = DirectCast(ParsedModule(m), TriggerStatementBody)
+        If Not tg.TriggerActions.Any(Function(a) a.TriggerActionType = action) Then Return
         Dim t As New Ctx With {.S = c.S, .Out = c.Out, .InProc = True, .Silent = True, .Trigger = ti.Name}
         Dim keep = (c.S.RowCount, c.S.LastIdentity)
         Try
-            If tg.TriggerActions.Any(Function(a) a.TriggerActionType = action) Then ExecList(tg.StatementList, t)
+            ExecList(tg.StatementList, t)
         Finally
             Cleanup(t)
             c.Db.L.Exec("DELETE FROM " & Db.Q("__inserted_" & ti.Name) & "; DELETE FROM " & Db.Q("__deleted_" & ti.Name))
