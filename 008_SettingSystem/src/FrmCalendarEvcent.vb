@@ -37,6 +37,7 @@ Public Class FrmCalendarEvcent
         ArchiveFiles()
 
         ' Shows the event that is selected in the freshly filled list, if there is one.
+        If LisBSearch.Items.Count > 0 Then LisBSearch.SelectedIndex = 0
         LisBSearch_SelectedIndexChanged(sender, e)
 
     End Sub

@@ -108,7 +108,6 @@ Public Class FrmMain
         AddItem(Set1, "SMS and e-mail tasks", Function() New FrmSMS_Email_Task)
         AddItem(Set1, "Send SMS", Function() New FrmSendSMS)
         AddItem(Set1, "Events", Function() New FrmCalEvent)
-        AddItem(Set1, "Events calendar", Function() New FrmCalendarEvcent)
         AddItem(Set1, "Report designs", Function() New FrmReportDesign)
         AddItem(Set1, "Cheque print list", Function() New FrmReportPrintCheck)
         AddItem(Set1, "Activation", Function() New FrmRegisteration)
