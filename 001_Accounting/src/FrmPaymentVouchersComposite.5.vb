@@ -349,7 +349,6 @@ Partial Public Class FrmPaymentVouchersComposite
                 End If
                 TxtAccountNo.Text = DGVINVOICE.CurrentRow.Cells("ToAccID").Value.ToString()
                 TxtAmount.Text = Math.Round(Val(DGVINVOICE.CurrentRow.Cells("VoucherAmount").Value.ToString()), 2)
-                TxtCheckNo.Text = DGVINVOICE.CurrentRow.Cells("CheckNo").Value.ToString()
                 TxtNoteDescriptions.Text = DGVINVOICE.CurrentRow.Cells("VoucherDescriptions").Value.ToString()
                 DtCheck.Text = DGVINVOICE.CurrentRow.Cells("CheckDate").Value.ToString()
                 CmbCostCenter.SelectedValue = If(DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString = "0", 0, DGVINVOICE.CurrentRow.Cells("CostCenterID").Value.ToString)
@@ -359,6 +358,7 @@ Partial Public Class FrmPaymentVouchersComposite
                 ' loading it again. This line must follow the CmbType assignment, because a type
                 ' change while saving is enabled resets the bank to index 0.
                 CmbBank.SelectedIndex = (DGVINVOICE.CurrentRow.Cells("BankID").Value.ToString)
+                TxtCheckNo.Text = DGVINVOICE.CurrentRow.Cells("CheckNo").Value.ToString()
                 TxtInvoceNo.Text = (DGVINVOICE.CurrentRow.Cells("InvoiceNo").Value.ToString)
                 TxtPerTax.Text = Math.Round(Val(DGVINVOICE.CurrentRow.Cells("PerTaxExp").Value.ToString()), 2)
                 TxtNetTax.Text = Math.Round(Val(DGVINVOICE.CurrentRow.Cells("TaxAmountExp").Value.ToString()), 2)

@@ -47,7 +47,7 @@ Public Class FrmReportOfSearchGaid
             ' If both numbers are given, this is a range. If only From is given, it is an exact
             ' match. If only To is given, the number filter is ignored.
             If Me.TxtFromNo.Text <> "" And Me.TxtToNo.Text <> "" Then
-                SelectStatement = "" & SelectStatement & "And MoveCode  BETWEEN @FromNo AND @ToNo"
+                SelectStatement = "" & SelectStatement & " And MoveCode  BETWEEN @FromNo AND @ToNo"
                 Params.Add(New SqlParameter("@FromNo", CObj(Me.TxtFromNo.Text)))
                 Params.Add(New SqlParameter("@ToNo", CObj(Me.TxtToNo.Text)))
             ElseIf Me.TxtFromNo.Text <> "" Then

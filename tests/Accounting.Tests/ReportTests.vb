@@ -317,6 +317,10 @@ Public Class ReportTests
         Dim F = Show(Of Accounting.FrmReportOfSearchGaid)()
         F.BtnShow.PerformClick()
         Assert.Equal({"1|2024/03/10|150", "2|2024/03/12|40", "3|2024/03/15|500", "5|2024/03/25|300"}, Rows(F.DGVINVOICE, "MoveCode", "DateGr", "DebitGaid"))
+        F.TxtFromNo.Text = "2"
+        F.TxtToNo.Text = "3"
+        F.BtnShow.PerformClick()
+        Assert.Equal({"2|2024/03/12|40", "3|2024/03/15|500"}, Rows(F.DGVINVOICE, "MoveCode", "DateGr", "DebitGaid"))
         F.Close()
     End Sub
 

@@ -182,6 +182,8 @@ Public Class VoucherTests
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "5101", "")
             Assert.Equal(Msg("AddAmounDocN"), Boxes.Texts.Last())
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "5101", "70")
+            F.CmbType.SelectedValue = 2
+            F.TxtCheckNo.Text = "5501"
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "2101", "30")
             F.BtnSave.PerformClick()
             Assert.Equal(100D, CDec(TestSession.Scalar(Con, "select VoucherTotal from AllVouchers where FrmValueVoucher=0 and FromAccID='1101'")))
@@ -196,10 +198,15 @@ Public Class VoucherTests
             F.BtnEdit.PerformClick()
             ClickLine(F.DGVINVOICE, 0)
             F.BtnAddItem.PerformClick()
+            ' The cheque line, edited for its amount only, keeps its cheque number.
+            ClickLine(F.DGVINVOICE, 1)
+            F.TxtAmount.Text = "40"
+            F.BtnAddItem.PerformClick()
             AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "1103", "20")
             F.BtnSave.PerformClick()
-            Assert.Equal("1101:0:120 1103:20:0 2101:30:0 5101:70:0", Journal(Con, 14))
-            Assert.Equal(3L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where TypeDoc=1 and CostCenterID=0"))
+            Assert.Equal("1101:0:130 1103:20:0 2101:40:0 5101:70:0", Journal(Con, 14))
+            Assert.Equal(2L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails where TypeDoc=1 and CostCenterID=0"))
+            Assert.Equal(5501D, CDec(TestSession.Scalar(Con, "select CheckNo from AllVouchersDetails where TypeDoc=2 and ToAccID='2101'")))
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchersDetails"))
             Assert.Equal("", Journal(Con, 14))
