@@ -955,7 +955,7 @@ BEGIN
     SELECT CONVERT(nvarchar(50), f.AssetNo), f.AssetID, f.ToDate, '', f.AccAmount, 21,
       CASE WHEN EXISTS (SELECT 1 FROM MoveGaidDetails x INNER JOIN MoveGaid g ON g.MoveID = x.MovementID WHERE g.BranchID = f.BranchID
         AND x.DocNo = CONVERT(nvarchar(50), f.AssetNo) AND x.GaneralType = 21) THEN CONVERT(bit, 1) ELSE CONVERT(bit, 0) END
-    FROM FxiedAssetsDetails f WHERE f.BranchID = @BranchID AND f.FinancialID = @FileYear
+    FROM FxiedAssetsDetails f WHERE f.BranchID = @BranchID AND f.FinancialID = @FileYear AND f.SubAmountValue <> 0
     UNION ALL
     SELECT CONVERT(nvarchar(50), a.AssetCode), a.AssetCode, a.DateRemove, '', a.AmountRemove, 22,
       CASE WHEN EXISTS (SELECT 1 FROM MoveGaidDetails x INNER JOIN MoveGaid g ON g.MoveID = x.MovementID WHERE g.BranchID = a.BranchID

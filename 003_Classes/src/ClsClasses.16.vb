@@ -294,12 +294,12 @@ Partial Public Class ClsClasses
 
     ''' <summary>
     ''' Disposal of an asset: the sale amount is debited to the cash account, the depreciation
-    ''' accumulated up to the disposal date to the accumulated depreciation account, the cost is
+    ''' accumulated up to the disposal date to the accumulated depreciation account, the cost (price plus additions) is
     ''' credited to the asset account, and what remains goes to the profit (or loss) account.
     ''' </summary>
     Private Sub PostLinesRemove(ByVal cn As SqlConnection, ByVal AssetCode As String, ByVal Lines As DataTable, ByRef DateGr As String)
         Dim Tb As New DataTable
-        Dim Ad As New SqlDataAdapter("Select AssetID,PurchasePrice,AmountRemove,DateRemove,AccID,AccDeID,AccCashID,AccProfitID,CostCenterID from FxiedAssets where AssetCode=@AssetCode and BranchID=@BranchID", cn)
+        Dim Ad As New SqlDataAdapter("Select AssetID,PurchasePrice+isnull((Select Sum(PriceAdded) from FxiedAssetsAdded where FxiedAssetsAdded.AssetID=FxiedAssets.AssetID and FxiedAssetsAdded.BranchID=FxiedAssets.BranchID),0) as PurchasePrice,AmountRemove,DateRemove,AccID,AccDeID,AccCashID,AccProfitID,CostCenterID from FxiedAssets where AssetCode=@AssetCode and BranchID=@BranchID", cn)
         Ad.SelectCommand.Parameters.AddWithValue("@AssetCode", If(AssetCode, ""))
         Ad.SelectCommand.Parameters.AddWithValue("@BranchID", If(BranchID, ""))
         Ad.Fill(Tb)

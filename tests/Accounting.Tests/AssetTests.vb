@@ -51,6 +51,28 @@ Public Class AssetTests
             Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssetsAdded where PriceAdded=600"))
             Assert.Equal("24 1800", Schedule(Con))
 
+            ' Sold today for 1000, the disposal posted: the asset account is credited with the price and the addition,
+            ' the loss is the form's, and Post documents lists none of the depreciation after the sale.
+            F.TabControl1.SelectedTab = F.TabPage1
+            F.BtnFinised.PerformClick()
+            Dim Sale = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
+            Application.DoEvents()
+            Sale.DTRemove.Text = F.DtStart.Text
+            Sale.TxtAccountNo.Text = "1101"
+            Sale.TxtAccountProfitNo.Text = "4101"
+            Sale.TxtAmountRemove.Text = "1000"
+            Assert.Equal("-800", Sale.TxtProfit.Text)
+            Sale.BtnSave.PerformClick()
+            Assert.Equal("1101:1000:0 1103:0:1800 4101:800:0", VoucherTests.Journal(Con, 22))
+            Dim P = Books.Show(Of Accounting.FrmPostDocumnets)(False)
+            Assert.Empty(Books.Rows(P.DGVINVOICE, "DocNo"))
+            P.Close()
+            F.BtnFinised.PerformClick()
+            Sale = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
+            Application.DoEvents()
+            Sale.BtnDelete.PerformClick()
+            Sale.Close()
+
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
             F.Close()
