@@ -54,22 +54,14 @@ Public Class AssetTests
             ' Sold today for 1000, the disposal posted: the asset account is credited with the price and the addition,
             ' the loss is the form's, and Post documents lists none of the depreciation after the sale.
             F.TabControl1.SelectedTab = F.TabPage1
-            F.BtnFinised.PerformClick()
-            Dim Sale = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
-            Application.DoEvents()
-            Sale.DTRemove.Text = F.DtStart.Text
-            Sale.TxtAccountNo.Text = "1101"
-            Sale.TxtAccountProfitNo.Text = "4101"
-            Sale.TxtAmountRemove.Text = "1000"
+            Dim Sale = Sell(F)
             Assert.Equal("-800", Sale.TxtProfit.Text)
             Sale.BtnSave.PerformClick()
             Assert.Equal("1101:1000:0 1103:0:1800 4101:800:0", VoucherTests.Journal(Con, 22))
             Dim P = Books.Show(Of Accounting.FrmPostDocumnets)(False)
             Assert.Empty(Books.Rows(P.DGVINVOICE, "DocNo"))
             P.Close()
-            F.BtnFinised.PerformClick()
-            Sale = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
-            Application.DoEvents()
+            Sale = OpenRemove(F)
             Sale.BtnDelete.PerformClick()
             Sale.Close()
 
@@ -97,21 +89,13 @@ Public Class AssetTests
             Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
 
             ' Sold today for 1000 (no period has ended yet): cash 1000 and a loss of 200 against the cost of 1200.
-            F.BtnFinised.PerformClick()
-            Dim R = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
-            Application.DoEvents()
-            R.DTRemove.Text = F.DtStart.Text
-            R.TxtAccountNo.Text = "1101"
-            R.TxtAccountProfitNo.Text = "4101"
-            R.TxtAmountRemove.Text = "1000"
+            Dim R = Sell(F)
             R.BtnSave.PerformClick()
             Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets where AssetStats=1 and AmountRemove=1000"))
             Assert.Equal("1101:1000:0 1103:0:1200 4101:200:0", VoucherTests.Journal(Con, 22))
 
             ' The disposal is reversed from the same form.
-            F.BtnFinised.PerformClick()
-            R = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
-            Application.DoEvents()
+            R = OpenRemove(F)
             R.BtnDelete.PerformClick()
             Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets where AssetStats=0"))
             Assert.Equal("", VoucherTests.Journal(Con, 22))
@@ -119,6 +103,24 @@ Public Class AssetTests
             F.Close()
         End Using
     End Sub
+
+    ''' <summary>The disposal form of the open asset, from its Finish button.</summary>
+    Private Shared Function OpenRemove(ByVal F As Accounting.FrmFxiedAsset) As Accounting.FrmFxiedAssetRemove
+        F.BtnFinised.PerformClick()
+        Dim R = Application.OpenForms.OfType(Of Accounting.FrmFxiedAssetRemove).Single()
+        Application.DoEvents()
+        Return R
+    End Function
+
+    ''' <summary>The disposal form filled for a sale today for 1000: cash 1101, gain or loss 4101; not yet saved.</summary>
+    Private Shared Function Sell(ByVal F As Accounting.FrmFxiedAsset) As Accounting.FrmFxiedAssetRemove
+        Dim R = OpenRemove(F)
+        R.DTRemove.Text = F.DtStart.Text
+        R.TxtAccountNo.Text = "1101"
+        R.TxtAccountProfitNo.Text = "4101"
+        R.TxtAmountRemove.Text = "1000"
+        Return R
+    End Function
 
     ''' <summary>The depreciation schedule of the asset: "periods total".</summary>
     Private Shared Function Schedule(ByVal Con As String) As String
