@@ -73,6 +73,7 @@ Partial Public Class FrmFxiedAsset
         TxtAccountExNo.Text = ""
         TxtAccountDeNo.Text = ""
         LblCountAddNo.Text = 0
+        TbA.Clear()
         LblCountDepNo.Text = 0
         LBL1.Text = 0
         LBL2.Text = 0

@@ -65,8 +65,14 @@ Public Class AssetTests
             Sale.BtnDelete.PerformClick()
             Sale.Close()
 
+            ' New after the asset with additions starts with none: the second asset's schedule is its price.
+            NewAsset(F, "1102")
+            F.BtnSave.PerformClick()
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from FxiedAssetsAdded where AssetID=2"))
+            Assert.Equal(1200D, CDec(TestSession.Scalar(Con, "select sum(AccAmount) from FxiedAssetsDetails where AssetID=2")))
+
             F.BtnDelete.PerformClick()
-            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from FxiedAssets where AssetID=2"))
             F.Close()
         End Using
     End Sub
