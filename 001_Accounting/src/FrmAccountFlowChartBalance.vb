@@ -124,7 +124,7 @@ Public Class FrmAccountFlowChartBalance
             ADDTotalCust()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -202,7 +202,7 @@ Public Class FrmAccountFlowChartBalance
             ADDTotalProv()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -252,7 +252,7 @@ Public Class FrmAccountFlowChartBalance
             ADDTotalFund()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -302,7 +302,7 @@ Public Class FrmAccountFlowChartBalance
             ADDTotalEmpl()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
