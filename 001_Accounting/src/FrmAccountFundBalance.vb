@@ -152,6 +152,7 @@ Public Class FrmAccountFundBalance
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         ' Runs whether the fill succeeded or failed.
         Clsmain.DBOperation()
@@ -322,7 +323,7 @@ Public Class FrmAccountFundBalance
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", CmbBranchName.SelectedValue)
         PermissionStringAcc = Clsmain.GetEnter6("UserDataPermission", "PermssisonStringAcc", "UserID", UserLoginID, "BranchID", CmbBranchName.SelectedValue)
         SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled = True Then FillGridSearch()
     End Sub
 
     Private Sub DGVINVOICE_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellContentClick
