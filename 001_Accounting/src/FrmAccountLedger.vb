@@ -130,6 +130,7 @@ Public Class FrmAccountLedger
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Clsmain.DBOperation()
         FrmW.Close()
@@ -211,13 +212,17 @@ Public Class FrmAccountLedger
         If keyData = Keys.Return Then SendKeys.Send("{TAB}")
         If keyData = Keys.F7 Then
             If BtnShow.Enabled = True Then FillGridSearch()
+            Return True
         End If
         If keyData = Keys.F4 Then
             If BtnPrint.Enabled = True Then BTNPRINTED()
+            Return True
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub DGVINVOICE_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
         If DGVINVOICE.CurrentRow.Cells("MainOrSub").Value.ToString = "1" Then
