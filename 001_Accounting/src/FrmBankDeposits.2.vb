@@ -138,7 +138,7 @@ Partial Public Class FrmBankDeposits
             ch = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), _
                                          Clsmain.GetMsg("HeaderRepN"), _
                                                       MessageBoxButtons.YesNo, _
-                                         MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, _
+                                         MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, _
                                          MessageBoxOptions.RightAlign)
             If ch = vbYes Then
             Else
@@ -203,11 +203,10 @@ Partial Public Class FrmBankDeposits
         DocNoR = DocNo
     End Function
     Private Sub LoadDispayInvoices()
-
+        Dim Scon As New SqlConnection
         Try
 
             Dim x As String
-            Dim Scon As New SqlConnection
             Dim ComSell As SqlCommand
             Scon.ConnectionString = SqlConstring
             Scon.Open()
@@ -253,7 +252,9 @@ Partial Public Class FrmBankDeposits
             SetThisFormPermissions()
             PostDone()
         Catch ex As Exception
-
+            Scon.Close()
+            BtnEdit.Enabled = False
+            BtnDelete.Enabled = False
         End Try
     End Sub
     Private Sub FillGridAdju()
