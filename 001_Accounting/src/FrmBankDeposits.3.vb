@@ -173,7 +173,7 @@ Partial Public Class FrmBankDeposits
             BTNLASTRECORD()
             Beep()
         Catch ex As Exception
-            trans.Rollback()
+            If trans.Connection IsNot Nothing Then trans.Rollback()
         End Try
         cmd.Dispose()
         Mycn.Close()
@@ -270,6 +270,9 @@ GetMaxNumber:
                     If TxtEntryNo.ReadOnly = True Then
                         GoTo GetMaxNumber
                     Else
+                        trans.Rollback()
+                        cmd.Dispose()
+                        Mycn.Close()
                         Exit Sub
                     End If
                 End If
@@ -366,7 +369,8 @@ GetMaxNumber:
                 Beep()
             End If
         Catch ex As Exception
-            trans.Rollback()
+            If trans.Connection IsNot Nothing Then trans.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Mycn.Close()
