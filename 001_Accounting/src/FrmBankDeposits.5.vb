@@ -48,9 +48,10 @@ Partial Public Class FrmBankDeposits
             '--------------------------------------
             DGVINVOICE.Rows(ROW).Cells("StatsPay").Value = CmbTypeStats.SelectedValue
             DGVINVOICE.Rows(ROW).Cells("BankID").Value = CmbBank.SelectedIndex
-
+            Return True
         Catch Ex As Exception
-
+            MsgBox(Ex.Message)
+            Return False
         End Try
     End Function
 
@@ -60,7 +61,7 @@ Partial Public Class FrmBankDeposits
             If ValidationsData() = True Then
                 ' A non-empty DeleteROW means edit mode and holds the selected row index as text.
                 If DeleteROW <> "" Then
-                    EditInvoice(DeleteROW)
+                    If EditInvoice(DeleteROW) = False Then Exit Sub
                 Else
                     Dim r As DataRow = Tb.NewRow()
                     ' An empty detail ID is stored as 0, marking a line that has no saved record
@@ -106,7 +107,7 @@ Partial Public Class FrmBankDeposits
             Call GetCountDoc()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -159,7 +160,9 @@ Partial Public Class FrmBankDeposits
         Dim AddNewOptions As New BasicData.FrmSearchData
         AddNewOptions.Frm = "2"
         AddNewOptions.ShowDialog()
-        CmbAccountNameFrom.SelectedValue = AddNewOptions.NOR
+        If AddNewOptions.NOR <> "0" Then
+            CmbAccountNameFrom.SelectedValue = AddNewOptions.NOR
+        End If
         CmbAccountNameFrom.Focus()
 
     End Sub
