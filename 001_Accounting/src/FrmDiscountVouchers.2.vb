@@ -65,8 +65,8 @@ Partial Public Class FrmDiscountVouchers
         cnNew.Close()
     End Sub
     Sub GetSetting()
+        Dim cnNew As New SqlConnection
         Try
-            Dim cnNew As New SqlConnection
             cnNew.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cnNew
@@ -90,7 +90,7 @@ Partial Public Class FrmDiscountVouchers
             dr.Close()
             cnNew.Close()
         Catch ex As Exception
-
+            cnNew.Close()
         End Try
 
     End Sub
@@ -127,7 +127,7 @@ Partial Public Class FrmDiscountVouchers
         ' The prompt appears only while Save is enabled; any answer other than Yes cancels the
         ' close.
         If BtnSave.Enabled = True Then
-            lMsg = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            lMsg = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If lMsg = vbYes Then
             Else
                 e.Cancel = True
@@ -263,6 +263,7 @@ Partial Public Class FrmDiscountVouchers
 
             End If
             dr.Close()
+            cnNew.Close()
             FillGridAdju()
             ShowAccountData()
             SetThisFormPermissions()
