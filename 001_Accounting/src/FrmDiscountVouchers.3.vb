@@ -262,6 +262,8 @@ Partial Public Class FrmDiscountVouchers
             ChAddTax.Checked = False
             PostGaid(UserLoginID)
         Catch ex As Exception
+            BTNENABLEDTRUE()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Sub
     Sub PostGaid(ByVal UserIDR As String)
@@ -360,6 +362,7 @@ Partial Public Class FrmDiscountVouchers
         CmdTask.Transaction = CmdTransaction
         CmdTask.CommandType = CommandType.StoredProcedure
         Dim RowAffectcted As Integer
+        Dim Committed As Boolean = False
         Try
 
             Dim MoveID As String
@@ -397,6 +400,7 @@ Partial Public Class FrmDiscountVouchers
             ' Commit comes before the balance update, the log entry and the list refresh, so those
             ' calls run outside the transaction and are not rolled back if they fail.
             CmdTransaction.Commit()
+            Committed = True
             Clsmain.UPDATERECORDGAIDDEBITORCREDIT(MoveID)
 
 
@@ -412,9 +416,12 @@ Partial Public Class FrmDiscountVouchers
             BTNLASTRECORD()
             Beep()
         Catch ex As Exception
-            ' Any exception rolls back every delete in this method without a message. The command
-            ' and connection are still closed below.
-            CmdTransaction.Rollback()
+            ' Any exception before the commit rolls back every delete in this method, and the error
+            ' is shown. The command and connection are still closed below.
+            If Not Committed Then
+                CmdTransaction.Rollback()
+            End If
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CmdTask.Dispose()
         Cn.Close()
