@@ -17,7 +17,7 @@ Partial Public Class FrmFxiedAsset
     End Sub
     Sub GetSetting()
         Try
-            Dim Cn As New SqlConnection
+            Using Cn As New SqlConnection
             Cn.ConnectionString = SqlConstring
             Dim Cmd As New SqlCommand
             Cmd.Connection = Cn
@@ -36,7 +36,9 @@ Partial Public Class FrmFxiedAsset
             Cmd.Dispose()
             Dr.Close()
             Cn.Close()
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
