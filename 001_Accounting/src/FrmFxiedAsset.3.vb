@@ -237,7 +237,7 @@ Partial Public Class FrmFxiedAsset
         ' The duplicate-code check applies only when adding.
         If X = False Then
             ' Any count other than "0" blocks saving.
-            If Clsmain.GetCount5("FxiedAssets", "AssetCode", "AssetCode", "BranchID", BranchID) = "0" Then
+            If Clsmain.GetCount5("FxiedAssets", "AssetCode", TxtAssetNo.Text, "BranchID", BranchID) = "0" Then
             Else
                 MessageBox.Show(Clsmain.GetMsg("NoFoundN"), Clsmain.GetMsg("HeaderRepN"))
                 TxtAssetNo.Focus()
@@ -411,9 +411,10 @@ Partial Public Class FrmFxiedAsset
                 BTNLASTRECORD()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
-        ' Also reached after any exception, because the Catch block is empty; the form then stays
-        ' in edit mode with no message.
+        ' Also reached after any exception, which is reported above; the form then stays
+        ' in edit mode.
         CMD.Dispose()
         CN.Close()
     End Sub
