@@ -146,7 +146,7 @@ Partial Public Class FrmFxiedAsset
                             ' The add month counts as a full month. An addition on 2021/05/10 in a
                             ' period ending 2021/12/31 gives 7 + 1 = 8 months.
                             NumerOfM = DateDiff("M", DTSet, NewRow("ToDate")) + 1
-                            DepSub = Val(Val(DataGridView1.Rows(R).Cells("PriceAdded").Value) * Val(RateM) / 100 / 12 * NumerOfM)
+                            DepSub = Val(DepSub) + Val(Val(DataGridView1.Rows(R).Cells("PriceAdded").Value) * Val(RateM) / 100 / 12 * NumerOfM)
 
                             ' DepersaveNew is never reset. It keeps the total of all additions so
                             ' far, because the book value is measured against the original price.
@@ -236,11 +236,11 @@ Partial Public Class FrmFxiedAsset
 
     End Function
     Private Sub FillGridAccount()
+        Dim SqlConn As New SqlConnection
         Try
 
             Dim sqlDA As SqlDataAdapter
             Dim StrRecord As String = ""
-            Dim SqlConn As New SqlConnection
             SqlConn.ConnectionString = SqlConstring
             SqlConn.Open()
             ' The query is used for its column layout: every amount column comes from AccAmount
@@ -258,12 +258,16 @@ Partial Public Class FrmFxiedAsset
             SumDeprationAssetsMain()
             SAVERECORDDEIALS()
         Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            SqlConn.Close()
         End Try
     End Sub
     Public Sub SAVERECORDDEIALS()
         Dim SqlCmd1 As SqlCommand
         Dim SqlConn1 As New SqlConnection
         SqlConn1.ConnectionString = SqlConstring
+        Try
         If SqlConn1.State = ConnectionState.Closed Then
             SqlConn1.Open()
         End If
@@ -317,6 +321,9 @@ Partial Public Class FrmFxiedAsset
             End If
         Catch ex As Exception
 
+        End Try
+        Finally
+            SqlConn1.Close()
         End Try
     End Sub
 End Class
