@@ -125,6 +125,7 @@ Partial Public Class FrmFxiedAsset
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         MySqlCommand.Dispose()
         sqlConn.Close()
@@ -145,7 +146,7 @@ Partial Public Class FrmFxiedAsset
         End If
 
         Dim A As String = Clsmain.MaxAccount("SELECT MoveCode FROM ViewMovementsEntry where FinancialID=" & FinancialID &
-                                                           " and BranchID=" & BranchID & " and DocNo in (Select AssetNo from  FxiedAssetsDetails where AssetID=" & Val(TxtAssetNo.Text) & " and BranchID=" & BranchID & ") And GaneralType=21 ")
+                                                           " and BranchID=" & BranchID & " and DocNo in (Select AssetNo from  FxiedAssetsDetails where AssetID=" & Val(TxtID.Text) & " and BranchID=" & BranchID & ") And GaneralType=21 ")
 
         ' A MaxAccount result other than 0 is treated as an existing posted entry.
         If A <> 0 Then
@@ -213,41 +214,48 @@ Partial Public Class FrmFxiedAsset
         If keyData = Keys.F8 Then
             If BtnDelete.Enabled Then
                 DELETEDRECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F4 Then
             If BtnPrint.Enabled Then
                 BTNPRINTED()
+                Return True
             End If
         End If
 
         If keyData = Keys.F7 Then
             If BtnFind.Enabled Then
                 BTNFINDRECORD()
+                Return True
             End If
         End If
         If keyData = Keys.F2 Then
             If BtnNew.Enabled Then
                 BTNADDRECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F6 Then
             If BtnUndo.Enabled Then
                 BTNUNDORECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F3 Then
             If BtnEdit.Enabled Then
                 BTNUPDATERECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F5 Then
             If BtnSave.Enabled Then
                 BTNSAVEANDUPDATERECORD()
+                Return True
             End If
         End If
 
@@ -255,9 +263,11 @@ Partial Public Class FrmFxiedAsset
         If keyData = Keys.Escape Then
             If BtnExit.Enabled Then
                 Me.Close()
+                Return True
             End If
         End If
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' The same posting and status checks as editing apply, then a Yes/No confirmation, then the
@@ -270,7 +280,7 @@ Partial Public Class FrmFxiedAsset
         End If
 
         Dim A1 As String = Clsmain.MaxAccount("SELECT MoveCode FROM ViewMovementsEntry where FinancialID=" & FinancialID &
-                                                           " and BranchID=" & BranchID & " and DocNo in (Select AssetNo from  FxiedAssetsDetails where AssetID=" & Val(TxtAssetNo.Text) & " and BranchID=" & BranchID & ") And GaneralType=21 ")
+                                                           " and BranchID=" & BranchID & " and DocNo in (Select AssetNo from  FxiedAssetsDetails where AssetID=" & Val(TxtID.Text) & " and BranchID=" & BranchID & ") And GaneralType=21 ")
 
         If A1 <> 0 Then
             MessageBox.Show(Clsmain.GetMsg("NotDeletPost"), Clsmain.GetMsg("HeaderRepN"))
@@ -345,6 +355,7 @@ Partial Public Class FrmFxiedAsset
             MySqlCommand.CommandText = "Select * from FxiedAssets where AssetID =@AssetID"
             MySqlCommand.Parameters.AddWithValue("@AssetID", TxtID.Text)
             Dim Dr As SqlClient.SqlDataReader = MySqlCommand.ExecuteReader
+            Try
 
             If Dr.Read Then
                 LblID.Text = Dr("AssetID").ToString
@@ -375,8 +386,10 @@ Partial Public Class FrmFxiedAsset
                 PostGaid(Dr("UserID").ToString)
             End If
             FillDateDetails()
-            Dr.Close()
-            sqlConn.Close()
+            Finally
+                Dr.Close()
+                sqlConn.Close()
+            End Try
 
         Catch ex As Exception
         End Try
@@ -452,7 +465,7 @@ Partial Public Class FrmFxiedAsset
 
             End If
         Catch ex As Exception
-
+            BtnPrint.Enabled = True
         End Try
     End Function
 
