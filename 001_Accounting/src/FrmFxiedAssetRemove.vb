@@ -131,6 +131,8 @@ Public Class FrmFxiedAssetRemove
         Comm.Connection = SqlConnectionclass
         Comm.CommandType = CommandType.Text
         Dim count As Integer
+        Dim Tran As SqlClient.SqlTransaction = SqlConnectionclass.BeginTransaction()
+        Comm.Transaction = Tran
         Try
             Comm.CommandText = "Update FxiedAssets set  AccCashID=@AccCashID,AccProfitID=@AccProfitID,AmountRemove=@AmountRemove,AssetStats=@AssetStats,DateRemove=@DateRemove,NotesRemove=@NotesRemove,DateRemoveHi=@DateRemoveHi where AssetID=@AssetID and BranchID=@BranchID"
             Comm.Parameters.Add("@AssetID", SqlDbType.Int).Direction = ParameterDirection.Input
@@ -182,6 +184,7 @@ Public Class FrmFxiedAssetRemove
             Comm.Parameters.Add("@AssetID", SqlDbType.Int).Value = TxtID.Text
             Comm.Parameters.Add("@DateRemove", SqlDbType.NVarChar, 50).Value = DTRemove.Text
             count = Comm.ExecuteNonQuery
+            Tran.Commit()
 
             Clsmain.SaveAllTransfer("استبعاد أصل ثابت", 87, 1, TxtAssetNo.Text, BranchID)
             ' 22 is the general type used by every journal lookup on this form; keep them all the
@@ -199,6 +202,8 @@ Public Class FrmFxiedAssetRemove
             Call PostGaid(UserLoginID)
             Call CloseForm()
         Catch ex As Exception
+            If Tran.Connection IsNot Nothing Then Tran.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Comm.Dispose()
         SqlConnectionclass.Close()
@@ -222,12 +227,13 @@ Public Class FrmFxiedAssetRemove
     End Sub
     ''' <summary>
     ''' Shortcuts respect each button's Enabled state, so the archive and posted locks also block
-    ''' F5, F8 and Escape. The function returns False, so keys keep their normal processing.
+    ''' F5, F8 and Escape. A key acted on here goes no further; others keep their normal processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If (keyData = Keys.F8) Then
             If BtnDelete.Enabled = True Then
                 Call DELETEDRECORD()
+                Return True
 
             Else
 
@@ -236,6 +242,7 @@ Public Class FrmFxiedAssetRemove
         If (keyData = Keys.F5) Then
             If BtnSave.Enabled = True Then
                 Call BTNSAVEANDUPDATERECORD()
+                Return True
 
             Else
 
@@ -245,11 +252,13 @@ Public Class FrmFxiedAssetRemove
         If (keyData = Keys.Escape) Then
             If BtnExit.Enabled = True Then
                 Call CloseForm()
+                Return True
 
             Else
 
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub CloseForm()
         g.GetValType("NS")
@@ -272,7 +281,7 @@ Public Class FrmFxiedAssetRemove
             Dim count As Integer
             Dim MoveStore As String
             Try
-                Comm.CommandText = "Update FxiedAssets set  AccCashID=@AccCashID,AccProfitID=@AccProfitID,AmountRemove=@AmountRemove,AssetStats=@AssetStats,DateRemove=@DateRemove,NotesRemove=@NotesRemove where AssetID=@AssetID and BranchID=@BranchID"
+                Comm.CommandText = "Update FxiedAssets set  AccCashID=@AccCashID,AccProfitID=@AccProfitID,AmountRemove=@AmountRemove,AssetStats=@AssetStats,DateRemove=@DateRemove,NotesRemove=@NotesRemove,DateRemoveHi=@DateRemoveHi where AssetID=@AssetID and BranchID=@BranchID"
                 Comm.Parameters.Add("@AssetID", SqlDbType.Int).Direction = ParameterDirection.Input
                 Comm.Parameters.Add("@BranchID", SqlDbType.Int).Direction = ParameterDirection.Input
                 Comm.Parameters.Add("@AmountRemove", SqlDbType.Float).Direction = ParameterDirection.Input
@@ -281,6 +290,7 @@ Public Class FrmFxiedAssetRemove
                 Comm.Parameters.Add("@AccCashID", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
                 Comm.Parameters.Add("@AccProfitID", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
                 Comm.Parameters.Add("@AssetStats", SqlDbType.Int).Direction = ParameterDirection.Input
+                Comm.Parameters.Add("@DateRemoveHi", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
                 Comm.Parameters(0).Value = TxtID.Text
                 Comm.Parameters(1).Value = BranchID
                 ' Reverses the disposal fields: amounts, accounts and status go to 0, and the date
@@ -291,6 +301,7 @@ Public Class FrmFxiedAssetRemove
                 Comm.Parameters(5).Value = 0
                 Comm.Parameters(6).Value = 0
                 Comm.Parameters(7).Value = 0
+                Comm.Parameters(8).Value = ""
                 count = Comm.ExecuteNonQuery
                 Comm.Parameters.Clear()
                 ' Restores all detail rows to the same reset state the save starts from.
@@ -333,6 +344,7 @@ Public Class FrmFxiedAssetRemove
                 ' whichever statement ran last.
                 If count > 0 Then ShowAsstes(TxtID.Text)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
             Comm.Dispose()
             SqlConnectionclass.Close()
@@ -382,8 +394,8 @@ Public Class FrmFxiedAssetRemove
         End If
     End Sub
     Function ShowAsstes(ByVal ValueID As String)
+        Dim ConnectionClass As New SqlConnection
         Try
-            Dim ConnectionClass As New SqlConnection
             ConnectionClass.ConnectionString = SqlConstring
             Dim CommandClass As New SqlCommand
             CommandClass.Connection = ConnectionClass
@@ -426,15 +438,15 @@ Public Class FrmFxiedAssetRemove
                 TxtPrice.Text = Math.Round(Val(TxtPrice.Text) + Val(GetScalarText("select Sum(PriceAdded) as D from FxiedAssetsAdded where AssetID=@AssetID and BranchID=@BranchID",
                     New SqlParameter("@AssetID", SqlDbType.Int) With {.Value = ValueID},
                     New SqlParameter("@BranchID", SqlDbType.Int) With {.Value = BranchID})), 2)
-                ' Setting this text fires the recalculation at 858, so it must follow the price
-                ' line above. If the text does not change, no recalculation happens.
-                TxtAmountPeriod.Text = Val(GetPeriodDepreciation())
                 ' Credit minus debit on the asset's depreciation account (AccDeID) for the current
                 ' financial year, so a credit balance reads as a positive opening depreciation.
                 TxtAmountOpen.Text = Val(GetScalarText("select Sum(StartCredit-StartDebit) as D from AccountBalance where AccID=(Select AccDeID from FxiedAssets where AssetCode=@AssetCode and BranchID=@BranchID) and BranchID=@BranchID and FinancialID=@FinancialID",
                     New SqlParameter("@AssetCode", SqlDbType.NVarChar, 50) With {.Value = TxtAssetNo.Text},
                     New SqlParameter("@BranchID", SqlDbType.Int) With {.Value = BranchID},
                     New SqlParameter("@FinancialID", SqlDbType.Int) With {.Value = FinancialID}))
+                ' Setting this text fires the recalculation at 858, so it must follow the price
+                ' and opening lines above. If the text does not change, no recalculation happens.
+                TxtAmountPeriod.Text = Val(GetPeriodDepreciation())
             Else
 
                 BtnBrowseGaid.Visible = False
@@ -447,6 +459,7 @@ Public Class FrmFxiedAssetRemove
             ConnectionClass.Close()
             Exit Function
         Catch ex As Exception
+            ConnectionClass.Close()
         End Try
     End Function
     Private Sub TxtCustomerNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtAssetNo.KeyPress, TxtPrice.KeyPress
