@@ -18,10 +18,10 @@ Public Class FrmMainAccount
     End Sub
 
     Private Sub LoadDisplayMainAccount()
+        Dim ConMain As New SqlConnection
         Try
 
             Dim dsMain As New DataSet
-            Dim ConMain As New SqlConnection
             ConMain.ConnectionString = SqlConstring
             If ConMain.State = ConnectionState.Closed Then
                 ConMain.Open()
@@ -47,14 +47,17 @@ Public Class FrmMainAccount
             ConMain.Close()
             BTNENABLEDTRUE()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            BTNENABLEDTRUE()
+        Finally
+            ConMain.Dispose()
         End Try
     End Sub
 
     Private Sub LoadDisplayMainAccountExpress()
+        Dim ConMain As New SqlConnection
         Try
             Dim dsMain As New DataSet
-            Dim ConMain As New SqlConnection
             ConMain.ConnectionString = SqlConstring
             If ConMain.State = ConnectionState.Closed Then
                 ConMain.Open()
@@ -70,6 +73,8 @@ Public Class FrmMainAccount
             ' reload.
             FillData1()
         Catch ex As Exception
+        Finally
+            ConMain.Dispose()
         End Try
     End Sub
 
@@ -106,6 +111,7 @@ Public Class FrmMainAccount
             If e.ColumnIndex = DataGridView1.Columns.Item("AddAcc").Index.ToString Then
                 ' The row with AccountValue 20 opens the purchase-expense list instead of the tree
                 ' picker.
+                If DataGridView1.CurrentRow.IsNewRow Then Exit Sub
                 If DataGridView1.CurrentRow.Cells("AccountValue").Value = 20 Then
                     DataGridView2.Visible = True
                     LoadDisplayMainAccountExpress()
@@ -231,7 +237,7 @@ Public Class FrmMainAccount
                 xR = 0
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         cmdMain.Dispose()
         ConMain.Close()
@@ -382,9 +388,9 @@ Public Class FrmMainAccount
             Try
                 For Each row As DataGridViewRow In DataGridView2.Rows
                     If Not row.IsNewRow Then
-                        ' The ID is taken from the combo only when it is empty, so an ID already
-                        ' set is never overwritten.
-                        If row.Cells("AccountID1").Value.ToString = "" Then
+                        ' The ID is taken from the combo only for the row whose combo changed, so
+                        ' other rows' IDs are never overwritten.
+                        If row.Index = e.RowIndex AndAlso e.ColumnIndex = DataGridView2.Columns.Item("CmbAccountName1").Index Then
                             row.Cells("AccountID1").Value = row.Cells("CmbAccountName1").Value
                         Else
                         End If
