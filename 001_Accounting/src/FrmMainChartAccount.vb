@@ -124,6 +124,9 @@ Public Class FrmMainChartAccount
                     Tb.Tables("ViewChartOfAccount").Rows(I).Item("Credit") = DBNull.Value
                     Tb.Tables("ViewChartOfAccount").Rows(I).Item("Balance") = DBNull.Value
                     Tb.Tables("ViewChartOfAccount").Rows(I).Item("StartDebit") = DBNull.Value
+                    Tb.Tables("ViewChartOfAccount").Rows(I).Item("StartCredit") = DBNull.Value
+                    Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceDebit") = DBNull.Value
+                    Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceCredit") = DBNull.Value
                 End If
             Next
             DGVINVOICE.DataSource = Tb.Tables("ViewChartOfAccount")
@@ -134,7 +137,7 @@ Public Class FrmMainChartAccount
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         Clsmain.DBOperation()
         FormPleaas.Close()
