@@ -69,8 +69,8 @@ Partial Public Class FrmMovementsEntry
     End Sub
 
     Sub GetSetting()
+        Dim Mastercn As New SqlConnection
         Try
-            Dim Mastercn As New SqlConnection
             Mastercn.ConnectionString = SqlConstring
             Dim MasterCmd As New SqlCommand
             MasterCmd.Connection = Mastercn
@@ -101,6 +101,8 @@ Partial Public Class FrmMovementsEntry
             dr.Close()
             Mastercn.Close()
         Catch ex As Exception
+        Finally
+            Mastercn.Close()
         End Try
     End Sub
 
@@ -172,6 +174,10 @@ Partial Public Class FrmMovementsEntry
         SetThisFormPermissions()
         ArchiveFiles()
         PostDone()
+        If ChPost.Checked = True Then
+            BtnEdit.Enabled = False
+            BtnDelete.Enabled = False
+        End If
         Dim row As DataGridViewRow
         For Each row In Me.DGVINVOICE.Rows
             If Not row.IsNewRow = True Then
@@ -188,8 +194,8 @@ Partial Public Class FrmMovementsEntry
         DocNoR = DocNo
     End Function
     Private Sub LoadDispayInvoices()
+        Dim Mastercn As New SqlConnection
         Try
-            Dim Mastercn As New SqlConnection
             Mastercn.ConnectionString = SqlConstring
             Dim MasterCmd As New SqlCommand
             MasterCmd.Connection = Mastercn
@@ -228,6 +234,8 @@ Partial Public Class FrmMovementsEntry
             dr.Close()
             Mastercn.Close()
         Catch ex As Exception
+        Finally
+            Mastercn.Close()
         End Try
     End Sub
     Public Sub GetInvoiceShow()
@@ -412,55 +420,66 @@ Partial Public Class FrmMovementsEntry
         If keyData = Keys.F8 Then
             If BtnDelete.Enabled = True Then
                 DELETERECORDmESSGE()
+                Return True
             End If
         End If
         If keyData = Keys.F12 Then
             If BtnPost.Enabled = True Then
                 UpdateDoneGaid()
+                Return True
             End If
         End If
         If keyData = Keys.F2 Then
             If BtnNew.Enabled = True Then
                 NEWRECORD()
+                Return True
             End If
         End If
         If keyData = Keys.F6 Then
             If BtnUndo.Enabled = True Then
                 BTNUNDORECORD()
+                Return True
             End If
         End If
         If keyData = Keys.F7 Then
             If BtnFind.Enabled = True Then
                 BTNFINDRECORD()
+                Return True
             End If
         End If
         If keyData = Keys.F3 Then
             If BtnEdit.Enabled = True Then
                 BTNEDITRECORD()
+                Return True
             End If
         End If
         If keyData = Keys.F4 Then
             If BtnPrint.Enabled = True Then
                 BTNPRINTED()
+                Return True
             End If
         End If
 
         If keyData = Keys.F5 Then
             If BtnSave.Enabled = True Then
                 BTNSAVEANDUPDATERECORD()
+                Return True
             End If
         End If
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             End If
         End If
         If keyData = Keys.F11 Then
             If BtnArchive.Enabled = True Then
                 BTNARCHIVERECORED()
+                Return True
             End If
         End If
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     ''' <summary>
