@@ -213,7 +213,8 @@ Partial Public Class FrmMovementsEntry
                 BTNLASTRECORD()
                 Beep()
             Catch ex As Exception
-                Trans.Rollback()
+                If Trans.Connection IsNot Nothing Then Trans.Rollback()
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
         End With
         cmd.Dispose()
@@ -319,6 +320,9 @@ Err:
                         If TxtEntryNo.ReadOnly Then
                             GoTo err
                         Else
+                            Trans.Rollback()
+                            cmd.Dispose()
+                            Con.Close()
                             Exit Sub
                         End If
                     End If
@@ -386,7 +390,8 @@ Err:
                 End If
 
             Catch ex As Exception
-                Trans.Rollback()
+                If Trans.Connection IsNot Nothing Then Trans.Rollback()
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
         End With
         cmd.Dispose()
