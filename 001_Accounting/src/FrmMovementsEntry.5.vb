@@ -52,6 +52,7 @@ Partial Public Class FrmMovementsEntry
         Exit Function
       End If
     Catch ex As Exception
+      ValidationsData = False
     End Try
   End Function
   ''' <summary>
@@ -311,7 +312,7 @@ Partial Public Class FrmMovementsEntry
     Dim SearchData As New BasicData.FrmSearchData
     SearchData.Frm = "2"
     SearchData.ShowDialog()
-    CmbAccountName.SelectedValue = SearchData.NOR
+    If SearchData.NOR <> "0" Then CmbAccountName.SelectedValue = SearchData.NOR
     CmbAccountName.Focus()
   End Sub
   Private Sub TxtDocNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtDocNo.KeyUp
