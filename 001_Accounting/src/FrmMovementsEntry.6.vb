@@ -269,9 +269,10 @@ Partial Public Class FrmMovementsEntry
 
             Beep()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        ' The Catch swallows every error, so these lines run whether or not a statement inside the
-        ' Try failed.
+        ' The Catch reports every error without rethrowing, so these lines run whether or not a
+        ' statement inside the Try failed.
         cmd.Dispose()
         con.Close()
     End Sub
