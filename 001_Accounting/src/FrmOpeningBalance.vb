@@ -119,8 +119,8 @@ Public Class FrmOpeningBalance
     Private Sub BTNENABLEDTRUE()
         BtnSave.Enabled = False
         BtnEdit.Enabled = True
-        BtnPrint.Enabled = True
-        BtnMantOpen.Enabled = True
+        BtnPrint.Enabled = ClsPer.HasPermission(PermissionString, 261)
+        BtnMantOpen.Enabled = (Clsmain.GetEnter4("UsersData", "TypeUser", "UserID", UserLoginID) = 0)
         DGVINVOICE.Columns("StartDebit").ReadOnly = True
         DGVINVOICE.Columns("StartCredit").ReadOnly = True
         For i As Integer = 0 To DGVINVOICE.Rows.Count - 1
@@ -239,12 +239,12 @@ Public Class FrmOpeningBalance
 
         Try
             If CmbTypeRport.SelectedIndex = 2 Then
-                SumTot = Math.Round(Val(Tb.Tables("ViewChartOfAccount").Compute("Sum(" & T & ")", "MainOrSub=1").ToString), 2)
+                SumTot = Math.Round(Val(Tb.Tables("ViewChartOfAccount").Compute("Sum(" & T & ")", "MainOrSub=1").ToString), 3)
             ElseIf CmbAccountName.SelectedValue = "0" Then
-                SumTot = Math.Round(Val(Tb.Tables("ViewChartOfAccount").Compute("Sum(" & T & ")", "LevelAccount=1").ToString), 2)
+                SumTot = Math.Round(Val(Tb.Tables("ViewChartOfAccount").Compute("Sum(" & T & ")", "LevelAccount=1").ToString), 3)
 
             Else
-                SumTot = Math.Round(Val(Tb.Tables("ViewChartOfAccount").Compute("Sum(" & T & ")", "AccID='" & CmbAccountName.SelectedValue & "'").ToString), 2)
+                SumTot = Math.Round(Val(Tb.Tables("ViewChartOfAccount").Compute("Sum(" & T & ")", "AccID='" & CmbAccountName.SelectedValue & "'").ToString), 3)
             End If
 
 
@@ -406,17 +406,23 @@ Public Class FrmOpeningBalance
         Call UPDATARECORDBALANCECARDACCOUNT()
     End Sub
     Private Sub UPDATARECORDBALANCECARDACCOUNT()
+        Dim Failed As Boolean = False
         For Each row As DataGridViewRow In DGVINVOICE.Rows
             If Not row.IsNewRow Then
 
                 If row.Cells("E").Value.ToString = "1" Then
-                    UpdateBalance(Math.Round(Val(row.Cells("StartDebit").Value.ToString()), 3), Math.Round(Val(row.Cells("StartCredit").Value.ToString()), 3), row.Cells("AccID").Value.ToString(), row.Cells("BranchIDR").Value.ToString())
+                    If Not UpdateBalance(Math.Round(Val(row.Cells("StartDebit").Value.ToString()), 3), Math.Round(Val(row.Cells("StartCredit").Value.ToString()), 3), row.Cells("AccID").Value.ToString(), row.Cells("BranchIDR").Value.ToString()) Then
+                        Failed = True
+                    End If
                     Clsmain.SaveAllTransfer("تعديل الرصيد الافتتاحي للحسابات", 54, 1, row.Cells("AccID").Value.ToString(), CmbBranchName.SelectedValue)
                 End If
             End If
 
         Next
 
+        If Failed Then
+            Exit Sub
+        End If
         BTNENABLEDTRUE()
         Beep()
         FillGridSearch()
@@ -435,6 +441,7 @@ Public Class FrmOpeningBalance
         Dim AccChil As String
         AccChil = AccID
         Dim RowEffected As Integer = 0
+        Dim Saved As Boolean = True
 
         Do While RowEffected = 0
             Dim command As SqlClient.SqlCommand
@@ -479,13 +486,14 @@ Public Class FrmOpeningBalance
                         command.Parameters.AddWithValue("@MainNo", MainNo)
                         ResultAfect = command.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        Saved = False
+                        MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
                     End Try
                 End If
 
                 If ResultAfect > 0 Then
                     AccChil = MainNo
-                    If AccChil = 0 Then
+                    If Val(AccChil) = 0 Then
                         RowEffected = 1
                     Else
                         RowEffected = 0
@@ -495,11 +503,14 @@ Public Class FrmOpeningBalance
                     RowEffected = 1
                 End If
             Catch ex As Exception
-
+                Saved = False
+                RowEffected = 1
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
             command.Dispose()
             connection.Close()
         Loop
+        Return Saved
     End Function
     Private Sub DGVINVOICE_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DGVINVOICE.CellFormatting
 
@@ -721,7 +732,7 @@ Public Class FrmOpeningBalance
                 End If
 
             Catch ex As Exception
-
+                RowEffected = 1
             End Try
             command.Dispose()
             connection.Close()
