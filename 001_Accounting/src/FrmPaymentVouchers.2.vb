@@ -41,6 +41,7 @@ Partial Public Class FrmPaymentVouchers
             ConSetting.Open()
             CmdSetting.CommandText = "SELECT * FROM  SettingSystem"
             Dim RdrSetting As SqlDataReader = CmdSetting.ExecuteReader
+            Try
             ' Only the first SettingSystem row is read. If the table is empty, the shared settings
             ' keep their earlier values.
             If RdrSetting.Read Then
@@ -50,10 +51,13 @@ Partial Public Class FrmPaymentVouchers
                 PerAm = Val(RdrSetting("PerSalesTax"))
                 ChangeUserNo = RdrSetting("ChangeUserDoc")
             End If
+            Finally
             CmdSetting.Dispose()
             RdrSetting.Close()
             ConSetting.Close()
+            End Try
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -70,13 +74,13 @@ Partial Public Class FrmPaymentVouchers
         ' matches neither branch, the currency globals stay unchanged.
         If RdrCurr.Read Then
             If currentLanguage = "ar-Sa" Then
-                CurrName = RdrCurr("CurrencyName")
-                PartCurr = RdrCurr("CurrencyPart")
-                CurrCode = RdrCurr("CurrencyCode")
+                CurrName = RdrCurr("CurrencyName").ToString
+                PartCurr = RdrCurr("CurrencyPart").ToString
+                CurrCode = RdrCurr("CurrencyCode").ToString
             ElseIf currentLanguage = "en-Us" Then
-                CurrName = RdrCurr("CurrencyNameEng")
-                PartCurr = RdrCurr("CurrencyPartEng")
-                CurrCode = RdrCurr("CurrencyCodeEng")
+                CurrName = RdrCurr("CurrencyNameEng").ToString
+                PartCurr = RdrCurr("CurrencyPartEng").ToString
+                CurrCode = RdrCurr("CurrencyCodeEng").ToString
 
             End If
         End If
@@ -133,7 +137,7 @@ Partial Public Class FrmPaymentVouchers
         ' form closes without asking.
         If BtnSave.Enabled Then
             Dim Msgr As String
-            Msgr = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Msgr = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Msgr = vbYes Then
 
             Else
