@@ -88,6 +88,7 @@ Partial Public Class FrmPaymentVouchers
 
     Private Sub LoadDispayInvoices()
 
+        Dim cnn As SqlConnection = Nothing
         Try
 
 
@@ -95,7 +96,6 @@ Partial Public Class FrmPaymentVouchers
             Dim str As String = ""
 
 
-            Dim cnn As SqlConnection
             Dim cmd As SqlCommand
             Dim RowCount As Short
             Dim sdr As SqlDataReader
@@ -163,8 +163,15 @@ Partial Public Class FrmPaymentVouchers
 
 
         Catch ex As Exception
+            CLEARDATA()
+            BtnEdit.Enabled = False
+            BtnDelete.Enabled = False
+            BtnPrint.Enabled = False
 
-
+        Finally
+            If cnn IsNot Nothing Then
+                cnn.Dispose()
+            End If
         End Try
 
 
@@ -836,7 +843,10 @@ Partial Public Class FrmPaymentVouchers
 
 
         Catch ex As Exception
-            tran1.Rollback()
+            If tran1.Connection IsNot Nothing Then
+                tran1.Rollback()
+            End If
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
 
         End Try
 
