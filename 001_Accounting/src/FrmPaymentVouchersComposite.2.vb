@@ -132,7 +132,7 @@ Partial Public Class FrmPaymentVouchersComposite
         Dim Massegdialog As String
         ' Confirmation is asked only while BtnSave is enabled; answering No cancels the close.
         If BtnSave.Enabled = True Then
-            Massegdialog = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Massegdialog = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Massegdialog = vbYes Then
             Else
                 e.Cancel = True
@@ -232,6 +232,8 @@ Partial Public Class FrmPaymentVouchersComposite
                 GetBalanceAcc()
             End If
             DR.Close()
+            cmd.Dispose()
+            cn.Close()
             ' The detail grid is loaded even when no header row matched, using whatever TxtID
             ' holds.
             FillGridAdju()
