@@ -13,6 +13,7 @@ Partial Public Class FrmPaymentVouchersComposite
         If keyData = Keys.F8 Then
             If BtnDelete.Enabled = True Then
                 DELETERECORDmESSGE()
+                Return True
             End If
         End If
 
@@ -20,50 +21,59 @@ Partial Public Class FrmPaymentVouchersComposite
             If BtnNew.Enabled = True Then
 
                 NEWRECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F6 Then
             If BtnUndo.Enabled = True Then
                 BTNUNDORECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F7 Then
             If BtnFind.Enabled = True Then
                 BTNFINDRECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F3 Then
             If BtnEdit.Enabled = True Then
                 BTNEDITRECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.F4 Then
             If BtnPrint.Enabled = True Then
                 BTNPRINTED()
+                Return True
             End If
         End If
 
         If keyData = Keys.F5 Then
             If BtnSave.Enabled = True Then
                 BTNSAVEANDUPDATERECORD()
+                Return True
             End If
         End If
 
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             End If
         End If
 
         If keyData = Keys.F11 Then
             If BtnArchive.Enabled = True Then
                 BTNARCHIVERECORED()
+                Return True
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' Browse mode. SetThisFormPermissions runs after the buttons are enabled so it can turn them
@@ -294,7 +304,7 @@ Partial Public Class FrmPaymentVouchersComposite
             CmbAccountNameTo.SelectedValue = Clsmain.MaxAccount("Select ToP 1 MAccID from MainData where MFrmValue=0 and MBranchID=" & BranchID & "")
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -407,6 +417,8 @@ Partial Public Class FrmPaymentVouchersComposite
         CmDel.Connection = CnDel
 
         Dim TrDelet As SqlTransaction
+        Dim Committed As Boolean = False
+        Try
         TrDelet = CnDel.BeginTransaction
         CmDel.Transaction = TrDelet
         CmDel.CommandType = CommandType.StoredProcedure
@@ -454,6 +466,7 @@ Partial Public Class FrmPaymentVouchersComposite
             ' audit log, the list reload and the move to the last record act on data that is
             ' already committed.
             TrDelet.Commit()
+            Committed = True
 
             Clsmain.UPDATERECORDGAIDDEBITORCREDIT(MoveID)
 
@@ -464,11 +477,14 @@ Partial Public Class FrmPaymentVouchersComposite
 
             Beep()
         Catch ex As Exception
-            TrDelet.Rollback()
+            If Not Committed Then TrDelet.Rollback()
+            MessageBox.Show(ex.Message)
         End Try
 
+        Finally
         CmDel.Dispose()
         CnDel.Close()
+        End Try
 
     End Sub
 
