@@ -60,7 +60,7 @@ Partial Public Class FrmPaymentVouchersComposite
             LblCountNo.Text = DGVINVOICE.Rows.Count
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub ClearText()
@@ -113,7 +113,9 @@ Partial Public Class FrmPaymentVouchersComposite
         Dim y As New FrmSearchData
         y.Frm = "2"
         y.ShowDialog()
-        CmbAccountNameFrom.SelectedValue = y.NOR
+        If y.NOR <> "0" Then
+            CmbAccountNameFrom.SelectedValue = y.NOR
+        End If
         CmbAccountNameFrom.Focus()
     End Sub
 
