@@ -36,7 +36,7 @@ Public Class FrmPostDocumnets
     ''' </summary>
     Sub GetSetting()
         Try
-            Dim con As New SqlClient.SqlConnection
+            Using con As New SqlClient.SqlConnection
             con.ConnectionString = SqlConstring
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = con
@@ -55,6 +55,7 @@ Public Class FrmPostDocumnets
             cmd.Dispose()
             reader.Close()
             con.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -75,6 +76,7 @@ Public Class FrmPostDocumnets
     ''' block.
     ''' </summary>
     Private Sub FillGridSearch()
+        If backgroundWorker1.IsBusy Then Exit Sub
         Dim frmPleaseWait As New Classes.FrmPleaseWait
         frmPleaseWait.Show()
         ' Lets the wait form paint before the query blocks the UI thread.
@@ -98,7 +100,7 @@ Public Class FrmPostDocumnets
             Else
                 Selectedfrm = CmbDocmnetType.SelectedValue
             End If
-            Dim con As New SqlConnection
+            Using con As New SqlConnection
             Dim cmd = New SqlClient.SqlCommand
             con.ConnectionString = SqlConstring
             If con.State = ConnectionState.Closed Then con.Open()
@@ -134,6 +136,7 @@ Public Class FrmPostDocumnets
             DGVINVOICE.DataSource = (Tb.Tables("View_PostDocment"))
             cmd.Dispose()
             con.Close()
+            End Using
             If DGVINVOICE.Rows.Count > 0 Then
                 BtnPost.Enabled = True
             Else
@@ -142,7 +145,7 @@ Public Class FrmPostDocumnets
             ' The status filter sets the final state of these buttons. Posting and select all/none
             ' are only offered for the @TypePost 0 list.
             If CmbType.SelectedIndex = 2 Then
-                BtnPost.Enabled = True
+                BtnPost.Enabled = (New Classes.ClsPermissions).HasPermission(PermissionString, 220)
                 BtnSelectAll.Enabled = True
                 BtnUnselected.Enabled = True
             Else
@@ -159,6 +162,7 @@ Public Class FrmPostDocumnets
             End If
             MoveRow()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Clsmain.DBOperation()
         frmPleaseWait.Close()
@@ -260,8 +264,8 @@ Public Class FrmPostDocumnets
 
     ''' <summary>
     ''' Enter is turned into Tab so the filter fields can be walked with Enter. F5 and F4 only act
-    ''' when their buttons are enabled. Nothing is returned, so the function yields False and every
-    ''' key still goes through normal processing.
+    ''' when their buttons are enabled. The base processing follows, so every key still goes through
+    ''' normal processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.Enter Then SendKeys.Send("{TAB}")
@@ -278,6 +282,7 @@ Public Class FrmPostDocumnets
         If keyData = Keys.Escape Then
             Me.Close()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     ''' <summary>
@@ -632,8 +637,8 @@ Public Class FrmPostDocumnets
             rptduto.SetvaluesForReport(sqlsstr, dsl, rptFileName, "ViewAllVouchers_VouchersDetails")
             Dim rptV As New Reports.FrmMainReport
             If currentLanguage = "ar-Sa" Then
-                ' Both language branches pass the same English amount text.
-                rptV.GetValue3(16, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), "0")
+                ' Each language branch passes the amount text in its own language.
+                rptV.GetValue3(16, Clsmain.tafketArb(Val(DocNet), CurrName, PartCurr), "0")
             ElseIf currentLanguage = "en-Us" Then
                 rptV.GetValue3(16, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), "0")
             End If
@@ -666,7 +671,7 @@ Public Class FrmPostDocumnets
             rptduto.SetvaluesForReport(sqlsstr, dsl, rptFileName, "ViewAllVouchers_VouchersDetails")
             Dim rptV As New Reports.FrmMainReport
             If currentLanguage = "ar-Sa" Then
-                rptV.GetValue3(16, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), "0")
+                rptV.GetValue3(16, Clsmain.tafketArb(Val(DocNet), CurrName, PartCurr), "0")
             ElseIf currentLanguage = "en-Us" Then
                 rptV.GetValue3(16, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), "0")
             End If
@@ -690,7 +695,7 @@ Public Class FrmPostDocumnets
             rptduto.SetvaluesForReport(sqlsstr, dsl, rptFileName, "ViewAllVouchers_VouchersDetails")
             Dim rptV As New Reports.FrmMainReport
             If currentLanguage = "ar-Sa" Then
-                rptV.GetValue3(16, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), "0")
+                rptV.GetValue3(16, Clsmain.tafketArb(Val(DocNet), CurrName, PartCurr), "0")
             ElseIf currentLanguage = "en-Us" Then
                 rptV.GetValue3(16, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), "0")
             End If
@@ -714,7 +719,7 @@ Public Class FrmPostDocumnets
             rptduto.SetvaluesForReport(sqlsstr, dsl, rptFileName, "ViewAllVouchers_VouchersDetails")
             Dim rptV As New Reports.FrmMainReport
             If currentLanguage = "ar-Sa" Then
-                rptV.GetValue(13, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr))
+                rptV.GetValue(13, Clsmain.tafketArb(Val(DocNet), CurrName, PartCurr))
             ElseIf currentLanguage = "en-Us" Then
                 rptV.GetValue(13, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr))
             End If
@@ -1119,8 +1124,8 @@ Public Class FrmPostDocumnets
             rptduto.SetvaluesForReport(sqlsstr, dsl, rptFileName, "ViewAllInvoice_InvoiceDetails")
             Dim rptV As New Reports.FrmMainReport
             If currentLanguage = "ar-Sa" Then
-                ' Both language branches pass the English amount text.
-                rptV.GetValueHi(14, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), True)
+                ' Each language branch passes the amount text in its own language.
+                rptV.GetValueHi(14, Clsmain.tafketArb(Val(DocNet), CurrName, PartCurr), True)
             ElseIf currentLanguage = "en-Us" Then
                 rptV.GetValueHi(14, Clsmain.tafketEng(Val(DocNet), CurrName, PartCurr), True)
             End If
