@@ -43,7 +43,7 @@ Partial Public Class FrmPromissoryVouchers
 
 
 
-            Dim connMain As New SqlClient.SqlConnection
+            Using connMain As New SqlClient.SqlConnection
 
             connMain.ConnectionString = SqlConstring
             CMD1 = New SqlClient.SqlCommand
@@ -51,7 +51,7 @@ Partial Public Class FrmPromissoryVouchers
             connMain.Open()
             CMD1.CommandText = "SELECT * FROM  SettingSystem"
 
-            Dim RECCMD As SqlClient.SqlDataReader = CMD1.ExecuteReader
+            Using RECCMD As SqlClient.SqlDataReader = CMD1.ExecuteReader
             If RECCMD.Read Then
 
 
@@ -65,8 +65,10 @@ Partial Public Class FrmPromissoryVouchers
             End If
             CMD1.Dispose()
             RECCMD.Close()
+            End Using
 
             connMain.Close()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -80,13 +82,13 @@ Partial Public Class FrmPromissoryVouchers
     Sub GetCyrrency()
         Dim CMD1 As SqlClient.SqlCommand
 
-        Dim connMain As New SqlClient.SqlConnection
+        Using connMain As New SqlClient.SqlConnection
         connMain.ConnectionString = SqlConstring
         CMD1 = New SqlClient.SqlCommand
         CMD1.Connection = connMain
         connMain.Open()
         CMD1.CommandText = "SELECT * FROM  Currency where LocalOrForiegn=0"
-        Dim RECCMD As SqlClient.SqlDataReader = CMD1.ExecuteReader
+        Using RECCMD As SqlClient.SqlDataReader = CMD1.ExecuteReader
         If RECCMD.Read Then
 
             ' Any language other than these two exact strings leaves the currency globals
@@ -107,7 +109,9 @@ Partial Public Class FrmPromissoryVouchers
 
         CMD1.Dispose()
         RECCMD.Close()
+        End Using
         connMain.Close()
+        End Using
 
     End Sub
     Sub BGCOLOR()
@@ -236,6 +240,7 @@ Partial Public Class FrmPromissoryVouchers
             Dim MyCommand As SqlCommand
             Dim MyDataReader As SqlDataReader
             MyConnection = New SqlConnection
+            Using MyConnection
             MyConnection.ConnectionString = SqlConstring
             MyConnection.Open()
             MyCommand = New SqlCommand
@@ -268,6 +273,7 @@ Partial Public Class FrmPromissoryVouchers
                 PostGaid(MyDataReader("UserID").ToString)
             End If
             MyDataReader.Close()
+            End Using
 
             FillGridAdju()
             ' The grid must be bound first; FillData copies each ToAccID into the AccountName
@@ -284,6 +290,7 @@ Partial Public Class FrmPromissoryVouchers
             CountInstallPayment()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Sub
     Function FromAccountBalance()
@@ -309,10 +316,9 @@ Partial Public Class FrmPromissoryVouchers
             AD.Fill(TB)
             DGVINVOICE.DataSource = TB
             ' With no detail rows, TB.Rows(0) throws and the empty Catch swallows it, so
-            ' TxtAccountNo keeps the header FromAccID and TxtInstallNo keeps whatever it showed
-            ' before.
-            TxtAccountNo.Text = TB.Rows(0).Item("ToAccID").ToString
+            ' TxtAccountNo keeps the header FromAccID.
             TxtInstallNo.Text = Val(TB.Rows.Count)
+            TxtAccountNo.Text = TB.Rows(0).Item("ToAccID").ToString
         Catch ex As Exception
 
         End Try
