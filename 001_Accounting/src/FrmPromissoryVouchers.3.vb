@@ -111,8 +111,7 @@ Partial Public Class FrmPromissoryVouchers
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         ' Each shortcut acts only when its button is enabled, so mode and permission state set on
-        ' the buttons also govern the keys. The function returns False, so keys are not marked
-        ' handled.
+        ' the buttons also govern the keys. Keys then go on to the base processing.
         If keyData = Keys.F8 AndAlso Me.BtnDelete.Enabled = True Then
             Call DELETERECORDmESSGE()
         End If
@@ -140,6 +139,7 @@ Partial Public Class FrmPromissoryVouchers
         If keyData = Keys.F11 AndAlso Me.BtnArchive.Enabled = True Then
             Call BTNARCHIVERECORED()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub BTNENABLEDTRUE()
@@ -373,7 +373,7 @@ Partial Public Class FrmPromissoryVouchers
             Call BTNLASTRECORD()
             Beep()
         Catch ex As Exception
-            tran.Rollback()
+            If tran.Connection IsNot Nothing Then tran.Rollback()
         End Try
         cmd.Dispose()
         Mycon.Close()
@@ -473,6 +473,9 @@ Back:
                     If TxtEntryNo.ReadOnly = True Then
                         GoTo Back
                     End If
+                    tran.Rollback()
+                    cmd.Dispose()
+                    Mycon.Close()
                     Exit Sub
                 End If
             End If
@@ -558,7 +561,7 @@ Back:
                 Beep()
             End If
         Catch ex As Exception
-            tran.Rollback()
+            If tran.Connection IsNot Nothing Then tran.Rollback()
         End Try
         cmd.Dispose()
         Mycon.Close()
