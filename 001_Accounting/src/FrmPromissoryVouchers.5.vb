@@ -106,8 +106,8 @@ Partial Public Class FrmPromissoryVouchers
             Dim TRow As DataRow
             Dim CountInsta As Integer = 1
             Dim ValueInst As Double
-            ' The share is rounded before it is used and the last row is not adjusted, so a net of
-            ' 1000 over 3 notes gives three rows of 333.33.
+            ' The share is rounded before it is used and the last row takes the remainder, so a net
+            ' of 1000 over 3 notes gives 333.33, 333.33 and 333.34.
             ValueInst = Math.Round(Val(TxtNet.Text) / Val(TxtInstallNo.Text), 2)
             Dim DateInst As String
             DateInst = DtStartInstall.Text
@@ -121,6 +121,9 @@ Partial Public Class FrmPromissoryVouchers
                 ' Adding zero months only puts the date into yyyy/MM/dd form.
                 TRow("CheckDate") = Format(DateAdd("M", 0, DateInst), "yyyy/MM/dd")
                 TRow("VoucherAmount") = Math.Round(Val(ValueInst), 2)
+                If Val(TxtInstallNo.Text) < CountInsta + 1 Then
+                    TRow("VoucherAmount") = Math.Round(Val(TxtNet.Text) - ValueInst * (CountInsta - 1), 2)
+                End If
                 TRow("VoucherDescriptions") = "سند أمر رقم : " & TRow("CheckNo") & " , تاريخ إستحقاق السند : " & TRow("CheckDate")
                 TRow("PromissoryStats") = "False"
                 TRow("BtnPayment") = Clsmain.GetMsg("VochNotPay")
@@ -160,7 +163,11 @@ Partial Public Class FrmPromissoryVouchers
                         ' before it.
                         CountDay = Math.Round((Val(TxtNet.Text) - Val(Countsum)) / (DGVINVOICE.Rows.Count - RD - 1), 2)
                     End If
-                    rows.Cells("VoucherAmount").Value = Val(CountDay)
+                    If rows.Index = DGVINVOICE.Rows.Count - 1 Then
+                        rows.Cells("VoucherAmount").Value = Math.Round(Val(TxtNet.Text) - Val(Countsum) - Val(CountDay) * (rows.Index - RD - 1), 2)
+                    Else
+                        rows.Cells("VoucherAmount").Value = Val(CountDay)
+                    End If
                 Else
                     Countsum = Val(rows.Cells("VoucherAmount").Value) + Val(Countsum)
 
