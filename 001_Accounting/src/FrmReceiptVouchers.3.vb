@@ -274,6 +274,10 @@ Partial Public Class FrmReceiptVouchers
             PostDone()
         Catch ex As Exception
 
+        Finally
+            If connection IsNot Nothing Then
+                connection.Close()
+            End If
         End Try
 
     End Sub
@@ -460,12 +464,14 @@ Partial Public Class FrmReceiptVouchers
         If keyData = Keys.F8 Then
             If (BtnDelete.Enabled) Then
                 DELETERECORDmESSGE()
+                Return True
             Else
             End If
         End If
         If keyData = Keys.F2 Then
             If (BtnNew.Enabled) Then
                 NEWRECORD()
+                Return True
             Else
             End If
 
@@ -473,6 +479,7 @@ Partial Public Class FrmReceiptVouchers
         If keyData = Keys.F6 Then
             If (BtnUndo.Enabled) Then
                 BTNUNDORECORD()
+                Return True
             Else
             End If
 
@@ -480,12 +487,14 @@ Partial Public Class FrmReceiptVouchers
         If keyData = Keys.F7 Then
             If (BtnFind.Enabled) Then
                 BTNFINDRECORD()
+                Return True
             Else
             End If
         End If
         If keyData = Keys.F3 Then
             If (BtnEdit.Enabled) Then
                 BTNEDITRECORD()
+                Return True
             Else
             End If
 
@@ -493,6 +502,7 @@ Partial Public Class FrmReceiptVouchers
         If keyData = Keys.F4 Then
             If (BtnPrint.Enabled) Then
                 BTNPRINTED()
+                Return True
             Else
             End If
         End If
@@ -501,12 +511,14 @@ Partial Public Class FrmReceiptVouchers
 
             If (BtnSave.Enabled) Then
                 BTNSAVEANDUPDATERECORD()
+                Return True
             Else
             End If
         End If
         If keyData = Keys.F11 Then
             If (BtnArchive.Enabled) Then
                 BTNARCHIVERECORED()
+                Return True
             Else
             End If
 
@@ -514,10 +526,12 @@ Partial Public Class FrmReceiptVouchers
         If keyData = (Keys.Escape) Then
             If (BtnExit.Enabled) Then
                 Me.Close()
+                Return True
             Else
             End If
         End If
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     ''' <summary>
     ''' Enables every button first and then calls SetThisFormPermissions to narrow them. Running the
