@@ -462,7 +462,7 @@ Partial Public Class FrmReceiptVouchers
     Function LoadDispayInvoices(ByVal InvID As String)
         Try
             Dim QSTR As String = ""
-            Dim ConnectionString As New SqlConnection
+            Using ConnectionString As New SqlConnection
             ConnectionString.ConnectionString = SqlConstring
             ConnectionString.Open()
             Dim Cmd As New SqlCommand
@@ -481,6 +481,7 @@ Partial Public Class FrmReceiptVouchers
                 DTSalesman.Text = Dr("ProvInvDate").ToString
             End If
             Dr.Close()
+            End Using
         Catch ex As Exception
 
         End Try
