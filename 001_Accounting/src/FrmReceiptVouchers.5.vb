@@ -16,7 +16,7 @@ Partial Public Class FrmReceiptVouchers
                 Dim Comm As String
                 Amount1 = "0"
                 Comm = "0"
-                Dim cons As New SqlConnection
+                Using cons As New SqlConnection
                 cons.ConnectionString = SqlConstring
                 Dim com1 As New SqlCommand
                 com1.Connection = cons
@@ -25,7 +25,7 @@ Partial Public Class FrmReceiptVouchers
                 com1.Parameters.AddWithValue("@TypeCash", CmbTypeCard.SelectedValue)
                 com1.Parameters.AddWithValue("@BranchID", BranchID)
                 com1.Parameters.AddWithValue("@AccID", Convert.ToString(CmbAccountName.SelectedValue))
-                Dim Rd6 As SqlDataReader = com1.ExecuteReader
+                Using Rd6 As SqlDataReader = com1.ExecuteReader
                 ' Only the first matching row is used. With no row, the cap and rate stay "0", so
                 ' the commission comes out 0.
                 If Rd6.Read Then
@@ -33,7 +33,9 @@ Partial Public Class FrmReceiptVouchers
                     Comm = Math.Round(Val(Rd6.Item("Comiss").ToString), 2)
                 End If
                 Rd6.Close()
+                End Using
                 cons.Close()
+                End Using
                 ' Net amounts up to ToAmount are charged in full; above it the charge stops at
                 ' ToAmount. Example: ToAmount 1000, Comiss 2.5, net 1500 gives 1000 * 2.5 * 0.01 =
                 ' 25, and net 400 gives 10.
@@ -47,7 +49,8 @@ Partial Public Class FrmReceiptVouchers
                 TxtCommAmount.Text = 0
             End If
         Catch ex As Exception
-
+            TxtCommAmount.Text = 0
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Sub
     Private Sub TxtCommAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtCommAmount.KeyUp
