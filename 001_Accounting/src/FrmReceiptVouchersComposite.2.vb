@@ -86,7 +86,7 @@ Partial Public Class FrmReceiptVouchersComposite
 
     Private Sub BTNUNDORECORD()
         Dim result As String = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
-             MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+             MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         ' Clearing X and reloading the last record throws away the unsaved changes.
         If result = DialogResult.Yes Then
             X = False
@@ -297,7 +297,7 @@ Partial Public Class FrmReceiptVouchersComposite
             If CmbTypeCard.SelectedValue <> "0" Then
                 Dim AmountStr As String = "0"
                 Dim PerStr As String = "0"
-                Dim CnCom As New SqlConnection
+                Using CnCom As New SqlConnection
                 CnCom.ConnectionString = SqlConstring
                 Dim Cmd As New SqlCommand
                 Cmd.Connection = CnCom
@@ -317,6 +317,7 @@ Partial Public Class FrmReceiptVouchersComposite
                 End If
                 DR.Close()
                 CnCom.Close()
+                End Using
                 ' An amount equal to ToAmount still takes the uncapped branch, which gives the
                 ' same result.
                 If Val(TxtAmount.Text) <= Val(AmountStr) Then
@@ -328,6 +329,8 @@ Partial Public Class FrmReceiptVouchersComposite
                 TxtCommAmount.Text = 0
             End If
         Catch ex As Exception
+            TxtCommAmount.Text = 0
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Sub
 
