@@ -17,6 +17,7 @@ Partial Public Class FrmReceiptVouchersComposite
             ' The clicked row index is kept as text. A non-empty DeleteROW makes BtnAddItem
             ' overwrite that row instead of appending, so it must be cleared after every add, edit
             ' or delete.
+            If e.RowIndex < 0 Then Exit Sub
             DeleteROW = e.RowIndex.ToString
 
 
@@ -35,6 +36,7 @@ Partial Public Class FrmReceiptVouchersComposite
                         CmbAccountNameTo.Focus()
                         SUMTotal()
                     Else
+                        DeleteROW = ""
                         Exit Sub
                     End If
                 End If
@@ -513,6 +515,8 @@ Partial Public Class FrmReceiptVouchersComposite
             Dr2.Close()
         Catch ex As Exception
 
+        Finally
+            con4.Close()
         End Try
 
     End Function
