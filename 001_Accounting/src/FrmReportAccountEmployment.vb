@@ -185,7 +185,7 @@ Public Class FrmReportAccountEmployment
             MoveRow()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         Clsmain.DBOperation()
@@ -426,7 +426,9 @@ Public Class FrmReportAccountEmployment
         PermissionStringAcc = CType(Clsmain.GetEnter6("UserDataPermission", "PermssisonStringAcc", "UserID", UserLoginID, "BranchID", BranchID), String)
 
         SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled = True Then
+            FillGridSearch()
+        End If
 
     End Sub
 
