@@ -101,6 +101,7 @@ Public Class FrmReportOfBalanceCostCenter
             ' This puts the current cell on the last row, which is the total.
             MoveRow()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         Clsmain.DBOperation()
