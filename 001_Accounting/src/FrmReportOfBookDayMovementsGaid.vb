@@ -163,8 +163,9 @@ Public Class FrmReportOfBookDayMovementsGaid
 
 
         Catch EX As Exception
+            MsgBox(EX.Message)
         End Try
-        ' Runs even when the query fails, because the exception above is swallowed, so the wait
+        ' Runs even when the query fails, because the exception above is caught, so the wait
         ' form always closes.
         Clsmain.DBOperation()
         FrmP.Close()
@@ -332,7 +333,9 @@ Public Class FrmReportOfBookDayMovementsGaid
         ' SetThisFormPermissions reads it.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled = True Then
+            FillGridSearch()
+        End If
     End Sub
 
     Private Sub TxtNotes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtNotes.TextChanged
