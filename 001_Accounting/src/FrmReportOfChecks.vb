@@ -104,7 +104,7 @@ Public Class FrmReportOfChecks
             ' "/  /" is the date pickers' text when no date is set. Both dates must be set for the
             ' range to apply.
             If Me.DTFrom.Text.Trim <> "/  /" And Me.DTTo.Text.Trim <> "/  /" Then
-                filter = filter + "And DateGr  BETWEEN @DateFrom AND @DateTo"
+                filter = filter + " And DateGr  BETWEEN @DateFrom AND @DateTo"
 
             End If
             ' With only the first voucher number, the filter matches that number exactly.
@@ -165,7 +165,7 @@ Public Class FrmReportOfChecks
 
             End If
             If Me.DTFrom.Text.Trim <> "/  /" And Me.DTTo.Text.Trim <> "/  /" Then
-                filter1 = filter1 + "And DateGr  BETWEEN @DateFrom AND @DateTo"
+                filter1 = filter1 + " And DateGr  BETWEEN @DateFrom AND @DateTo"
 
             End If
             If Me.TxtFromNo.Text <> "" And Me.TxtToNo.Text <> "" Then
@@ -250,7 +250,7 @@ Public Class FrmReportOfChecks
             Call MoveRow()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         ' Runs whether or not the search failed, before the wait form closes.
         Call Clsmain.DBOperation()
