@@ -139,7 +139,7 @@ Public Class FrmReportOfDopsitBankComposite
             ADDTotal()
             MoveRow()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         Clsmain.DBOperation()
@@ -295,7 +295,9 @@ Public Class FrmReportOfDopsitBankComposite
         ' The permission string must be loaded before SetThisFormPermissions reads it.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        Call FillGridSearch()
+        If BtnShow.Enabled OrElse adjuR = "1" Then
+            Call FillGridSearch()
+        End If
     End Sub
 
     Private Sub CmbNameSalesman_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbNameSalesman.KeyUp
