@@ -144,9 +144,10 @@ Public Class FrmReportOfMovementCostCenter
             ADDTotal()
             MoveRow()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
-        ' Runs and closes the wait form even after a failed query. Errors are swallowed, leaving
-        ' the grid as Clear left it.
+        ' Runs and closes the wait form even after a failed query. Errors are shown to the user,
+        ' and the grid stays as Clear left it.
         Clsmain.DBOperation()
         Pm.Close()
     End Sub
@@ -248,7 +249,7 @@ Public Class FrmReportOfMovementCostCenter
             Dim k As Integer = 1
             For Each r As DataGridViewRow In DGVINVOICE.Rows
                 If Not r.IsNewRow Then
-                    If r.Cells("AccName").Value <> "===========" Then
+                    If Convert.ToString(r.Cells("AccName").Value) <> "===========" Then
                         r.Cells("S").Value = k
                         k = k + 1
                     Else
