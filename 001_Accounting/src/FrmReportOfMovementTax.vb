@@ -40,7 +40,7 @@ Public Class FrmReportOfMovementTax
 
         ' TaxPerItem is selected three times to match the three-column shape the other filldataset
         ' calls pass. CAST AS FLOAT sorts numerically, so 5 comes before 15.
-        strSQL = "SELECT DISTINCT TaxPerItem,TaxPerItem,TaxPerItem FROM AllInvoicesDetails Where TaxPerItem<>0 ORDER BY CAST(TaxPerItem AS FLOAT)"
+        strSQL = "SELECT TaxPerItem,TaxPerItem,TaxPerItem FROM AllInvoicesDetails Where TaxPerItem<>0 GROUP BY TaxPerItem ORDER BY CAST(TaxPerItem AS FLOAT)"
         Clsmain.filldataset(CmbVAT, dtCombobox, strSQL, "1")
         CmbVAT.SelectedIndex = 0
 
@@ -271,10 +271,11 @@ Public Class FrmReportOfMovementTax
             ' This selects the last row, which is the net VAT line.
             MoveRow()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         Clsmain.DBOperation()
-        ' The Catch above swallows every error, so the wait form is always closed.
+        ' The Catch above catches every error, so the wait form is always closed.
         Show.Close()
     End Sub
     Private Sub FillGridSearchGaid()
@@ -337,6 +338,7 @@ Public Class FrmReportOfMovementTax
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub FillGridSearchExpenses()
@@ -418,6 +420,7 @@ Public Class FrmReportOfMovementTax
                 Ad.Fill(Tb, "ViewAllInvoice")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub FillGridSearchVoucher()
@@ -535,6 +538,7 @@ Public Class FrmReportOfMovementTax
                 Ad.Fill(Tb, "ViewAllInvoice")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Function SumTotal(ByVal T As String, ByVal FrmV As String)
@@ -931,12 +935,12 @@ Public Class FrmReportOfMovementTax
         Dim strSQL As String = ""
 
         Dim dtCombobox As New DataSet
-        ' Branch "0" lists all cost centers. Otherwise only those with MBranchID equal to BranchID
-        ' are listed.
+        ' Branch "0" lists all cost centers. Otherwise only those with MBranchID equal to the
+        ' selected branch are listed.
         If CmbBranchName.SelectedValue = "0" Then
             strSQL = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5"
         Else
-            strSQL = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID=" + BranchID + ""
+            strSQL = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID=" + CmbBranchName.SelectedValue.ToString() + ""
         End If
         Clsmain.filldataset(CmbCostCenter, dtCombobox, strSQL, "2")
         CmbCostCenter.SelectedValue = 0
