@@ -94,7 +94,7 @@ Public Class FrmReportOfMovementsGaid
             ' These indexes must match the order of DUOrder.Items in the designer.
             If DUOrder.SelectedIndex = 0 Then
                 strSearch &= " Order By BranchCode,Cast(MoveCode as int)"
-                strOrderBy = " Order By MoveCode"
+                strOrderBy = " Order By BranchCode,Cast(MoveCode as int)"
             ElseIf DUOrder.SelectedIndex = 1 Then
                 strSearch &= " Order By DateGr"
                 strOrderBy = " Order By DateGr"
@@ -108,8 +108,8 @@ Public Class FrmReportOfMovementsGaid
             Ad = New SqlDataAdapter("Select  ROW_NUMBER() OVER(" & strOrderBy & ") as Sr,MoveID,EntNo as MoveCode,DateGr,DateHi," & LangFieldMDD & " as MDDName,UserName,DebitGaid,CreditGaid from dbo.ViewGaidEntry where FinancialID= " & FinancialID & " " & strSearch & " ", SqlConstring)
             Ad.SelectCommand.Parameters.AddWithValue("@DateFrom", DTFrom.Text)
             Ad.SelectCommand.Parameters.AddWithValue("@DateTo", DTTo.Text)
-            Ad.SelectCommand.Parameters.AddWithValue("@FromNo", TxtFromNo.Text)
-            Ad.SelectCommand.Parameters.AddWithValue("@ToNo", TxtToNo.Text)
+            Ad.SelectCommand.Parameters.AddWithValue("@FromNo", Val(TxtFromNo.Text))
+            Ad.SelectCommand.Parameters.AddWithValue("@ToNo", Val(TxtToNo.Text))
             ' Val turns "0012" into 12, so the single-number match ignores leading zeros.
             Ad.SelectCommand.Parameters.AddWithValue("@FromNoValue", Val(TxtFromNo.Text))
             cmd = New SqlCommandBuilder(Ad)
@@ -123,6 +123,7 @@ Public Class FrmReportOfMovementsGaid
             ADDTotal()
             MoveRow()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Clsmain.DBOperation()
         fr.Close()
@@ -301,7 +302,7 @@ Public Class FrmReportOfMovementsGaid
         ' because both depend on it.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled = True Then FillGridSearch()
     End Sub
 
     Private Sub BtnPrintMult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrintMult.Click
