@@ -163,6 +163,7 @@ Public Class FrmReportOfVouchersDiscount
             Call ADDTotal()
             MoveRow()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         ' This runs after the Try, so the wait form is closed even when the search throws.
         Clsmain.DBOperation()
@@ -228,7 +229,7 @@ Public Class FrmReportOfVouchersDiscount
             newbalance("VoucherDetails") = "================"
             newbalance("VoucherTotal") = 0
             newbalance("TaxAmountExp") = 0
-            newbalance("VoucherCode") = 0
+            newbalance("VoucherCode") = DBNull.Value
             Tb.Tables("ViewAllVouchers").Rows.Add(newbalance)
             '----------------------------------------------------------------
             newbalance = Tb.Tables("ViewAllVouchers").NewRow
@@ -244,8 +245,7 @@ Public Class FrmReportOfVouchersDiscount
     End Sub
 
     ''' <summary>
-    ''' Nothing here converts to False, so F7, F4 and Escape are still passed on after being
-    ''' handled.
+    ''' F7, F4 and Escape are still passed on to the base processing after being handled.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F7 Then
@@ -264,7 +264,7 @@ Public Class FrmReportOfVouchersDiscount
             Me.Close()
         End If
         '-----------------------------------------------------
-        Return Nothing
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub DGVINVOICE_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
@@ -364,7 +364,8 @@ Public Class FrmReportOfVouchersDiscount
         ' Permissions must be loaded before SetThisFormPermissions reads PermissionString.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        ' Without the show right the first search runs only for a voucher form's Find (adjuR "1").
+        If BtnShow.Enabled OrElse adjuR = "1" Then FillGridSearch()
     End Sub
 
     Private Sub TxtAmountFrom_KeyPress1(sender As Object, e As KeyPressEventArgs) Handles TxtAmountFrom.KeyPress, TxtAmountTo.KeyPress
