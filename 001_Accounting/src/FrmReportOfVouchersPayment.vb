@@ -135,7 +135,7 @@ Public Class FrmReportOfVouchersPayment
                 Condetion = Condetion & "  And FromAccID='" & CmbAccountName.SelectedValue & "'"
             End If
             If DUOrder.SelectedIndex = 0 Then
-                Order = Order & " Order By " & AccCode
+                Order = Order & " Order By ViewAllVouchers." & AccCode.Trim
             ElseIf DUOrder.SelectedIndex = 1 Then
                 Order += " ORDER BY VoucherTotal  DESC "
             ElseIf DUOrder.SelectedIndex = 2 Then
@@ -170,6 +170,7 @@ Public Class FrmReportOfVouchersPayment
             ADDTotal()
             MoveRow()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Clsmain.DBOperation()
         FrmMsg.Close()
@@ -219,7 +220,7 @@ Public Class FrmReportOfVouchersPayment
             dr("VoucherDetails") = "================"
             dr("FromAccount") = "=========="
             dr("VoucherTotal") = 0
-            dr("VoucherCode") = 0
+            dr("VoucherCode") = DBNull.Value
             dr("TaxAmountExp") = 0
             Tb.Tables("ViewAllVouchers").Rows.Add(dr)
 
@@ -241,8 +242,7 @@ Public Class FrmReportOfVouchersPayment
     End Sub
 
     ''' <summary>
-    ''' No return value is set, so the function returns False and the key still goes on to normal
-    ''' processing.
+    ''' The key still goes on to the base processing (menu shortcuts, MDI keys) after being handled.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F7 Then
@@ -262,7 +262,7 @@ Public Class FrmReportOfVouchersPayment
         If keyData = Keys.Escape Then
             Me.Close()
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub DGVINVOICE_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
@@ -376,7 +376,10 @@ Public Class FrmReportOfVouchersPayment
         ' search runs.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        ' Without the show right the first search runs only for a voucher form's Find (adjuR "1").
+        If BtnShow.Enabled = True OrElse adjuR = "1" Then
+            FillGridSearch()
+        End If
     End Sub
 
     Private Sub CmbCostCenter_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbCostCenter.KeyUp
