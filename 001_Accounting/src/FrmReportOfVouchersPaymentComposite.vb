@@ -163,6 +163,7 @@ Public Class FrmReportOfVouchersPaymentComposite
             ADDTotal()
             MoveRow()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Call Clsmain.DBOperation()
         frmW.Close()
@@ -198,7 +199,7 @@ Public Class FrmReportOfVouchersPaymentComposite
             ' The separator row carries 0 in the amount columns, so the sums computed afterwards
             ' are unchanged by it.
             DrNewRow("VoucherTotal") = 0
-            DrNewRow("VoucherCode") = 0
+            DrNewRow("VoucherCode") = DBNull.Value
             DrNewRow("TaxAmountExp") = 0
 
 
@@ -219,7 +220,7 @@ Public Class FrmReportOfVouchersPaymentComposite
     End Sub
     ''' <summary>
     ''' Shortcuts check the buttons' Enabled state, so F7 and F4 follow the same permissions as the
-    ''' buttons. The function returns False.
+    ''' buttons. Every key then goes on to the base processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = System.Windows.Forms.Keys.F7 Then
@@ -236,7 +237,7 @@ Public Class FrmReportOfVouchersPaymentComposite
         If keyData = System.Windows.Forms.Keys.Escape Then
             Me.Close()
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
 
@@ -346,7 +347,9 @@ Public Class FrmReportOfVouchersPaymentComposite
         ' The permission string must be loaded before SetThisFormPermissions reads it.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         Call SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled Then
+            FillGridSearch()
+        End If
     End Sub
 
     Private Sub CmbCostCenter_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbCostCenter.KeyUp
