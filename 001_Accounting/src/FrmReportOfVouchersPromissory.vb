@@ -121,6 +121,7 @@ Public Class FrmReportOfVouchersPromissory
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
         ' This is outside the Try, so the wait form closes even when the query fails.
@@ -204,7 +205,7 @@ Public Class FrmReportOfVouchersPromissory
         If keyData = Keys.Escape Then
             Me.Close()
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
 
@@ -274,6 +275,7 @@ Public Class FrmReportOfVouchersPromissory
 
         Catch ex As Exception
 
+
         End Try
 
     End Function
@@ -314,7 +316,10 @@ Public Class FrmReportOfVouchersPromissory
         ' Permissions are loaded before the first search so both buttons reflect them.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        ' Without the show right the first search runs only for a voucher form's Find (adjuR "1").
+        If BtnShow.Enabled = True OrElse adjuR = "1" Then
+            FillGridSearch()
+        End If
 
     End Sub
 
