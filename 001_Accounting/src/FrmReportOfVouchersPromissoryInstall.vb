@@ -118,9 +118,10 @@ Public Class FrmReportOfVouchersPromissoryInstall
             ADDTotal()
             MoveRow()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
-        ' This runs even when the search fails, because the Try swallows every error.
+        ' This runs even when the search fails, because the Catch handles every error.
         Clsmain.DBOperation()
         WP.Close()
     End Sub
@@ -163,7 +164,7 @@ Public Class FrmReportOfVouchersPromissoryInstall
         Close()
     End Sub
     ''' <summary>
-    ''' No value is returned, so the result is False and the key still reaches the focused control.
+    ''' Every key then goes on to the base processing, and on to the focused control.
     ''' F7 and F4 obey the same Enabled flags that the permissions set.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
@@ -180,6 +181,7 @@ Public Class FrmReportOfVouchersPromissoryInstall
         If keyData = Keys.Escape Then
             Me.Close()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub DGVINVOICE_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
         If DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString() <> "" Then
@@ -259,10 +261,12 @@ Public Class FrmReportOfVouchersPromissoryInstall
 
     Private Sub FrmReportOfVouchersPromissoryInstall_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Permissions are read here, after Load has set the filters, and then the first search
-        ' runs.
+        ' runs when the show right is granted.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled = True Then
+            FillGridSearch()
+        End If
     End Sub
 
     Private Sub DGVINVOICE_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DGVINVOICE.CellFormatting
