@@ -62,8 +62,8 @@ Public Class FrmReportOfVouchersReceipt
     End Function
 
     Private Sub FillGridSearch()
-        ' DoEvents lets the wait form paint before the query blocks the UI thread. The empty Catch
-        ' means f.Close is always reached.
+        ' DoEvents lets the wait form paint before the query blocks the UI thread. The Catch
+        ' reports the error, and f.Close is always reached.
         Dim f As New Classes.FrmPleaseWait
         f.Show()
         Application.DoEvents()
@@ -76,7 +76,7 @@ Public Class FrmReportOfVouchersReceipt
             Dim SqlParams As New List(Of SqlClient.SqlParameter)
 
             ' Only these two languages set the name columns. With any other value the columns stay
-            ' empty, the query fails, and the empty Catch leaves the grid unchanged.
+            ' empty, the query fails, and the Catch reports the error.
             If currentLanguage = "ar-Sa" Then
                 NameCol = " ToAccount"
                 NameCol2 = " AccName"
@@ -163,7 +163,7 @@ Public Class FrmReportOfVouchersReceipt
             'End Account
             'Start Order
             If DUOrder.SelectedIndex = 0 Then
-                StrOrder = StrOrder + " Order By " & NameCol
+                StrOrder = StrOrder + " Order By ViewAllVouchers." & NameCol2.Trim
             ElseIf DUOrder.SelectedIndex = 1 Then
                 StrOrder = StrOrder + " ORDER BY VoucherTotal  DESC "
             ElseIf DUOrder.SelectedIndex = 2 Then
@@ -201,6 +201,7 @@ Public Class FrmReportOfVouchersReceipt
             ADDTotal()
             MoveRow()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         Clsmain.DBOperation()
         f.Close()
@@ -252,7 +253,7 @@ Public Class FrmReportOfVouchersReceipt
         Me.Close()
     End Sub
     ''' <summary>
-    ''' No value is returned, so this gives False and the keys still reach normal processing.
+    ''' The keys still go on to the base processing after being handled.
     ''' </summary>
     Protected Overloads Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F7 Then
@@ -270,12 +271,13 @@ Public Class FrmReportOfVouchersReceipt
         If keyData = System.Windows.Forms.Keys.Escape Then
             Me.Close()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub DGVINVOICE_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
-        ' The totals row has no VoucherCode and is ignored. One detail line opens the simple
-        ' receipt form. Several lines open the composite form.
-        If Not DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString = "" Then
+        ' The totals row has no VoucherCode and the separator row has code 0; both are ignored.
+        ' One detail line opens the simple receipt form. Several lines open the composite form.
+        If Not DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString = "" AndAlso DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString <> "0" Then
             If Val(DGVINVOICE.CurrentRow.Cells("CNO").Value.ToString) = 1 Then
                 Dim F As New FrmReceiptVouchers
                 ' "0" means no width is stored, so the form keeps its designer width.
@@ -369,7 +371,10 @@ Public Class FrmReportOfVouchersReceipt
         ' Permissions are read in Shown, after Load, and before the first search.
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        ' Without the show right the first search runs only for a voucher form's Find (adjuR "1").
+        If BtnShow.Enabled = True OrElse adjuR = "1" Then
+            FillGridSearch()
+        End If
     End Sub
 
     Private Sub CmbCostCenter_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbCostCenter.KeyUp
