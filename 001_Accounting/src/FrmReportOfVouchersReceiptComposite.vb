@@ -200,6 +200,8 @@ Public Class FrmReportOfVouchersReceiptComposite
             ADDTotal()
             MoveRow()
         Catch ex As Exception
+            Tb.Clear()
+            MsgBox(ex.Message)
         End Try
         ' These run outside the Try, so the wait form closes even when the query fails.
         Clsmain.DBOperation()
@@ -256,8 +258,8 @@ Public Class FrmReportOfVouchersReceiptComposite
     End Sub
 
     ''' <summary>
-    ''' The function never sets a return value, so it returns False and every key, F4, F7 and Escape
-    ''' included, still goes on to the focused control.
+    ''' Every key, F4, F7 and Escape included, still goes on to the base processing and the focused
+    ''' control.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F7 Then
@@ -277,11 +279,12 @@ Public Class FrmReportOfVouchersReceiptComposite
         If keyData = Keys.Escape Then
             Me.Close()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub DGVINVOICE_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
-        ' The value must be non-empty before the voucher form opens.
-        If DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString <> "" Then
+        ' The value must be non-empty and not the separator row's 0 before the voucher form opens.
+        If DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString <> "" AndAlso DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString <> "0" Then
             Dim Who As New FrmReceiptVouchersComposite
             If Clsmain.GetSizeWForm("Vou") <> "0" Then : Who.Width = Clsmain.GetSizeWForm("Vou") : End If
             Who.GetTypeAddj(0, Clsmain.GetInvoiceRef(DGVINVOICE.CurrentRow.Cells("VoucherCode").Value.ToString))
@@ -378,7 +381,9 @@ Public Class FrmReportOfVouchersReceiptComposite
     Private Sub FrmReportOfVouchersReceiptComposite_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         PermissionString = Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID)
         SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled = True Then
+            FillGridSearch()
+        End If
     End Sub
 
     Private Sub CmbCostCenter_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbCostCenter.SelectedIndexChanged
