@@ -21,7 +21,7 @@ Public Class FrmReportTaxBook
         Dim str As String = "SELECT BWCode,BWBrWaName,BWBrWaNameEng FROM BranchsAndWarehouse where BWType=0"
         Clsmain.filldataset(CmbBranchName, dt, str, "1")
         CmbBranchName.SelectedValue = BranchID
-        str = "SELECT DISTINCT TaxPerItem,TaxPerItem,TaxPerItem FROM AllInvoicesDetails Where TaxPerItem<>0 ORDER BY CAST(TaxPerItem AS FLOAT)"
+        str = "SELECT TaxPerItem,TaxPerItem,TaxPerItem FROM AllInvoicesDetails Where TaxPerItem<>0 GROUP BY TaxPerItem ORDER BY CAST(TaxPerItem AS FLOAT)"
         ' The rate list is read from existing invoice lines. Only rates other than 0 are listed,
         ' ordered numerically.
         Clsmain.filldataset(CmbVAT, dt, str, "1")
@@ -313,6 +313,8 @@ Public Class FrmReportTaxBook
             DGVINVOICE.DataSource = Tb.Tables("CashBook")
 
         Catch ex As Exception
+            Tb.Clear()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -348,6 +350,8 @@ Public Class FrmReportTaxBook
     ''' number, or 0 when nothing matches.
     ''' </summary>
     Public Function SumNet(ByVal Type As String, ByVal Frm As String, ByVal CT As String, Optional ByVal TyIt As String = "") As Object
+        Dim cmd As SqlCommand = Nothing
+        Dim Cn As SqlConnection = Nothing
         Try
             Dim FROM1 As String = DTFrom.Text
             Dim To1 As String = DTTo.Text
@@ -360,8 +364,6 @@ Public Class FrmReportTaxBook
             ' type, including the opening balance and the journal subquery.
             If CmbBranchName.SelectedValue <> 0 Then Ww = " And BranchID=" & CmbBranchName.SelectedValue & ""
 
-            Dim cmd As SqlCommand
-            Dim Cn As SqlConnection
             Cn = New SqlConnection
             Cn.ConnectionString = SqlConstring
             cmd = New SqlCommand
@@ -544,19 +546,22 @@ Public Class FrmReportTaxBook
             Cn.Close()
             Return Ret
         Catch ex As Exception
+        Finally
+            If cmd IsNot Nothing Then cmd.Dispose()
+            If Cn IsNot Nothing Then Cn.Close()
         End Try
     End Function
 
     ''' <summary>
     ''' The wait form is shown and DoEvents lets it paint before the queries block the UI thread.
-    ''' Print is enabled even when filling fails.
+    ''' Print is enabled only when the grid was filled.
     ''' </summary>
     Public Sub FillDataGrid()
         Dim dd As New FrmPleaseWait
         dd.Show()
         Application.DoEvents()
         FillGridSearch()
-        BtnPrint.Enabled = True
+        BtnPrint.Enabled = Tb.Tables.Contains("CashBook") AndAlso Tb.Tables("CashBook").Rows.Count > 0
         MoveRow()
         Clsmain.DBOperation()
         dd.Close()
@@ -587,7 +592,7 @@ Public Class FrmReportTaxBook
 
     ''' <summary>
     ''' F7 acts as Show and F4 as Print, each only while its button is enabled. Escape closes the
-    ''' form. No value is returned, so the result is False.
+    ''' form. Every key then goes on to the base processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.F7 Then
@@ -597,6 +602,7 @@ Public Class FrmReportTaxBook
             If BtnPrint.Enabled Then Call BTNPRINTED() Else Exit Function
         End If
         If keyData = Keys.Escape Then Me.Close()
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub DGVINVOICE_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DGVINVOICE.DataError
         Try
@@ -667,6 +673,7 @@ Public Class FrmReportTaxBook
                 ' NOR "0" means the search was closed without a choice.
                 If FrmSearch.NOR = "0" Then Exit Sub
                 Me.CmbBranchName.SelectedValue = FrmSearch.NOR
+                FillCostCenter()
         End Select
     End Sub
     Private Sub CmbCostCenter_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles CmbCostCenter.KeyUp
