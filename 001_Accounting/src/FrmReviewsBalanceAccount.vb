@@ -210,7 +210,7 @@ Public Class FrmReviewsBalanceAccount
             ADDTotal()
             MoveRow()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         ' These run outside the Try, so the wait form closes even when the search fails.
         Clsmain.DBOperation()
@@ -325,6 +325,7 @@ Public Class FrmReviewsBalanceAccount
         ElseIf keyData = Keys.Escape Then
             Me.Close()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     ''' <summary>
