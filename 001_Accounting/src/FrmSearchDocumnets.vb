@@ -25,10 +25,10 @@ Public Class FrmSearchDocumnets
         ' DoEvents lets the wait form paint before the query blocks the UI thread.
         Pl.Show() : Application.DoEvents()
 
+        Dim sqlcon As New SqlConnection
         Try
             Dim inc As Integer = 0
             Dim SumValues As Integer = 0
-            Dim sqlcon As New SqlConnection
             Dim cmd As New SqlCommand
             Dim sqldta As SqlDataAdapter
             sqlcon.ConnectionString = SqlConstring
@@ -63,7 +63,9 @@ Public Class FrmSearchDocumnets
             DGVINVOICE.DataSource = Tb.Tables("Tab")
             cmd.Dispose() : sqlcon.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+        Finally
+            sqlcon.Dispose()
         End Try
         ' This runs whether or not the query succeeded, so the wait form always closes.
         Clsmain.DBOperation() : Pl.Close()
@@ -176,6 +178,7 @@ Public Class FrmSearchDocumnets
         If keyData = Keys.Escape Then
             Me.Close()
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     ''' <summary>
