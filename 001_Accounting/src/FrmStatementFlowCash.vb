@@ -131,6 +131,7 @@ Public Class FrmStatementFlowCash
             Tb.Tables("ViewReivewBalance").Rows.Add(DR)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
 
         End Try
@@ -207,7 +208,7 @@ Public Class FrmStatementFlowCash
             ADDTotalNet()
             MoveRow()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Clsmain.DBOperation()
         FG.Close()
@@ -264,12 +265,14 @@ Public Class FrmStatementFlowCash
     End Function
     Public Sub BalanceAccount()
         For i As Integer = 0 To Tb.Tables("ViewReivewBalance").Rows.Count - 1
+            If IsDBNull(Tb.Tables("ViewReivewBalance").Rows(i).Item("SDebit")) OrElse IsDBNull(Tb.Tables("ViewReivewBalance").Rows(i).Item("SCredit")) Then Continue For
             If Tb.Tables("ViewReivewBalance").Rows(i).Item("AccID") <> "==========" Then Tb.Tables("ViewReivewBalance").Rows(i).Item("DebitCurr") = (Val(Tb.Tables("ViewReivewBalance").Rows(i).Item("SDebit")) - Val(Tb.Tables("ViewReivewBalance").Rows(i).Item("SCredit")))
         Next
     End Sub
     Public Function SUMTotal(ByVal TN As String, ByVal Filed As String, ByVal Filed1 As Integer)
         For Each ROW As DataGridViewRow In DGVINVOICE.Rows
             If IsDBNull(ROW.Cells("TypeCash").Value) Then Continue For
+            If IsDBNull(ROW.Cells("" & Filed & "").Value) Then Continue For
             If Val(ROW.Cells("TypeCash").Value) = Filed1 Then
 
                 TN = Val(ROW.Cells("" & Filed & "").Value) + Val(TN)
@@ -422,7 +425,7 @@ Public Class FrmStatementFlowCash
             Me.Close()
 
         End If
-
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 #End Region
 
@@ -469,7 +472,9 @@ Public Class FrmStatementFlowCash
         PermissionString = (Clsmain.GetEnter6("UserDataPermission", "PermssisonString", "UserID", UserLoginID, "BranchID", BranchID))
         PermissionStringAcc = (Clsmain.GetEnter6("UserDataPermission", "PermssisonStringAcc", "UserID", UserLoginID, "BranchID", BranchID))
         SetThisFormPermissions()
-        FillGridSearch()
+        If BtnShow.Enabled Then
+            FillGridSearch()
+        End If
     End Sub
 
     Private Sub CmbCostCenter_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbCostCenter.KeyUp
