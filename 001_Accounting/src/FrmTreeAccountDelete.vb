@@ -9,7 +9,7 @@ Public Class FrmTreeAccountDelete
         Try
             ' Any error returns 0, so the level loop builds only the root.
             GETMAXLEVEL = 0
-            Dim cnn As New SqlConnection
+            Using cnn As New SqlConnection
             cnn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cnn
@@ -21,15 +21,16 @@ Public Class FrmTreeAccountDelete
             End If
             str.Close()
             cnn.Close()
+            End Using
         Catch ex As Exception
             Exit Function
         End Try
     End Function
 
     Private Sub FillGridSearch()
+        Dim connection As SqlConnection = Nothing
         Try
             Dim command As SqlCommand
-            Dim connection As SqlConnection
             connection = New SqlConnection()
             command = New SqlCommand()
             connection.ConnectionString = SqlConstring
@@ -48,7 +49,7 @@ Public Class FrmTreeAccountDelete
 
             ' Each pass rereads every account but adds only one level, so a parent node always
             ' exists before its children look it up by key.
-            For Level As Integer = 1 To CInt(GETMAXLEVEL())
+            For Level As Integer = 1 To CInt(Val(GETMAXLEVEL()))
                 Dim str As SqlDataReader
                 str = command.ExecuteReader
                 While str.Read()
@@ -67,6 +68,7 @@ Public Class FrmTreeAccountDelete
                                 ElseIf currentLanguage = "en-Us" Then
                                     node.Nodes.Add(GroupID, " " & str("AccID") & "||" & str("AccNameEng"), 0, 3).Tag = str("AccID")
                                 End If
+                                node = node.Nodes(GroupID)
                                 If str("MainFinalAccount") = 0 Then
                                     node.ForeColor = Color.Maroon
                                 ElseIf str("MainFinalAccount") = 1 Then
@@ -89,7 +91,9 @@ Public Class FrmTreeAccountDelete
             Next
             connection.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
     End Sub
@@ -115,7 +119,7 @@ Public Class FrmTreeAccountDelete
                 ' 1101||Cash" gives "1101".
                 strArr = BlordAllorestr.Split("|")
                 ' IDs are added parent before child, giving e.g. "11,1101,1102," with a trailing
-                ' comma; a parent is tried before its children.
+                ' comma; a parent is listed before its children.
                 Sql += "" & strArr(0).Trim & ","
             End If
             ' Recurses into every child, checked or not, so checked accounts at any depth are
@@ -162,11 +166,13 @@ Public Class FrmTreeAccountDelete
             ' 6 is the numeric value of DialogResult.Yes.
             If st = 6 Then
 
-                For i = 0 To AccALL.Length - 1
+                DeleteFailed = False
+                For i = AccALL.Length - 1 To 0 Step -1
                     ' Skips the empty element after the trailing comma.
                     If AccALL(i).ToString <> "" Then
                         ' The parent number is looked up before this account's row is deleted.
                         Call DELETEDRECORD(AccALL(i).ToString, Clsmain.GetMainNo(AccALL(i).ToString))
+                        If DeleteFailed Then Exit Sub
                     End If
                 Next
             End If
@@ -178,12 +184,13 @@ Public Class FrmTreeAccountDelete
     Dim strArr As String()
     Dim Sql As String = ""
     Dim AccALL As Array
+    Dim DeleteFailed As Boolean = False
     Sub DELETEDRECORD(ByRef AccID As String, ByRef AccMainID As String)
+        Dim cnn As SqlConnection = Nothing
         Try
             ' Only accounts that no other account names as MainAccountNo are deleted; others are
             ' skipped without a message.
             If Val(Clsmain.GetCount3("TreeAccount", "MainAccountNo", AccID)) = 0 Then
-                Dim cnn As SqlConnection
                 Dim com As SqlCommand
                 cnn = New SqlConnection
                 cnn.ConnectionString = SqlConstring
@@ -210,7 +217,11 @@ Public Class FrmTreeAccountDelete
                 cnn.Close()
             End If
         Catch ex As Exception
+            DeleteFailed = True
+            MessageBox.Show(ex.Message)
             Exit Sub
+        Finally
+            If cnn IsNot Nothing Then cnn.Close()
         End Try
     End Sub
 
