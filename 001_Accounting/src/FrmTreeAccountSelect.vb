@@ -18,7 +18,7 @@ Public Class FrmTreeAccountSelect
             ' A failed query is swallowed and leaves 0, so the level loop in FillGridSearch then
             ' runs no passes.
             GETMAXLEVEL = 0
-            Dim cn As New SqlClient.SqlConnection
+            Using cn As New SqlClient.SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = cn
@@ -30,12 +30,13 @@ Public Class FrmTreeAccountSelect
             End If
             dr.Close()
             cn.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
     Private Sub FillGridSearch()
         Try
-            Dim cn As New SqlClient.SqlConnection
+            Using cn As New SqlClient.SqlConnection
             Dim cmd As New SqlClient.SqlCommand
             cn.ConnectionString = SqlConstring
             cn.Open()
@@ -76,10 +77,10 @@ Public Class FrmTreeAccountSelect
                                     Nnod.Nodes.Add(AccNo, " " & dr("AccID") & "||" & dr("AccNameEng"), 0, 3).Tag = dr("AccID")
 
                                 End If
+                                Nnod = Nnod.Nodes(AccNo)
 
 
-                                ' The colour goes on the parent node Nnod, not the added child. A
-                                ' later child row overwrites it.
+                                ' The colour goes on the added child node.
                                 If dr("MainFinalAccount") = 0 Then
                                     Nnod.ForeColor = Color.Maroon
                                 ElseIf dr("MainFinalAccount") = 1 Then
@@ -99,6 +100,7 @@ Public Class FrmTreeAccountSelect
                 dr.Close()
             Next k
             cn.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -108,7 +110,7 @@ Public Class FrmTreeAccountSelect
         Me.BuildTheTree(Me.TreeViewAccount)
         TreeViewAccount.CollapseAll()
         ' Nodes(0) is the chart root, which FillGridSearch adds first.
-        TreeViewAccount.Nodes(0).Expand()
+        If TreeViewAccount.Nodes.Count > 0 Then TreeViewAccount.Nodes(0).Expand()
 
     End Sub
     Public Sub BuildTheTree(ByRef TrVw As TreeView)
@@ -144,9 +146,10 @@ Public Class FrmTreeAccountSelect
         Next nod
     End Sub
     ''' <summary>
-    ''' SqlAcc is not reset here, so each loss of focus adds the checked IDs again.
+    ''' SqlAcc is reset to the seed here, so each loss of focus rebuilds it from the checked IDs.
     ''' </summary>
     Private Sub TreeViewAccount_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TreeViewAccount.LostFocus
+        SqlAcc = "'0'"
         For Each nod As TreeNode In TreeViewAccount.Nodes
 
             SetDgBundle1(nod)
