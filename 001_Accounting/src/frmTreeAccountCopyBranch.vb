@@ -15,11 +15,11 @@ Public Class FrmTreeAccountCopyBranch
         ShowTree()
     End Sub
     Public Function GETMAXLEVEL()
+        Dim Cn As New SqlConnection
         Try
             ' Stays 0 if the query fails, leaving only the root node in the tree.
             GETMAXLEVEL = 0
 
-            Dim Cn As New SqlConnection
             Cn.ConnectionString = SqlConstring
             Dim Cm As New SqlCommand
             Cm.Connection = Cn
@@ -32,11 +32,13 @@ Public Class FrmTreeAccountCopyBranch
             Drd.Close()
             Cn.Close()
         Catch ex As Exception
+        Finally
+            Cn.Close()
         End Try
     End Function
     Private Sub FillGridSearch()
+        Dim Cn As New SqlConnection
         Try
-            Dim Cn As New SqlConnection
             Dim Cm As New SqlCommand
             Cn.ConnectionString = SqlConstring
             Cn.Open()
@@ -58,7 +60,7 @@ Public Class FrmTreeAccountCopyBranch
             ParentNode.ForeColor = Color.Navy
             ' Rows are read once per level so a parent node exists before its children are looked
             ' up by key. A row whose parent key is not found throws and is skipped.
-            For ii As Integer = 1 To GETMAXLEVEL()
+            For ii As Integer = 1 To Val(GETMAXLEVEL())
                 Dim Drd As SqlDataReader = Cm.ExecuteReader
                 While Drd.Read
                     Try
@@ -75,11 +77,11 @@ Public Class FrmTreeAccountCopyBranch
                                     ParentNode.Nodes.Add(AccID, " " & Drd("AccID") & "||" & Drd("AccNameEng"), 0, 3).Tag = Drd("AccID")
                                 End If
                                 If Drd("MainFinalAccount") = 0 Then
-                                    ParentNode.ForeColor = Color.Maroon
+                                    ParentNode.Nodes(AccID).ForeColor = Color.Maroon
                                 ElseIf Drd("MainFinalAccount") = 1 Then
-                                    ParentNode.ForeColor = Color.Black
+                                    ParentNode.Nodes(AccID).ForeColor = Color.Black
                                 ElseIf Drd("MainFinalAccount") = 2 Then
-                                    ParentNode.ForeColor = Color.DarkGreen
+                                    ParentNode.Nodes(AccID).ForeColor = Color.DarkGreen
                                 End If
 
                             Catch ex As Exception
@@ -95,7 +97,10 @@ Public Class FrmTreeAccountCopyBranch
 
             Next
             Cn.Close()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            Cn.Close()
         End Try
     End Sub
     Sub ShowTree()
