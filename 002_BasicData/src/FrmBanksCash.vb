@@ -312,17 +312,14 @@ Public Class FrmBanksCash
                 End If
 
                 ' Validation also writes. When the account is not used by another row of this
-                ' branch, a new record creates its ledger account and an edited one renames it.
-                ' This happens before SAVERECORD or UPDATERECORD runs.
+                ' branch, an edited record renames its ledger account before UPDATERECORD runs.
                 If TxtAccountNo.Text <> "0" Then
 
                     If TxtAccountNo.Text.ToString <> "" Then
-                        If Clsmain.GetCountNot9("MainData", "MAccID", TxtAccountNo.Text, "BranchID", BranchID, "MFrmValue", "0", "MDCodeID", TxtCashNo.Text) = "0" Then
+                        If Clsmain.GetCountNot9("MainData", "MAccID", TxtAccountNo.Text, "MBranchID", BranchID, "MFrmValue", "0", "MDCodeID", TxtCashNo.Text) = "0" Then
 
-                            If X = False Then
-                                Clsmain.SaveAcc(TxtAccountNo.Text, TxtCashArb.Text, Clsmain.MaxAccount("Select MainAccountNo from TreeAccount where AccID=(select TOP 1 MAccID as Max from MainData where MFrmValue =0 )"), "True", "",
-                                                TxtCashEng.Text, 0, 0)
-                            Else
+                            ' A new record's account is created by SAVERECORD after the insert.
+                            If X = True Then
                                 Clsmain.UpdateAcc(TxtAccountNo.Text, TxtCashArb.Text, "",
                                                   TxtCashEng.Text)
                             End If
@@ -379,6 +376,7 @@ Public Class FrmBanksCash
                 Next
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Con.Close()
@@ -415,12 +413,13 @@ Public Class FrmBanksCash
             cmd.Parameters(6).Value = TxtAccountNo.Text
             cmd.Parameters(7).Value = TxtCashEng.Text
 
+            Dim MainAccNo As Object = Clsmain.MaxAccount("Select MainAccountNo from TreeAccount where AccID=(select TOP 1 MAccID as Max from MainData where MFrmValue =0 )")
             RF = cmd.ExecuteNonQuery
             ' The change is logged whether or not the insert reported affected rows. The third
             ' argument is 0 here, 1 for an edit and 2 for a delete.
             Clsmain.SaveAllTransfer("إضافة صندوق - بنك", 8, 0, TxtCashNo.Text, BranchID)
             If RF > 0 Then
-
+                Clsmain.SaveAcc(TxtAccountNo.Text, TxtCashArb.Text, MainAccNo, "True", "", TxtCashEng.Text, 0, 0)
                 SAVERECORDCOMSS("S")
 
                 TxtCashNo.ReadOnly = True
@@ -429,6 +428,7 @@ Public Class FrmBanksCash
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Con.Close()
@@ -478,6 +478,7 @@ Public Class FrmBanksCash
                 LisBSearch.SelectedIndex = SSINDEX
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Con.Close()
@@ -578,7 +579,7 @@ Public Class FrmBanksCash
         If TxtCashNo.Text = "" Then
             MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
         Else
-            Dim AnswerDel As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim AnswerDel As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If AnswerDel = vbYes Then
 
                 ' This is the same PIN gate as editing. It runs only after the user has confirmed
@@ -684,8 +685,8 @@ Public Class FrmBanksCash
 
         ' AccNoR is set by the account tree dialog, and "0" means nothing was picked. It is reset
         ' afterwards so a later open does not reuse the old choice.
-        TxtAccountNo.Text = AccNoR
-        If TxtAccountNo.Text.ToString <> "0" Then
+        If CStr(AccNoR) <> "0" Then
+            TxtAccountNo.Text = AccNoR
             ' Picking an account also copies its Arabic and English names into the name boxes.
             ShowDataReady(TxtAccountNo.Text)
             TxtCashArb.Focus()
