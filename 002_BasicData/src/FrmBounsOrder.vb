@@ -263,7 +263,7 @@ Public Class FrmBounsOrder
                 Beep()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ComSave.Dispose()
         cnSave.Close()
@@ -325,7 +325,7 @@ Public Class FrmBounsOrder
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
         CmUpdate.Dispose()
@@ -432,7 +432,7 @@ Public Class FrmBounsOrder
         End If
         Dim Result As String
         ' Any answer other than Yes cancels the delete.
-        Result = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Result = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If Result <> DialogResult.Yes Then
             Exit Sub
         End If
@@ -465,13 +465,13 @@ Public Class FrmBounsOrder
         cnDelete.Close()
     End Sub
     Public Function ShowConData(ByVal ConNo As String)
+        Dim cnCustomer As New SqlClient.SqlConnection
         Try
 
             ' Showing a record always returns the form to browse mode, even if an edit was in
             ' progress.
             BTNENABLEDTRUE()
 
-            Dim cnCustomer As New SqlClient.SqlConnection
             cnCustomer.ConnectionString = SqlConstring
             Dim cmdCustomer As New SqlClient.SqlCommand
             cmdCustomer.Connection = cnCustomer
@@ -501,6 +501,8 @@ Public Class FrmBounsOrder
             cnCustomer.Close()
         Catch ex As Exception
 
+        Finally
+            cnCustomer.Close()
         End Try
     End Function
 
