@@ -172,6 +172,8 @@ Public Class FrmBranches
         BtnClearStamp.Enabled = False
         BtnAddLogo.Enabled = False
         BtnAddStamp.Enabled = False
+        SetThisFormPermissions()
+        ArchiveFiles()
     End Sub
     ''' <summary>
     ''' This is edit mode, used for both adding and editing. The list is locked so the selection
@@ -288,15 +290,11 @@ Public Class FrmBranches
         Else
             If TxtAccountNo.Text.ToString <> "" Then
                 If Clsmain.GetCountNot7("BranchsAndWarehouse", "BWAccID", TxtAccountNo.Text, "BWType", 0, "BwCodeID", TxtBranchNo.Text) = "0" Then
-                    ' When the account number passes the check above, this function writes to the
-                    ' ledger before the branch row is saved. It creates the account when adding (X
-                    ' False) and updates it when editing. It does this on every save attempt that
-                    ' gets this far.
-                    If X = False Then
-                        ' The parent account is taken from the account of one existing branch, the
-                        ' TOP 1 BWAccID row, using the same lookup as BTNADDRECORD.
-                        Clsmain.SaveAcc(TxtAccountNo.Text, TxtBranchNameArb.Text, Clsmain.MaxAccount("Select MainAccountNo from TreeAccount where AccID=(select TOP 1 BWAccID as Max from BranchsAndWarehouse where BWType =0)"), "True", TxtBranchTax.Text, TxtBranchNameEng.Text, 0, 0)
-                    Else
+                    ' When the account number passes the check above and a branch is being edited,
+                    ' this function updates the ledger account before the branch row is saved, on
+                    ' every save attempt that gets this far. When adding, SAVERECORD creates the
+                    ' account after the branch row is inserted.
+                    If X = True Then
                         Clsmain.UpdateAcc(TxtAccountNo.Text, TxtBranchNameArb.Text, TxtBranchTax.Text, TxtBranchNameEng.Text)
                     End If
                 Else
@@ -331,14 +329,15 @@ Public Class FrmBranches
                 cmd.Parameters.Add("@BWImageStamp", SqlDbType.Image).Direction = ParameterDirection.Input
                 cmd.Parameters(0).Value = TxtBranchID.Text
                 If OpenFileDialog2.FileName <> "-1" Then
-                    Dim fs As New IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                    Dim br As New IO.BinaryReader(fs)
-                    Dim pic() As Byte
-                    ' ReDim takes an upper bound, not a length. A 1000-byte file gives pic(999),
-                    ' which holds all 1000 bytes.
-                    ReDim pic(CInt(fs.Length - 1))
-                    br.Read(pic, 0, CInt(fs.Length))
-                    cmd.Parameters(1).Value = pic
+                    Using fs As New IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                        Dim br As New IO.BinaryReader(fs)
+                        Dim pic() As Byte
+                        ' ReDim takes an upper bound, not a length. A 1000-byte file gives pic(999),
+                        ' which holds all 1000 bytes.
+                        ReDim pic(CInt(fs.Length - 1))
+                        br.Read(pic, 0, CInt(fs.Length))
+                        cmd.Parameters(1).Value = pic
+                    End Using
                 Else
                     cmd.Parameters(1).Value = DBNull.Value
                 End If
@@ -394,12 +393,13 @@ Public Class FrmBranches
             End If
             If OpenFileDialog1.FileName <> "" Then
                 If OpenFileDialog1.FileName <> "-1" Then
-                    Dim fs As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                    Dim br As New IO.BinaryReader(fs)
-                    Dim pic() As Byte
-                    ReDim pic(CInt(fs.Length - 1))
-                    br.Read(pic, 0, CInt(fs.Length))
-                    cmd.Parameters(11).Value = pic
+                    Using fs As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                        Dim br As New IO.BinaryReader(fs)
+                        Dim pic() As Byte
+                        ReDim pic(CInt(fs.Length - 1))
+                        br.Read(pic, 0, CInt(fs.Length))
+                        cmd.Parameters(11).Value = pic
+                    End Using
                 Else
                     cmd.Parameters(11).Value = DBNull.Value
                 End If
@@ -408,11 +408,17 @@ Public Class FrmBranches
             End If
             cmd.Parameters(12).Value = TxtBranchTax.Text
             cmd.Parameters(13).Value = TxtBranchNameEng.Text
+            ' The parent account is taken from the account of one existing branch, the TOP 1
+            ' BWAccID row, using the same lookup as BTNADDRECORD. It is read before the insert.
+            Dim MainAccNo As Object = Clsmain.MaxAccount("Select MainAccountNo from TreeAccount where AccID=(select TOP 1 BWAccID as Max from BranchsAndWarehouse where BWType =0)")
             Dim Saved As Integer = cmd.ExecuteNonQuery
             ' The log entry is written once ExecuteNonQuery returns, whether or not any row was
             ' affected.
             Clsmain.SaveAllTransfer("إضافة فرع", 0, 0, TxtBranchNo.Text, 0)
             If Saved > 0 Then
+                If TxtAccountNo.Text <> "" AndAlso TxtAccountNo.Text <> "0" Then
+                    Clsmain.SaveAcc(TxtAccountNo.Text, TxtBranchNameArb.Text, MainAccNo, "True", TxtBranchTax.Text, TxtBranchNameEng.Text, 0, 0)
+                End If
                 SAVERECORDSTAMP()
                 ' The permission row is inserted only after a successful insert of a new branch.
                 ' Updates never insert one.
@@ -423,6 +429,7 @@ Public Class FrmBranches
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         cnn.Close()
@@ -514,12 +521,13 @@ Public Class FrmBranches
             End If
             If OpenFileDialog1.FileName <> "" Then
                 If OpenFileDialog1.FileName <> "-1" Then
-                    Dim fs As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                    Dim br As New IO.BinaryReader(fs)
-                    Dim pic() As Byte
-                    ReDim pic(CInt(fs.Length - 1))
-                    br.Read(pic, 0, CInt(fs.Length))
-                    cmd.Parameters(11).Value = pic
+                    Using fs As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                        Dim br As New IO.BinaryReader(fs)
+                        Dim pic() As Byte
+                        ReDim pic(CInt(fs.Length - 1))
+                        br.Read(pic, 0, CInt(fs.Length))
+                        cmd.Parameters(11).Value = pic
+                    End Using
                 Else
                     cmd.Parameters(11).Value = DBNull.Value
                 End If
@@ -542,6 +550,7 @@ Public Class FrmBranches
                 LisBSearch.SelectedIndex = S
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         cnn.Close()
@@ -564,6 +573,8 @@ Public Class FrmBranches
                 End If
             End If
             X = True
+            OpenFileDialog1.FileName = ""
+            OpenFileDialog2.FileName = ""
             BtnEnableFalse()
         End If
     End Sub
@@ -646,7 +657,7 @@ Public Class FrmBranches
         ElseIf Clsmain.GetCount3("BranchsAndWarehouse", "BWType", 0) = 1 Then
             MessageBox.Show(Clsmain.GetMsg("NotDeleteN"), Clsmain.GetMsg("HeaderRepN"))
         Else
-            Dim C As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim C As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If C = vbYes Then
                 ' The confirmation comes first, then the PIN check for users without permission
                 ' 581.
@@ -700,8 +711,8 @@ Public Class FrmBranches
     ''' actually read.
     ''' </summary>
     Function ShowBranches(ByVal ValueID As String)
+        Dim cnn As New SqlClient.SqlConnection
         Try
-            Dim cnn As New SqlClient.SqlConnection
             cnn.ConnectionString = SqlConstring
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = cnn
@@ -728,6 +739,8 @@ Public Class FrmBranches
             SHOWPHOTOLOG()
             SHOWPHOTOSTAMP()
         Catch ex As Exception
+        Finally
+            cnn.Close()
         End Try
     End Function
     Private Sub SHOWPHOTOLOG()
@@ -742,10 +755,9 @@ Public Class FrmBranches
             conn.Open()
             Dim Cmd As New SqlClient.SqlCommand(Str, conn)
             Cmd.Parameters.Add("@BWCode", SqlDbType.Int).Value = TxtBranchID.Text
-            ' A NULL column makes this cast throw. No row makes PicBytes Nothing, so Length
-            ' throws. In both cases the catch clears the picture.
-            Dim PicBytes As Byte() = CType(Cmd.ExecuteScalar, Byte())
-            If PicBytes.Length > 0 Then
+            ' A NULL column or no row leaves PicBytes Nothing, and the picture is cleared.
+            Dim PicBytes As Byte() = TryCast(Cmd.ExecuteScalar, Byte())
+            If PicBytes IsNot Nothing AndAlso PicBytes.Length > 0 Then
                 Dim Mstr As New System.IO.MemoryStream(PicBytes, True)
                 Mstr.Write(PicBytes, 0, PicBytes.Length)
                 PCBLogo.Image = New System.Drawing.Bitmap(Mstr)
@@ -770,9 +782,9 @@ Public Class FrmBranches
             conn.Open()
             Dim Cmd As New SqlClient.SqlCommand(Str, conn)
             Cmd.Parameters.Add("@BWCode", SqlDbType.Int).Value = TxtBranchID.Text
-            ' A NULL stamp or a missing row lands in the catch, which clears the picture.
-            Dim PicBytes As Byte() = CType(Cmd.ExecuteScalar, Byte())
-            If PicBytes.Length > 0 Then
+            ' A NULL stamp or a missing row leaves PicBytes Nothing, which clears the picture.
+            Dim PicBytes As Byte() = TryCast(Cmd.ExecuteScalar, Byte())
+            If PicBytes IsNot Nothing AndAlso PicBytes.Length > 0 Then
                 Dim Mstr As New System.IO.MemoryStream(PicBytes, True)
                 Mstr.Write(PicBytes, 0, PicBytes.Length)
                 PCBStamp.Image = New System.Drawing.Bitmap(Mstr)
@@ -804,8 +816,8 @@ Public Class FrmBranches
         Frm.ShowDialog()
         ' AccNoR is set by FrmTreeAccount, and "0" means no account was picked. It is reset to 0
         ' afterwards so a later browse does not reuse an old choice.
-        TxtAccountNo.Text = AccNoR
-        If TxtAccountNo.Text.ToString <> "0" Then
+        If CStr(AccNoR) <> "0" Then
+            TxtAccountNo.Text = AccNoR
             ' Picking an account overwrites both branch names with the account's names.
             ShowDataReady(AccNoR)
             TxtBranchNameArb.Focus()
@@ -968,10 +980,11 @@ Public Class FrmBranches
             If System.IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\Images\" & TxtImageLogo.Text) Then
                 PCBLogo.Image = System.Drawing.Image.FromFile(DMain & TxtImageLogo.Text)
             End If
-            ' The limit is in bytes: 153600 = 150 × 1024. Above it the preview is cleared and the
-            ' message is shown.
+            ' The limit is in bytes: 153600 = 150 × 1024. Above it the preview and the file choice
+            ' are cleared and the message is shown.
             If New System.IO.FileInfo(OpenFileDialog1.FileName).Length > 153600 Then
                 PCBLogo.Image = Nothing
+                OpenFileDialog1.FileName = ""
                 MessageBox.Show(Clsmain.GetMsg("SelectImageSize"), Clsmain.GetMsg("HeaderRep"))
             End If
             D = DMain & D
@@ -1021,6 +1034,7 @@ Public Class FrmBranches
             End If
             If New System.IO.FileInfo(OpenFileDialog2.FileName).Length > 153600 Then
                 PCBStamp.Image = Nothing
+                OpenFileDialog2.FileName = ""
                 MessageBox.Show(Clsmain.GetMsg("SelectImageSize"), Clsmain.GetMsg("HeaderRep"))
             End If
             D = DMain & D
