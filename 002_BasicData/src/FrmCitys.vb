@@ -68,6 +68,10 @@ Public Class FrmCitys
             End If
 
         Catch ex As Exception
+            CLEARDATA()
+            If CityIDValue IsNot Nothing Then
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+            End If
         Finally
             sqlCon.Close()
         End Try
@@ -249,6 +253,7 @@ Public Class FrmCitys
                 BtnNew.Focus()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         sqlCon.Close()
@@ -307,6 +312,7 @@ Public Class FrmCitys
         Me.BS.CancelEdit()
         ' Back to browse mode. The field values are not reloaded here.
         X = False
+        TxtCodeCountry.ReadOnly = True
         BTNENABLEDTRUE()
     End Sub
 
@@ -352,7 +358,7 @@ Public Class FrmCitys
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         sqlCon.Close()
@@ -371,7 +377,7 @@ Public Class FrmCitys
             MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
         Else
             Dim s As String
-            s = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            s = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
             If s = vbYes Then
                 ' The user confirms before the permission or PIN check, and delete uses the same
