@@ -69,9 +69,9 @@ Public Class FrmCountAllData
     ''' </summary>
     Function GetCountSend(ByVal Value As String, ByVal NoB As Integer) As Integer
 
+        Dim Con As New SqlConnection
         Try
             GetCountSend = 0
-            Dim Con As New SqlConnection
             Con.ConnectionString = SqlConstring
             Con.Open()
             Dim cmdS As New SqlCommand
@@ -177,6 +177,7 @@ Public Class FrmCountAllData
         Catch ex As Exception
             ' Any failure, including a failed connection open, yields 0 for that cell.
             GetCountSend = 0
+            Con.Close()
         End Try
         Exit Function
     End Function
@@ -188,9 +189,9 @@ Public Class FrmCountAllData
     ''' </summary>
     Function GetCount(ByVal Value As String) As Integer
 
+        Dim Con As New SqlConnection
         Try
             GetCount = 0
-            Dim Con As New SqlConnection
             Con.ConnectionString = SqlConstring
             Con.Open()
             Dim cmdS As New SqlCommand
@@ -291,6 +292,7 @@ Public Class FrmCountAllData
 
         Catch ex As Exception
             GetCount = 0
+            Con.Close()
         End Try
         Exit Function
     End Function
