@@ -45,8 +45,8 @@ Public Class FrmCountries
 
             Reader = Command.ExecuteReader
 
-            ' If no row matches, the fields keep their previous values. Errors are ignored and the
-            ' fields stay as they were.
+            ' If no row matches, the fields keep their previous values. On an error the fields are
+            ' cleared and the error is shown.
             If Reader.Read Then
 
                 Me.TxtCodeCountry.Text = Reader.Item("CountryID").ToString
@@ -56,7 +56,11 @@ Public Class FrmCountries
             End If
 
         Catch ex As Exception
-
+            Me.TxtCodeCountry.Text = ""
+            Me.TxtNameCountA.Text = ""
+            Me.TxtNameCountE.Text = ""
+            Me.TxtZipCode.Text = ""
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         Finally
             Conn.Close()
         End Try
@@ -242,7 +246,7 @@ Public Class FrmCountries
             Command.Parameters(3).Value = TxtZipCode.Text
 
             ' The code text goes into an Int parameter; the key filter on TxtCodeCountry keeps it
-            ' to digits. Any exception ends the method with no message and leaves the form in edit
+            ' to digits. Any exception shows its message and leaves the form in edit
             ' mode.
             Dim RecAffected As Integer = Command.ExecuteNonQuery
             'insart to savealltransfer
@@ -261,7 +265,7 @@ Public Class FrmCountries
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Command.Dispose()
         Conn.Close()
@@ -314,6 +318,7 @@ Public Class FrmCountries
         ' Typed values stay in the text boxes; only the mode returns to browsing.
         Me.BS.CancelEdit()
         X = False
+        Me.TxtCodeCountry.ReadOnly = True
         BTNENABLEDTRUE()
     End Sub
     Private Sub BtnEdit_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit.Click
@@ -363,7 +368,7 @@ Public Class FrmCountries
                 Me.FillCom()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Command.Dispose()
         Conn.Close()
@@ -384,7 +389,7 @@ Public Class FrmCountries
 
         Else
 
-            xd = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            xd = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
             If xd = vbYes Then
                 ' Permission is checked only after the user says Yes, so a refused PIN cancels the
