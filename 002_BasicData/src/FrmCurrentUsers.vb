@@ -26,6 +26,7 @@ Public Class FrmCurrentUsers
             Ad.Fill(Tb, "CountsData")
             D2.DataSource = Tb.Tables("CountsData")
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
         Clsmain.DBOperation()
