@@ -264,8 +264,8 @@ Public Class FrmDepartment
             ElseIf currentLanguage = "en-Us" Then
                 CMD.Parameters(3).Value = Clsmain.GetEnter4("EmployeesDetails", "EmployeeCode", "EmployeeNameE", CmbDepartmentManager.Text)
             End If
-            ' If the command throws, nothing is reported. The form stays in edit mode with Save
-            ' enabled, so the user can correct and retry.
+            ' If the command throws, the error message is shown. The form stays in edit mode with
+            ' Save enabled, so the user can correct and retry.
             recAffect = CMD.ExecuteNonQuery()
             If recAffect > 0 Then
                 ' The log entry uses 101 for this screen. The next argument is 0 for add, 1 for
@@ -277,6 +277,7 @@ Public Class FrmDepartment
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ' This is outside the Try, so the command and connection are released after a caught error
         ' too.
@@ -316,6 +317,7 @@ Public Class FrmDepartment
                 FillCom()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CMD.Dispose()
         SqlConn.Close()
@@ -432,7 +434,7 @@ Public Class FrmDepartment
         ' MessageBox.Show returns a DialogResult, and 6 is DialogResult.Yes. Any other answer
         ' leaves the record alone.
         AskDel = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, _
-                  MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                  MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If AskDel = 6 Then
             SqlConn = New SqlClient.SqlConnection
             SqlConn.ConnectionString = SqlConstring
@@ -499,9 +501,10 @@ Public Class FrmDepartment
                     CmbDepartmentManager.Text = Clsmain.GetEnter4("EmployeesDetails", "EmployeeNameE", "EmployeeCode", DR("ManagerCode").ToString)
                 End If
             End If
-            DR.Close()
-            Sqlcon.Close()
         Catch ex As Exception
+        Finally
+            If DR IsNot Nothing Then DR.Close()
+            If Sqlcon IsNot Nothing Then Sqlcon.Close()
         End Try
     End Function
 
@@ -537,9 +540,15 @@ Public Class FrmDepartment
         Catch ex As Exception
         End Try
     End Sub
+    Private Sub TxtNameEng_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtNameEng.GotFocus
+        Try
+            SetKeyboardLanguage("en")
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub TxtNameEng_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNameEng.KeyUp
         Try
-            ' Switches back to English on key release in the English name box, not on focus.
+            ' Also switches back to English on key release in the English name box.
             SetKeyboardLanguage("en")
         Catch ex As Exception
         End Try
