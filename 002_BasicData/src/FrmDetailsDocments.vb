@@ -77,6 +77,8 @@ Public Class FrmDetailsDocments
             ' Duplicates are not removed, so a description appears once per matching record.
             Ad.Fill(Tb, "T")
             DGVINVOICE.DataSource = Tb.Tables("T")
+        Catch ex As SqlException
+            MessageBox.Show(ex.Message)
         Catch ex As Exception
         End Try
     End Sub
