@@ -13,10 +13,13 @@ Public Class FrmEmployessMap
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Enter Then
             SendKeys.Send("{TAB}")
+            Return True
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub FillComboBoxes()
         Dim dataSet As New DataSet
@@ -93,17 +96,17 @@ Public Class FrmEmployessMap
     End Sub
     ''' <summary>
     ''' Draws one row per department: a name label on the left, then one 50x50 button per matching
-    ''' employee. Any error is caught and dropped, so the panel keeps whatever was added before it
-    ''' and no message is shown.
+    ''' employee. Any error is caught and its message is shown, and the panel keeps whatever was
+    ''' added before it.
     ''' </summary>
     Private Sub DrawCars(ByVal TypeSql As String, ByVal ShowDue As Boolean)
         Me.Panel1.Controls.Clear()
+        Dim cn As SqlConnection = Nothing
+        Dim dr As SqlDataReader = Nothing
         Try
             Dim TypeCar As String = ""
             Dim TypeCarS As String = ""
             Dim cmd As SqlCommand
-            Dim cn As SqlConnection
-            Dim dr As SqlDataReader
             cn = New SqlClient.SqlConnection
             cn.ConnectionString = SqlConstring
             cmd = New SqlClient.SqlCommand(TypeSql, cn)
@@ -249,6 +252,10 @@ Public Class FrmEmployessMap
             End If
             cn.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -290,6 +297,7 @@ Public Class FrmEmployessMap
         cmd = New SqlClient.SqlCommand(SQLS, cn)
         cmd.Parameters.AddWithValue("@EmployeeCode", ChkBx.Name)
         cn.Open()
+        Try
         Dim dr As SqlDataReader
         dr = cmd.ExecuteReader
         If dr.HasRows Then
@@ -301,7 +309,9 @@ Public Class FrmEmployessMap
             Loop
         End If
         dr.Close()
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
         Return s1
     End Function
     ''' <summary>
@@ -311,8 +321,8 @@ Public Class FrmEmployessMap
     Private Sub BtnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Flag As Integer = 1
         Do Until Flag = 0
+            Flag = 0
             For Each ctl As Control In Me.Controls
-                Flag = 0
                 If TypeOf ctl Is Panel Then
                     If ctl.Name = "Panel1" Then
                         Continue For
