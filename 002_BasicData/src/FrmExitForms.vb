@@ -53,6 +53,7 @@ Public Class FrmExitForms
 
             If BtnPrint.Enabled = True Then
                 BTNPRINTED()
+                Return True
             Else
 
             End If
@@ -61,6 +62,7 @@ Public Class FrmExitForms
         If keyData = Keys.F2 Then   'BTNADDRECORD
             If BtnNew.Enabled = True Then
                 BTNADDRECORD()
+                Return True
             Else
 
             End If
@@ -69,6 +71,7 @@ Public Class FrmExitForms
         If keyData = Keys.F5 Then   'BTNSAVEANDUPDATERECORD
             If BtnSave.Enabled = True Then
                 Me.BTNSAVEANDUPDATERECORD()
+                Return True
             Else
 
             End If
@@ -77,6 +80,7 @@ Public Class FrmExitForms
         If keyData = Keys.F7 Then   'FINDFORID
             If BtnSearch.Enabled = True Then
                 LoadLeave("1")
+                Return True
 
             End If
 
@@ -85,10 +89,12 @@ Public Class FrmExitForms
         If keyData = Keys.Escape Then  'BtnExit
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
 
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub BTNSAVEANDUPDATERECORD()
         If Validations() = True Then
@@ -117,8 +123,8 @@ Public Class FrmExitForms
             CMD.Parameters(0).Value = Clsmain.MaxRecordC2("PermissionExit", "PermissionOrderNo")
             CMD.Parameters(1).Value = CmbEmpNo.Text
             CMD.Parameters(2).Value = DtOrder.Text
-            CMD.Parameters(3).Value = DTLeaveStart.Text
-            CMD.Parameters(4).Value = DTPLeaveEnd.Text
+            CMD.Parameters(3).Value = Format(DTLeaveStart.Value, "HH:mm:ss")
+            CMD.Parameters(4).Value = Format(DTPLeaveEnd.Value, "HH:mm:ss")
             CMD.Parameters(5).Value = TxtNote.Text
             CMD.Parameters(6).Value = CmbTypeExit.SelectedIndex
             CMD.Parameters(7).Value = Val(TxtNoMin.Text)
@@ -132,7 +138,7 @@ Public Class FrmExitForms
                 BTNENABLEDTRUE()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CMD.Dispose()
         Conn.Close()
@@ -148,15 +154,16 @@ Public Class FrmExitForms
         CmbEmpName.SelectedValue = 0
     End Sub
     Public Function ShowDataTime()
+        Dim Conn As New SqlConnection
+        Dim dr As SqlDataReader = Nothing
         Try
-            Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring
             Dim Cmd As New SqlCommand
             Cmd.Connection = Conn
             Conn.Open()
             Cmd.CommandText = "Select * from EmployessPeriod where PeriodNo =1 and EmployeeCode=@EmployeeCode and DayID=(Select datepart (dw, ('" & Clsmain.ConvertDateCalendar(DtOrder.Text, "Gregorian", "ar-Sa") & "')))"
             Cmd.Parameters.AddWithValue("@EmployeeCode", CmbEmpNo.Text)
-            Dim dr As SqlDataReader = Cmd.ExecuteReader
+            dr = Cmd.ExecuteReader
             If dr.Read Then
                 DTLeaveStart.Text = dr("FromTime").ToString
                 DTPLeaveEnd.Text = dr("ToTime").ToString
@@ -167,7 +174,8 @@ Public Class FrmExitForms
             dr.Close()
             Conn.Close()
         Catch ex As Exception
-
+            If dr IsNot Nothing Then dr.Close()
+            Conn.Close()
         End Try
     End Function
     Private Sub CmbEmpNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbEmpNo.SelectedIndexChanged
@@ -295,16 +303,16 @@ Public Class FrmExitForms
             Dim X As String
             X = "0"
             Dim TimeStart As DateTime
-            TimeStart = DTLeaveStart.Text
+            TimeStart = Format(DTLeaveStart.Value, "HH:mm:ss")
             Dim TimeEnd As DateTime
-            TimeEnd = DTPLeaveEnd.Text
+            TimeEnd = Format(DTPLeaveEnd.Value, "HH:mm:ss")
             Dim DiffTime As TimeSpan
 
             DiffTime = TimeEnd - TimeStart
             TxtNoMin.Text = DiffTime.TotalMinutes
 
         Catch ex As Exception
-
+            TxtNoMin.Text = ""
         End Try
     End Sub
     Private Sub CmTypeLeave_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbTypeExit.KeyUp
@@ -325,6 +333,7 @@ Public Class FrmExitForms
     End Sub
     Private Sub TxtPasswordNo_TextChanged(sender As Object, e As EventArgs) Handles TxtPasswordNo.TextChanged
         Try
+            BtnNew.Enabled = False
             Dim str As String
             str = Clsmain.GetEnter4("EmployeesDetails", "Passwords", "EmployeeCode", CmbEmpNo.Text)
             If str.Trim = TxtPasswordNo.Text.Trim Then
@@ -342,9 +351,9 @@ Public Class FrmExitForms
 
     End Sub
     Private Sub SHOWPHOTO()
+        Dim conn As New SqlConnection
         Try
 
-            Dim conn As New SqlConnection
             conn.ConnectionString = SqlConstring
             Dim cmdText As String = "SELECT EmpImage FROM dbo.EmployeesDetails WHERE EmployeeCode = @EmployeeCode"
             If conn.State = ConnectionState.Open Then conn.Close()
@@ -365,6 +374,7 @@ Public Class FrmExitForms
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             PCBLog.Image = Nothing
             PCBLog.BorderStyle = BorderStyle.None
         End Try
@@ -380,7 +390,7 @@ Public Class FrmExitForms
     End Sub
     Private Sub BTNENABLEDTRUE()
 
-        BtnNew.Enabled = True
+        BtnNew.Enabled = False
         BtnSearch.Enabled = False
         BtnSave.Enabled = False
         BtnExit.Enabled = True
