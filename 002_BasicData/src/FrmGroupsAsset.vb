@@ -295,17 +295,19 @@ Public Class FrmGroupsAsset
             Dim i As Integer = cmd.ExecuteNonQuery
             ' The log entry uses action 0 for add, 1 for edit and 2 for delete, all under 85. It
             ' is written before the row count is checked. An exception skips both the log and the
-            ' mode reset, and no message is shown.
+            ' mode reset, and its message is shown.
             Clsmain.SaveAllTransfer("إضافة مجموعة أصل", 85, 0, TxtUnitNo.Text, 0)
             If i > 0 Then
                 TxtUnitNo.ReadOnly = True
                 BTNENABLEDTRUE()
+                SetThisFormPermissions()
+                ArchiveFiles()
 
                 FillCom()
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
@@ -346,15 +348,17 @@ Public Class FrmGroupsAsset
             If i > 0 Then
                 TxtUnitNo.ReadOnly = True
                 BTNENABLEDTRUE()
-                ' FillCom rebuilds the list. Restoring the index reselects that position, which
+                SetThisFormPermissions()
+                ArchiveFiles()
+                ' FillCom rebuilds the list. Restoring the value reselects that record, which
                 ' raises SelectedIndexChanged and reloads the fields from the database.
-                Dim A As Integer = LisBSearch.SelectedIndex
+                Dim A As Object = LisBSearch.SelectedValue
                 FillCom()
-                LisBSearch.SelectedIndex = A
+                LisBSearch.SelectedValue = A
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
@@ -390,6 +394,8 @@ Public Class FrmGroupsAsset
     ''' </summary>
     Sub BTNUNDORECORD()
         BTNENABLEDTRUE()
+        SetThisFormPermissions()
+        ArchiveFiles()
 
         TxtUnitNo.ReadOnly = True
 
@@ -475,7 +481,7 @@ Public Class FrmGroupsAsset
             MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
             Exit Sub
         End If
-        Dim TheMessage As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim TheMessage As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
         Select Case TheMessage
 
@@ -528,9 +534,9 @@ Public Class FrmGroupsAsset
     ''' the query fails, the fields keep their previous contents.
     ''' </summary>
     Function ShowBranches(ByVal ValueID As String)
+        Dim con As New SqlClient.SqlConnection
         Try
             Dim cmd As SqlClient.SqlCommand
-            Dim con As New SqlClient.SqlConnection
             con.ConnectionString = SqlConstring
             cmd = New SqlClient.SqlCommand
             cmd.Connection = con
@@ -553,7 +559,7 @@ Public Class FrmGroupsAsset
             con.Close()
 
         Catch ex As Exception
-
+            con.Close()
         End Try
     End Function
 
