@@ -147,6 +147,7 @@ Public Class FrmLeaveForms
                 BTNENABLEDTRUE()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         cmd.Dispose()
         cn.Close()
@@ -303,6 +304,7 @@ Public Class FrmLeaveForms
     End Sub
     Private Sub TxtPasswordNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPasswordNo.TextChanged
         Try
+            BtnNew.Enabled = False
             Dim Passwords As String
             Passwords = Clsmain.GetEnter4("EmployeesDetails", "Passwords", "EmployeeCode", CmbEmpNo.Text)
             If Passwords.Trim = TxtPasswordNo.Text.Trim Then
@@ -320,9 +322,9 @@ Public Class FrmLeaveForms
         End Try
     End Sub
     Private Sub SHOWPHOTO()
+        Dim cn As New SqlConnection
         Try
             Dim Sq As String
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Sq = "SELECT EmpImage FROM dbo.EmployeesDetails WHERE EmployeeCode = @EmployeeCode"
             If cn.State = ConnectionState.Open Then cn.Close()
@@ -346,6 +348,7 @@ Public Class FrmLeaveForms
 
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             PCBLog.Image = Nothing
             PCBLog.BorderStyle = BorderStyle.None
         End Try
@@ -359,7 +362,7 @@ Public Class FrmLeaveForms
         TxtPasswordNo.Enabled = False
     End Sub
     Private Sub BTNENABLEDTRUE()
-        BtnNew.Enabled = True
+        BtnNew.Enabled = False
         BtnSearch.Enabled = False
         BtnSave.Enabled = False
         BtnExit.Enabled = True
