@@ -145,7 +145,7 @@ Public Class FrmLoansForms
                 BTNENABLEDTRUE()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
         cmdTrack.Dispose()
@@ -306,6 +306,7 @@ Public Class FrmLoansForms
 
     Private Sub TxtPasswordNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPasswordNo.TextChanged
         Try
+            BtnNew.Enabled = False
             Dim CurPass As String = Clsmain.GetEnter4("EmployeesDetails", "Passwords", "EmployeeCode", CmbEmpNo.Text)
             If CurPass.Trim = TxtPasswordNo.Text.Trim Then
                 SHOWPHOTO()
@@ -325,11 +326,11 @@ Public Class FrmLoansForms
         End Try
     End Sub
     Private Sub SHOWPHOTO()
+        Dim Conx As New SqlConnection
         Try
 
             Dim myImage As Byte()
             Dim stream As MemoryStream
-            Dim Conx As New SqlConnection
             Conx.ConnectionString = SqlConstring
 
             Dim sSql As String = "SELECT EmpImage FROM dbo.EmployeesDetails WHERE EmployeeCode = @EmployeeCode"
@@ -360,6 +361,7 @@ Public Class FrmLoansForms
             Conx.Close()
 
         Catch ex As Exception
+            Conx.Close()
             PCBLog.Image = Nothing
             PCBLog.BorderStyle = BorderStyle.None
         End Try
@@ -378,7 +380,7 @@ Public Class FrmLoansForms
         ShowPayAll()
     End Sub
     Private Sub BTNENABLEDTRUE()
-        BtnNew.Enabled = True
+        BtnNew.Enabled = False
         BtnSearch.Enabled = False
         BtnSave.Enabled = False
         BtnExit.Enabled = True
@@ -551,11 +553,11 @@ Public Class FrmLoansForms
     End Sub
   
     Function ShowPayAll()
+        Dim sqlconn As New SqlConnection
 
         Try
             Dim EndDate As String
             EndDate = Clsmain.GetAnyDays(DTLeaveStart.Text)
-            Dim sqlconn As New SqlConnection
             sqlconn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = sqlconn
@@ -571,7 +573,7 @@ Public Class FrmLoansForms
             Dr.Close()
             sqlconn.Close()
         Catch ex As Exception
-
+            sqlconn.Close()
 
         End Try
 
