@@ -278,7 +278,7 @@ Public Class FrmProfessions
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
 
         End Try
 
@@ -334,8 +334,8 @@ Public Class FrmProfessions
             Exit Sub
         Else
             X = True
-            TxtNameArb.Focus()
             BtnEnableFalse()
+            TxtNameArb.Focus()
         End If
 
 
@@ -430,7 +430,7 @@ Public Class FrmProfessions
             MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
             Exit Sub
         Else
-            MsgResult = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            MsgResult = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             ' MessageBox.Show returns a DialogResult, which VB stores here as its number.
             ' DialogResult.Yes and MsgBoxResult.Yes share the value 6, so only a Yes answer goes
             ' on to the delete.
@@ -475,10 +475,10 @@ Public Class FrmProfessions
     End Sub
     Function ShowBranches(ByVal ValueID As String)
 
+        Dim SQLConn1 As New SqlConnection
 
         Try
 
-            Dim SQLConn1 As New SqlConnection
             SQLConn1.ConnectionString = SqlConstring
             Dim SqlComm As New SqlCommand
             SqlComm.Connection = SQLConn1
@@ -501,6 +501,7 @@ Public Class FrmProfessions
             SQLConn1.Close()
 
         Catch ex As Exception
+            SQLConn1.Close()
         End Try
 
     End Function
