@@ -213,6 +213,7 @@ Public Class FrmQualification
             Else
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Cmda.Dispose() : c.Close()
     End Sub
@@ -235,6 +236,7 @@ Public Class FrmQualification
             Else
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Cmda.Dispose() : c.Close()
 
@@ -246,7 +248,7 @@ Public Class FrmQualification
         ' A record must be loaded first. The number field keeps its read-only state here, so only
         ' the names can change.
         If TxtDepNo.Text = "" Then : MessageBox.Show(Clsmain.GetMsg("SelectEditN"), Clsmain.GetMsg("HeaderRepN")) : Exit Sub
-        Else : X = True : TxtNameArb.Focus() : BtnEnableFalse()
+        Else : X = True : BtnEnableFalse() : TxtNameArb.Focus()
         End If
     End Sub
     Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
@@ -311,7 +313,7 @@ Public Class FrmQualification
             Exit Sub
         End If
         Dim Msg As String
-        Msg = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Msg = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If Msg = vbYes Then
             Dim Cmda As SqlClient.SqlCommand, c As SqlClient.SqlConnection, r As Integer
             c = New SqlClient.SqlConnection : c.ConnectionString = ModBaiscData.SqlConstring : c.Open()
@@ -340,8 +342,8 @@ Public Class FrmQualification
         End Try
     End Sub
     Public Function ShowBranches(ByVal ValueID As String)
+        Dim Cmda As SqlClient.SqlCommand, Con As SqlClient.SqlConnection = Nothing
         Try
-            Dim Cmda As SqlClient.SqlCommand, Con As SqlClient.SqlConnection
             Con = New SqlClient.SqlConnection : Con.ConnectionString = ModBaiscData.SqlConstring : Cmda = New SqlClient.SqlCommand : Cmda.Connection = Con : Con.Open()
             Cmda.CommandText = "select * from Qualifications where QualificationID = @ValueID"
             Cmda.Parameters.AddWithValue("@ValueID", ValueID)
@@ -355,6 +357,8 @@ Public Class FrmQualification
             dr.Close()
             Con.Close()
         Catch ex As Exception
+        Finally
+            If Con IsNot Nothing Then Con.Close()
         End Try
     End Function
     Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged
