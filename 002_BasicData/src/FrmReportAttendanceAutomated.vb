@@ -34,6 +34,10 @@ Public Class FrmReportAttendanceAutomated
     ''' </summary>
     Dim TimeIn As String = ""
     ''' <summary>
+    ''' Holds the last error raised while BtnSave stores punches; empty when all were stored.
+    ''' </summary>
+    Dim SaveError As String = ""
+    ''' <summary>
     ''' PS1 to PE2 are filled by ShowConData.
     ''' </summary>
     Dim PS1 As String = ""
@@ -150,7 +154,7 @@ Public Class FrmReportAttendanceAutomated
         Dim myValue As String
         message = Clsmain.GetMsg("DeleteN") ' Set prompt.
         title = Clsmain.GetMsg("HeaderRepN") ' Set title.
-        myValue = MessageBox.Show(message, title, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        myValue = MessageBox.Show(message, title, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         ' 6 is DialogResult.Yes.
         If myValue = 6 Then
             Dim Conn As New SqlConnection
@@ -177,6 +181,7 @@ Public Class FrmReportAttendanceAutomated
                     LoadLeave()
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, title)
             End Try
             command.Dispose()
             Conn.Close()
@@ -227,7 +232,7 @@ Public Class FrmReportAttendanceAutomated
             Dim DayS As String = DateDiff("d", DtOrderFrom.Text, DtOrderTo.Text) + 1
             Dim DS As SqlDataAdapter
             If CmbEmpNo.SelectedValue <> "0" Then
-                Dim conn As New SqlConnection
+                Using conn As New SqlConnection
                 Dim comm As New SqlCommand
                 conn.ConnectionString = ModBaiscData.SqlConstring
                 conn.Open()
@@ -271,6 +276,7 @@ Public Class FrmReportAttendanceAutomated
                 DataGridView1.DataSource = Tb.Tables("AttendensEmpl")
                 conn.Close()
                 MoveRow()
+                End Using
             End If
         Catch ex As Exception
         End Try
@@ -612,10 +618,12 @@ Public Class FrmReportAttendanceAutomated
                 transection.Commit()
             Catch ex As Exception
                 transection.Rollback()
+                SaveError = ex.Message
             End Try
             command.Dispose()
             Conn.Close()
         Catch ex As Exception
+            SaveError = ex.Message
         End Try
     End Sub
     Public Sub SAVERECORD(ByVal DateDayIn As String, ByVal PeriodType As Integer, ByVal PeriodCurrNo As String, ByVal TimeCurr As String, ByVal Notes As String)
@@ -891,10 +899,12 @@ Public Class FrmReportAttendanceAutomated
                 transection.Commit()
             Catch ex As Exception
                 transection.Rollback()
+                SaveError = ex.Message
             End Try
             command.Dispose()
             Conn.Close()
         Catch ex As Exception
+            SaveError = ex.Message
         End Try
     End Sub
 
@@ -907,11 +917,11 @@ Public Class FrmReportAttendanceAutomated
         Try
             If BtnSave.Enabled = True Then
                 If DataGridView1.CurrentRow.Cells("Outcom1").Value.ToString <> "===" Then
-                    If DataGridView1.CurrentRow.Cells("Incom1").Value.ToString <> "-------" Then
-                        If DataGridView1.CurrentRow.Cells("Incom1").Value.ToString <> "" Then
-                            If DataGridView1.CurrentRow.Cells("Incom1").Value.ToString <> "__:__:__" Then
+                    If e.FormattedValue.ToString <> "-------" Then
+                        If e.FormattedValue.ToString <> "" Then
+                            If e.FormattedValue.ToString <> "__:__:__" Then
                                 If e.ColumnIndex = DataGridView1.Columns("Incom1").Index.ToString Then
-                                    If IsDate(DataGridView1.CurrentRow.Cells("Incom1").Value.ToString) Then
+                                    If IsDate(e.FormattedValue.ToString) Then
                                     Else
                                         e.Cancel = True
                                     End If
@@ -919,11 +929,11 @@ Public Class FrmReportAttendanceAutomated
                             End If
                         End If
                     End If
-                    If DataGridView1.CurrentRow.Cells("Outcom1").Value.ToString() <> "-------" Then
-                        If DataGridView1.CurrentRow.Cells("Outcom1").Value.ToString() <> "" Then
-                            If DataGridView1.CurrentRow.Cells("Outcom1").Value.ToString() <> "__:__:__" Then
+                    If e.FormattedValue.ToString() <> "-------" Then
+                        If e.FormattedValue.ToString() <> "" Then
+                            If e.FormattedValue.ToString() <> "__:__:__" Then
                                 If e.ColumnIndex = DataGridView1.Columns("Outcom1").Index.ToString Then
-                                    If IsDate(DataGridView1.CurrentRow.Cells("Outcom1").Value.ToString) Then
+                                    If IsDate(e.FormattedValue.ToString) Then
                                     Else
                                         e.Cancel = True
                                     End If
@@ -933,11 +943,11 @@ Public Class FrmReportAttendanceAutomated
                     End If
                 End If
                 If DataGridView1.CurrentRow.Cells("Outcom2").Value.ToString <> "===" Then
-                    If DataGridView1.CurrentRow.Cells("Incom2").Value.ToString <> "-------" Then
-                        If DataGridView1.CurrentRow.Cells("Incom2").Value.ToString <> "" Then
-                            If DataGridView1.CurrentRow.Cells("Incom2").Value.ToString <> "__:__:__" Then
+                    If e.FormattedValue.ToString <> "-------" Then
+                        If e.FormattedValue.ToString <> "" Then
+                            If e.FormattedValue.ToString <> "__:__:__" Then
                                 If e.ColumnIndex = DataGridView1.Columns("Incom2").Index.ToString Then
-                                    If IsDate(DataGridView1.CurrentRow.Cells("Incom2").Value.ToString) Then
+                                    If IsDate(e.FormattedValue.ToString) Then
                                     Else
                                         e.Cancel = True
                                     End If
@@ -945,11 +955,11 @@ Public Class FrmReportAttendanceAutomated
                             End If
                         End If
                     End If
-                    If DataGridView1.CurrentRow.Cells("Outcom2").Value.ToString <> "-------" Then
-                        If DataGridView1.CurrentRow.Cells("Outcom2").Value.ToString <> "" Then
-                            If DataGridView1.CurrentRow.Cells("Outcom2").Value.ToString <> "__:__:__" Then
+                    If e.FormattedValue.ToString <> "-------" Then
+                        If e.FormattedValue.ToString <> "" Then
+                            If e.FormattedValue.ToString <> "__:__:__" Then
                                 If e.ColumnIndex = DataGridView1.Columns("Outcom2").Index.ToString Then
-                                    If IsDate(DataGridView1.CurrentRow.Cells("Outcom2").Value.ToString) Then
+                                    If IsDate(e.FormattedValue.ToString) Then
                                     Else
                                         e.Cancel = True
                                     End If
@@ -979,6 +989,7 @@ Public Class FrmReportAttendanceAutomated
     ''' </summary>
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         GetPeriodSetting()
+        SaveError = ""
         Dim NameEnter As String = ""
         ' LoadLeave leaves the stored procedure's original date in DayNa when TypeCalendarNo is
         ' "0", and in DayNaH otherwise. This picks the unconverted date for saving.
@@ -1038,7 +1049,11 @@ Public Class FrmReportAttendanceAutomated
         Next
         ' Edit mode ends before the reload, so the rebuilt grid comes up read-only.
         BtnEnableFalse()
-        MessageBox.Show(Clsmain.GetMsg("ZAtteUpdate"), Clsmain.GetMsg("HeaderRepN"))
+        If SaveError = "" Then
+            MessageBox.Show(Clsmain.GetMsg("ZAtteUpdate"), Clsmain.GetMsg("HeaderRepN"))
+        Else
+            MessageBox.Show(SaveError, Clsmain.GetMsg("HeaderRepN"))
+        End If
         LoadLeave()
     End Sub
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
