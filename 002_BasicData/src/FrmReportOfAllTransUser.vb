@@ -162,10 +162,10 @@ Public Class FrmReportOfAllTransUser
             ' Puts the current cell on the last row so the grid scrolls to the end.
             MoveRow()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         Clsmain.DBOperation()
-        ' The wait form closes even when the query fails, because the Catch above swallows the
+        ' The wait form closes even when the query fails, because the Catch above handles the
         ' error.
         frm.Close()
     End Sub
@@ -182,7 +182,7 @@ Public Class FrmReportOfAllTransUser
                 Me.DGVINVOICE.Item(DGVINVOICE.Columns.Item("BeforAmountDoc").Index, Me.DGVINVOICE.Rows(e.RowIndex).Index).Style.BackColor = Color.Gold
                 Me.DGVINVOICE.Item(DGVINVOICE.Columns.Item("AfterAmountDoc").Index, Me.DGVINVOICE.Rows(e.RowIndex).Index).Style.BackColor = Color.Gold
             End If
-            If IsDBNull(Me.DGVINVOICE.Rows(e.RowIndex).Cells("AfterDateDoc").Value) Then
+            If IsDBNull(Me.DGVINVOICE.Rows(e.RowIndex).Cells("BeforDateDoc").Value) OrElse IsDBNull(Me.DGVINVOICE.Rows(e.RowIndex).Cells("AfterDateDoc").Value) Then
             ElseIf Me.DGVINVOICE.Rows(e.RowIndex).Cells("BeforDateDoc").Value = Me.DGVINVOICE.Rows(e.RowIndex).Cells("AfterDateDoc").Value Then
                 Me.DGVINVOICE.Item(Me.DGVINVOICE.Columns.Item("BeforDateDoc").Index, Me.DGVINVOICE.Rows(e.RowIndex).Index).Style.BackColor = Color.PaleGreen
                 Me.DGVINVOICE.Item(Me.DGVINVOICE.Columns.Item("AfterDateDoc").Index, Me.DGVINVOICE.Rows(e.RowIndex).Index).Style.BackColor = Color.PaleGreen
