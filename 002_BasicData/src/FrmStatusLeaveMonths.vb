@@ -28,7 +28,7 @@ Public Class FrmStatusLeaveMonths
             CmbJobDepartment.SelectedValue = 0
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -60,10 +60,10 @@ Public Class FrmStatusLeaveMonths
         Dim Frm As New FrmPleaseWait
         Frm.Show()
         Application.DoEvents()
+        Dim Cn As SqlConnection = Nothing
         Try
             Dim Ad As SqlDataAdapter
             Dim Cmd As SqlCommand
-            Dim Cn As SqlConnection
             ' CDate parses the month text shown, so it depends on the same CustomFormat.
             Dim DNo As String = Clsmain.GetAnyDays(CDate(DtOrder.Text))
 
@@ -99,6 +99,8 @@ Public Class FrmStatusLeaveMonths
 
         Catch ex As Exception
 
+        Finally
+            If Cn IsNot Nothing Then Cn.Dispose()
         End Try
 
         ' Runs after the Try so the wait form closes even when loading fails. Errors are swallowed
@@ -117,7 +119,9 @@ Public Class FrmStatusLeaveMonths
                 ' Day codes 1 to 4 each get a mark and a colour matching the legend labels
                 ' (Label8, Label10, Label11, Label9). Any other value, null included, shows "!"
                 ' and keeps the default colour.
-                If DGData.Rows(i).Cells("Day" & Fnc & "").Value = 1 Then
+                If IsDBNull(DGData.Rows(i).Cells("Day" & Fnc & "").Value) Then
+                    DGData.Item(DGData.Columns("Day" & Fnc & "").Index, i).Value = "!"
+                ElseIf DGData.Rows(i).Cells("Day" & Fnc & "").Value = 1 Then
                     DGData.Item(DGData.Columns("Day" & Fnc & "").Index, i).Style.BackColor = Color.LimeGreen
                     DGData.Item(DGData.Columns("Day" & Fnc & "").Index, i).Value = "/"
                 ElseIf DGData.Rows(i).Cells("Day" & Fnc & "").Value = 2 Then
