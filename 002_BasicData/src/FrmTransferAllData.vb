@@ -79,9 +79,13 @@ Public Class FrmTransferAllData
         ElseIf Value = "COCE" Then
             _Sqlcmd.CommandText = "Select count(*) as D from AllTransUser where Status='False' and TypeForm = 50 and BranchID in (0," + BranchID + ") and NameButton=" & NoB & ""
         End If
-        _SqlRs = _Sqlcmd.ExecuteReader
-        If _SqlRs.Read Then aL_Resualt = Val(_SqlRs.Item(0).ToString)
-        _SqlRs.Close() : _SqlCn.Close()
+        Try
+            _SqlRs = _Sqlcmd.ExecuteReader
+            If _SqlRs.Read Then aL_Resualt = Val(_SqlRs.Item(0).ToString)
+            _SqlRs.Close()
+        Finally
+            _SqlCn.Close()
+        End Try
         GetCountSend = aL_Resualt : Exit Function
     End Function
     Function GetCountReciv(ByVal Value$, ByVal NoB As Integer) As Integer
@@ -142,9 +146,13 @@ Public Class FrmTransferAllData
         ElseIf Value = "COCE" Then
             _Sqlcmd.CommandText = "Select count(*) as D from AllTransUser where Status='False' and TypeForm = 50 and BranchID in (0," + BranchID + ") and NameButton=" & NoB & ""
         End If
-        _SqlRs = _Sqlcmd.ExecuteReader
-        If _SqlRs.Read Then aL_Resualt = Val(_SqlRs.Item(0).ToString)
-        _SqlRs.Close() : _SqlCn.Close()
+        Try
+            _SqlRs = _Sqlcmd.ExecuteReader
+            If _SqlRs.Read Then aL_Resualt = Val(_SqlRs.Item(0).ToString)
+            _SqlRs.Close()
+        Finally
+            _SqlCn.Close()
+        End Try
         GetCountReciv = aL_Resualt : Exit Function
     End Function
     Private Sub FillGridSearch()
@@ -162,7 +170,7 @@ Public Class FrmTransferAllData
             Ad = New SqlDataAdapter("Select " + Stquary + " as TypeName1,0 AS AddRow1 ,0 AS EditRow1,0 AS DeleteRow1 from MainDataDefault where MDDFrmValue=100 ", SqlConstring)
             cmd = New SqlCommandBuilder(Ad) : Ad.Fill(Tb, "D1") : D2.DataSource = Tb.Tables("D1")
             '===========
-            Ad = New SqlDataAdapter("Select DateSyn,TimeSyn,ComputerName,BranchID as BranchIDR from SynchronizationUpdate where BranchID=" + BranchID + " and  DateSyn<='" + Format(Now, "yyyy/MM/dd") + "' and DateSyn>='" & DateAdd("D", -3, Format(Now, "yyyy/MM/dd")) & "'", SqlConstring)
+            Ad = New SqlDataAdapter("Select DateSyn,TimeSyn,ComputerName,BranchID as BranchIDR from SynchronizationUpdate where BranchID=" + BranchID + " and  DateSyn<='" + Format(Now, "yyyy/MM/dd") + "' and DateSyn>='" & Format(DateAdd("D", -3, Now), "yyyy/MM/dd") & "'", SqlConstring)
             cmd = New SqlCommandBuilder(Ad) : Ad.Fill(Tb, "D2") : D3.DataSource = Tb.Tables("D2")
             '===========
             Ad = New SqlDataAdapter("Select InvoiceNo,InvoiceDis,BranchID as BranchIDT,DateSyn as DateSynC from SynchronizationConflicts where BranchID=" + BranchID + " ", SqlConstring)
@@ -218,6 +226,7 @@ Public Class FrmTransferAllData
             If D6.Rows.Count > 0 Then BtnSave.Enabled = True Else BtnSave.Enabled = False
             ADDTotalSend() : If SqlConFrom <> "" Then ADDTotalReciv()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Clsmain.DBOperation() : WS.Close()
     End Sub
@@ -407,6 +416,7 @@ Public Class FrmTransferAllData
             NewR1("DeleteRow1") = GetCountSend("EDI", 2)
             Tb.Tables("D1").Rows.Add(NewR1)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub ADDTotalReciv()
@@ -595,6 +605,7 @@ Public Class FrmTransferAllData
             NewR1("DeleteRow") = GetCountReciv("EDI", 2)
             Tb.Tables("D").Rows.Add(NewR1)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub BtnSave_Click(sender As System.Object, e As System.EventArgs) Handles BtnSave.Click
