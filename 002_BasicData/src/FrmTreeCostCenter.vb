@@ -34,8 +34,8 @@ Public Class FrmTreeCostCenter
     End Sub
 
     Sub CreateTreeView(ByVal parentNode As TreeNodeCollection, ByVal parentID As Integer, ByVal mytab As DataTable)
-        Try
-            For Each xxx As DataRow In mytab.Rows
+        For Each xxx As DataRow In mytab.Rows
+            Try
                 If IsDBNull(xxx("PerNo")) Then Continue For
                 ' Rows whose PerNo matches the parent's MDCode become its children, and top-level
                 ' rows carry PerNo 0. PerNo links must form a tree, or the recursion never ends.
@@ -62,9 +62,9 @@ Public Class FrmTreeCostCenter
                     End If
                
                 End If
-            Next xxx
-        Catch ex As Exception
-        End Try
+            Catch ex As Exception
+            End Try
+        Next xxx
     End Sub
 
     Private Sub TreeViewAccount_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeViewAccount.AfterSelect
@@ -100,6 +100,7 @@ Public Class FrmTreeCostCenter
             ShowAccount()
         End If
         If keyData = Keys.Escape Then
+            CostNo = ""
             Me.Close()
         End If
         ' Returning False lets every key continue through normal processing.
