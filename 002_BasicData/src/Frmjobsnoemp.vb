@@ -255,8 +255,8 @@ Public Class FrmJobsNoEmp
             ' The log entry is written even when no row was affected. The third argument is 0 for
             ' add, 1 for edit and 2 for delete.
             Clsmain.SaveAllTransfer("إضافة وظيفة", 100, 0, TxtDepNo.Text, "0")
-            ' Any exception is swallowed. The form then stays in edit mode and the user can retry
-            ' or undo.
+            ' Any exception shows its message. The form then stays in edit mode and the user can
+            ' retry or undo.
             If RES > 0 Then
                 TxtDepNo.ReadOnly = True
                 BTNENABLEDTRUE()
@@ -264,7 +264,7 @@ Public Class FrmJobsNoEmp
                 Beep()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         SqlConnection1.Close()
@@ -299,7 +299,7 @@ Public Class FrmJobsNoEmp
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         SqlConnection1.Close()
@@ -316,8 +316,8 @@ Public Class FrmJobsNoEmp
         End If
         ' The ID box stays read-only in edit mode, so the key in the WHERE clause cannot change.
         X = True
-        TxtNameArb.Focus()
         BtnEnableFalse()
+        TxtNameArb.Focus()
     End Sub
 
     Private Sub BtnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUndo.Click
@@ -390,7 +390,7 @@ Public Class FrmJobsNoEmp
             Exit Sub
         End If
         Dim D As String
-        D = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        D = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If D = vbYes Then
 
             Dim SqlConnection1 As New SqlClient.SqlConnection
@@ -436,10 +436,9 @@ Public Class FrmJobsNoEmp
     ''' If no row matches, the fields keep their previous values. Errors are swallowed.
     ''' </summary>
     Public Function ShowBranches(ByVal ValueID As String)
-
+        Dim SqlConnection As New SqlClient.SqlConnection
+        Dim sqlcommand As New SqlClient.SqlCommand
         Try
-            Dim SqlConnection As New SqlClient.SqlConnection
-            Dim sqlcommand As New SqlClient.SqlCommand
 
 
             SqlConnection.ConnectionString = SqlConString
@@ -460,7 +459,7 @@ Public Class FrmJobsNoEmp
             SqlConnection.Close()
 
         Catch ex As Exception
-
+            SqlConnection.Close()
         End Try
     End Function
 
