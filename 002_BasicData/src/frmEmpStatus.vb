@@ -280,7 +280,7 @@ Public Class FrmEmpStatus
                 Beep()
             End If
         Catch myerror As Exception
-
+            MessageBox.Show(myerror.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Com.Dispose()
         Con.Close()
@@ -322,7 +322,7 @@ Public Class FrmEmpStatus
             End If
 
         Catch myerror As Exception
-
+            MessageBox.Show(myerror.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
         Com.Dispose()
@@ -392,7 +392,7 @@ Public Class FrmEmpStatus
             MessageBox.Show(Clsmain.GetMsg("SelectDeleteN"), Clsmain.GetMsg("HeaderRepN"))
         Else
             ' Only Yes goes on to delete. Any other answer leaves the record alone.
-            Dim MM As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim MM As String = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If MM = vbYes Then
 
                 Dim Con As New SqlClient.SqlConnection
@@ -431,14 +431,14 @@ Public Class FrmEmpStatus
 
     End Sub
     Function ShowBranches(ByVal ValueID As String)
+        Dim Con1 As New SqlClient.SqlConnection
+        Dim dataread As SqlClient.SqlDataReader = Nothing
         Try
-            Dim Con1 As New SqlClient.SqlConnection
             Con1.ConnectionString = SqlConstring
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = Con1
             Dim dt As DataTable
 
-            Dim dataread As SqlClient.SqlDataReader
             Con1.Open()
             cmd.CommandText = "select * from EmpStatus where StTypeID =@StTypeID"
             cmd.Parameters.AddWithValue("@StTypeID", ValueID)
@@ -457,7 +457,9 @@ Public Class FrmEmpStatus
             dataread.Close()
             Con1.Close()
         Catch ex As Exception
-
+            If dataread IsNot Nothing Then dataread.Close()
+            Con1.Close()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
 
     End Function
