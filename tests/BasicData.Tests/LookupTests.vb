@@ -58,6 +58,61 @@ Public Class LookupTests
         SaveEditDelete(TestSession.Login(), Function() New FrmBranches, "BranchsAndWarehouse", "BWCode", "BWBrWaNameEng", {"TxtBranchNameArb", "TxtBranchNameEng"})
     End Sub
 
+    Private Sub Run(Con As String, Sql As String, Value As Object)
+        Using cn As New Data.SqlClient.SqlConnection(Con)
+            cn.Open()
+            Dim cmd As New Data.SqlClient.SqlCommand(Sql, cn)
+            cmd.Parameters.AddWithValue("@P0", Value)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BranchesKeepPermissionLocks()
+        Dim Con = TestSession.Login()
+        ' The user may print branches but not add, edit or delete them (97-99).
+        Dim Per = CStr(Scalar(Con, "select PermssisonString from UserDataPermission where UserID=1000 and BranchID=1"))
+        Run(Con, "update UserDataPermission set PermssisonString=@P0 where UserID=1000 and BranchID=1", Per.Substring(0, 96) & "000" & Per.Substring(99))
+        Dim F As New FrmBranches : F.Show() : Application.DoEvents()
+        Assert.Equal({False, False, False, True}, {F.BtnNew.Enabled, F.BtnEdit.Enabled, F.BtnDelete.Enabled, F.BtnPrint.Enabled})
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BranchEditKeepsLogoAndStamp()
+        Dim Con = TestSession.Login()
+        Run(Con, "update BranchsAndWarehouse set BWImage=@P0, BWImageStamp=@P0 where BWCode=1", New Byte() {1, 2, 3})
+        Using Boxes As New MessageBoxes()
+            ' New, then Undo, then the main branch is renamed without choosing images.
+            Dim F As New FrmBranches : F.Show() : Application.DoEvents()
+            F.BtnNew.PerformClick() : F.BtnUndo.PerformClick()
+            F.LisBSearch.SelectedValue = 1 : Application.DoEvents()
+            F.BtnEdit.PerformClick() : F.TxtBranchNameEng.Text = "Head office" : F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal("Head office", Scalar(Con, "select BWBrWaNameEng from BranchsAndWarehouse where BWCode=1"))
+            Assert.Equal(1, CInt(Scalar(Con, "select count(*) from BranchsAndWarehouse where BWCode=1 and BWImage is not null and BWImageStamp is not null")))
+            F.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' New, then Undo, then Edit of the first record: the key box stays locked, so the edit
+    ''' saves onto the record shown.
+    ''' </summary>
+    <Fact>
+    Public Sub KeyLockedAfterUndo()
+        Dim Con = TestSession.Login()
+        For Each F As Form In {New FrmCountries, New FrmCitys}
+            F.Show() : Application.DoEvents()
+            Dim Click = Sub(Name As String) CType(F.Controls.Find(Name, True)(0), Button).PerformClick()
+            Click("BtnNew") : Click("BtnUndo")
+            CType(F.Controls.Find("LisBSearch", True)(0), ListBox).SelectedValue = 1 : Application.DoEvents()
+            Click("BtnEdit")
+            Assert.True(CType(F.Controls.Find("TxtCodeCountry", True)(0), TextBox).ReadOnly, F.Name)
+            F.Close()
+        Next
+    End Sub
+
     <Fact>
     Public Sub BanksCash()
         SaveEditDelete(TestSession.Login(), Function() New FrmBanksCash, "MainData", "MDCode", "MNameEng", {"TxtCashArb", "TxtCashEng"})

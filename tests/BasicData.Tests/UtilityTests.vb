@@ -49,6 +49,18 @@ Public Class UtilityTests
     End Sub
 
     <Fact>
+    Public Sub TransferAllDataListsLastThreeDaysOfSynchronization()
+        Dim Con = TestSession.Login()
+        For Each Day In {1, 10}
+            Scalar(Con, "insert into SynchronizationUpdate (BranchID,DateSyn,TimeSyn,ComputerName) values (1,'" & Today.AddDays(-Day).ToString("yyyy/MM/dd") & "','10:00','PC" & Day & "')")
+        Next
+        Dim F As New FrmTransferAllData : F.Show() : Application.DoEvents()
+        F.BtnFind.PerformClick() : Application.DoEvents()
+        Assert.Equal({"PC1"}, F.D3.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells("ComputerName").Value)))
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub ReportOfAllTransUser()
         Dim Con = TestSession.Login()
         AddCashBox()
