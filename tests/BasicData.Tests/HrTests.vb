@@ -178,6 +178,43 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub ExitFormsOnTheSecondCalendar()
+        Dim Con = LoginWithEmployee()
+        ' The other calendar setting shows the times as ss:mm:HH; the hours stay what was picked.
+        Run(Con, "Update SettingSystem set TypeCalendarNo=1")
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmExitForms : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : F.TxtPasswordNo.Text = "4321" : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.DTLeaveStart.Value = Today.AddHours(9) : F.DTPLeaveEnd.Value = Today.AddHours(10.5)
+            F.CmbTypeExit.SelectedIndex = 1
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal({"09:00:00", "10:30:00", "90"}, {"FromTime", "ToTime", "NoMinutes"}.Select(Function(c) Scalar(Con, "select " & c & " from PermissionExit where EmployeeCode='101'").ToString))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RequestFormsWaitForTheEmployeesPassword()
+        Dim Con = LoginWithEmployee()
+        Run(Con, "Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,HireDate,Passwords) Values ('102',N'موظف ثان','Second Employee',1,1,1,1,'2020/01/01','8765')")
+        For Each F As Form In New List(Of Form) From {New FrmLoansForms, New FrmLeaveForms, New FrmExitForms}
+            F.Show() : Application.DoEvents()
+            Dim Ctl = Function(Name As String) F.Controls.Find(Name, True)(0)
+            ' Picking the employee is not enough: New waits for his password, and picking another
+            ' employee after it waits for that one's.
+            CType(Ctl("CmbEmpNo"), ComboBox).SelectedValue = Emp : Application.DoEvents()
+            Assert.False(Ctl("BtnNew").Enabled, F.Name)
+            Ctl("TxtPasswordNo").Text = "4321" : Application.DoEvents()
+            Assert.True(Ctl("BtnNew").Enabled, F.Name)
+            CType(Ctl("CmbEmpNo"), ComboBox).SelectedValue = "102" : Application.DoEvents()
+            Assert.False(Ctl("BtnNew").Enabled, F.Name)
+            F.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub LoansForms()
         Dim Con = LoginWithEmployee()
         Using Boxes As New MessageBoxes()
@@ -251,6 +288,31 @@ Public Class HrTests
             F.BtnEdit.PerformClick() : F.BtnSave.PerformClick() : Application.DoEvents()
             Assert.Single(Boxes.Texts)
             Assert.Equal(485, CInt(Scalar(Con, "select AveLeat from AttendanceEmployessPeriod where EmployeeCode='101' and TypePeriod=1")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReportAttendanceAutomatedRefusesATypedTimeThatIsNoTime()
+        Dim Con = LoginWithEmployee()
+        Dim Day As String = Today.ToString("yyyy/MM/dd")
+        Run(Con, "Insert into AttendanceEmployessAutomated (EmployeeCode,DateInsert,TimeInsert,Type) Values (@P0,@P1,'08:05:00',0),(@P0,@P1,'16:10:00',1)", Emp, Day)
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmReportAttendanceAutomated : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : F.DtOrderFrom.Value = Today : F.DtOrderTo.Value = Today
+            F.BtnDetails.PerformClick() : Application.DoEvents()
+            F.BtnEdit.PerformClick()
+            Dim Grid = F.DataGridView1
+            Grid.CurrentCell = Grid.Rows(0).Cells("Incom1") : Grid.BeginEdit(True)
+            Grid.EditingControl.Text = "25:70:00" : Grid.NotifyCurrentCellDirty(True)
+            ' Leaving the cell is refused, so the typed text never reaches the cell.
+            Try
+                Grid.CurrentCell = Grid.Rows(0).Cells("Outcom1")
+            Catch ex As InvalidOperationException
+            End Try
+            Assert.Equal("Incom1", Grid.CurrentCell.OwningColumn.Name)
+            Grid.CancelEdit() : Grid.EndEdit()
+            Assert.Equal("08:05:00", Grid.Rows(0).Cells("Incom1").Value.ToString)
             F.Close()
         End Using
     End Sub

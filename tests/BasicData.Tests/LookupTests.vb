@@ -124,6 +124,25 @@ Public Class LookupTests
     End Sub
 
     <Fact>
+    Public Sub GroupsAssetEditOfAFoundGroup()
+        Dim Con = TestSession.Login()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New FrmGroupsAsset : F.Show() : Application.DoEvents()
+            For Each Name In {"Group A", "Group B"}
+                F.BtnNew.PerformClick() : F.TxtUnitArb.Text = Name : F.TxtUnitEng.Text = Name : F.BtnSave.PerformClick() : Application.DoEvents()
+            Next
+            ' Found by name, the second group is edited twice; the first group stays as it was.
+            F.TxtSearch.Text = "Group B" : Application.DoEvents()
+            For Each Name In {"Group B2", "Group B3"}
+                F.BtnEdit.PerformClick() : F.TxtUnitArb.Text = Name : F.TxtUnitEng.Text = Name : F.BtnSave.PerformClick() : Application.DoEvents()
+            Next
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal({"Group A", "Group B3"}, {"Group A%", "Group B%"}.Select(Function(n) Convert.ToString(Scalar(Con, "select MNameEng from MainData where MFrmValue=11 and MNameEng like '" & n & "'"))))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Citys()
         SaveEditDelete(TestSession.Login(), Function() New FrmCitys, "Cities", "CityID", "CityNameEng", {"TxtNameCountA", "TxtNameCountE"})
     End Sub
