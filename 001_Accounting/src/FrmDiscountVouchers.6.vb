@@ -168,7 +168,8 @@ GetMaxNumber:
                 Beep()
             End If
         Catch ex As Exception
-            trans.Rollback()
+            If trans.Connection IsNot Nothing Then trans.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Mycn.Close()

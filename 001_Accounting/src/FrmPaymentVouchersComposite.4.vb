@@ -202,7 +202,8 @@ Repeat:
                 Beep()
             End If
         Catch ex As Exception
-            SqlTran.Rollback()
+            If SqlTran.Connection IsNot Nothing Then SqlTran.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SqlCom.Dispose()
         SqlCon.Close()

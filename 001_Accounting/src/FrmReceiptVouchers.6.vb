@@ -362,7 +362,8 @@ GetMaxNumber:
                 Beep()
             End If
         Catch ex As Exception
-            trans.Rollback()
+            If trans.Connection IsNot Nothing Then trans.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Mycn.Close()
@@ -473,7 +474,8 @@ GetMaxNumber:
             BTNLASTRECORD()
             Beep()
         Catch ex As Exception
-            tran1.Rollback()
+            If tran1.Connection IsNot Nothing Then tran1.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd1.Dispose()
         cnn.Close()

@@ -680,7 +680,8 @@ Partial Public Class FrmReceiptVouchersComposite
             BTNLASTRECORD()
             Beep()
         Catch ex As Exception
-            TrDelet.Rollback()
+            If TrDelet.Connection IsNot Nothing Then TrDelet.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CmDel.Dispose()
         CnDel.Close()
@@ -842,7 +843,8 @@ Repeat:
                 Beep()
             End If
         Catch ex As Exception
-            SqlTran.Rollback()
+            If SqlTran.Connection IsNot Nothing Then SqlTran.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SqlCom.Dispose()
         SqlCon.Close()
