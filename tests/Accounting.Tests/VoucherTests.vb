@@ -114,6 +114,28 @@ Public Class VoucherTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ReceiptVoucherCompositeLineKeptWhenNotDeleted()
+        Dim Con = LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.No)
+            Dim F As New Accounting.FrmReceiptVouchersComposite
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            SelectNone(F.CmbCostCenter, F.CmbTypeCard)
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "1103", "100")
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "4101", "50")
+            ' The user clicks the delete cell of the first line, answers No, then adds a third line.
+            F.DGVINVOICE.CurrentCell = F.DGVINVOICE.Rows(0).Cells("Delete")
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.DGVINVOICE, {New DataGridViewCellEventArgs(F.DGVINVOICE.CurrentCell.ColumnIndex, 0)})
+            Assert.Equal(Msg("DeleteAccN"), Boxes.Texts.Last())
+            AddLine(F.CmbAccountNameFrom, F.TxtAmount, F.BtnAddItem, "5101", "25")
+            F.BtnSave.PerformClick()
+            Assert.Equal("1101:175:0 1103:0:100 4101:0:50 5101:0:25", Journal(Con, 15))
+            F.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Adds a line as a user does: picks the account, types the amount, clicks the add button. The forms clear the
     ''' account list with Text = "", which leaves Mono's selection in place (.NET: none), so it is cleared first.
@@ -336,6 +358,35 @@ Public Class VoucherTests
             R.Close()
             F.BtnDelete.PerformClick()
             Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PromissoryNotesSplitAnUnevenNet()
+        Dim Con = LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmPromissoryVouchers
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.TxtAccountNo.Text = "1103"
+            F.TxtNet.Text = "1000"
+            F.TxtInstallNo.Text = "3"
+            F.BtnSave.PerformClick()
+            Assert.Equal("333.33 333.33 333.34", Amounts(Con, 3))
+
+            ' The user sets the first of 4 notes of the 1000 net to 300; the rest is spread over the others.
+            F.BtnEdit.PerformClick()
+            F.TxtInstallNo.Text = "4"
+            F.DGVINVOICE.CurrentCell = F.DGVINVOICE.Rows(0).Cells("VoucherAmount")
+            F.DGVINVOICE.BeginEdit(True)
+            F.DGVINVOICE.EditingControl.Text = "300"
+            F.DGVINVOICE.EndEdit()
+            ' Leaving the cell validates it (Mono's grid does not raise CellValidated when the current cell is set in code).
+            GetType(DataGridView).GetMethod("OnCellValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.DGVINVOICE, {New DataGridViewCellEventArgs(F.DGVINVOICE.CurrentCell.ColumnIndex, 0)})
+            F.BtnSave.PerformClick()
+            Assert.Equal("300 233.33 233.33 233.34", Amounts(Con, 3))
             F.Close()
         End Using
     End Sub
