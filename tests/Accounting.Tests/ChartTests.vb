@@ -95,6 +95,19 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Public Sub DocumentsNotPostedWithoutThePermission()
+        Dim Con = TestSession.Login()
+        Voucher(Con, 1, 1, 1, Now.ToString("yyyy/MM/dd"), "1101", "1103", 150)
+        ' The user may show documents but not post them (permission 220).
+        Dim Perm = CStr(TestSession.Scalar(Con, "select PermssisonString from UserDataPermission where BranchID=1"))
+        Exec(Con, "update UserDataPermission set PermssisonString=@p0 where BranchID=1", Perm.Substring(0, 219) & "0" & Perm.Substring(220))
+        Dim F = Show(Of Accounting.FrmPostDocumnets)(False)
+        Assert.Single(Rows(F.DGVINVOICE, "DocNo"))
+        Assert.False(F.BtnPost.Enabled)
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub DocumentsFound()
         Dim Con = Open()
         Dim F As New Accounting.FrmSearchDocumnets
