@@ -110,6 +110,60 @@ Public Class AssetTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AssetNumberTypedByTheUser()
+        Dim Con = VoucherTests.LoginPosting()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmFxiedAsset
+            F.Show()
+            Application.DoEvents()
+            ' Asset 1 saved as number 5, its depreciation posted: it is neither edited nor deleted.
+            NewAsset(F, "1103")
+            F.TxtAssetNo.Text = "5"
+            F.BtnSave.PerformClick()
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets where AssetID=1 and AssetCode=5"))
+            F.BtnEdit.PerformClick()
+            Assert.Equal(VoucherTests.Msg("NotDeletPost"), Boxes.Texts.Last())
+            Assert.False(F.BtnSave.Enabled)
+            F.BtnDelete.PerformClick()
+            Assert.Equal(VoucherTests.Msg("NotDeletPost"), Boxes.Texts.Last())
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
+
+            ' A second asset under the same number is refused.
+            NewAsset(F, "1102")
+            F.TxtAssetNo.Text = "5"
+            F.BtnSave.PerformClick()
+            Assert.Equal(VoucherTests.Msg("NoFoundN"), Boxes.Texts.Last())
+            Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from FxiedAssets"))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DecliningBalanceWithTwoAdditionsInAYear()
+        Dim Con = TestSession.Login()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmFxiedAsset
+            F.Show()
+            Application.DoEvents()
+            ' 1200 at 50 % declining balance from 2024/01/01, with 600 and 300 added on 2024/03/01.
+            NewAsset(F, "1103")
+            F.CmbTypeDep.SelectedIndex = 1
+            F.DtStart.Text = "2024/01/01"
+            F.TabControl1.SelectedTab = F.TabPage2
+            For Each Amount In {"600", "300"}
+                F.TxtNoteAdded.Text = "Extension " & Amount
+                F.TxtAddAmount.Text = Amount
+                F.DateFixedAdd.Text = "2024/03/01"
+                F.BtnAddWare.PerformClick()
+            Next
+            F.BtnSave.PerformClick()
+            ' 2024: 600 on the price, and 10 months at 50 % on each addition: 250 and 125.
+            Assert.Equal(975D, CDec(TestSession.Scalar(Con, "select AccAmount from FxiedAssetsDetails where AssetID=1 and FromDate='2024/01/01'")))
+            F.Close()
+        End Using
+    End Sub
+
     ''' <summary>The disposal form of the open asset, from its Finish button.</summary>
     Private Shared Function OpenRemove(ByVal F As Accounting.FrmFxiedAsset) As Accounting.FrmFxiedAssetRemove
         F.BtnFinised.PerformClick()
