@@ -44,6 +44,9 @@ Public Class JournalTests
             F.Show()
             Application.DoEvents()
             Assert.Equal(2, F.DGVINVOICE.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+            ' Posted, it is neither edited nor deleted until it is unposted.
+            Assert.False(F.BtnEdit.Enabled)
+            Assert.False(F.BtnDelete.Enabled)
             F.BtnPost.PerformClick()
             Assert.Equal(False, TestSession.Scalar(Con, "select Done from MoveGaid"))
             F.BtnEdit.PerformClick()
