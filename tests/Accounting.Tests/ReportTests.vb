@@ -312,6 +312,28 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ReportsStayEmptyWithoutTheShowRight()
+        Dim Con = Open()
+        ' The show rights of the day book and journal entries (268), bank deposits (778), employees' accounts (214)
+        ' and fund balances (401) taken away: opening the form lists nothing, as its Show button and F7 cannot.
+        Dim Rights = CStr(TestSession.Scalar(Con, "select PermssisonString from UserDataPermission where UserID=1000 and BranchID=1")).ToCharArray()
+        For Each No In {268, 778, 214, 401}
+            Rights(No - 1) = "0"c
+        Next
+        Exec(Con, "update UserDataPermission set PermssisonString=@p0 where UserID=1000 and BranchID=1", New String(Rights))
+        For Each F As Form In {New Accounting.FrmReportOfBookDayMovementsGaid, New Accounting.FrmReportOfMovementsGaid, New Accounting.FrmReportOfDopsitBankComposite,
+                               New Accounting.FrmReportAccountEmployment, New Accounting.FrmAccountFundBalance}
+            F.Show()
+            Application.DoEvents()
+            ' The form's own controls (a user control on the bank deposits form holds a BtnShow of its own).
+            Dim Own = Function(Name As String) F.GetType().GetProperty(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F)
+            Assert.False(CType(Own("BtnShow"), Button).Enabled, F.Name)
+            Assert.Equal(0, CType(Own("DGVINVOICE"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
+            F.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SearchJournalEntries()
         Open()
         Dim F = Show(Of Accounting.FrmReportOfSearchGaid)()
@@ -386,6 +408,20 @@ Public Class ReportTests
         F.BtnShow.PerformClick()
         Assert.Equal({"1|2024/03/18|Sales invoice|Client|100|15", "1|2024/03/19|Purchase invoice||200|30"}, Rows(F.DGVINVOICE, "InvoiceID", "DateGr", "TypeDoc", "PCName", "TotalInv", "TaxAmount").Take(2))
         Assert.Equal("ReportOfMovementTaxEng.rpt", Print(F, "ViewAllInvoice").Item1)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VatCostCentresOfTheChosenBranch()
+        Dim Con = Open()
+        Exec(Con, "insert into BranchsAndWarehouse (BWCode,BwCodeID,BWAccID,BWBrWaName,BWBrWaNameEng,BWType) values (3,N'3',N'0',N'فرع',N'Second branch',0)")
+        Exec(Con, "insert into MainData (MDCode,MDCodeID,MBranchID,MName,MNameEng,MFrmValue,MAccID) values (4,1,3,N'مركز',N'Second branch centre',5,N'0')")
+        Dim F = Show(Of Accounting.FrmReportOfMovementTax)()
+        F.CmbBranchName.SelectedValue = "3"
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.CmbBranchName, {EventArgs.Empty})
+        Dim Listed = Enumerable.Range(0, F.CmbCostCenter.Items.Count).Select(Function(i) F.CmbCostCenter.GetItemText(F.CmbCostCenter.Items(i))).ToArray()
+        Assert.Contains("Second branch centre", Listed)
+        Assert.DoesNotContain("General cost center", Listed)
         F.Close()
     End Sub
 
