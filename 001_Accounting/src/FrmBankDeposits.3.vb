@@ -93,7 +93,7 @@ Partial Public Class FrmBankDeposits
         If TxtID.Text <> "" Then
             Dim MsgResult As String
             MsgResult = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
-                                MessageBoxDefaultButton.Button3, _
+                                MessageBoxDefaultButton.Button2, _
                                 MessageBoxOptions.RightAlign)
             ' 6 is the value of DialogResult.Yes.
             If MsgResult = 6 Then

@@ -316,7 +316,7 @@ Partial Public Class FrmDiscountVouchers
         If TxtID.Text <> "" Then
             Dim R As String
 
-            R = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            R = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
             If R = vbYes Then
                 ' Users without permission 581 must confirm a PIN. If A.P is 0, the delete is

@@ -86,7 +86,7 @@ Partial Public Class FrmDiscountVouchers
     End Sub
     Private Sub BTNUNDORECORD()
         Dim B As String
-        B = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        B = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         ' Undo resets X, turns the buttons back on and shows the last record.
         If B = vbYes Then
             X = False

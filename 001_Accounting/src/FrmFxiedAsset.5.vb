@@ -293,7 +293,7 @@ Partial Public Class FrmFxiedAsset
 
         Dim S As String
         Dim rowCount As Integer
-        S = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        S = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         ' 6 is the value of DialogResult.Yes.
         If S = 6 Then
             If ClsPer.HasPermission(ModAccounting.PermissionString, 581) = False Then

@@ -270,7 +270,7 @@ Public Class FrmFxiedAssetRemove
             Exit Sub
         End If
         Dim ConfirmRecord As String
-        ConfirmRecord = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        ConfirmRecord = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If ConfirmRecord = vbYes Then
             Dim SqlConnectionclass As New SqlClient.SqlConnection
             SqlConnectionclass.ConnectionString = SqlConstring

@@ -15,7 +15,7 @@ Partial Public Class FrmMovementsEntry
     Private Sub FrmMovementsEntry_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim msgRes As String
         If BtnSave.Enabled = True Then
-            msgRes = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            msgRes = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             ' Yes lets the close go ahead. Any other answer cancels it and keeps the form open.
             If msgRes = vbYes Then Exit Sub
             e.Cancel = True

@@ -149,7 +149,7 @@ Partial Public Class FrmMovementsEntry
     Private Sub DELETERECORDmESSGE()
         If TxtID.Text <> "" Then
             Dim str As String
-            str = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            str = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If str = vbYes Then
                 ' Delete uses the same permission-581 or PIN gate as edit, and it runs only after
                 ' the user answers Yes.
@@ -469,7 +469,7 @@ Err:
     End Sub
     Private Sub BTNUNDORECORD()
         Dim str As String
-        str = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        str = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If str = vbYes Then
             X = False
             BTNENABLEDTRUE()

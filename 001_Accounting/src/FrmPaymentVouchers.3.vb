@@ -727,7 +727,7 @@ Partial Public Class FrmPaymentVouchers
 
     Private Sub DELETERECORDmESSGE()
         If TxtID.Text <> "" Then
-            Dim Mass As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim Mass As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Mass = vbYes Then
                 ' Users without permission 581 must also confirm with a PIN. A result of 0 cancels
                 ' the delete.

@@ -373,7 +373,7 @@ Partial Public Class FrmPaymentVouchersComposite
         Dim X As String
         Dim CF As Classes.FrmConfimPasswordPIN
         If TxtID.Text <> "" Then
-            X = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            X = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
             ' 6 is the Yes result of the dialog.
             If X = 6 Then

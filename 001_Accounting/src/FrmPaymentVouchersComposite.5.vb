@@ -329,7 +329,7 @@ Partial Public Class FrmPaymentVouchersComposite
             ' removal, the editor is cleared and the total is recomputed.
             If e.ColumnIndex = DGVINVOICE.CurrentRow.Cells("Delete").ColumnIndex Then
                 If BtnSave.Enabled = True Then
-                    ANSWERROWBid = MessageBox.Show(Clsmain.GetMsg("DeleteAccN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                    ANSWERROWBid = MessageBox.Show(Clsmain.GetMsg("DeleteAccN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
                     If ANSWERROWBid = vbYes Then
                         DGVINVOICE.Rows.RemoveAt(DeleteROW)
                         DeleteROW = ""

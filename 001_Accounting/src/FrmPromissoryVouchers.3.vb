@@ -319,7 +319,7 @@ Partial Public Class FrmPromissoryVouchers
                 MessageBox.Show(Clsmain.GetMsg("DeletePromissTransfer"), Clsmain.GetMsg("HeaderRepN"))
                 Exit Sub
             End If
-            Dim Msgr As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim Msgr As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Msgr = vbYes Then
                 ' Without permission 581 the PIN dialog must return a nonzero P, or the delete is
                 ' abandoned.

@@ -227,7 +227,7 @@ Partial Public Class FrmPromissoryVouchers
     Private Sub BTNUNDORECORD()
 
         Dim i As String
-        i = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        i = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         Select Case i
             ' Leaves edit mode and reloads the last record, discarding unsaved changes.
             Case vbYes
@@ -441,7 +441,7 @@ Partial Public Class FrmPromissoryVouchers
                     ' "False". It passes the voucher number and the installment's CheckNo.
                     If DGVINVOICE.CurrentRow.Cells("PromissoryStats").Value.ToString = "False" Then
                         Dim i As String
-                        i = MessageBox.Show(Clsmain.GetMsg("TransferPromiss"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                        i = MessageBox.Show(Clsmain.GetMsg("TransferPromiss"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
                         Select Case i
                             Case vbYes
                                 Dim frm As New FrmReceiptVouchers

@@ -133,7 +133,7 @@ Partial Public Class FrmReceiptVouchers
         ' Save is enabled only while a record is being edited. Answering No cancels the close so
         ' the unsaved entry is kept.
         If BtnSave.Enabled = True Then
-            Dim msg As String = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim msg As String = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If msg = vbYes Then
 
             Else

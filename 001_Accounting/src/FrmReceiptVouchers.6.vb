@@ -399,7 +399,7 @@ GetMaxNumber:
 
     Private Sub DELETERECORDmESSGE()
         If TxtID.Text <> "" Then
-            Dim Mass As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim Mass As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Mass = vbYes Then
                 ' Users without permission 581 confirm with a PIN; a P of 0 cancels.
                 If ClsPer.HasPermission(PermissionString, 581) = False Then
@@ -509,7 +509,7 @@ GetMaxNumber:
     End Sub
 
     Private Sub BTNUNDORECORD()
-        Dim B As String = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Dim B As String = MessageBox.Show(Clsmain.GetMsg("UndoDocNo"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If B = vbYes Then
             X = False
             BTNENABLEDTRUE()

@@ -26,7 +26,7 @@ Partial Public Class FrmReceiptVouchersComposite
                 ' Delete column does nothing.
                 If BtnSave.Enabled = True Then
                     str = MessageBox.Show(Clsmain.GetMsg("DeleteAccN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, _
-                                MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+                                MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
                     If str = vbYes Then
                         DGVINVOICE.Rows.RemoveAt(DeleteROW)
                         DeleteROW = ""

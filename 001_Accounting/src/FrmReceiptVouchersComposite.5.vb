@@ -119,7 +119,7 @@ Partial Public Class FrmReceiptVouchersComposite
     Private Sub FrmReceiptVouchersComposite_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' While a voucher is being entered, closing asks first; any answer but Yes keeps it open.
         If BtnSave.Enabled = True Then
-            Dim Msgr As String = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim Msgr As String = MessageBox.Show(Clsmain.GetMsg("CloseFormN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Msgr = vbYes Then
             Else
                 e.Cancel = True
@@ -611,7 +611,7 @@ Partial Public Class FrmReceiptVouchersComposite
 
     Private Sub DELETERECORDmESSGE()
         If TxtID.Text <> "" Then
-            Dim Mass As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            Dim Mass As String = MessageBox.Show(Clsmain.GetMsg("DeleteDocN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If Mass = vbYes Then
                 ' Users without permission 581 confirm with a PIN; a P of 0 cancels.
                 If ClsPer.HasPermission(PermissionString, 581) = False Then

@@ -585,7 +585,7 @@ Public Class FrmPayrollSettingMontly
         End If
 
         Dim stb As String = ""
-        stb = MessageBox.Show(Clsmain.GetMsg("DeleteAllPayroll"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        stb = MessageBox.Show(Clsmain.GetMsg("DeleteAllPayroll"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If stb = DialogResult.Yes Then
             Dim Conn As New SqlConnection
             Conn.ConnectionString = SqlConstring

@@ -1109,7 +1109,7 @@ Public Class FrmReportAttendanceAutomated
             Dim myValue As String
             message = Clsmain.GetMsg("ClosePeriod") ' Set prompt.
             title = Clsmain.GetMsg("HeaderRepN") ' Set title.
-            myValue = MessageBox.Show(message, title, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+            myValue = MessageBox.Show(message, title, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
             If myValue = 6 Then
                 For Each row As DataGridViewRow In DataGridView1.Rows
                     If Not row.IsNewRow Then

@@ -19,7 +19,7 @@ Partial Public Class ClsClasses
             Dim LocalY As String
             Dim DateFromValue As String
             Call GetPeriodSetting()
-            Exp = MessageBox.Show(GetMsg("ZAttenEmp"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button3)
+            Exp = MessageBox.Show(GetMsg("ZAttenEmp"), GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
             NoPeriod = 0
             NoDateCheck = ""
             ExtraHourse1 = ""

@@ -238,7 +238,7 @@ Public Class FrmSynchronization
         Dim resp As String
 
 
-        resp = MessageBox.Show(Clsmain.GetMsg("SynIns"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        resp = MessageBox.Show(Clsmain.GetMsg("SynIns"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
         ' MessageBox.Show returns a DialogResult, which is stored as a string here and then
         ' compared with vbYes.

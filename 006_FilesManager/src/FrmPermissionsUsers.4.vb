@@ -221,7 +221,7 @@ Partial Public Class FrmPermissionsUsers
         End If
 
         If Clsmain.GetCount5("UsersData", "TypeUser", CStr(0), "UserID", TxtUserNo.Text) = 0 Then
-            Dim a As String = CStr(CInt(MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)))
+            Dim a As String = CStr(CInt(MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)))
             If a = 6 Then
                 If Not ClsPer.HasPermission(PermissionString, 581) Then
                     Dim FP As New Classes.FrmConfimPasswordPIN

@@ -702,7 +702,7 @@ Public Class FrmUsersGroups
             Exit Sub
         End If
         Dim DELmassage1 As String
-        DELmassage1 = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        DELmassage1 = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
         If DELmassage1 = vbYes Then
 
             ' Applies the same gate as editing, after the user has confirmed the delete.

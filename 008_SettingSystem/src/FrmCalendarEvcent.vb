@@ -452,7 +452,7 @@ Public Class FrmCalendarEvcent
             Exit Sub
         End If
         Dim Cc As String
-        Cc = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3, MessageBoxOptions.RightAlign)
+        Cc = MessageBox.Show(Clsmain.GetMsg("DeleteN"), Clsmain.GetMsg("HeaderRepN"), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign)
 
         If Cc = vbYes Then
             ' The PIN is asked for only after the user confirms the delete, and only for users
