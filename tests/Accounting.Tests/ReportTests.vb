@@ -198,6 +198,21 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ReceiptVouchersByAccountName()
+        Dim Con = Open()
+        Voucher(Con, 9, 1, 3, "2024/03/11", "1102", "1103", 20)
+        Using Boxes As New MessageBoxes()
+            Dim F = Show(Of Accounting.FrmReportOfVouchersReceipt)()
+            F.CmbAccountName.SelectedIndex = 0
+            F.DUOrder.SelectedIndex = 0
+            F.BtnShow.PerformClick()
+            Assert.Equal({"1|3|Bank|20", "2|1|Cash box|150", "|||170"}, Rows(F.DGVINVOICE, "Sr", "VoucherCode", "FromAccount", "VoucherTotal"))
+            Assert.Empty(Boxes.Texts)
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReceiptVouchersByLine()
         Open()
         Dim F = Show(Of Accounting.FrmReportOfVouchersReceiptComposite)()
@@ -579,6 +594,61 @@ Public Class ReportTests
         Assert.Contains("|The statement balances|0|", Shown)
         Assert.Equal("StatmentFlowCashEng.rpt", Print(F, "ViewReivewBalance").Item1)
         F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CashFlowStatementWithAHiddenBalance()
+        Dim Con = Open()
+        Exec(Con, "update AccountBalance set StartDebit=1000 where AccID='1101'; update AccountBalance set StartCredit=1000 where AccID='3101'")
+        Rebuild()
+        ' The user may not see the customers' balance (PermssisonStringAcc lists the accounts hidden from him).
+        Exec(Con, "update UserDataPermission set PermssisonStringAcc='1103' where UserID=1000")
+        Using Boxes As New MessageBoxes()
+            Dim F = Show(Of Accounting.FrmStatementFlowCash)()
+            F.BtnShow.PerformClick()
+            Dim Shown = Rows(F.DGVINVOICE, "AccID", "AccName", "DebitCurr", "TypeCash")
+            Assert.Contains("1103|Customers||1", Shown)
+            Assert.Contains("|Net cash flow from operating activities|-340|11", Shown)
+            Assert.Contains("|Net cash flow from financing activities|500|11", Shown)
+            Assert.Contains("|Net cash flow|160|13", Shown)
+            Assert.Empty(Boxes.Texts)
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReportsSearchAsTheyOpenOnlyWithTheShowRight()
+        Dim Con = Open()
+        ' The name of each report form, with " searched" when its grid was filled as it opened.
+        Dim Opened = Function() New Form() {New Accounting.FrmReportOfVouchersReceipt, New Accounting.FrmReportOfVouchersReceiptComposite,
+                                            New Accounting.FrmReportOfVouchersPayment, New Accounting.FrmReportOfVouchersPaymentComposite,
+                                            New Accounting.FrmReportOfVouchersDiscount, New Accounting.FrmReportOfVouchersPromissory,
+                                            New Accounting.FrmReportOfVouchersPromissoryInstall, New Accounting.FrmStatementFlowCash}.Select(
+                                            Function(F)
+                                                F.Show()
+                                                Application.DoEvents()
+                                                Dim Searched = CType(Ctl(F, "DGVINVOICE"), DataGridView).DataSource IsNot Nothing
+                                                F.Close()
+                                                Return F.GetType().Name & If(Searched, " searched", "")
+                                            End Function).ToArray()
+        Using Boxes As New MessageBoxes()
+            Assert.All(Opened(), Sub(R) Assert.EndsWith(" searched", R))
+            ' Without the show rights: receipt 264, payment 266, discount 319, cash flow 531, promissory notes 685.
+            Dim Rights = CStr(TestSession.Scalar(Con, "select PermssisonString from UserDataPermission where UserID=1000")).ToCharArray()
+            For Each No In {264, 266, 319, 531, 685}
+                Rights(No - 1) = "0"c
+            Next
+            Exec(Con, "update UserDataPermission set PermssisonString=@p0 where UserID=1000", New String(Rights))
+            Assert.All(Opened(), Sub(R) Assert.DoesNotContain(" searched", R))
+            ' Find on a receipt voucher (its own right, 76) still lists the vouchers in the report.
+            Dim V = Show(Of Accounting.FrmReceiptVouchers)(False)
+            V.BtnFind.PerformClick()
+            Application.DoEvents()
+            Dim Found = Application.OpenForms.OfType(Of Accounting.FrmReportOfVouchersReceipt).Last()
+            Assert.NotNull(Found.DGVINVOICE.DataSource)
+            Found.Close()
+            Assert.Empty(Boxes.Texts)
+        End Using
     End Sub
 
     <Fact>
