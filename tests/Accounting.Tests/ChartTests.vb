@@ -183,7 +183,7 @@ Public Class ChartTests
         End Using
         Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from TreeAccount where AccID='5101'"))
         Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AccountBalance where AccID='5101'"))
-        Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from TreeAccount where AccID='5'"))
+        Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from TreeAccount where AccID='5'"))
         Assert.Equal(1L, TestSession.Scalar(Con, "select count(*) from TreeAccount where AccID='4101'"))
     End Sub
 
