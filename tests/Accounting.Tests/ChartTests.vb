@@ -188,6 +188,69 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Public Sub ChartTreesColourEachAccount()
+        TestSession.Login()
+        For Each F As Form In {New Accounting.FrmTreeAccountSelect, New Accounting.FrmTreeAccountDelete, New Accounting.FrmTreeAccountCopyBranch}
+            F.Show()
+            Application.DoEvents()
+            Dim Tree = CType(F.Controls.Find("TreeViewAccount", True).First(), TreeView)
+            Assert.Equal(Color.Navy, Node(Tree, "0").ForeColor)
+            Assert.Equal(Color.Maroon, Node(Tree, "1101").ForeColor)
+            Assert.Equal(Color.Black, Node(Tree, "4101").ForeColor)
+            F.Close()
+        Next
+    End Sub
+
+    ''' <summary>Runs Act while the database refuses every change of AccountBalance; the refusal ends when Act returns, or after 20 seconds.</summary>
+    Private Shared Function WhileBalancesRefused(ByVal Con As String, ByVal Act As Action) As TimeSpan
+        Exec(Con, "create table BalancesLocked (Locked int); insert into BalancesLocked values (1)")
+        Exec(Con, "create trigger BalancesLockedCheck on AccountBalance after update as if exists (select * from BalancesLocked) throw 50000, 'Balances are locked', 1")
+        Dim Done As New Threading.ManualResetEvent(False)
+        Dim Lifted As New Threading.Thread(Sub()
+                                               Done.WaitOne(20000)
+                                               Exec(Con, "delete from BalancesLocked")
+                                           End Sub)
+        Lifted.Start()
+        Dim Started = Now
+        Act()
+        Dim Took = Now - Started
+        Done.Set()
+        Lifted.Join()
+        Return Took
+    End Function
+
+    <Fact>
+    Public Sub OpeningBalanceRefusedIsReported()
+        Dim Con = TestSession.Login()
+        Dim F As New Accounting.FrmOpeningBalance
+        F.Show()
+        Application.DoEvents()
+        Pick(F.CmbBranchName, 0)
+        F.CmbAccountName.SelectedIndex = 0
+        F.BtnEdit.PerformClick()
+        Enter(F.DGVINVOICE, "1101", "StartDebit", "1000")
+        Using Boxes As New MessageBoxes(DialogResult.OK)
+            Assert.True(WhileBalancesRefused(Con, Sub() F.BtnSave.PerformClick()).TotalSeconds < 10)
+            Assert.Contains(Boxes.Texts, Function(T) T.Contains("Balances are locked"))
+        End Using
+        Assert.True(F.BtnSave.Enabled)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningBalanceMaintenanceRefusedEnds()
+        Dim Con = TestSession.Login()
+        Exec(Con, "update AccountBalance set StartDebit=1000 where AccID='1101'")
+        Dim F As New Accounting.FrmOpeningBalance
+        F.Show()
+        Application.DoEvents()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Assert.True(WhileBalancesRefused(Con, Sub() F.BtnMantOpen.PerformClick()).TotalSeconds < 10)
+        End Using
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub ChartCopiedToBranch()
         Dim Con = TestSession.Login()
         Exec(Con, "insert into BranchsAndWarehouse (BWCode,BwCodeID,BWAccID,BWBrWaName,BWBrWaNameEng,BWType) values (3,'3','0',N'فرع',N'Second branch',0)")
