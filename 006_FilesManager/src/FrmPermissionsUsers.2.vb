@@ -134,6 +134,7 @@ Partial Public Class FrmPermissionsUsers
                                 ElseIf currentLanguage = "en-Us" Then
                                     NodeMain.Nodes.Add(NoVar2, " " & sqlreader("AccID") & "||" & sqlreader("AccNameEng"), 0, 3).Tag = sqlreader("AccID")
                                 End If
+                                NodeMain = NodeMain.Nodes(NoVar2)
 
                                 If sqlreader("MainFinalAccount") = 0 Then
                                     NodeMain.ForeColor = Color.Maroon
