@@ -362,7 +362,6 @@ Partial Public Class FrmDiscountVouchers
         CmdTask.Transaction = CmdTransaction
         CmdTask.CommandType = CommandType.StoredProcedure
         Dim RowAffectcted As Integer
-        Dim Committed As Boolean = False
         Try
 
             Dim MoveID As String
@@ -400,7 +399,6 @@ Partial Public Class FrmDiscountVouchers
             ' Commit comes before the balance update, the log entry and the list refresh, so those
             ' calls run outside the transaction and are not rolled back if they fail.
             CmdTransaction.Commit()
-            Committed = True
             Clsmain.UPDATERECORDGAIDDEBITORCREDIT(MoveID)
 
 
@@ -418,9 +416,7 @@ Partial Public Class FrmDiscountVouchers
         Catch ex As Exception
             ' Any exception before the commit rolls back every delete in this method, and the error
             ' is shown. The command and connection are still closed below.
-            If Not Committed Then
-                CmdTransaction.Rollback()
-            End If
+            If CmdTransaction.Connection IsNot Nothing Then CmdTransaction.Rollback()
             MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CmdTask.Dispose()

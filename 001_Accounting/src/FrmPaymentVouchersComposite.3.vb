@@ -417,7 +417,6 @@ Partial Public Class FrmPaymentVouchersComposite
         CmDel.Connection = CnDel
 
         Dim TrDelet As SqlTransaction
-        Dim Committed As Boolean = False
         Try
         TrDelet = CnDel.BeginTransaction
         CmDel.Transaction = TrDelet
@@ -466,7 +465,6 @@ Partial Public Class FrmPaymentVouchersComposite
             ' audit log, the list reload and the move to the last record act on data that is
             ' already committed.
             TrDelet.Commit()
-            Committed = True
 
             Clsmain.UPDATERECORDGAIDDEBITORCREDIT(MoveID)
 
@@ -477,7 +475,7 @@ Partial Public Class FrmPaymentVouchersComposite
 
             Beep()
         Catch ex As Exception
-            If Not Committed Then TrDelet.Rollback()
+            If TrDelet.Connection IsNot Nothing Then TrDelet.Rollback()
             MessageBox.Show(ex.Message)
         End Try
 

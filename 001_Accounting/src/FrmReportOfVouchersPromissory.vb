@@ -275,7 +275,6 @@ Public Class FrmReportOfVouchersPromissory
 
         Catch ex As Exception
 
-
         End Try
 
     End Function
