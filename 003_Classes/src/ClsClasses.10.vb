@@ -27,9 +27,11 @@ Partial Public Class ClsClasses
             CONTUP = CURCOM.ExecuteNonQuery()
 
         Catch ex As Exception
+            Throw
+        Finally
+            CURCOM.Dispose()
+            Sqlcu1.Close()
         End Try
-        CURCOM.Dispose()
-        Sqlcu1.Close()
     End Sub
     Public Sub BuildTheTree(ByRef TrVw As TreeView)
         Dim ParentNode As New TreeNode
@@ -41,9 +43,9 @@ Partial Public Class ClsClasses
         BuildNodes(ParentNode)
     End Sub
     Public Function GetAccountPost(ByVal Filed1 As String)
+        Dim Sqlcon As New SqlConnection
         Try
             GetAccountPost = 0
-            Dim Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = SqlConstring
             Dim CURCOM As New SqlCommand
             CURCOM.Connection = Sqlcon
@@ -62,13 +64,14 @@ Partial Public Class ClsClasses
             Sqlcon.Close()
 
         Catch ex As Exception
+            Sqlcon.Close()
 
         End Try
     End Function
     Public Function GetAccountPostHR(ByVal Filed1 As String)
+        Dim Sqlcon As New SqlConnection
         Try
             GetAccountPostHR = 0
-            Dim Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = SqlConstring
             Dim CURCOM As New SqlCommand
             CURCOM.Connection = Sqlcon
@@ -87,13 +90,14 @@ Partial Public Class ClsClasses
             Sqlcon.Close()
 
         Catch ex As Exception
+            Sqlcon.Close()
 
         End Try
     End Function
     Public Function GetLastPriceCustomer(ByVal TypeFiled As String, ByVal ItemNo As String, ByVal unitID As String, ByVal BraNo As String, ByVal custID As String, ByVal fy As String, ByVal Frm As String)
+        Dim Sqlcon As New SqlConnection
         Try
             GetLastPriceCustomer = 0
-            Dim Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = SqlConstring
 
             Dim CURCOM As New SqlCommand
@@ -116,13 +120,14 @@ Partial Public Class ClsClasses
 
             Sqlcon.Close()
         Catch ex As Exception
+            Sqlcon.Close()
 
         End Try
     End Function
     Public Function DiscountCustomerPer(ByVal CustID As String, ByVal Type As String)
+        Dim Sqlcon As New SqlConnection
         Try
             DiscountCustomerPer = 0
-            Dim Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = SqlConstring
             Dim CURCOM As New SqlCommand
             CURCOM.Connection = Sqlcon
@@ -138,13 +143,14 @@ Partial Public Class ClsClasses
             DRow.Close()
             Sqlcon.Close()
         Catch ex As Exception
+            Sqlcon.Close()
         End Try
     End Function
 
     Public Function DiscountCustomerType(ByVal CustID As String)
+        Dim Sqlcon As New SqlConnection
         Try
             DiscountCustomerType = 1
-            Dim Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = SqlConstring
             Dim CURCOM As New SqlCommand
             CURCOM.Connection = Sqlcon
@@ -159,12 +165,13 @@ Partial Public Class ClsClasses
             DRow.Close()
             Sqlcon.Close()
         Catch ex As Exception
+            Sqlcon.Close()
         End Try
     End Function
     Public Function DiscountUser(ByVal UserID As String, ByVal BranID As String, ByVal type As String)
+        Dim Sqlcon As New SqlConnection
         Try
             DiscountUser = "0"
-            Dim Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = SqlConstring
             Dim CURCOM As New SqlCommand
             CURCOM.Connection = Sqlcon
@@ -187,12 +194,13 @@ Partial Public Class ClsClasses
             DRow.Close()
             Sqlcon.Close()
         Catch ex As Exception
+            Sqlcon.Close()
         End Try
     End Function
     Public Function ShowLevelAccount(ByVal AccountNo As String)
+        Dim Sqlcon As New SqlConnection
         Try
             ShowLevelAccount = 1
-            Dim Sqlcon As New SqlConnection
             Sqlcon.ConnectionString = SqlConstring
             Dim CURCOM As New SqlCommand
             CURCOM.Connection = Sqlcon
@@ -207,6 +215,7 @@ Partial Public Class ClsClasses
             DRow.Close()
             Sqlcon.Close()
         Catch ex As Exception
+            Sqlcon.Close()
         End Try
     End Function
 
@@ -240,11 +249,11 @@ Partial Public Class ClsClasses
                 ChildNode = New TreeNode
                 ChildNode.Name = "Node" & rowPermission("AccID").ToString
                 ChildNode.Text = " " & rowPermission("AccID").ToString & " || " & rowPermission("AccName").ToString
-                If rowPermission("MainFinalAccount").ToString = 0 Then
+                If Val(rowPermission("MainFinalAccount").ToString) = 0 Then
                     ChildNode.ForeColor = Color.Black
-                ElseIf rowPermission("MainFinalAccount").ToString = 1 Then
+                ElseIf Val(rowPermission("MainFinalAccount").ToString) = 1 Then
                     ChildNode.ForeColor = Color.Blue
-                ElseIf rowPermission("MainFinalAccount").ToString = 2 Then
+                ElseIf Val(rowPermission("MainFinalAccount").ToString) = 2 Then
                     ChildNode.ForeColor = Color.Maroon
                 End If
                 ChildNode.Checked = False
@@ -253,6 +262,7 @@ Partial Public Class ClsClasses
             Next
             UserPermissions = Nothing
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -272,6 +282,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = "MDCode"
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOXACC4(ByVal TABLE As String, ByVal COMBO As Object)
@@ -288,6 +299,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = "ID"
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -310,6 +322,7 @@ Partial Public Class ClsClasses
             COMBO1.DataSource = DT.Tables("TBL")
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOX4(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal COMBO As Object)
@@ -326,6 +339,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = "" & FIELD1 & ""
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOXITEMS(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal COMBO As Object)
@@ -344,6 +358,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = "" & FIELD1 & ""
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOX6(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal COMBO As Object)
@@ -362,6 +377,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = "" & FIELD1 & ""
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOXORDERBY6(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal COMBO As Object)
@@ -380,6 +396,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = "" & FIELD1 & ""
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
