@@ -71,6 +71,7 @@ Partial Public Class ClsClasses
                 .DataSource = dt
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FillDataSetItems2(ByRef CobBox As Object, ByRef CobBox1 As Object)
@@ -118,6 +119,7 @@ Partial Public Class ClsClasses
                 .DataSource = dt
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -157,6 +159,7 @@ Partial Public Class ClsClasses
             End With
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub SetAutoComplete(ByRef CobBox As Object, ByRef CobBox1 As Object)
@@ -197,6 +200,7 @@ Partial Public Class ClsClasses
                 .AutoCompleteCustomSource = source1
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub SetAutoComplete(ByRef CobBox As Object, ByRef CobBox1 As Object, ByRef CobBox2 As Object)
@@ -219,6 +223,8 @@ Partial Public Class ClsClasses
                 .AutoCompleteCustomSource = source
             End With
             With CobBox1
+                .AutoCompleteMode = AutoCompleteMode.SuggestAppend
+                .AutoCompleteSource = AutoCompleteSource.CustomSource
                 .AutoCompleteCustomSource = source
             End With
             Dim i1 As Integer
@@ -254,6 +260,7 @@ Partial Public Class ClsClasses
             End With
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOX66(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELDNOT As String, ByVal COMBO As Object)
@@ -270,6 +277,7 @@ Partial Public Class ClsClasses
             End With
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOX8(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal COMBO As Object)
@@ -289,6 +297,7 @@ Partial Public Class ClsClasses
             End With
             DA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
