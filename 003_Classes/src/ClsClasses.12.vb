@@ -135,9 +135,9 @@ Partial Public Class ClsClasses
 
     Public Function GetEnter6(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = ""
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -160,15 +160,16 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
     End Function
     Public Function GetEnter8(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal FIELD6 As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = ""
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -187,15 +188,16 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
     End Function
     Public Function GetEnter10(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal FIELD6 As String, ByVal FIELD7 As String, ByVal FIELD8 As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = ""
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -217,6 +219,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
@@ -226,9 +229,9 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function MaxRecordC2(ByVal Tab As String, ByVal Filed1 As String)
         Dim MaxRec
+        Dim cn As New SqlConnection
         Try
             MaxRec = 1
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cn
@@ -248,14 +251,15 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return MaxRec
     End Function
     Public Function MaxRecord2(ByVal Tab As String, ByVal Filed1 As String)
         Dim MaxRec
+        Dim cn As New SqlConnection
         Try
             MaxRec = 1
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cn
@@ -273,6 +277,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return MaxRec
     End Function
@@ -283,9 +288,9 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function MaxRecord4(ByVal Tab As String, ByVal Filed1 As String, ByVal Filed2 As String, ByVal Filed3 As String)
         Dim MaxRec
+        Dim cn As New SqlConnection
         Try
             MaxRec = 1
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cn
@@ -302,16 +307,17 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return MaxRec
     End Function
 
     Public Function MaxRecord6(ByVal Tab As String, ByVal Filed1 As String, ByVal Filed2 As String, ByVal Filed3 As String, ByVal Filed4 As String, ByVal Filed5 As String)
         Dim MaxRec
+        Dim cn As New SqlConnection
 
         Try
             MaxRec = 1
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cn
@@ -329,16 +335,17 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return MaxRec
     End Function
 
     Public Function MaxRecord8(ByVal Tab As String, ByVal Filed1 As String, ByVal Filed2 As String, ByVal Filed3 As String, ByVal Filed4 As String, ByVal Filed5 As String, ByVal Filed6 As String, ByVal Filed7 As String)
         Dim MaxRec
+        Dim cn As New SqlConnection
 
         Try
             MaxRec = 1
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cn
@@ -357,6 +364,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return MaxRec
     End Function
@@ -364,9 +372,9 @@ Partial Public Class ClsClasses
     Public Function MaxRecord10(ByVal Tab As String, ByVal Filed1 As String, ByVal Filed2 As String, ByVal Filed3 As String, ByVal Filed4 As String, ByVal Filed5 As String, ByVal Filed6 As String, ByVal Filed7 As String, ByVal Filed8 As String, ByVal Filed9 As String)
 
         Dim MaxRec
+        Dim cn As New SqlConnection
         Try
             MaxRec = 1
-            Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = cn
@@ -386,15 +394,16 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return MaxRec
     End Function
     Public Function GetItemJoin(ByVal ItemID As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = 0
 
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -416,18 +425,19 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
     End Function
     Public Function GetCount3(ByVal TABLE As String, ByVal FIELD1 As String, ByVal FIELD2 As String)
         Dim Result
+        Dim cn As New SqlConnection()
 
         Try
             Result = 0
 
 
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -448,6 +458,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
@@ -487,8 +498,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function UpadteMainAccNo(ByVal AccNo As String, ByVal MainAcco As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             If cn.State = ConnectionState.Closed Then
                 cn.Open()
@@ -529,6 +540,8 @@ Partial Public Class ClsClasses
             cn.Close()
 
         Catch ex As Exception
+            cn.Close()
+            Throw
 
         End Try
         Return Result
