@@ -14,7 +14,7 @@ Partial Public Class ClsClasses
 , ByVal FIELD3 As String, ByVal FIELD4 As String) As Object
         Try
             GetCount5 = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -31,6 +31,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -47,7 +48,7 @@ Partial Public Class ClsClasses
             ByVal FIELD5 As String, ByVal FIELD6 As String) As Object
         Try
             GetCount7 = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -67,6 +68,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -81,7 +83,7 @@ Partial Public Class ClsClasses
             ByVal FIELD5 As String, ByVal FIELD6 As String) As Object
         Try
             GetCountNot7 = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -101,6 +103,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -114,7 +117,7 @@ Partial Public Class ClsClasses
             ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String) As Object
         Try
             GetCountGaid = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -134,6 +137,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -148,7 +152,7 @@ Partial Public Class ClsClasses
             ByVal FIELD5 As String, ByVal FIELD6 As String) As Object
         Try
             GetCountNot9 = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -170,6 +174,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -186,7 +191,7 @@ Partial Public Class ClsClasses
             ByVal FIELD5 As String, ByVal FIELD6 As String) As Object
         Try
             GetCountNot11 = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -208,6 +213,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -219,7 +225,7 @@ Partial Public Class ClsClasses
            ByVal FIELD5 As String, ByVal FIELD6 As String) As Object
         Try
             GetCountNot5 = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -237,6 +243,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -251,7 +258,7 @@ Partial Public Class ClsClasses
             ByVal FIELD7 As String, ByVal FIELD8 As String) As Object
         Try
             GetCount9 = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -273,6 +280,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -287,7 +295,7 @@ Partial Public Class ClsClasses
         Try
             Dim TRSAdp As SqlDataAdapter
             Dim TRSstr As String
-            Dim TRSsql As New SqlConnection
+            Using TRSsql As New SqlConnection
             Dim TRSDS As New DataSet
             TRSsql.ConnectionString = ModClasses.SqlConstring
             TRSDS.EnforceConstraints = False
@@ -310,6 +318,7 @@ Partial Public Class ClsClasses
             TRSDS.EnforceConstraints = True
             TRSAdp.Dispose()
             TRSsql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -397,7 +406,7 @@ Partial Public Class ClsClasses
 
         Try
             QuantityStocksBranch = "0"
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -424,6 +433,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -507,7 +517,7 @@ Partial Public Class ClsClasses
             " And DateGr +' '+ TimeIN <=@DT and FinancialID=" & ModClasses.FinancialID & " and " & _
             " FrmValue =7)),0)))"
             SumQuantity = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             If TrsSql.State = ConnectionState.Closed Then TrsSql.Open()
             Dim cmd As New SqlCommand
@@ -532,6 +542,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
