@@ -73,7 +73,7 @@ Partial Public Class ClsClasses
     ''' row, the previous values stay.
     ''' </summary>
     Public Sub GetPeriodSetting()
-        Dim CN As New SqlConnection
+        Using CN As New SqlConnection
         CN.ConnectionString = SqlConstring
         Dim cmd As New SqlCommand
         cmd.Connection = CN
@@ -92,6 +92,7 @@ Partial Public Class ClsClasses
         cmd.Dispose()
         rdr.Close()
         CN.Close()
+        End Using
     End Sub
     ''' <summary>
     ''' Returns the employee's scheduled FromTime text for that period and weekday, or "" when no
@@ -100,7 +101,7 @@ Partial Public Class ClsClasses
     Public Function GetAttandancePriod(ByVal EmpID As String, ByVal PeriodNo As String, ByVal DateDayIn As String)
         Try
             GetAttandancePriod = ""
-            Dim CN As New SqlConnection
+            Using CN As New SqlConnection
             CN.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = CN
@@ -126,6 +127,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             rdr.Close()
             CN.Close()
+            End Using
         Catch ex As Exception
 
         End Try
