@@ -4,6 +4,8 @@ Imports System.Data.SqlClient
 Imports System.Linq
 Partial Public Class ClsClasses
     Function SAVERECORDAFTERSAVE(ByVal SqlIn As String, ByVal FromDate As String, ByVal ToDate As String)
+        Dim Cmd As SqlCommand = Nothing
+        Dim Con As SqlConnection = Nothing
         Try
             Dim k As Integer
             Dim TypeAvr As Integer
@@ -12,8 +14,6 @@ Partial Public Class ClsClasses
             Dim NoMin As Integer
             Dim ExtraHourse1 As String
             Dim NoDateCheck As String
-            Dim Cmd As SqlCommand
-            Dim Con As SqlConnection
             Dim NoPeriod As Integer
             Dim LocalN As String
             Dim LocalY As String
@@ -264,7 +264,10 @@ Partial Public Class ClsClasses
             Con.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
+        Finally
+            If Cmd IsNot Nothing Then Cmd.Dispose()
+            If Con IsNot Nothing Then Con.Close()
         End Try
 
     End Function
@@ -281,6 +284,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = FIELD1
             ADP.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
         End Try
     End Sub
     Function UpdateCopayInNo(ByVal InvoiceIDR As String, ByVal BranchID As String, ByVal Frm As String)
@@ -303,7 +307,7 @@ Partial Public Class ClsClasses
                 .ExecuteNonQuery()
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
         End Try
         Cmd.Dispose()
         ConpCopy.Close()
@@ -328,7 +332,7 @@ Partial Public Class ClsClasses
                 .ExecuteNonQuery()
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
         End Try
         Cmd.Dispose()
         ConpCopy.Close()
@@ -352,7 +356,7 @@ Partial Public Class ClsClasses
                 .ExecuteNonQuery()
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
         End Try
         Cmd.Dispose()
         ConpCopy.Close()
@@ -373,6 +377,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = "MDCode"
             da.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, GetMsg("HeaderRepN"))
         End Try
     End Sub
     Function SaveSetting(ByVal No As String)
