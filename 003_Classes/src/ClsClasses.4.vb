@@ -121,8 +121,10 @@ Partial Public Class ClsClasses
     End Function
     Function GetMonthHig(ByVal MyDate As DateTime) As String
         Dim x As String = ""
+        Dim HCal As New HijriCalendar()
+        Dim HMonth As Integer = HCal.GetMonth(MyDate)
         If currentLanguage = "ar-Sa" Then
-            Select Case MyDate.Month
+            Select Case HMonth
                 Case "01" Or "1"
                     x = "محرم"
                 Case "02" Or "2"
@@ -149,7 +151,7 @@ Partial Public Class ClsClasses
                     x = "ذو الحجة"
             End Select
         Else
-            Select Case MyDate.Month
+            Select Case HMonth
                 Case "01" Or "1"
                     x = "Muharram"
                 Case "02" Or "2"
