@@ -77,10 +77,10 @@ Partial Public Class ClsClasses
     ''' unknown T the command text stays empty and execution throws.
     ''' </summary>
     Function SumChartBranches(Month As String, DF As String, DT As String, ByVal T As String, BraID As String) As Double
+        Dim cn As SqlConnection = Nothing
+        Dim cmd As SqlCommand = Nothing
+        Dim dr As SqlDataReader = Nothing
         Try
-            Dim cn As SqlConnection
-            Dim cmd As SqlCommand
-            Dim dr As SqlDataReader
             SumChartBranches = (0)
             cn = New SqlConnection
             cn.ConnectionString = (SqlConstring)
@@ -166,6 +166,10 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cmd IsNot Nothing Then cmd.Dispose()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Function
 #End Region
