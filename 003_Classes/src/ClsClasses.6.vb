@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 
 Partial Public Class ClsClasses
+    Private Shared ReadOnly RenameRandom As New Random
     Public Function getRandomRename(ByVal s As String) As String
         Dim out As Double
         Dim q As Random
@@ -14,8 +15,10 @@ Partial Public Class ClsClasses
         End If
 
         Randomize()
-        q = New Random
-        out = q.Next(111111111, 999999999)
+        q = RenameRandom
+        SyncLock RenameRandom
+            out = q.Next(111111111, 999999999)
+        End SyncLock
         Return out & ext
     End Function
 
@@ -68,12 +71,12 @@ Partial Public Class ClsClasses
 #End Region
 
     Public Function GetPostDoc(ByVal FrmValueR As String) As Boolean
+        Dim con As New SqlConnection
+        Dim com As New SqlClient.SqlCommand
         Try
             Dim Flag As Boolean
             Flag = False
-            Dim con As New SqlConnection
             con.ConnectionString = SqlConstring
-            Dim com As New SqlClient.SqlCommand
             com.Connection = con
             If con.State = ConnectionState.Closed Then con.Open()
             com.CommandText = "SELECT Count(*) as N FROM MainDataDefault WHERE  PostAuto='True' and MDDFrmValue=4 and MDDValueNo= " & FrmValueR & ""
@@ -91,6 +94,9 @@ Partial Public Class ClsClasses
             con.Close()
             Return Flag
         Catch ex As Exception
+            com.Dispose()
+            con.Close()
+            Throw
         End Try
     End Function
 
@@ -126,6 +132,7 @@ Partial Public Class ClsClasses
             COMBO1.ValueMember = FIELD1
             A.Dispose()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
