@@ -357,9 +357,9 @@ Partial Public Class ClsClasses
         If sqlconn.State = ConnectionState.Closed Then sqlconn.Open()
         Dim sqlcomm As New SqlClient.SqlCommand
         sqlcomm.Connection = sqlconn
-        ' Pr is a Short, so more than 32767 non-matching rows before a match raises an overflow.
-        Dim Pr As Short = 0
-        Dim sdr As SqlDataReader
+        ' Pr counts the non-matching rows read before a match.
+        Dim Pr As Integer = 0
+        Dim sdr As SqlDataReader = Nothing
         If Value = "0" Then
             sqlcomm.CommandText = " select * from " & QuoteSqlName(Tabl) & " order By " & QuoteSqlName(Filed1) & ""
         ElseIf Value = "1" Then
@@ -375,19 +375,22 @@ Partial Public Class ClsClasses
             sqlcomm.Parameters.AddWithValue("@FinancialID", FinancialID)
             sqlcomm.Parameters.AddWithValue("@Filed3", Filed3)
         End If
-        sdr = sqlcomm.ExecuteReader
-        While sdr.Read
-            ' The match is a string comparison, so IdNo 5 matches "5" but not "5.0" or " 5".
-            ' Filed1 is looked up as a column name here and is not bracket-quoted.
-            If sdr("" & Filed1 & "").ToString = IdNo.ToString Then
-                Exit While
-            Else
-                Pr = Pr + 1
-            End If
-        End While
-        sqlcomm.Dispose()
-        sdr.Close()
-        sqlconn.Close()
+        Try
+            sdr = sqlcomm.ExecuteReader
+            While sdr.Read
+                ' The match is a string comparison, so IdNo 5 matches "5" but not "5.0" or " 5".
+                ' Filed1 is looked up as a column name here and is not bracket-quoted.
+                If sdr("" & Filed1 & "").ToString = IdNo.ToString Then
+                    Exit While
+                Else
+                    Pr = Pr + 1
+                End If
+            End While
+        Finally
+            sqlcomm.Dispose()
+            If sdr IsNot Nothing Then sdr.Close()
+            sqlconn.Close()
+        End Try
         Return Pr
     End Function
     Private Function QuoteSqlName(ByVal Name As String) As String
