@@ -164,13 +164,14 @@ Partial Public Class ClsClasses
                         com.Parameters.AddWithValue("@MainAccountNo", AcIDFinal)
                         AcIDZ = com.ExecuteNonQuery
                     Catch ex As Exception
+                        Throw
                     End Try
 
                 End If
                 If AcIDZ > 0 Then
                     AcIDOld = AcIDFinal
                     ' A parent number that converts to zero ends the climb. So does a pass that
-                    ' neither updates nor inserts, or any exception.
+                    ' neither updates nor inserts; any exception ends it and goes to the caller.
                     If CDbl(AcIDOld) = 0 Then
                         flag = 1
                     Else
@@ -182,6 +183,9 @@ Partial Public Class ClsClasses
                 End If
             Catch ex As Exception
                 flag = 1
+                com.Dispose()
+                Conn.Close()
+                Throw
             End Try
 
             com.Dispose()
