@@ -145,11 +145,11 @@ Partial Public Class ClsClasses
     End Sub
 
     Function GetQuantityOpen(ByVal ItemNo As String, ByVal WareNo As String, ByVal BraNo As String)
+        Dim Cnn1 As SqlConnection = Nothing
         Try
             ' Returned unchanged when no Quantity row matches the item, warehouse and branch, or
             ' when the query fails.
             GetQuantityOpen = "0"
-            Dim Cnn1 As SqlConnection
             Dim cmd As SqlCommand
             Dim read As SqlDataReader
             Cnn1 = New SqlConnection
@@ -174,6 +174,7 @@ Partial Public Class ClsClasses
             Cnn1.Close()
         Catch ex As Exception
         Finally
+            If Cnn1 IsNot Nothing Then Cnn1.Close()
         End Try
     End Function
 
@@ -250,19 +251,23 @@ Partial Public Class ClsClasses
                 If Reslt > 0 Then
                 End If
             Catch ex As Exception
+                CMD.Dispose()
+                cn.Close()
+                Throw
             End Try
             CMD.Dispose()
             cn.Close()
         Catch ex As Exception
+            Throw
         Finally
         End Try
     End Function
 
 
     Function GetDayID(ByVal DT As String)
+        Dim Cnn1 As SqlConnection = Nothing
         Try
             GetDayID = "0"
-            Dim Cnn1 As SqlConnection
             Dim cmd As SqlCommand
             Dim read As SqlDataReader
             Cnn1 = New SqlConnection
@@ -283,7 +288,9 @@ Partial Public Class ClsClasses
             read.Close()
             Cnn1.Close()
         Catch ex As Exception
+            Throw
         Finally
+            If Cnn1 IsNot Nothing Then Cnn1.Close()
         End Try
     End Function
 
@@ -303,8 +310,8 @@ Partial Public Class ClsClasses
     End Function
 
     Public Sub GetSettingSystem()
+        Dim Cnn1 As SqlConnection = Nothing
         Try
-            Dim Cnn1 As SqlConnection
             Dim cmd As SqlCommand
             Dim read As SqlDataReader
             Cnn1 = New SqlConnection
@@ -328,6 +335,7 @@ Partial Public Class ClsClasses
             Cnn1.Close()
         Catch ex As Exception
         Finally
+            If Cnn1 IsNot Nothing Then Cnn1.Close()
         End Try
     End Sub
 
