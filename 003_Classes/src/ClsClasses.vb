@@ -43,12 +43,12 @@ Partial Public Class ClsClasses
     ByVal dwReserved As Integer) As Boolean
     ''' <summary>
     ''' Any exception is swallowed, and the caller then receives Nothing instead of an array. The
-    ''' same holds for the other Try-wrapped readers.
+    ''' same holds for GetEmailCompany and GetEmailTritle.
     ''' </summary>
     Public Function GetQrCodeIn(ByVal ID As String)
+        Dim Cn As New SqlConnection
         Try
             Dim Obj(0) As Object
-            Dim Cn As New SqlConnection
             Cn.ConnectionString = SqlConstring
             Dim Cmd As New SqlCommand
             Cmd.Connection = Cn
@@ -68,12 +68,13 @@ Partial Public Class ClsClasses
             Cn.Close()
             Return Obj
         Catch ex As Exception
+            Cn.Close()
         End Try
     End Function
     Public Function GetEmailCompany()
+        Dim Cn As New SqlConnection
         Try
             Dim Obj(4) As Object
-            Dim Cn As New SqlConnection
             Cn.ConnectionString = SqlConstring
             Dim Cmd As New SqlCommand
             Cmd.Connection = Cn
@@ -88,7 +89,7 @@ Partial Public Class ClsClasses
             ' Only the first CompanyInformation row is read. Slots are 0 image, 1 Arabic name, 2
             ' display name, 3 VAT, 4 English name.
             If DR.Read Then
-                Obj(0) = DR("CIImage").ToString
+                Obj(0) = If(IsDBNull(DR("CIImage")), "", DR("CIImage"))
                 Obj(1) = DR("CINameArb").ToString
                 Obj(2) = DR("CompanyName").ToString
                 Obj(3) = DR("CIVATNo").ToString
@@ -105,6 +106,7 @@ Partial Public Class ClsClasses
             Cn.Close()
             Return Obj
         Catch ex As Exception
+            Cn.Close()
         End Try
     End Function
     Public Function GetEmailTritle()
@@ -274,6 +276,7 @@ Partial Public Class ClsClasses
             Cn.Close()
             Return Obj
         Catch ex As Exception
+            Throw
         End Try
     End Function
     ''' <summary>
