@@ -95,6 +95,7 @@ Public Class UserAccount
             Account()
         Catch ex As Exception
         End Try
+        RaiseEvent TextChanged(Me, e)
     End Sub
 
     Private Sub UserControl1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -105,8 +106,8 @@ Public Class UserAccount
     Private Sub LisBSearch_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles LisBSearch.DoubleClick
         ' Setting the text raises TextChanged, which requeries and sets Height to 313. Height = 25
         ' must stay after it so the list ends up closed.
-        TxtSearchItem.Text = LisBSearch.Text
         TxtValue.Text = LisBSearch.SelectedValue
+        TxtSearchItem.Text = LisBSearch.Text
         Height = 25
     End Sub
 
@@ -118,8 +119,8 @@ Public Class UserAccount
             Case Keys.Enter
                 ' Same order as the double-click handler: Height = 25 must follow the text
                 ' assignment.
-                TxtSearchItem.Text = LisBSearch.Text
                 TxtValue.Text = LisBSearch.SelectedValue
+                TxtSearchItem.Text = LisBSearch.Text
                 Height = 25
         End Select
     End Sub
