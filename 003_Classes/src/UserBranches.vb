@@ -20,13 +20,28 @@ Public Class UserBranches
     Public Overrides Property Text() As String
         Get
             ' Reading Text can check list items as a side effect.
-            ShowSelectBranch()
+            If Not ReadingCreateParams Then ShowSelectBranch()
             Return TxtValue.Text
         End Get
         Set(ByVal value As String)
             ShowSelectBranch()
             TxtValue.Text = value
         End Set
+    End Property
+    Private ReadingCreateParams As Boolean = False
+    ''' <summary>
+    ''' Mono reads CreateParams, and with it Text, whenever the control's bounds change (the list
+    ''' closing); that read must not check the stored codes again over the user's new checks.
+    ''' </summary>
+    Protected Overrides ReadOnly Property CreateParams As CreateParams
+        Get
+            ReadingCreateParams = True
+            Try
+                Return MyBase.CreateParams
+            Finally
+                ReadingCreateParams = False
+            End Try
+        End Get
     End Property
     Const BorderThickness As Integer = 1
     Public Sub New()
@@ -60,7 +75,7 @@ Public Class UserBranches
             CKBBranches.ValueMember = "BWCode"
             Ad.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub UserControl2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -114,7 +129,7 @@ Public Class UserBranches
         ' 25 is the collapsed height. Any other height counts as expanded.
         If Height = 25 Then
             Height = 401
-            CKBBranches.SelectedIndex = 0
+            If CKBBranches.Items.Count > 0 Then CKBBranches.SelectedIndex = 0
             CKBBranches.Focus()
         Else
             Height = 25
@@ -124,6 +139,8 @@ Public Class UserBranches
         End If
     End Sub
     Private Sub TxtValue_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtValue.TextChanged
+        ' A new value replaces the old checks.
+        UNCheckAll()
         ShowSelectBranch()
     End Sub
     Public Sub ShowSelectBranch()
@@ -161,7 +178,7 @@ Public Class UserBranches
                 End If
             End If
         Next
-        TxtValue.Text = Branch
+        If CKBBranches.Items.Count > 0 Then TxtValue.Text = Branch
         Return Branch
     End Function
 
