@@ -27,14 +27,13 @@ Public Class UserControl2
             Return TxtValue.Text
         End Get
         Set(ByVal value As String)
-            ' This lookup uses the number already in TxtValue, before the new value is stored
-            ' below.
+            ' The new number is stored first, so the lookup below uses it.
+            TxtValue.Text = value
             If ModClasses.currentLanguage = "ar-Sa" Then
                 TxtSearchItem.Text = Cl.GetEnter4("TreeAccount", "AccName", "AccID", TxtValue.Text)
             ElseIf ModClasses.currentLanguage = "en-Us" Then
                 TxtSearchItem.Text = Cl.GetEnter4("TreeAccount", "AccNameEng", "AccID", TxtValue.Text)
             End If
-            TxtValue.Text = value
 
         End Set
     End Property
@@ -84,6 +83,7 @@ Public Class UserControl2
             Me.LisBSearch.ValueMember = "AccID"
             SBA.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
