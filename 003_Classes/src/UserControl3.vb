@@ -43,12 +43,12 @@ Public Class UserControl3
             Return TxtValue.Text
         End Get
         Set(ByVal value As String)
+            TxtValue.Text = value
             If currentLanguage = "ar-Sa" Then
                 TxtSearchItem.Text = Cl.GetEnter4("TreeAccount", "AccName", "AccID", TxtValue.Text)
             ElseIf currentLanguage = "en-Us" Then
                 TxtSearchItem.Text = Cl.GetEnter4("TreeAccount", "AccNameEng", "AccID", TxtValue.Text)
             End If
-            TxtValue.Text = value
         End Set
 
     End Property
