@@ -113,8 +113,8 @@ Public Class UserCustomer
     Private Sub LisBSearch_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LisBSearch.DoubleClick
         ' Setting the text raises TextChanged, which reruns the search and expands the control, so
         ' the collapse to 25 has to come after it.
-        TxtSearchItem.Text = LisBSearch.Text
         TxtValue.Text = LisBSearch.SelectedValue
+        TxtSearchItem.Text = LisBSearch.Text
         Me.Height = 25
     End Sub
 
