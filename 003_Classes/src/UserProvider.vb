@@ -101,6 +101,7 @@ Public Class UserProvider
 
     Private Sub TxtSearchItem_TextChanged(sender As Object, e As EventArgs) Handles TxtSearchItem.TextChanged
 
+        RaiseEvent TextChanged(Me, e)
         ' Each keystroke runs both queries; any failure is swallowed and the list keeps its
         ' previous rows.
         Try
@@ -126,8 +127,8 @@ Public Class UserProvider
 
         ' Setting the text fires TextChanged, which reruns the search and sets Height to 313, so
         ' Height = 25 must come after it.
-        TxtSearchItem.Text = LisBSearch.Text
         TxtValue.Text = CStr(LisBSearch.SelectedValue)
+        TxtSearchItem.Text = LisBSearch.Text
         Height = 25
     End Sub
 
@@ -138,8 +139,8 @@ Public Class UserProvider
             Case Keys.Enter
 
 
-                TxtSearchItem.Text = LisBSearch.Text
                 TxtValue.Text = CStr(LisBSearch.SelectedValue)
+                TxtSearchItem.Text = LisBSearch.Text
                 Height = 25
         End Select
     End Sub
