@@ -48,7 +48,7 @@ Partial Public Class Synchroniz
                 SqlcommandTo.Parameters.AddWithValue("@SalesManCode", If(NoR, ""))
                 SqlcommandTo.Parameters.AddWithValue("@BranchID", If(BraID, ""))
                 SqlcommandTo.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
 
             End If
 
@@ -162,7 +162,8 @@ Partial Public Class Synchroniz
             If ycn > 0 Then
             End If
         Catch exp As Exception
-
+            Conf = False
+            Clsmain.writeDebug(exp.Message)
         End Try
         SqlcommandTo.Dispose()
         Sqlconnectio_2.Close()
@@ -240,7 +241,7 @@ Partial Public Class Synchroniz
                     SqlcommandTo.Parameters.AddWithValue("@MFrmValue", If(T, ""))
                 End If
                 SqlcommandTo.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
 
             End If
             SqlcommandTo.Parameters.Add("@MDCode", SqlDbType.Int).Direction = ParameterDirection.Input
