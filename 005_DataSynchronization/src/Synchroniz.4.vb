@@ -78,6 +78,8 @@ Partial Public Class Synchroniz
                 cmdTo.CommandText = "Delete from EmployeesDetails  Where  EmployeeCode =@EmployeeCode"
                 cmdTo.Parameters.AddWithValue("@EmployeeCode", NoR)
                 flag = cmdTo.ExecuteNonQuery()
+                cmdTo.Dispose()
+                ConnTo.Close()
                 Exit Sub
 
             End If
@@ -244,6 +246,8 @@ Partial Public Class Synchroniz
                 ' bind ContractID as Int.
                 cmdTo.Parameters.AddWithValue("@ContractID", NoR)
                 flag = cmdTo.ExecuteNonQuery()
+                cmdTo.Dispose()
+                ConnTo.Close()
                 Exit Sub
 
             End If
@@ -336,6 +340,8 @@ Partial Public Class Synchroniz
                 cmdTo.CommandText = "Delete from Country  Where  CountryID =@CountryID"
                 cmdTo.Parameters.AddWithValue("@CountryID", NoR)
                 cmdTo.ExecuteNonQuery()
+                cmdTo.Dispose()
+                ConnTo.Close()
                 Exit Sub
             End If
 
