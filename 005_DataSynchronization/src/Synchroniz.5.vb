@@ -51,10 +51,10 @@ Partial Public Class Synchroniz
             ' with those index assignments.
             SqlCom.Parameters.Add("@CityID", SqlDbType.Int).Direction = ParameterDirection.Input
             SqlCom.Parameters.Add("@CountryID", SqlDbType.Int).Direction = ParameterDirection.Input
-            ' An input string longer than a parameter's declared Size is cut to that size when
-            ' sent, so names are stored with at most 10 characters.
-            SqlCom.Parameters.Add("@CityNameArb", SqlDbType.NVarChar, 10).Direction = ParameterDirection.Input
-            SqlCom.Parameters.Add("@CityNameEng", SqlDbType.NVarChar, 10).Direction = ParameterDirection.Input
+            ' No Size is declared for the name parameters, so it is taken from each value and
+            ' names are sent whole.
+            SqlCom.Parameters.Add("@CityNameArb", SqlDbType.NVarChar).Direction = ParameterDirection.Input
+            SqlCom.Parameters.Add("@CityNameEng", SqlDbType.NVarChar).Direction = ParameterDirection.Input
             SqlCom.Parameters.Add("@CKey", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
             ' If FillCities loaded no row, nothing is written and no conflict is recorded.
             If Tb1.Tables("Cities").Rows.Count > 0 Then
@@ -79,8 +79,8 @@ Partial Public Class Synchroniz
     End Sub
     ''' <summary>
     ''' Copies account settings: each MainAccCompany row is updated by its AccountValue, then
-    ''' MainAccPurExp is replaced as a whole. Every exception here is discarded with nothing logged
-    ''' and no conflict recorded.
+    ''' MainAccPurExp is replaced as a whole. Every exception here is logged and clears Conf, and
+    ''' no conflict is recorded.
     ''' </summary>
     Sub SAVERECORDMAINACCOUNT(ByVal TypeQu As String, ByVal NoR As String)
         Dim SqlCon As New SqlConnection
@@ -119,6 +119,8 @@ Partial Public Class Synchroniz
                 I = SqlCom.ExecuteNonQuery()
             Next
         Catch ex As Exception
+            Conf = False
+            Clsmain.writeDebug(ex.Message)
         End Try
 
         SqlCom.Dispose()
@@ -131,8 +133,8 @@ Partial Public Class Synchroniz
     ''' with InvID and InvNo substituted.
     ''' </summary>
     Private Sub InsertPaymentInvoice(ByVal InvID As String, ByVal InvNo As String)
-        ' The outer Try discards connection failures without clearing Conf; only errors inside the
-        ' inner Try mark the copy as failed.
+        ' Connection failures caught by the outer Try clear Conf, as do errors inside the inner
+        ' Try, marking the copy as failed.
         Try
 
 
@@ -262,6 +264,8 @@ Partial Public Class Synchroniz
             SqlCom.Dispose()
             SqlCon.Close()
         Catch ex As Exception
+            Conf = False
+            Clsmain.writeDebug(ex.Message)
         End Try
     End Sub
 
