@@ -181,7 +181,7 @@ Partial Public Class Synchroniz
                 cmd.Parameters.Add("@PerTaxAmount", SqlDbType.Float).Direction = ParameterDirection.Input
                 cmd.Parameters(47).Value = Val(Tb1.Tables("AllInvoices").Rows(0).Item("PerTaxAmount").ToString)
                 cmd.Parameters.Add("@PCTaxNo", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
-                cmd.Parameters(48).Value = Val(Tb1.Tables("AllInvoices").Rows(0).Item("PCTaxNo").ToString)
+                cmd.Parameters(48).Value = Tb1.Tables("AllInvoices").Rows(0).Item("PCTaxNo").ToString
                 cmd.Parameters.Add("@CustPoint", SqlDbType.Money).Direction = ParameterDirection.Input
                 cmd.Parameters(49).Value = Val(Tb1.Tables("AllInvoices").Rows(0).Item("CustPoint").ToString)
                 cmd.Parameters.Add("@PreparationID", SqlDbType.Int).Direction = ParameterDirection.Input
@@ -225,9 +225,10 @@ Partial Public Class Synchroniz
             Conf = False
             SAVERECORDCONFLICT(NoR, TypeQu, DisDoc, FrmR)
             Clsmain.writeDebug(ex.Message)
+        Finally
+            cmd.Dispose()
+            cnn.Close()
         End Try
-        cmd.Dispose()
-        cnn.Close()
     End Sub
 
 
@@ -256,7 +257,7 @@ Partial Public Class Synchroniz
             ' the same single set.
             Cmd.CommandText = "Delete From ExpensesProduction where InvoiceCode=@InvoiceCode and BranchID=@BranchID"
             Cmd.Parameters.AddWithValue("@InvoiceCode", NoR)
-            Cmd.Parameters.AddWithValue("@BranchID", BranchID)
+            Cmd.Parameters.AddWithValue("@BranchID", BraID)
             resulit = Cmd.ExecuteNonQuery
 
             Cmd.Parameters.Clear()
@@ -292,6 +293,9 @@ Partial Public Class Synchroniz
             ' and no conflict is recorded for it.
             Clsmain.writeDebug(ex.Message)
             tran.Rollback()
+        Finally
+            Cmd.Dispose()
+            cnn.Close()
         End Try
     End Sub
 
