@@ -43,6 +43,9 @@ Partial Public Class Synchroniz
                 Com.ExecuteNonQuery()
             Next
         Catch ex As Exception
+            Com.Dispose()
+            Consql.Close()
+            Throw
         End Try
         Com.Dispose()
         Consql.Close()
@@ -86,8 +89,8 @@ Partial Public Class Synchroniz
 
             Com.Parameters.Clear()
             For I As Integer = 0 To Tb1.Tables("Quantity1").Rows.Count - 1
-                ' A failed insert is skipped and the loop goes on; the commit below still runs, so
-                ' the delete stands even if every insert fails.
+                ' A failed insert ends the loop and the whole transaction is rolled back, the
+                ' delete included.
                 Try
                     Com.Parameters.Clear()
                     Com.CommandText = "Insert into [Quantity]  ([WareHouseID] ,[ItemID],[BranchID],[QuantityAv],[QuantityIn],[Note],[ExpireDate],[RequestQuantity],[RequestPoint],[ExpireDayNo],[BatchNo],[ColorID],[SizeID]) VALUES (" & _
@@ -112,6 +115,7 @@ Partial Public Class Synchroniz
 
                     RES = Com.ExecuteNonQuery()
                 Catch ex2 As Exception
+                    Throw
                 End Try
 
             Next
@@ -123,8 +127,10 @@ Partial Public Class Synchroniz
             Com.Dispose()
             Consql.Close()
         Catch ex As Exception
-            ' Rollback is reached when the delete or the commit throws.
+            ' Rollback is reached when the delete, an insert or the commit throws.
             Tran.Rollback()
+            Com.Dispose()
+            Consql.Close()
         End Try
     End Sub
     ''' <summary>
@@ -153,9 +159,8 @@ Partial Public Class Synchroniz
 
         Dim RES As Integer
         Try
-            ' This inner Catch takes any error from the delete, the loop or the commit, so the
-            ' outer Rollback runs only if Dispose or Close throws. When the delete or the commit
-            ' fails, nothing is committed and Close ends the open transaction without saving it.
+            ' This inner Catch passes any error from the delete, the loop or the commit on to the
+            ' outer Catch, which rolls back, closes the connection and rethrows.
             Try
                 Com.Parameters.Clear()
                 Com.CommandText = "DELETE FROM UnitsItems  " & _
@@ -166,8 +171,8 @@ Partial Public Class Synchroniz
 
                 Com.Parameters.Clear()
                 For I As Integer = 0 To Tb1.Tables("UnitsItems1").Rows.Count - 1
-                    ' Each insert is tried alone; a failing row is left out and the commit still
-                    ' happens.
+                    ' Each insert is tried alone; a failing row ends the loop and nothing is
+                    ' committed.
                     Try
                         Com.Parameters.Clear()
                         Com.CommandText = "Insert into [UnitsItems]  ([ItemID] ,[UnitID],[BranchID],[Qty],[UnitSalesPrice],[UnitMinSalesPrice],[UnitWholePrice],[UnitBarcode],[UnitPriceCost],[UnitPriceAverage],[UnitPriceCostOpen],[UnitDefaut]) VALUES (" & _
@@ -189,17 +194,22 @@ Partial Public Class Synchroniz
 
                         RES = Com.ExecuteNonQuery()
                     Catch ex2 As Exception
+                        Throw
                     End Try
                 Next
                 Tran.Commit()
                 If RES > 0 Then
                 End If
             Catch ex As Exception
+                Throw
             End Try
             Com.Dispose()
             Consql.Close()
         Catch ex As Exception
             Tran.Rollback()
+            Com.Dispose()
+            Consql.Close()
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -224,8 +234,8 @@ Partial Public Class Synchroniz
 
         Dim RES As Integer
         Try
-            ' As in InsertUnitDefualet1, errors from the delete or the commit stop here, so the
-            ' outer Rollback is reached only from Dispose or Close.
+            ' As in InsertUnitDefualet1, errors from the delete, the inserts or the commit pass on
+            ' to the outer Catch, which rolls back.
             Try
                 Com.Parameters.Clear()
                 Com.CommandText = "DELETE FROM UnitsItems  " & _
@@ -255,17 +265,22 @@ Partial Public Class Synchroniz
 
                         RES = Com.ExecuteNonQuery()
                     Catch ex2 As Exception
+                        Throw
                     End Try
                 Next
                 Tran.Commit()
                 If RES > 0 Then
                 End If
             Catch ex As Exception
+                Throw
             End Try
             Com.Dispose()
             Consql.Close()
         Catch ex As Exception
             Tran.Rollback()
+            Com.Dispose()
+            Consql.Close()
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -299,8 +314,8 @@ Partial Public Class Synchroniz
 
             Com.Parameters.Clear()
             For I As Integer = 0 To Tb1.Tables("Quantity").Rows.Count - 1
-                ' A failed insert is skipped; the delete and the successful inserts are still
-                ' committed together.
+                ' A failed insert ends the loop; the delete and the inserts are rolled back
+                ' together.
                 Try
                     Com.Parameters.Clear()
                     Com.CommandText = "Insert into [Quantity]  ([WareHouseID] ,[ItemID],[BranchID],[QuantityAv],[QuantityIn],[Note],[ExpireDate],[RequestQuantity],[RequestPoint],[ExpireDayNo],[BatchNo],[ColorID],[SizeID]) VALUES (" & _
@@ -321,11 +336,12 @@ Partial Public Class Synchroniz
 
                     RES = Com.ExecuteNonQuery()
                 Catch ex2 As Exception
+                    Throw
                 End Try
 
             Next
-            ' Commit happens after the loop whatever the inserts did; the outer Rollback covers
-            ' only a failing delete or commit.
+            ' Commit happens after the loop once every insert has succeeded; the outer Rollback
+            ' covers a failing delete, insert or commit.
             Tran.Commit()
             If RES > 0 Then
             End If
@@ -333,6 +349,8 @@ Partial Public Class Synchroniz
             Consql.Close()
         Catch ex As Exception
             Tran.Rollback()
+            Com.Dispose()
+            Consql.Close()
         End Try
     End Sub
 End Class
