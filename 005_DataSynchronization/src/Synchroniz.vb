@@ -46,12 +46,15 @@ Partial Public Class Synchroniz
                 If Tb.Tables("AllDataRec").Rows(I)("TypeForm").ToString = 27 Then
                     SAVERECORDINVOICE(Tb.Tables("AllDataRec").Rows(I)("NameButton").ToString, Tb.Tables("AllDataRec").Rows(I)("No").ToString, Tb.Tables("AllDataRec").Rows(I)("BranchID").ToString, 5, Tb.Tables("AllDataRec").Rows(I)("DisForm").ToString, Tb.Tables("AllDataRec").Rows(I)("TypeForm").ToString)
                     ' Runs only after SAVERECORDINVOICE returns without throwing. Any exception
-                    ' leaves the loop through the outer Catch and skips the remaining rows without
-                    ' notice. Rows handled before it stay handled.
+                    ' leaves the loop through the outer Catch, which logs it and marks the run
+                    ' as failed; the remaining rows are skipped. Rows handled before it stay
+                    ' handled.
                     UPDATETRANSFER(Tb.Tables("AllDataRec").Rows(I)("ID").ToString)
                 End If
             Next
         Catch ex As Exception
+            Conf = False
+            Clsmain.writeDebug(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -69,10 +72,13 @@ Partial Public Class Synchroniz
                     Dim ComD1 As New SqlCommand
                     ComD1.Connection = D
                     ComD1.CommandType = CommandType.Text
-                    ' The updates run without a transaction and each commits on its own. If one
-                    ' throws, the later ones are skipped and the earlier ones stay applied. Items
+                    ' The updates run in one transaction. If one throws, the transaction is
+                    ' rolled back and the error is passed on to the caller. Items
                     ' is renamed first, then the tables that reference it.
+                    Dim Tr As SqlTransaction = Nothing
                     Try
+                        Tr = D.BeginTransaction()
+                        ComD1.Transaction = Tr
                         ComD1.Parameters.Clear()
                         ' Both parameters are added once and reused by every statement below; only
                         ' CommandText changes.
@@ -90,13 +96,18 @@ Partial Public Class Synchroniz
                         ComD1.ExecuteNonQuery()
                         ComD1.CommandText = "Update AllInvoicesDetails set OfferItem=@ItemNo where OfferItem=@ItemID"
                         ComD1.ExecuteNonQuery()
+                        Tr.Commit()
                     Catch ex As Exception
+                        If Tr IsNot Nothing Then Tr.Rollback()
+                        Throw
+                    Finally
+                        ComD1.Dispose()
+                        D.Close()
                     End Try
-                    ComD1.Dispose()
-                    D.Close()
                 End If
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -114,7 +125,10 @@ Partial Public Class Synchroniz
                     Dim ComD1 As New SqlCommand
                     ComD1.Connection = D
                     ComD1.CommandType = CommandType.Text
+                    Dim Tr As SqlTransaction = Nothing
                     Try
+                        Tr = D.BeginTransaction()
+                        ComD1.Transaction = Tr
                         ' Parameters are cleared before each statement so the newly added
                         ' parameter sits at index 0, which the Parameters(0).Value line depends
                         ' on.
@@ -136,13 +150,18 @@ Partial Public Class Synchroniz
                         ComD1.Parameters(0).Value = AccNo
                         ComD1.Parameters.AddWithValue("@OldAccID", AccID)
                         ComD1.ExecuteNonQuery()
+                        Tr.Commit()
                     Catch ex As Exception
+                        If Tr IsNot Nothing Then Tr.Rollback()
+                        Throw
+                    Finally
+                        ComD1.Dispose()
+                        D.Close()
                     End Try
-                    ComD1.Dispose()
-                    D.Close()
                 End If
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -150,11 +169,11 @@ Partial Public Class Synchroniz
     ''' is raised.
     ''' </summary>
     Sub UpdatePriceInvoice(NoR As String, BraID As String, Frm As String)
+        Dim D As New SqlConnection
+        Dim ComD As New SqlCommand
         Try
-            Dim D As New SqlConnection
             D.ConnectionString = SqlConFrom
             If D.State = ConnectionState.Closed Then D.Open()
-            Dim ComD As New SqlCommand
             ComD.Connection = D
             ComD.CommandType = CommandType.Text
             ComD.Parameters.Clear()
@@ -163,60 +182,68 @@ Partial Public Class Synchroniz
             ComD.Parameters.AddWithValue("@Frm", If(Frm, ""))
             ComD.Parameters.AddWithValue("@BraID", If(BraID, ""))
             Dim E As Integer = ComD.ExecuteNonQuery
+        Catch ex As Exception
+            Throw
+        Finally
             ComD.Dispose()
             D.Close()
-        Catch ex As Exception
         End Try
     End Sub
     ''' <summary>
     ''' Totals expense Amount for one invoice. The view filters on TypeFrm, while AllInvoices uses
-    ''' FrmValue. The result is 0 when no rows match (SUM gives NULL, and Val("") is 0) or when the
-    ''' connection or query fails, because 0 is set before anything can throw.
+    ''' FrmValue. The result is 0 when no rows match (SUM gives NULL, and Val("") is 0). If the
+    ''' connection or query fails, the error is passed on to the caller.
     ''' </summary>
     Function SumExpress(NoR As String, BraID As String, Frm As String)
+        Dim D As New SqlConnection
+        Dim ComD As New SqlCommand
+        Dim Dr As SqlDataReader = Nothing
         Try
             SumExpress = 0
-            Dim D As New SqlConnection
             D.ConnectionString = SqlConFrom
-            Dim ComD As New SqlCommand
             ComD.Connection = D
             If D.State = ConnectionState.Closed Then D.Open()
             ComD.CommandText = "Select sum(Amount) As D from View_ExpenssInvoice where InvoiceID=@NoR and BranchID=@BraID and TypeFrm=@Frm"
             ComD.Parameters.AddWithValue("@NoR", If(NoR, ""))
             ComD.Parameters.AddWithValue("@BraID", If(BraID, ""))
             ComD.Parameters.AddWithValue("@Frm", If(Frm, ""))
-            Dim Dr As SqlDataReader = ComD.ExecuteReader
+            Dr = ComD.ExecuteReader
             ' Val reads leading digits with "." as the decimal point whatever the culture, e.g.
             ' "1250.75" gives 1250.75.
             If Dr.Read Then SumExpress = Val(Dr("D").ToString)
-            Dr.Close()
+        Catch ex As Exception
+            Throw
+        Finally
+            If Dr IsNot Nothing Then Dr.Close()
             ComD.Dispose()
             D.Close()
-        Catch ex As Exception
         End Try
     End Function
     ''' <summary>
-    ''' Returns NetInv of the first matching invoice, or 0 when there is no match, when NetInv is
-    ''' NULL, or on any failure.
+    ''' Returns NetInv of the first matching invoice, or 0 when there is no match or when NetInv is
+    ''' NULL. Any failure is passed on to the caller.
     ''' </summary>
     Function GetNetInvoice(NoR As String, BraID As String, Frm As String)
+        Dim D As New SqlConnection
+        Dim ComD As New SqlCommand
+        Dim Dr As SqlDataReader = Nothing
         Try
             GetNetInvoice = 0
-            Dim D As New SqlConnection
             D.ConnectionString = SqlConFrom
-            Dim ComD As New SqlCommand
             ComD.Connection = D
             If D.State = ConnectionState.Closed Then D.Open()
             ComD.CommandText = "Select NetInv from AllInvoices where InvoiceID=@NoR and BranchID=@BraID and FrmValue=@Frm"
             ComD.Parameters.AddWithValue("@NoR", If(NoR, ""))
             ComD.Parameters.AddWithValue("@BraID", If(BraID, ""))
             ComD.Parameters.AddWithValue("@Frm", If(Frm, ""))
-            Dim Dr As SqlDataReader = ComD.ExecuteReader
+            Dr = ComD.ExecuteReader
             If Dr.Read Then GetNetInvoice = Val(Dr("NetInv").ToString)
-            Dr.Close()
+        Catch ex As Exception
+            Throw
+        Finally
+            If Dr IsNot Nothing Then Dr.Close()
             ComD.Dispose()
             D.Close()
-        Catch ex As Exception
         End Try
     End Function
 
