@@ -50,6 +50,8 @@ Partial Public Class Synchroniz
                 ' converted to the column type by SQL Server.
                 SqlCommandTo.Parameters.AddWithValue("@NoR", If(NoR, ""))
                 SqlCommandTo.ExecuteNonQuery()
+                SqlCommandTo.Dispose()
+                SqlConnectionSTo.Close()
                 Exit Sub
             End If
             ' Values are set by position further down, so the order of these Add calls must match
@@ -128,6 +130,8 @@ Partial Public Class Synchroniz
                 SqlCommandTo.Parameters.AddWithValue("@NoR", If(NoR, ""))
                 SqlCommandTo.Parameters.AddWithValue("@T", If(T, ""))
                 SqlCommandTo.ExecuteNonQuery()
+                SqlCommandTo.Dispose()
+                SqlConnectionSTo.Close()
                 Exit Sub
             End If
             SqlCommandTo.Parameters.Add("@BWCode", SqlDbType.Int).Direction = ParameterDirection.Input
@@ -208,6 +212,8 @@ Partial Public Class Synchroniz
                 SqlCommandTo.CommandText = "Delete from dbo.CustomersPoints  Where  PoCustomerNo =@NoR"
                 SqlCommandTo.Parameters.AddWithValue("@NoR", If(NoR, ""))
                 SqlCommandTo.ExecuteNonQuery()
+                SqlCommandTo.Dispose()
+                SqlConnectionSTo.Close()
                 Exit Sub
             End If
             SqlCommandTo.Parameters.Add("@PoCustomerNo", SqlDbType.Int).Direction = ParameterDirection.Input
@@ -243,9 +249,9 @@ Partial Public Class Synchroniz
                 ' Val reads the leading number with "." as the decimal point and returns 0 when it
                 ' finds none. For example, "12.5" gives 12.5, "1,5" gives 1, and an empty or NULL
                 ' balance gives 0, so these three values never fail conversion.
-                SqlCommandTo.Parameters(11).Value = Val(Tb1.Tables("CustomersPoints").Rows(i)("PoOpenBalance").ToString)
-                SqlCommandTo.Parameters(12).Value = Val(Tb1.Tables("CustomersPoints").Rows(i)("PoMoveBalance").ToString)
-                SqlCommandTo.Parameters(13).Value = Val(Tb1.Tables("CustomersPoints").Rows(i)("PoCurrentBalance").ToString)
+                SqlCommandTo.Parameters(11).Value = Val(Convert.ToString(Tb1.Tables("CustomersPoints").Rows(i)("PoOpenBalance"), System.Globalization.CultureInfo.InvariantCulture))
+                SqlCommandTo.Parameters(12).Value = Val(Convert.ToString(Tb1.Tables("CustomersPoints").Rows(i)("PoMoveBalance"), System.Globalization.CultureInfo.InvariantCulture))
+                SqlCommandTo.Parameters(13).Value = Val(Convert.ToString(Tb1.Tables("CustomersPoints").Rows(i)("PoCurrentBalance"), System.Globalization.CultureInfo.InvariantCulture))
                 RETn = SqlCommandTo.ExecuteNonQuery
             Next
             If RETn > 0 Then
@@ -286,6 +292,8 @@ Partial Public Class Synchroniz
                 SqlCommandTo.CommandText = "Delete from Job   Where  JobID =@NoR"
                 SqlCommandTo.Parameters.AddWithValue("@NoR", If(NoR, ""))
                 SqlCommandTo.ExecuteNonQuery()
+                SqlCommandTo.Dispose()
+                SqlConnectionSTo.Close()
                 Exit Sub
             End If
             SqlCommandTo.Parameters.Add("@JobID", SqlDbType.Int).Direction = ParameterDirection.Input
@@ -337,6 +345,8 @@ Partial Public Class Synchroniz
                 SqlCommandTo.CommandText = "Delete from Qualifications   where  QualificationID =@NoR"
                 SqlCommandTo.Parameters.AddWithValue("@NoR", If(NoR, ""))
                 SqlCommandTo.ExecuteNonQuery()
+                SqlCommandTo.Dispose()
+                SqlConnectionSTo.Close()
                 Exit Sub
             End If
             ' QualificationID is sent as text, while the ID parameters of the other tables here
@@ -387,6 +397,8 @@ Partial Public Class Synchroniz
                 SqlCommandTo.CommandText = "Delete from Professions   where  IDProfessions =@NoR"
                 SqlCommandTo.Parameters.AddWithValue("@NoR", If(NoR, ""))
                 SqlCommandTo.ExecuteNonQuery()
+                SqlCommandTo.Dispose()
+                SqlConnectionSTo.Close()
                 Exit Sub
             End If
             SqlCommandTo.Parameters.Add("@IDProfessions", SqlDbType.Int).Direction = ParameterDirection.Input
