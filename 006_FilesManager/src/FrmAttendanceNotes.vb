@@ -108,6 +108,7 @@ Public Class FrmAttendanceNotes
             iMachineNumber = CmbDeveic.SelectedIndex + 1
             If TxtIPAddress.Text.Trim = "" Then
                 MessageBox.Show("الرجاء تحديد رقم IP في جهاز البصمه", "IP Address")
+                Me.Cursor = Cursors.Default
                 Exit Sub
 
             End If
@@ -183,10 +184,9 @@ Public Class FrmAttendanceNotes
                     If Cl = "1" Then
                         DateOld = Clsmain.GetDate(GetEmploy, "H")
                     Else
-                        DateOld = GetEmploy
+                        DateOld = GetEmploy.ToString("yyyy/MM/dd")
                     End If
 
-                    DateOld = GetEmploy.ToString("yyyy/MM/dd")
                     TimeOld = GetEmploy.ToString("HH:mm:ss")
                     ' This is the same string comparison as the file import, so DtOrderFrom.Text
                     ' and DtOrderTo.Text must also be in yyyy/MM/dd form.
@@ -209,8 +209,9 @@ Public Class FrmAttendanceNotes
                         ' The device text goes into SAVERECORD's Integer parameter. Non-numeric
                         ' text fails that conversion here and the loop's Catch absorbs it, so the
                         ' row stays in the grid but is not stored.
-                        SAVERECORD(sdwEnrollNumber, DateOld, TimeOld, CmbDeveic.Text.ToString)
-                        If AppTyp = 0 Then
+                        If Not CBool(SAVERECORD(sdwEnrollNumber, DateOld, TimeOld, CmbDeveic.Text.ToString)) Then
+                            Tb.Rows.Remove(r)
+                        ElseIf AppTyp = 0 Then
                             ' This finds the inserted row by code, date and time. With duplicates
                             ' the first match wins, and MaxAccount gives 0 when nothing matches or
                             ' the query fails.
@@ -304,7 +305,7 @@ Public Class FrmAttendanceNotes
             cmd.Connection = connection
             ' Table Details
             cmd.CommandType = CommandType.Text
-            ' Insert failures are swallowed, so callers cannot tell whether the row was stored.
+            ' Insert failures are swallowed, and True is returned only when a row was stored.
             Try
                 cmd.CommandText = "INSERT INTO [dbo].[AttendanceEmployessAutomated] ([EmployeeCode] ,[DateInsert],[TimeInsert],[Type],[Done],[DayID]) VALUES(@EmployeeCode,@DateInsert,@TimeInsert,@Type,@Done,@DayID)"
                 cmd.Parameters.Add("@EmployeeCode", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
@@ -323,6 +324,7 @@ Public Class FrmAttendanceNotes
 
                 Dim recordsAffected As Integer = cmd.ExecuteNonQuery()
                 If recordsAffected > 0 Then
+                    SAVERECORD = True
                 End If
             Catch ex As Exception
             End Try
@@ -361,17 +363,18 @@ Public Class FrmAttendanceNotes
         End If
         ' One Try covers the whole loop, so a bad line (fewer than four fields or an unreadable
         ' date) ends the import, while lines before it stay saved.
+        Dim SR As StreamReader = Nothing
         Try
             Dim GetDate As String = ""
-            Dim SR As StreamReader
             Dim CountRw As Integer
             SR = File.OpenText(Me.TxtPath.Text)
             Dim line As String
             Dim InsertDate As Date
             CountRw = 1
             With Me.DataGridView1
-                ' RowCount can only be set while the grid has no DataSource. Once a device read
-                ' has bound Tb, this throws and the Catch below skips the whole file.
+                ' RowCount can only be set while the grid has no DataSource, so any binding left
+                ' by a device read is dropped first.
+                .DataSource = Nothing
                 .RowCount = 1
             End With
 
@@ -411,8 +414,9 @@ Public Class FrmAttendanceNotes
                             ' it is removed after the loop when more than one row exists.
                             .RowCount = .RowCount + 1
                             .InvalidateRow(.RowCount - 2)
-                            SAVERECORD(Spall(0), GetDate, Spall(2), "1")
-                            If AppTyp = 0 Then
+                            If Not CBool(SAVERECORD(Spall(0), GetDate, Spall(2), "1")) Then
+                                .Rows.RemoveAt(.RowCount - 2)
+                            ElseIf AppTyp = 0 Then
                                 Dim Val2 As String = Clsmain.MaxAccount("Select ID from AttendanceEmployessAutomated where EmployeeCode='" & Replace(Spall(0), "'", "''") & "' and DateInsert='" & GetDate & "' and TimeInsert='" & Replace(Spall(2), "'", "''") & "'")
                                 Clsmain.SaveAllTransfer("إضافة حضور وأنصراف", 1000, 0, Val2, BranchID)
                             End If
@@ -420,11 +424,12 @@ Public Class FrmAttendanceNotes
                     End If
                 End If
             Loop Until line Is Nothing
+            CountRw = Me.DataGridView1.RowCount
             If Me.DataGridView1.RowCount > 1 Then
                 Me.DataGridView1.RowCount = Me.DataGridView1.RowCount - 1
             End If
 
-            If DataGridView1.Rows.Count > 0 Then
+            If CountRw > 1 Then
                 MessageBox.Show(Clsmain.GetMsg("TranaferDate"), Clsmain.GetMsg("HeaderRepN"))
                 ' TxtPath was set before this import, so its TextChanged handler will not
                 ' re-enable the button until the path changes.
@@ -434,6 +439,7 @@ Public Class FrmAttendanceNotes
             SR.Close()
             FileClose(1)
         Catch ex As Exception
+            If SR IsNot Nothing Then SR.Close()
 
         End Try
         Clsmain.DBOperation()
