@@ -101,11 +101,19 @@ Partial Public Class FrmBackupRestor
                 cmd.CommandText = "ALTER DATABASE " & DBName & " SET OFFLINE WITH ROLLBACK IMMEDIATE RESTORE DATABASE " & DBName & " FROM  DISK = @Path WITH  FILE = 1,  NOUNLOAD,  STATS = 10 ALTER DATABASE " & DBName & " SET ONLINE "
                 Affected = cmd.ExecuteNonQuery()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+                Try
+                    cmd.CommandText = "ALTER DATABASE " & DBName & " SET ONLINE "
+                    cmd.ExecuteNonQuery()
+                Catch ex2 As Exception
+                    MessageBox.Show(ex2.Message, Clsmain.GetMsg("HeaderRepN"))
+                End Try
             End Try
             cmd.Dispose()
             SqlConnection1.Close()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Sub
 #End Region
@@ -159,8 +167,8 @@ Partial Public Class FrmBackupRestor
             ff.PathBackup = TxtPathBackup.Text
             ff.ShowDialog()
         Catch ex As Exception
-            ' Any failure while opening the progress window closes the whole application.
-            Application.Exit()
+            ' Any failure while opening the progress window is reported to the user.
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
     End Sub
 
