@@ -33,6 +33,8 @@ Partial Public Class FrmPermissionsUsers
             Call ArchiveFiles()
             Call ShowTree()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Me.Close()
         End Try
     End Sub
     ''' <summary>
@@ -90,8 +92,8 @@ Partial Public Class FrmPermissionsUsers
 
     End Sub
     Private Sub FillGridSearch()
+        Dim sqlConaction As New SqlConnection
         Try
-            Dim sqlConaction As New SqlConnection
             Dim savecommand As New SqlCommand
             Dim sqlreader As SqlDataReader
             Dim NodeMain As TreeNode
@@ -153,6 +155,8 @@ Partial Public Class FrmPermissionsUsers
             Next
             sqlConaction.Close()
         Catch ex As Exception
+        Finally
+            sqlConaction.Close()
         End Try
 
     End Sub
