@@ -458,6 +458,7 @@ Partial Public Class FrmPermissionsUsers
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CSR.Dispose()
         Con.Close()
@@ -515,15 +516,16 @@ Partial Public Class FrmPermissionsUsers
                 INSERTPERMISSIONUSERSHR()
                 BTNENABLEDTRUE()
                 ' The selection is captured before the list is rebuilt. If the list comes back
-                ' shorter, restoring it throws and the error is swallowed.
+                ' shorter (the edit no longer matches the search), the position is not restored.
                 Dim index As Integer = LisBSearch.SelectedIndex
                 SearhUser()
 
-                LisBSearch.SelectedIndex = index
+                If index < LisBSearch.Items.Count Then LisBSearch.SelectedIndex = index
 
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         CSR.Dispose()
         Con.Close()
