@@ -72,6 +72,7 @@ Partial Public Class FrmPermissionsUsers
                 TR.Commit()
             Catch ex As Exception
                 TR.Rollback()
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
 
             cmdC.Dispose()
@@ -87,13 +88,17 @@ Partial Public Class FrmPermissionsUsers
             Dim cmdC As New SqlCommand
             cmdC.Connection = cnC
             Dim n As Integer
+            Dim TR As SqlTransaction
+            TR = cnC.BeginTransaction
+            cmdC.Transaction = TR
             cmdC.CommandType = CommandType.Text
+            Try
             cmdC.Parameters.Clear()
             cmdC.CommandText = "Delete from UserDataPermissionHR where UserID=@UserID and BranchID=@BranchID"
             cmdC.Parameters.AddWithValue("@UserID", TxtUserNo.Text)
             cmdC.Parameters.AddWithValue("@BranchID", CmbBranchName.SelectedValue)
             n = cmdC.ExecuteNonQuery()
-            If Not CheckForAlphaCharactersHr(TxtPermssisonStringHr.Text) Then
+            If TxtPermssisonStringHr.Text <> "" AndAlso Not CheckForAlphaCharactersHr(TxtPermssisonStringHr.Text) Then
                 cmdC.CommandType = CommandType.StoredProcedure
                 cmdC.Parameters.Clear()
                 cmdC.CommandText = "Insert_UsersDataPermissionHR"
@@ -123,6 +128,11 @@ Partial Public Class FrmPermissionsUsers
                 End If
                 n = cmdC.ExecuteNonQuery()
             End If
+            TR.Commit()
+            Catch ex As Exception
+                TR.Rollback()
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+            End Try
             cmdC.Dispose()
             cnC.Close()
         Catch ex As Exception
@@ -466,6 +476,7 @@ Partial Public Class FrmPermissionsUsers
                 If PermissionStringR = "" Then
                     chldnd.Checked = False
                 Else
+                    chldnd.Checked = False
                     Dim S As Array = PermissionStringAcc.Split(CType(",", Char))
                     For I As Integer = 0 To S.Length - 1
                         If chldnd.Name = S(I) Then
