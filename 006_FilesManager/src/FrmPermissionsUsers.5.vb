@@ -458,6 +458,9 @@ Partial Public Class FrmPermissionsUsers
 
                 sqlstring = "Select * from UsersData where " & " UserName " & " like N'" & TxtSearch.Text.Replace("'", "''") & "%'"
             End If
+            If Sup = 1 AndAlso sqlstring <> "" Then
+                sqlstring &= If(TxtSearch.Text = "", " where ", " and ") & " TypeUser = '1'"
+            End If
             Dim rptstr As String = ""
             ' The comparisons are case-sensitive, so only "ar-Sa" or "en-Us" selects a report
             ' file.
