@@ -109,7 +109,7 @@ Public Class FrmReportOfDeleteDoc
             DGVINVOICE.DataSource = Tb.Tables("ViewAllInvoice")
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Clsmain.DBOperation()
         f.Close()
