@@ -132,9 +132,9 @@ Public Class FrmStartCloseFinancialYearInformation
 
         conTmp.Open()
 
-        ' Under LIKE, an underscore in the typed name matches any single character, and the name
-        ' box accepts underscores. Only databases this login can access are counted.
-        cmd.CommandText = "Select DISTINCT name from master.dbo.sysdatabases where name Like @name and has_dbaccess(Name) = 1 "
+        ' The typed name is compared exactly, and the name box accepts underscores. Only
+        ' databases this login can access are counted.
+        cmd.CommandText = "Select DISTINCT name from master.dbo.sysdatabases where name = @name and has_dbaccess(Name) = 1 "
         cmd.Parameters.AddWithValue("@name", Me.TxtFinicialName.Text)
 
         Dim rd As SqlDataReader = cmd.ExecuteReader()
