@@ -262,7 +262,12 @@ Public Class FrmUpdateSetting
         Dim StartSerial As Integer
         ' Val returns a Double, and storing it in an Integer rounds any fractional input.
         StartSerial = Val(TxtSearilNo.Text)
-        FillGridSearchGaid()
+        Try
+            FillGridSearchGaid()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End Try
         SqlConnection = New SqlClient.SqlConnection
         SqlConnection.ConnectionString = SqlConstring
         If SqlConnection.State = ConnectionState.Closed Then SqlConnection.Open()
@@ -292,6 +297,7 @@ Public Class FrmUpdateSetting
             Tb.Clear()
             Ad.Fill(Tb, "MoveGaid")
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub FillGridSearchUnitPrice()
@@ -427,9 +433,8 @@ Public Class FrmUpdateSetting
         SqlCommand.CommandType = CommandType.Text
         For i = 0 To Tb.Tables("AllInvoices").Rows.Count - 1
             SqlCommand.Parameters.Clear()
-            ' The update matches on InvoiceCode alone, so every AllInvoices row with that code
-            ' gets this QR value, whatever its branch or FrmValue.
-            SqlCommand.CommandText = "Update AllInvoices set QrCode=@QrCode Where InvoiceCode=" & Tb.Tables("AllInvoices").Rows(i)("InvoiceCode").ToString() & ""
+            ' The update matches on InvoiceCode together with the row's branch and FrmValue.
+            SqlCommand.CommandText = "Update AllInvoices set QrCode=@QrCode Where InvoiceCode=" & Tb.Tables("AllInvoices").Rows(i)("InvoiceCode").ToString() & " and BranchID=" & Tb.Tables("AllInvoices").Rows(i)("BranchID").ToString() & " and FrmValue=" & Tb.Tables("AllInvoices").Rows(i)("FrmValue").ToString() & ""
             SqlCommand.Parameters.Add("@QrCode", SqlDbType.Image).Direction = ParameterDirection.Input
             ' The timestamp joins the date part of DateGr with the time part of TimeIN as
             ' "yyyy-MM-dd HH:mm:ss". Seller data comes from ObInformation(2) and (3), and the
@@ -464,6 +469,7 @@ Public Class FrmUpdateSetting
             Dim Themax As Integer = cmden.ExecuteNonQuery()
             If Themax > 0 Then MessageBox.Show(Clsmain.GetMsg("SaveRecord") & Clsmain.GetMsg("HeaderRepN"))
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
 
         End Try
         cmden.Dispose()
