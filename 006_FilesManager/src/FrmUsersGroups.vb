@@ -463,6 +463,7 @@ Public Class FrmUsersGroups
 
             End If
         Catch Ex As Exception
+            MessageBox.Show(Ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ' This is reached after the catch as well, so a failed insert still closes the connection.
         Sqlcmd.Dispose()
@@ -523,6 +524,7 @@ Public Class FrmUsersGroups
                 LisBSearch.SelectedIndex = S
             End If
         Catch Ex As Exception
+            MessageBox.Show(Ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         Sqlcmd.Dispose()
         Sqlcon.Close()
@@ -766,7 +768,7 @@ Public Class FrmUsersGroups
                 Me.TxtUserGArb.Text = sqldr("GroupUserName").ToString
                 Me.TxtUserGEng.Text = sqldr("GroupUserNameEng").ToString
                 Me.TxtPermssisonString.Text = GetLengthPer(sqldr("PermssisonString").ToString)
-                Me.TxtPermssisonStringHr.Text = GetLengthPer(sqldr("PermssisonStringHr").ToString)
+                Me.TxtPermssisonStringHr.Text = GetLengthPerHr(sqldr("PermssisonStringHr").ToString)
 
             End If
             sqldr.Close()
