@@ -167,8 +167,8 @@ Namespace DSReportTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [AllInvoicesDetailsPayment] ([AmountCash], [AmountVBank], [ChangeAmou"& _ 
-                "nt], [PointAmount], [RemainInv], [PaymentInv], [PaymentInv]) VALUES (@AmountCash"& _ 
-                ", @AmountVBank, @ChangeAmount, @PointAmount, @RemainInv, @NetIn, @NetRet);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT AmountCash, A"& _ 
+                "nt], [PointAmount], [RemainInv], [PaymentInv]) VALUES (@AmountCash"& _ 
+                ", @AmountVBank, @ChangeAmount, @PointAmount, @RemainInv, @NetIn);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT AmountCash, A"& _ 
                 "mountVBank, ChangeAmount, PointAmount, RemainInv, PaymentInv AS NetIn, ID, Paymen"& _ 
                 "tInv AS NetRet FROM AllInvoicesDetailsPayment WHERE (ID = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
@@ -183,7 +183,7 @@ Namespace DSReportTableAdapters
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [AllInvoicesDetailsPayment] SET [AmountCash] = @AmountCash, [AmountVBank]"& _ 
                 " = @AmountVBank, [ChangeAmount] = @ChangeAmount, [PointAmount] = @PointAmount, ["& _ 
-                "RemainInv] = @RemainInv, [PaymentInv] = @NetIn, [PaymentInv] = @NetRet WHERE (((@"& _ 
+                "RemainInv] = @RemainInv, [PaymentInv] = @NetIn WHERE (((@"& _ 
                 "IsNull_AmountCash = 1 AND [AmountCash] IS NULL) OR ([AmountCash] = @Original_Amo"& _ 
                 "untCash)) AND ((@IsNull_AmountVBank = 1 AND [AmountVBank] IS NULL) OR ([AmountVB"& _ 
                 "ank] = @Original_AmountVBank)) AND ((@IsNull_ChangeAmount = 1 AND [ChangeAmount]"& _ 
