@@ -175,9 +175,9 @@ Namespace DSReportTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [DistributionExpenses] ([FromDate], [ToDate], [CostNotes], [CostID], "& _ 
-                "[TimeIN], [InvoiceCode], [DateGr], [Note], [Note], [CostAmount], [DisType], [Not"& _ 
-                "e]) VALUES (@FromDate, @ToDate, @CostNotes, @CostID, @TimeIN, @InvoiceCode, @Dat"& _ 
-                "eGr, @Note, @BranchTo, @CostAmount, @DisType, @CosName);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT FromDate, ToDate, CostNotes, CostID, T"& _ 
+                "[TimeIN], [InvoiceCode], [DateGr], [Note], [CostAmount], [DisType"& _ 
+                "]) VALUES (@FromDate, @ToDate, @CostNotes, @CostID, @TimeIN, @InvoiceCode, @Dat"& _ 
+                "eGr, @Note, @CostAmount, @DisType);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT FromDate, ToDate, CostNotes, CostID, T"& _ 
                 "imeIN, InvoiceCode, DateGr, Note, Note AS BranchTo, CostAmount, DisType, ID, Not"& _ 
                 "e AS CosName FROM DistributionExpenses WHERE (ID = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
@@ -197,8 +197,8 @@ Namespace DSReportTableAdapters
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [DistributionExpenses] SET [FromDate] = @FromDate, [ToDate] = @ToDate, [Co"& _ 
                 "stNotes] = @CostNotes, [CostID] = @CostID, [TimeIN] = @TimeIN, [InvoiceCode] = @"& _ 
-                "InvoiceCode, [DateGr] = @DateGr, [Note] = @Note, [Note] = @BranchTo, [CostAmount"& _ 
-                "] = @CostAmount, [DisType] = @DisType, [Note] = @CosName WHERE (((@IsNull_FromDa"& _ 
+                "InvoiceCode, [DateGr] = @DateGr, [Note] = @Note, [CostAmount"& _ 
+                "] = @CostAmount, [DisType] = @DisType WHERE (((@IsNull_FromDa"& _ 
                 "te = 1 AND [FromDate] IS NULL) OR ([FromDate] = @Original_FromDate)) AND ((@IsNu"& _ 
                 "ll_ToDate = 1 AND [ToDate] IS NULL) OR ([ToDate] = @Original_ToDate)) AND ((@IsN"& _ 
                 "ull_CostID = 1 AND [CostID] IS NULL) OR ([CostID] = @Original_CostID)) AND ((@Is"& _ 
