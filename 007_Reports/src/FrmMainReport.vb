@@ -134,7 +134,7 @@ Public Class FrmMainReport
             SDA.Dispose()
             sqlconnection.Close()
         Catch ex As System.Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -148,7 +148,8 @@ Public Class FrmMainReport
         cmdsql.Connection = cnsql
         cnsql.Open()
         cmdsql.CommandText = "SELECT PrintNameC,PriceDeci,QtyDeci FROM SettingSystem "
-        Dim wrsql As SqlDataReader
+        Dim wrsql As SqlDataReader = Nothing
+        Try
         wrsql = cmdsql.ExecuteReader
         If wrsql.Read Then
             If wrsql("PrintNameC").ToString = True Then
@@ -163,9 +164,11 @@ Public Class FrmMainReport
             Price3D = Val(Len(Price3)) - 2
             Qty3D = Val(Len(Qty3)) - 2
         End If
+        Finally
         cmdsql.Dispose()
-        wrsql.Close()
+        If wrsql IsNot Nothing Then wrsql.Close()
         cnsql.Close()
+        End Try
 
         Return result
     End Function
@@ -176,6 +179,7 @@ Public Class FrmMainReport
             Dim cmdsql As New SqlCommand
             cnsql.ConnectionString = SqlConstring
             cnsql.Open()
+            Try
             cmdsql = cnsql.CreateCommand
             cmdsql.CommandType = CommandType.StoredProcedure
             cmdsql.CommandText = "InventoryOfChecks"
@@ -196,9 +200,12 @@ Public Class FrmMainReport
             ' send data from dataset to report
 
 
+            Finally
             cmdsql.Dispose()
             cnsql.Close()
+            End Try
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -329,7 +336,7 @@ Public Class FrmMainReport
             End If
 
             ' Clears the shared values so the next report does not inherit them. An earlier
-            ' exception skips this reset.
+            ' exception does this reset in the Catch below.
             XValue = 0
             XText = ""
             NameR = ""
@@ -337,7 +344,13 @@ Public Class FrmMainReport
             NameR2 = ""
             FrmPer = ""
         Catch ex As Exception
-
+            XValue = 0
+            XText = ""
+            NameR = ""
+            NameR1 = ""
+            NameR2 = ""
+            FrmPer = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Function
 
@@ -382,6 +395,7 @@ Public Class FrmMainReport
             Dim cmdsql As New SqlCommand
             cnsql.ConnectionString = SqlConstring
             cnsql.Open()
+            Try
             cmdsql = cnsql.CreateCommand
             cmdsql.CommandType = CommandType.Text
             ' Lists only cost numbers that have expense rows for this invoice and branch. A
@@ -410,9 +424,12 @@ Public Class FrmMainReport
             ' send data from dataset to report
 
 
+            Finally
             cmdsql.Dispose()
             cnsql.Close()
+            End Try
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
