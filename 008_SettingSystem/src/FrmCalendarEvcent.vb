@@ -276,7 +276,7 @@ Public Class FrmCalendarEvcent
             SqlCmd.Parameters(8).Value = BranchID
             Dim Result As Integer
             ' The connection is opened before the Try block, so a failure to connect is not caught
-            ' here. Any other exception is swallowed and leaves the form in editing mode.
+            ' here. Any other exception is shown to the user and leaves the form in editing mode.
             Result = SqlCmd.ExecuteNonQuery
 
             ' The log entry is written whether or not a row was inserted. Code 218 with action 0,
@@ -289,7 +289,7 @@ Public Class FrmCalendarEvcent
                 Me.FillCom()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SqlCmd.Dispose()
         SqlConn.Close()
@@ -337,11 +337,11 @@ Public Class FrmCalendarEvcent
                 ' position is the same event only while the list order is unchanged.
                 xx = LisBSearch.SelectedIndex
                 Call Me.FillCom()
-                LisBSearch.SelectedIndex = xx
+                If xx < LisBSearch.Items.Count Then LisBSearch.SelectedIndex = xx
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         SqlCmd.Dispose()
         SqlConn.Close()
@@ -511,15 +511,15 @@ Public Class FrmCalendarEvcent
 
     End Sub
     Function ShowEvents(ByVal ValueID As String)
+        Dim SqlConn As New SqlConnection
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Try
-            Dim SqlConn As New SqlConnection
             SqlConn.ConnectionString = SqlConstring
             Dim SqlCmd As New SqlCommand
             SqlCmd.Connection = SqlConn
             SqlConn.Open()
             SqlCmd.CommandText = "select * from EventsCalander where ID =@ID"
             SqlCmd.Parameters.Add("@ID", SqlDbType.Int).Value = ValueID
-            Dim dr As SqlClient.SqlDataReader
             dr = SqlCmd.ExecuteReader
             ' When no row matches, the fields keep their previous values.
             If dr.Read() Then
@@ -537,6 +537,8 @@ Public Class FrmCalendarEvcent
             dr.Close()
             SqlConn.Close()
         Catch ex As Exception
+            If dr IsNot Nothing Then dr.Close()
+            SqlConn.Close()
         End Try
 
     End Function
