@@ -4,6 +4,7 @@ Imports Classes
 
 Public Class FrmEmail_Task
     Dim cls As New ClsClasses
+    Private AutoSaveFailed As Boolean
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Enter moves focus like Tab, and Escape closes the window.
         If keyData = Keys.Enter Then
@@ -19,13 +20,13 @@ Public Class FrmEmail_Task
     End Sub
     Function SelectDataSMS()
         Try
-            Dim Sql As New SqlClient.SqlConnection
+            Using Sql As New SqlClient.SqlConnection
             Sql.ConnectionString = SqlConstring
             Dim Cmd As New SqlClient.SqlCommand
             Cmd.Connection = Sql
             Sql.Open()
             Cmd.CommandText = "Select * from EmailSettings"
-            Dim dr As SqlClient.SqlDataReader = Cmd.ExecuteReader
+            Using dr As SqlClient.SqlDataReader = Cmd.ExecuteReader
             If dr.Read Then
                 TxtSender.Text = dr("SenderName").ToString
                 TxtUserName.Text = dr("UserName").ToString
@@ -38,8 +39,11 @@ Public Class FrmEmail_Task
                 TxtPassword.Text = ""
             End If
             dr.Close()
+            End Using
             Sql.Close()
+            End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Function
     Private Sub FillData()
@@ -102,7 +106,9 @@ Public Class FrmEmail_Task
 
         ' The document flags are saved first, because SAVERECORD closes the form once its insert
         ' affects a row.
+        AutoSaveFailed = False
         SAVERECORDAUTOSMS()
+        If AutoSaveFailed Then Exit Sub
         SAVERECORD()
     End Sub
     Private Sub SAVERECORDAUTOSMS()
@@ -131,6 +137,8 @@ Public Class FrmEmail_Task
             Next
 
         Catch ex As Exception
+            AutoSaveFailed = True
+            MessageBox.Show(ex.Message)
         End Try
         cmd.Dispose()
         cn.Close()
@@ -144,6 +152,7 @@ Public Class FrmEmail_Task
         cmd.CommandType = CommandType.Text
         Dim Rowsaffected As Integer
         Try
+            cmd.Transaction = cn.BeginTransaction()
             cmd.Parameters.Clear()
             ' EmailSettings is cleared before the insert, so it holds one row. SelectDataSMS reads
             ' only the first row it finds.
@@ -155,11 +164,14 @@ Public Class FrmEmail_Task
             cmd.Parameters.AddWithValue("@UserName", TxtUserName.Text)
             cmd.Parameters.AddWithValue("@Password", Encr_Descr_Class.Encrypt(TxtPassword.Text))
             Rowsaffected = cmd.ExecuteNonQuery
+            cmd.Transaction.Commit()
             If Rowsaffected > 0 Then
                 Me.Close()
             End If
 
         Catch ex As Exception
+            If cmd.Transaction IsNot Nothing Then cmd.Transaction.Rollback()
+            MessageBox.Show(ex.Message)
         End Try
         cmd.Dispose()
         cn.Close()
