@@ -43,8 +43,8 @@ Partial Public Class FrmOptionsSystem
     Public Function ShowSettingHR()
         ' Any error is caught and ignored. Fields assigned before the failure keep their loaded
         ' values, and the rest keep their defaults.
+        Dim ConHR As New SqlClient.SqlConnection
         Try
-            Dim ConHR As New SqlClient.SqlConnection
             Dim comHR As SqlClient.SqlCommand
             ConHR.ConnectionString = ModSetting.SqlConstring
             comHR = New SqlClient.SqlCommand
@@ -76,6 +76,8 @@ Partial Public Class FrmOptionsSystem
             ConHR.Close()
         Catch ex As Exception
 
+        Finally
+            ConHR.Close()
         End Try
     End Function
 
