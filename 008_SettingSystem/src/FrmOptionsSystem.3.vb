@@ -33,8 +33,8 @@ Partial Public Class FrmOptionsSystem
         ' Indexes 0 to 6 match the seven list items and DayID 1 to 7. Each day uses its own
         ' connection and its own Try, so a failing day does not stop the others.
         For I = 0 To 6
+            Dim cn As New SqlClient.SqlConnection
             Try
-                Dim cn As New SqlClient.SqlConnection
                 cn.ConnectionString = SqlConstring
                 Dim sqlcomand As New SqlClient.SqlCommand
                 sqlcomand.Connection = cn
@@ -54,6 +54,7 @@ Partial Public Class FrmOptionsSystem
                 DbShow.Close()
                 cn.Close()
             Catch ex As Exception
+                cn.Close()
             End Try
         Next
     End Sub
@@ -242,16 +243,19 @@ Partial Public Class FrmOptionsSystem
             If BtnSave.Enabled = True Then
                 Call BTNSAVEANDUPDATERECORD()
             End If
+            Return True
         End If
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
             End If
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function 'ProcessCmdKey 
     Public Function ShowSetting()
+        Dim cn As New SqlClient.SqlConnection
         Try
-            Dim cn As New SqlClient.SqlConnection
             Dim sqlcomand As New SqlClient.SqlCommand
             cn.ConnectionString = SqlConstring
             sqlcomand.Connection = cn
@@ -339,7 +343,7 @@ Partial Public Class FrmOptionsSystem
             ' A missing or non-numeric "SD" setting gives 0 and selects the first report type.
             CmbTypeReport.SelectedIndex = Val(Clsmain.GetSetting("SD"))
         Catch ex As Exception
-
+            cn.Close()
         End Try
     End Function
 End Class
