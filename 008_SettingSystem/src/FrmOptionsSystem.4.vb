@@ -6,7 +6,7 @@ Partial Public Class FrmOptionsSystem
     ''' <summary>
     ''' Saves the form's options to SettingSystem. When the table is empty it inserts one row;
     ''' otherwise it updates every row, since the UPDATE has no WHERE clause. Any exception is
-    ''' discarded without a message. The posting flags, registry values and language are written
+    ''' reported in a message. The posting flags, registry values and language are written
     ''' only after a save that affects at least one row.
     ''' </summary>
     Public Sub SAVERECORD()
@@ -257,6 +257,7 @@ Partial Public Class FrmOptionsSystem
                 Clsmain.SaveSetting(CStr(CmbTypeReport.SelectedIndex))
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         ' Reached after a caught exception as well, but not when Open itself fails.
         cmd.Dispose()
@@ -292,6 +293,9 @@ Partial Public Class FrmOptionsSystem
                 End If
             Next
         Catch ex As Exception
+            cmd.Dispose()
+            Cnnistion.Close()
+            Throw
         End Try
         cmd.Dispose()
         Cnnistion.Close()
