@@ -23,7 +23,7 @@ Partial Public Class FrmOptionsSystem
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -74,7 +74,7 @@ Partial Public Class FrmOptionsSystem
             Next
             datadatabase.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
