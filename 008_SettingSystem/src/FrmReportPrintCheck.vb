@@ -114,6 +114,7 @@ Public Class FrmReportPrintCheck
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         ' Runs whether or not the search succeeded, as does closing the wait form.
         Clsmain.DBOperation()
@@ -160,7 +161,8 @@ Public Class FrmReportPrintCheck
 
     Private Sub DGVINVOICE_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
         ' The chosen VoucherID is passed back through VouID, and the form closes at once.
-        VouID = DGVINVOICE.CurrentRow.Cells("VoucherID").Value.ToString
+        If e.RowIndex < 0 Then Exit Sub
+        VouID = Convert.ToString(DGVINVOICE.Rows(e.RowIndex).Cells("VoucherID").Value)
 
 
         Close()
@@ -223,6 +225,7 @@ Public Class FrmReportPrintCheck
                 frm.ShowDialog()
                 ' An NOR of "0" means nothing was picked, and the current selection stays.
                 If frm.NOR <> "0" Then Me.CmbAccountNameFund.SelectedValue = frm.NOR
+                frm.Dispose()
 
         End Select
     End Sub
@@ -241,6 +244,7 @@ Public Class FrmReportPrintCheck
                 frm.Frm = "3"     'GetAllAccount
                 frm.ShowDialog()
                 If frm.NOR <> "0" Then Me.CmbAccountName.SelectedValue = frm.NOR
+                frm.Dispose()
 
         End Select
     End Sub
