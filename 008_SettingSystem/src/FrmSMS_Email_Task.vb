@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 
 Public Class FrmSMS_Email_Task
     Dim cls As New Classes.ClsClasses
+    Dim autoSmsFailed As Boolean
 
     Private Sub FrmSMS_Email_Task_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If currentLanguage = "ar-Sa" Then
@@ -114,8 +115,11 @@ Public Class FrmSMS_Email_Task
 
     Private Sub BtnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnOk.Click
         ' The grid is saved first, because SAVERECORD closes the form once its insert succeeds.
+        autoSmsFailed = False
         SAVERECORDAUTOSMS()
-        SAVERECORD()
+        If Not autoSmsFailed Then
+            SAVERECORD()
+        End If
     End Sub
 
     Private Sub SAVERECORD()
@@ -126,6 +130,8 @@ Public Class FrmSMS_Email_Task
         Dim cmd As New SqlCommand
         cmd.Connection = con
         cmd.CommandType = CommandType.Text
+        Dim tr As SqlTransaction = con.BeginTransaction()
+        cmd.Transaction = tr
         Try
             Dim isexec As Integer
             cmd.Parameters.Clear()
@@ -140,11 +146,15 @@ Public Class FrmSMS_Email_Task
             cmd.Parameters.AddWithValue("@Password", TxtPassword.Text)
             cmd.Parameters.AddWithValue("@TypeID", DUCalendar.SelectedIndex)
             isexec = cmd.ExecuteNonQuery()
+            tr.Commit()
             If isexec > 0 Then
                 Me.Close()
             End If
         Catch ex As Exception
-
+            If tr.Connection IsNot Nothing Then
+                tr.Rollback()
+            End If
+            MessageBox.Show(ex.Message)
         End Try
         cmd.Dispose()
         con.Close()
@@ -175,6 +185,8 @@ Public Class FrmSMS_Email_Task
                 End If
             Next
         Catch ex As Exception
+            autoSmsFailed = True
+            MessageBox.Show(ex.Message)
         End Try
         cmd.Dispose()
         con.Close()
