@@ -47,6 +47,7 @@ Public Class FrmSendSMS
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "إرسال SMS")
 
         End Try
     End Sub
@@ -162,10 +163,10 @@ Public Class FrmSendSMS
     End Function
     Public Function SelectAllCustomerQtafi() As String
         Dim strphone As String
+        Dim sqlconn As New SqlConnection
         Try
             Dim dr As SqlDataReader
             strphone = ""
-            Dim sqlconn As New SqlConnection
             sqlconn.ConnectionString = SqlConstring
             Dim sqlcomm As New SqlCommand
             sqlcomm.Connection = sqlconn
@@ -193,16 +194,19 @@ Public Class FrmSendSMS
             sqlconn.Close()
 
         Catch ex As Exception
-
+            strphone = ""
+            MessageBox.Show(ex.Message, "إرسال SMS")
+        Finally
+            sqlconn.Close()
         End Try
         Return strphone
     End Function
     Public Function SelectAllCustomer() As String
         Dim strphone As String
+        Dim sqlconn As New SqlConnection
         Try
             Dim dr As SqlDataReader
             strphone = ""
-            Dim sqlconn As New SqlConnection
             sqlconn.ConnectionString = SqlConstring
             Dim sqlcomm As New SqlCommand
             sqlcomm.Connection = sqlconn
@@ -214,7 +218,7 @@ Public Class FrmSendSMS
                 strCondition = " and ProviderCustomerID=@ProviderCustomerID "
                 sqlcomm.Parameters.AddWithValue("@ProviderCustomerID", CmbCustomer.SelectedValue)
             End If
-            If CmbGroupCustomer.SelectedValue <> 0 Then
+            If RbSendCustomer.Checked = False AndAlso CmbGroupCustomer.SelectedValue <> 0 Then
                 strCondition = " and GroupNo=@GroupNo "
                 sqlcomm.Parameters.AddWithValue("@GroupNo", CmbGroupCustomer.SelectedValue)
             End If
@@ -234,16 +238,19 @@ Public Class FrmSendSMS
             sqlconn.Close()
 
         Catch ex As Exception
-
+            strphone = ""
+            MessageBox.Show(ex.Message, "إرسال SMS")
+        Finally
+            sqlconn.Close()
         End Try
         Return strphone
     End Function
     Public Function SelectAllEmployee() As String
         Dim strphone As String
+        Dim sqlconn As New SqlConnection
         Try
             Dim dr As SqlDataReader
             strphone = ""
-            Dim sqlconn As New SqlConnection
             sqlconn.ConnectionString = SqlConstring
             Dim sqlcomm As New SqlCommand
             sqlcomm.Connection = sqlconn
@@ -255,7 +262,7 @@ Public Class FrmSendSMS
                 strCondition = " and EmployeeCode=@EmployeeCode "
                 sqlcomm.Parameters.AddWithValue("@EmployeeCode", CmbEmployeeData.SelectedValue)
             End If
-            If CmbDepEmplyee.SelectedValue <> 0 Then
+            If RbSendEmployessData.Checked = False AndAlso CmbDepEmplyee.SelectedValue <> 0 Then
                 strCondition = " and DepartmentID=@DepartmentID "
                 sqlcomm.Parameters.AddWithValue("@DepartmentID", CmbDepEmplyee.SelectedValue)
             End If
@@ -275,16 +282,19 @@ Public Class FrmSendSMS
             sqlconn.Close()
 
         Catch ex As Exception
-
+            strphone = ""
+            MessageBox.Show(ex.Message, "إرسال SMS")
+        Finally
+            sqlconn.Close()
         End Try
         Return strphone
     End Function
     Public Function SelectAllProvidser() As String
         Dim strphone As String
+        Dim sqlconn As New SqlConnection
         Try
             Dim dr As SqlDataReader
             strphone = ""
-            Dim sqlconn As New SqlConnection
             sqlconn.ConnectionString = SqlConstring
             Dim sqlcomm As New SqlCommand
             sqlcomm.Connection = sqlconn
@@ -313,7 +323,10 @@ Public Class FrmSendSMS
             sqlconn.Close()
 
         Catch ex As Exception
-
+            strphone = ""
+            MessageBox.Show(ex.Message, "إرسال SMS")
+        Finally
+            sqlconn.Close()
         End Try
         Return strphone
     End Function
@@ -354,6 +367,7 @@ Public Class FrmSendSMS
             SaveLetterSMS()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "إرسال SMS")
 
         End Try
 
@@ -467,7 +481,7 @@ Public Class FrmSendSMS
         ReqPst.Method = "POST"
         ReqPst.ContentType = "application/x-www-form-urlencoded"
 
-        Page = "user=" & username & "&pwd=" & password
+        Page = "user=" & System.Uri.EscapeDataString(username) & "&pwd=" & System.Uri.EscapeDataString(password)
 
         ReqPst.ContentLength = Page.Length
 
@@ -481,7 +495,11 @@ Public Class FrmSendSMS
 
         Value = Split(Resp, "=")
 
-        LblBalance.Text = Val(Value(1))
+        If UBound(Value) >= 1 Then
+            LblBalance.Text = Val(Value(1))
+        Else
+            LblBalance.Text = Resp
+        End If
 
 
     End Sub
@@ -499,6 +517,8 @@ Public Class FrmSendSMS
         objStream = New System.IO.StreamReader(objWebResponse.GetResponseStream)
 
         strFila1 = objStream.ReadToEnd()
+        objStream.Close()
+        objWebResponse.Close()
         LblBalance.Text = strFila1
 
     End Sub
