@@ -10,9 +10,9 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function GetEnter4(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = ""
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -29,6 +29,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
@@ -38,9 +39,9 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function GetEnter2(ByVal TABLE As String, ByVal FIELD As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = ""
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -56,6 +57,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             Result = "2"
         End Try
         Return Result
@@ -66,9 +68,9 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function MaxAccount(ByVal Sql As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = 0
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -87,6 +89,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             Result = 0
         End Try
         Return Result
@@ -97,8 +100,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function GetBalance(ByVal AccID As String, ByVal FIELD As String, ByVal BranID As String)
         Dim Balance As Double = 0
+        Dim cn As New SqlConnection()
         Try
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -117,6 +120,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Balance
@@ -127,8 +131,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function GetMainNo(ByVal AccID As String)
         Dim Result As String = "0"
+        Dim cn As New SqlConnection()
         Try
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -148,6 +152,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
@@ -310,8 +315,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function GetCampanyData() As String
         Dim Str As String = ""
+        Dim cn As New SqlConnection(SqlConstring)
         Try
-            Dim cn As New SqlConnection(SqlConstring)
             cn.Open()
             Dim cmd As New SqlCommand("Select * from CompanyInformation", cn)
             Dim dr As SqlDataReader = cmd.ExecuteReader()
@@ -330,6 +335,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return Str
     End Function
@@ -338,8 +344,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function SAVERECORDBALANCE(ByVal AccID As String, ByVal FinancialIDR As String, ByVal BranchIDR As String, ByVal MainAccountNo As String)
         Dim Result As Integer = 0
+        Dim cn As New SqlConnection(SqlConstring)
         Try
-            Dim cn As New SqlConnection(SqlConstring)
             cn.Open()
             Dim cmd As New SqlCommand("Select Count(*) from AccountBalance where AccID=@AccID and BranchID=@BranchID and FinancialID=@FinancialID", cn)
             cmd.Parameters.AddWithValue("@AccID", If(AccID, ""))
@@ -353,6 +359,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return Result
     End Function
@@ -412,8 +419,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function SaveAcc(ByVal AccID As String, ByVal AccName As String, ByVal MainAccountNo As String, ByVal MainOrSub As String, ByVal TaxNo As String, ByVal AccNameEng As String, ByVal MaxBalance As String, ByVal AccPeriod As String)
         Dim Result As Integer = 0
+        Dim cn As New SqlConnection(SqlConstring)
         Try
-            Dim cn As New SqlConnection(SqlConstring)
             cn.Open()
             Dim cmd As New SqlCommand("INSERT INTO TreeAccount ([AccID], [AccName], [MainFinalAccount], [MaxBalance], [MainAccountNo], [AccPeriod], [MainOrSub], [LevelAccount], [AccNameEng], [TaxNo])" & _
                                       " VALUES (@AccID, @AccName, @MainFinalAccount, @MaxBalance, @MainAccountNo, @AccPeriod, @MainOrSub, @LevelAccount, @AccNameEng, @TaxNo)", cn)
@@ -433,6 +440,7 @@ Partial Public Class ClsClasses
             SAVERECORDBALANCE(AccID, FinancialID, BranchID, MainAccountNo)
             UpadteMainAccNo(AccID, MainAccountNo)
         Catch ex As Exception
+            cn.Close()
         End Try
         Return Result
     End Function
@@ -441,8 +449,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function UpdateAcc(ByVal AccID As String, ByVal AccName As String, ByVal TaxNo As String, ByVal AccNameEng As String)
         Dim Result As Integer = 0
+        Dim cn As New SqlConnection(SqlConstring)
         Try
-            Dim cn As New SqlConnection(SqlConstring)
             cn.Open()
             Dim cmd As New SqlCommand("Update TreeAccount set AccName=@AccName,AccNameEng=@AccNameEng,TaxNo=@TaxNo where AccID=@AccID", cn)
             cmd.Parameters.AddWithValue("@AccName", If(AccName, ""))
@@ -453,6 +461,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return Result
     End Function

@@ -110,9 +110,9 @@ Partial Public Class ClsClasses
         End Try
     End Function
     Public Function GetEmailTritle()
+        Dim Cn As New SqlConnection
         Try
             Dim Obj(2) As Object
-            Dim Cn As New SqlConnection
             Cn.ConnectionString = SqlConstring
             Dim Cmd As New SqlCommand
             Cmd.Connection = Cn
@@ -135,6 +135,7 @@ Partial Public Class ClsClasses
             Cn.Close()
             Return Obj
         Catch ex As Exception
+            Cn.Close()
         End Try
     End Function
     ''' <summary>
@@ -251,9 +252,9 @@ Partial Public Class ClsClasses
         Next
     End Sub
     Public Function GetEmailData()
+        Dim Cn As New SqlConnection
         Try
             Dim Obj(2) As Object
-            Dim Cn As New SqlConnection
             Cn.ConnectionString = SqlConstring
             Dim Cmd As New SqlCommand
             Cmd.Connection = Cn
@@ -276,6 +277,7 @@ Partial Public Class ClsClasses
             Cn.Close()
             Return Obj
         Catch ex As Exception
+            Cn.Close()
             Throw
         End Try
     End Function
