@@ -33,6 +33,13 @@ Public Class RulesTests
     End Sub
 
     <Fact>
+    Public Sub HijriMonthNameOfADate()
+        ModClasses.currentLanguage = "en-Us"
+        Assert.Equal("Rajab", Cls.GetMonthHig(New Date(2024, 1, 25)))
+        Assert.Equal("Ramadan", Cls.GetMonthHig(New Date(2024, 3, 20)))
+    End Sub
+
+    <Fact>
     Public Sub SettingsRoundTrip()
         Dim App As String = "ClassesTests" & Guid.NewGuid().ToString("N")
         Assert.Equal("", Cls.GetRegValue(App, "printreport"))
