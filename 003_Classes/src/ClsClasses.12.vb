@@ -469,9 +469,9 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function SelectPerent(ByVal AccNo As String)
         Dim Result
+        Dim cn As New SqlConnection()
         Try
             Result = 0
-            Dim cn As New SqlConnection()
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand()
             cmd.Connection = cn
@@ -488,6 +488,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Return Result
