@@ -333,7 +333,7 @@ Partial Public Class ClsClasses
         Try
             Dim TRSAdp As SqlDataAdapter
             Dim TRSstr As String
-            Dim TRSsql As New SqlConnection
+            Using TRSsql As New SqlConnection
             Dim TRSDS As New DataSet
             TRSsql.ConnectionString = ModClasses.SqlConstring
             TRSDS.EnforceConstraints = False
@@ -355,6 +355,7 @@ Partial Public Class ClsClasses
             TRSDS.EnforceConstraints = True
             TRSAdp.Dispose()
             TRSsql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -369,7 +370,7 @@ Partial Public Class ClsClasses
         Try
             Dim TRSAdp As SqlDataAdapter
             Dim TRSstr As String
-            Dim TRSsql As New SqlConnection
+            Using TRSsql As New SqlConnection
             Dim TRSDS As New DataSet
             TRSsql.ConnectionString = ModClasses.SqlConstring
             TRSDS.EnforceConstraints = False
@@ -393,6 +394,7 @@ Partial Public Class ClsClasses
             TRSDS.EnforceConstraints = True
             TRSAdp.Dispose()
             TRSsql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -445,7 +447,7 @@ Partial Public Class ClsClasses
     Public Function QuantityStocks(ByVal ItemNo As String, ByVal Qty As String) As Object
         Try
             QuantityStocks = "0"
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -460,6 +462,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cmd.Dispose()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
@@ -555,7 +558,7 @@ Partial Public Class ClsClasses
         ByVal BraID As String, ByVal CustID As String) As Object
         Try
             PricsCustomerItems = 0
-            Dim TrsSql As New SqlConnection
+            Using TrsSql As New SqlConnection
             TrsSql.ConnectionString = ModClasses.SqlConstring
             Dim cmd As New SqlCommand
             cmd.Connection = TrsSql
@@ -578,6 +581,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             dr.Close()
             TrsSql.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Function
