@@ -24,8 +24,8 @@ Partial Public Class ClsClasses
     ''' clears the run's shared entry.
     ''' </summary>
     Public Sub ZeroGaid()
+        Dim cn As New SqlConnection(SqlConstring)
         Try
-            Dim cn As New SqlConnection(SqlConstring)
             cn.Open()
             Dim cmd As New SqlCommand("Delete from MoveGaid where BranchID=@BranchID and FinancialID=@FinancialID and MoveID not in (Select MovementID from MoveGaidDetails)", cn)
             cmd.Parameters.AddWithValue("@BranchID", If(BranchID, ""))
@@ -34,6 +34,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         PostMoveID = ""
         PostTypeR = "0"
@@ -45,8 +46,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function DocmentPost(ByVal BranchIDR As String, ByVal FinancialIDR As String, ByVal DocNo As String, ByVal GaneralType As String)
         Dim Result As String = "0"
+        Dim cn As New SqlConnection(SqlConstring)
         Try
-            Dim cn As New SqlConnection(SqlConstring)
             cn.Open()
             Dim cmd As New SqlCommand("Select MoveGaid.MoveCode from MoveGaid inner join MoveGaidDetails on MoveGaidDetails.MovementID=MoveGaid.MoveID where MoveGaid.BranchID=@BranchID and MoveGaid.FinancialID=@FinancialID and MoveGaidDetails.DocNo=@DocNo and MoveGaidDetails.GaneralType=@GaneralType", cn)
             cmd.Parameters.AddWithValue("@BranchID", If(BranchIDR, ""))
@@ -61,6 +62,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return Result
     End Function
@@ -71,8 +73,8 @@ Partial Public Class ClsClasses
     ''' </summary>
     Public Function GetBalanceCurrent(ByVal AccID As String)
         Dim Balance As Double = 0
+        Dim cn As New SqlConnection(SqlConstring)
         Try
-            Dim cn As New SqlConnection(SqlConstring)
             cn.Open()
             Dim cmd As New SqlCommand("Select isnull((Select Sum(StartDebit-StartCredit) from AccountBalance where AccID=@AccID and BranchID=@BranchID and FinancialID=@FinancialID),0)" & _
                                       " + isnull((Select Sum(DebitLocal-CreditLocal) from MoveGaidDetails inner join MoveGaid on MoveGaid.MoveID=MoveGaidDetails.MovementID where MoveGaidDetails.AccID=@AccID and MoveGaid.BranchID=@BranchID and MoveGaid.FinancialID=@FinancialID),0)", cn)
@@ -83,6 +85,7 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
         End Try
         Return Balance
     End Function
