@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Partial Public Class ClsClasses
     ''' <summary>
-    ''' If the query fails the exception is swallowed, so the control keeps whatever list it had
+    ''' If the query fails the error is shown, and the control keeps whatever list it had
     ''' before.
     ''' </summary>
     Public Sub GetBatchNo(ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal COMBO As Object)
@@ -29,7 +29,7 @@ Partial Public Class ClsClasses
 
             da.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -53,7 +53,7 @@ Partial Public Class ClsClasses
 
             da.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOX8(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal Ord As String, ByVal COMBO As Object)
@@ -76,7 +76,7 @@ Partial Public Class ClsClasses
 
             da.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOXUNIT8(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal Ord As String, ByVal COMBO As Object)
@@ -106,7 +106,7 @@ Partial Public Class ClsClasses
 
             da.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOXCostCenter(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal COMBO As Object)
@@ -129,7 +129,7 @@ Partial Public Class ClsClasses
 
             da.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
