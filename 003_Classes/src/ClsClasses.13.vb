@@ -320,6 +320,7 @@ Partial Public Class ClsClasses
             TRSsql.Close()
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Function
 
@@ -357,6 +358,7 @@ Partial Public Class ClsClasses
             TRSsql.Close()
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Function
     ''' <summary>
@@ -396,6 +398,7 @@ Partial Public Class ClsClasses
             TRSsql.Close()
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Function
 
