@@ -122,8 +122,8 @@ Public Class UserCustomer
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
-                TxtSearchItem.Text = LisBSearch.Text
                 TxtValue.Text = LisBSearch.SelectedValue
+                TxtSearchItem.Text = LisBSearch.Text
                 Me.Height = 25
         End Select
     End Sub
