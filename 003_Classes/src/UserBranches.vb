@@ -190,7 +190,7 @@ Public Class UserBranches
     Private Sub BtnUnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUnSelect.Click
         UNCheckAll()
         BTNADD()
-        CKBBranches.SelectedIndex = 0
+        If CKBBranches.Items.Count > 0 Then CKBBranches.SelectedIndex = 0
         CKBBranches.Focus()
     End Sub
     Private Sub UserBranches_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
