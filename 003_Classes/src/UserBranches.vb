@@ -142,6 +142,7 @@ Public Class UserBranches
         ' A new value replaces the old checks.
         UNCheckAll()
         ShowSelectBranch()
+        RaiseEvent TextChanged(Me, e)
     End Sub
     Public Sub ShowSelectBranch()
         If TxtValue.Text = "" Then

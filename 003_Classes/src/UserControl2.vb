@@ -229,6 +229,7 @@ Public Class UserControl2
         If TxtValue.Text = "" Then
             TxtSearchItem.Text = ""
         End If
+        RaiseEvent TextChanged(Me, e)
     End Sub
     Private Sub LisBSearch_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LisBSearch.MouseClick
         Me.TxtSearchItem.Text = LisBSearch.Text

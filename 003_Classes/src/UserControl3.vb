@@ -259,6 +259,7 @@ Public Class UserControl3
         If TxtValue.Text = "" Then
             TxtSearchItem.Text = ""
         End If
+        RaiseEvent TextChanged(Me, e)
     End Sub
 
 

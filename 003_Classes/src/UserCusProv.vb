@@ -104,6 +104,7 @@ Public Class UserCusProv
             AllProviderOrCustomer()
         Catch ex As Exception
         End Try
+        RaiseEvent TextChanged(Me, e)
     End Sub
 
     Private Sub UserCusProv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -104,6 +104,7 @@ Public Class UserCustomer
             Customer()
         Catch ex As Exception
         End Try
+        RaiseEvent TextChanged(Me, e)
     End Sub
 
     Private Sub UserCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
