@@ -30,7 +30,7 @@ Public Class UserAccount
         Dim sql As String = ""
 
         ' The comparison is exact. If currentLanguage matches neither value, sql stays empty and
-        ' Fill throws; TextChanged swallows that, leaving the list as it was.
+        ' Fill throws; TextChanged shows that, leaving the list as it was.
         If currentLanguage = "ar-Sa" Then
             sql = "SELECT DISTINCT AccID,AccName FROM TreeAccount WHERE   (AccName LIKE @Search) and MainOrSub=1 and  AccID in (Select AccID from AccountBalance where BranchID=@BranchID) "
         Else
@@ -94,6 +94,7 @@ Public Class UserAccount
             Height = 313
             Account()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         RaiseEvent TextChanged(Me, e)
     End Sub

@@ -104,13 +104,13 @@ Public Class UserControl3
 
             Da.Fill(Ds, "TBL")
 
-            ' Errors are swallowed, so after a failed query the list keeps its previous rows.
+            ' After a failed query the list keeps its previous rows.
             LisBSearch.DataSource = Ds.Tables("TBL")
             LisBSearch.DisplayMember = "AccName"
             LisBSearch.ValueMember = "AccID"
             Da.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
