@@ -73,6 +73,37 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
+    Public Sub PickersKeepTheChosenRowWhenAnotherNameHoldsIt()
+        Dim Con = TestSession.Login()
+        ' "Cash" is within "Cash box" and "Ahmed" within "Ahmed Trading": taking the shorter name searches it again.
+        Execute(Con, "INSERT INTO TreeAccount (AccID, AccName, AccNameEng, MainFinalAccount, MainAccountNo, MainOrSub, LevelAccount) VALUES ('1104', N'نقد', N'Cash', 0, '11', 1, 3)")
+        Execute(Con, "INSERT INTO AccountBalance (AccID, BranchID, FinancialID, MainAccountNo) VALUES ('1104', 1, 1, '11')")
+        Execute(Con, "INSERT INTO ProviderCustomers (ProviderCustomerID, ProviderCustomerCode, BranchID, PCName, AccID) VALUES (5, 5, 1, N'Ahmed Trading', '1103'), (6, 6, 1, N'Ahmed', '1103')")
+        Dim F As New Accounting.FrmReportOfVouchersReceipt
+        F.Show()
+        Application.DoEvents()
+        Dim Acc = Find(Of UserAccount)(F, "CmbNameCustomers")
+        Acc.TxtSearchItem.Text = "cash"
+        Assert.Equal({"1101 Cash box", "1104 Cash"}, Listed(Acc.LisBSearch))
+        Acc.LisBSearch.SelectedIndex = 1
+        Raise(Acc.LisBSearch, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("1104", Acc.TxtValue.Text)
+        Assert.Equal("Cash", Acc.Text)
+        F.Close()
+
+        Dim R As New Accounting.FrmReportOfVouchersDiscount
+        R.Show()
+        Application.DoEvents()
+        Dim Cus = Find(Of UserCusProv)(R, "TxtCusProv")
+        Cus.TxtSearchItem.Text = "ahmed"
+        Cus.LisBSearch.SelectedIndex = 1
+        Raise(Cus.LisBSearch, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("6", Cus.TxtValue.Text)
+        Assert.Equal("Ahmed", Cus.Text)
+        R.Close()
+    End Sub
+
+    <Fact>
     Public Sub MovementAccountBoxNamesAnyAccountOfTheChart()
         TestSession.Login()
         Dim F As New Accounting.FrmMovementsBalance
