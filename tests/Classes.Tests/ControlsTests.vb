@@ -201,6 +201,24 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
+    Public Sub BranchPickerTakesTheBranchesLeftCheckedWhenItCloses()
+        Dim Con = TestSession.Login()
+        Execute(Con, "INSERT INTO BranchsAndWarehouse (BWCode, BwCodeID, BWBrWaName, BWBrWaNameEng, BWType, BWAddress, BWVatNo) VALUES (3, '3', N'فرع', N'North branch', 0, '', '')")
+        Dim F As New Accounting.FrmAccountLedger
+        F.Show()
+        Application.DoEvents()
+        Dim Br = Find(Of UserBranches)(F, "CmbBranch")
+        ' The list opened, the session's branch swapped for the other one, the list closed.
+        Br.BtnShow.PerformClick()
+        Br.CKBBranches.SetItemChecked(0, False)
+        Br.CKBBranches.SetItemChecked(1, True)
+        Br.BtnShow.PerformClick()
+        Assert.Equal("3", Br.Text)
+        Assert.Equal("North branch", Br.TxtSearchItem.Text)
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub PostedReceiptShowsItsAccountAndItsJournalEntry()
         Dim Con = TestSession.Login()
         Execute(Con, "INSERT INTO AllVouchers (VoucherID, VoucherCode, BranchID, UserID, FrmValueVoucher, DateGr, DateVoucher, FromAccID, VoucherDetails, VoucherTotal, FinancialID, RefDocNo, RefDocDate) " &
