@@ -62,7 +62,7 @@ Partial Public Class Synchroniz
                 Cmd.CommandText = "Delete ItemsProduction where ItemID=@NoR and ProductItem='0'"
                 Cmd.Parameters.AddWithValue("@NoR", NoR)
                 Cmd.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
             End If
             ' Values are assigned by index below, so this Add order must stay in step with the
             ' index used for each column. The Clear above removes @NoR first, so index 0 is
@@ -131,14 +131,14 @@ Partial Public Class Synchroniz
                 Cmd.CommandText = "Delete from dbo.CostProduction  where  CostNo =@NoR"
                 Cmd.Parameters.AddWithValue("@NoR", NoR)
                 Cmd.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
             ElseIf TypeQu = 3 Then
                 ' TypeQu 3 treats NoR as a CostValue and deletes every cost definition that has
                 ' it, not a single CostNo.
                 Cmd.CommandText = "Delete from dbo.CostProduction   where  CostValue =@NoR"
                 Cmd.Parameters.AddWithValue("@NoR", NoR)
                 Cmd.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
             End If
             ' The text command binds by name, so these eight parameters serve both the INSERT and
             ' the UPDATE. The UPDATE matches on the CostNo of the source row, not on NoR. Only the
@@ -205,7 +205,7 @@ Partial Public Class Synchroniz
                 Cmd.CommandText = "Delete from UsersData  where  UserID =@NoR"
                 Cmd.Parameters.AddWithValue("@NoR", NoR)
                 Cmd.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
             End If
             ' Only the first row of the Users table is written. With no row nothing executes, Row
             ' stays 0, the permissions are not copied and no conflict is recorded.
@@ -280,7 +280,7 @@ Partial Public Class Synchroniz
                 Cmd.Parameters.AddWithValue("@T", T)
                 Cmd.Parameters.AddWithValue("@BraID", BraID)
                 Cmd.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
             End If
             ' Only the first row of the Customers table is written; with no row nothing executes
             ' and no conflict is recorded.
@@ -387,7 +387,7 @@ Partial Public Class Synchroniz
                 Cmd.Parameters.AddWithValue("@NoR", NoR)
                 Cmd.Parameters.AddWithValue("@BraID", BraID)
                 Cmd.ExecuteNonQuery()
-                Exit Sub
+                Exit Try
             End If
             Cmd.Parameters.Add("@CustomerID", SqlDbType.Int).Direction = ParameterDirection.Input
             Cmd.Parameters.Add("@BranchID", SqlDbType.Int).Direction = ParameterDirection.Input
