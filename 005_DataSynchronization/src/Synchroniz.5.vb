@@ -234,9 +234,9 @@ Partial Public Class Synchroniz
                     ' Val turns an empty or non-numeric value into 0, so a null in these source
                     ' columns is stored as 0 rather than NULL. For example, Val("") is 0 and
                     ' Val("12.5") is 12.5.
-                    SqlCom.Parameters(24).Value = Val(Tb1.Tables("AllInvoicesDetailsPayment").Rows(0)("ComissCard").ToString)
-                    SqlCom.Parameters(25).Value = Val(Tb1.Tables("AllInvoicesDetailsPayment").Rows(0)("NetInvFc").ToString)
-                    SqlCom.Parameters(26).Value = Val(Tb1.Tables("AllInvoicesDetailsPayment").Rows(0)("Transfer").ToString)
+                    SqlCom.Parameters(24).Value = Val(Convert.ToString(Tb1.Tables("AllInvoicesDetailsPayment").Rows(0)("ComissCard"), System.Globalization.CultureInfo.InvariantCulture))
+                    SqlCom.Parameters(25).Value = Val(Convert.ToString(Tb1.Tables("AllInvoicesDetailsPayment").Rows(0)("NetInvFc"), System.Globalization.CultureInfo.InvariantCulture))
+                    SqlCom.Parameters(26).Value = Val(Convert.ToString(Tb1.Tables("AllInvoicesDetailsPayment").Rows(0)("Transfer"), System.Globalization.CultureInfo.InvariantCulture))
 
                     ' A missing CurrencyID, or one equal to 0, is written as NULL instead of 0.
                     If Val(Tb1.Tables("AllInvoicesDetailsPayment").Rows(0)("CurrencyID").ToString) = 0 Then

@@ -175,15 +175,15 @@ Partial Public Class Synchroniz
                 cmd.Parameters.Add("@TaxAmount", SqlDbType.Money).Direction = ParameterDirection.Input
                 ' Val turns an empty or NULL value into 0 instead of failing. For example, Val("")
                 ' is 0 and Val("15.5") is 15.5.
-                cmd.Parameters(46).Value = Val(Tb1.Tables("AllInvoices").Rows(0).Item("TaxAmount").ToString)
+                cmd.Parameters(46).Value = Val(Convert.ToString(Tb1.Tables("AllInvoices").Rows(0).Item("TaxAmount"), System.Globalization.CultureInfo.InvariantCulture))
 
 
                 cmd.Parameters.Add("@PerTaxAmount", SqlDbType.Float).Direction = ParameterDirection.Input
-                cmd.Parameters(47).Value = Val(Tb1.Tables("AllInvoices").Rows(0).Item("PerTaxAmount").ToString)
+                cmd.Parameters(47).Value = Val(Convert.ToString(Tb1.Tables("AllInvoices").Rows(0).Item("PerTaxAmount"), System.Globalization.CultureInfo.InvariantCulture))
                 cmd.Parameters.Add("@PCTaxNo", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
                 cmd.Parameters(48).Value = Tb1.Tables("AllInvoices").Rows(0).Item("PCTaxNo").ToString
                 cmd.Parameters.Add("@CustPoint", SqlDbType.Money).Direction = ParameterDirection.Input
-                cmd.Parameters(49).Value = Val(Tb1.Tables("AllInvoices").Rows(0).Item("CustPoint").ToString)
+                cmd.Parameters(49).Value = Val(Convert.ToString(Tb1.Tables("AllInvoices").Rows(0).Item("CustPoint"), System.Globalization.CultureInfo.InvariantCulture))
                 cmd.Parameters.Add("@PreparationID", SqlDbType.Int).Direction = ParameterDirection.Input
                 cmd.Parameters(50).Value = Val(Tb1.Tables("AllInvoices").Rows(0).Item("PreparationID").ToString)
                 cmd.Parameters.Add("@WaybillNo", SqlDbType.NVarChar, 50).Direction = ParameterDirection.Input
@@ -274,8 +274,8 @@ Partial Public Class Synchroniz
                 ' are both skipped.
                 If Val(Tb1.Tables("ExpensesProduction").Rows(i).Item("CostAmount")) > 0 Then
                     Cmd.Parameters(0).Value = Tb1.Tables("ExpensesProduction").Rows(i).Item("CostNo").ToString
-                    Cmd.Parameters(1).Value = Val(Tb1.Tables("ExpensesProduction").Rows(i).Item("CostPerValue").ToString)
-                    Cmd.Parameters(2).Value = Val(Tb1.Tables("ExpensesProduction").Rows(i).Item("CostAmount").ToString)
+                    Cmd.Parameters(1).Value = Val(Convert.ToString(Tb1.Tables("ExpensesProduction").Rows(i).Item("CostPerValue"), System.Globalization.CultureInfo.InvariantCulture))
+                    Cmd.Parameters(2).Value = Val(Convert.ToString(Tb1.Tables("ExpensesProduction").Rows(i).Item("CostAmount"), System.Globalization.CultureInfo.InvariantCulture))
                     Cmd.Parameters(3).Value = Tb1.Tables("ExpensesProduction").Rows(i).Item("CostNotes").ToString
                     ' InvoiceCode is the central code passed in, not the branch row's own value.
                     Cmd.Parameters(4).Value = NoR
