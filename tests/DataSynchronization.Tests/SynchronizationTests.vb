@@ -105,4 +105,46 @@ Public Class SynchronizationTests
         Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from SynchronizationUpdate")))
         Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from AllTransUser where InitializationDate=0")))
     End Sub
+
+    <Fact>
+    Public Sub RunCopiesNamesNumbersAndFractionsWhole()
+        ' On a machine whose culture writes decimals with a comma: a city name longer than ten
+        ' characters, a customer's point balance and an invoice's tax with fractions, and a tax
+        ' number with a leading zero.
+        Dim SourceDB = "S" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim Source = TestSession.Server & ";Initial Catalog=" & SourceDB
+        Execute(Source, "update Cities set CityNameEng=N'Riyadh Province' where CityID=1; " &
+                        "insert into CustomersPoints (PoCustomerNo, PoCustomerName, PoBranchNo, PoOpenBalance) values (5, N'Sami', 1, 12.5); " &
+                        "insert into AllInvoices (InvoiceCode, InvoiceID, BranchID, UserID, FinancialID, FrmValue, TaxAmount, PCTaxNo) values (1, 7, 1, 1, 1, 9, 15.75, N'0300123456'); " &
+                        "insert into AllTransUser (TypeForm, NameButton, No, BranchID) values (21, 1, N'1', 1), (96, 0, N'5', 1), (16, 0, N'7', 1)")
+
+        Dim Con = TestSession.Login()
+        Dim Server As New SqlClient.SqlConnectionStringBuilder(Source)
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Using Boxes As New MessageBoxes(DialogResult.Yes), Closer As New RunCloser
+            Dim F As New FrmSynchronization
+            F.Show()
+            Application.DoEvents()
+            F.TxtID.Text = "1"
+            F.RBManual.Checked = True
+            F.TxtServerName.Text = Server.DataSource
+            F.TxtPublication.Text = SourceDB
+            F.txtwebuserurl.Text = Server.UserID
+            F.txtwebpasswordurl.Text = Server.Password
+            F.BtnSave.PerformClick()
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Try
+                F.BtnSynchronization.PerformClick()
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = Culture
+            End Try
+            Assert.Equal(1, Closer.Runs)
+            F.Close()
+        End Using
+        Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from SynchronizationConflicts")))
+        Assert.Equal("Riyadh Province", TestSession.Scalar(Con, "select CityNameEng from Cities where CityID=1"))
+        Assert.Equal(12.5, CDbl(TestSession.Scalar(Con, "select PoOpenBalance from CustomersPoints where PoCustomerNo=5")))
+        Assert.Equal(15.75D, CDec(TestSession.Scalar(Con, "select TaxAmount from AllInvoices where InvoiceID=7 and FrmValue=9")))
+        Assert.Equal("0300123456", TestSession.Scalar(Con, "select PCTaxNo from AllInvoices where InvoiceID=7 and FrmValue=9"))
+    End Sub
 End Class
