@@ -384,7 +384,7 @@ Partial Public Class FrmPermissionsUsers
             cmd.Parameters.AddWithValue("@UserID", TxtUserNo.Text)
             Dim reader As SqlDataReader = cmd.ExecuteReader
             If reader.Read Then
-                TxtPermssisonStringHr.Text = CStr(GetLengthPer(reader("PermssisonString").ToString()))
+                TxtPermssisonStringHr.Text = CStr(GetLengthPerHr(reader("PermssisonString").ToString()))
             Else
                 TxtPermssisonStringHr.Text = "0000000000000000000000000000000000000000000000000000000000000000" & _
                                            "000000000000000000000000000000000000000000000000000000000000000" & _
