@@ -307,6 +307,7 @@ Public Class FrmUpdateSetting
             Tb.Clear()
             Ad.Fill(Tb, "UnitsItems")
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -320,7 +321,12 @@ Public Class FrmUpdateSetting
         Dim SqlConnection As SqlConnection
         Dim Barcode As Integer
         Barcode = Val(TxtBarcodeNo.Text)
-        FillGridSearchUnitPrice()
+        Try
+            FillGridSearchUnitPrice()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End Try
         SqlConnection = New SqlClient.SqlConnection
         SqlConnection.ConnectionString = SqlConstring
         If SqlConnection.State = ConnectionState.Closed Then SqlConnection.Open()
@@ -368,7 +374,12 @@ Public Class FrmUpdateSetting
         Dim SqlCom As SqlCommand
         Dim Sqlcon As SqlConnection
         Dim Themax As Integer
-        FillGridSearchDelete()
+        Try
+            FillGridSearchDelete()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End Try
         Sqlcon = New SqlClient.SqlConnection
         Sqlcon.ConnectionString = SqlConstring
         If Sqlcon.State = ConnectionState.Closed Then Sqlcon.Open()
@@ -406,6 +417,7 @@ Public Class FrmUpdateSetting
             Tb.Clear()
             Ad.Fill(Tb, "MoveGaid")
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub FillInvoiceSearchQR()
@@ -418,13 +430,19 @@ Public Class FrmUpdateSetting
             Tb.Clear()
             Ad.Fill(Tb, "AllInvoices")
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub UpdateQRCode()
         Dim Themax As Integer
         Dim SqlCommand As SqlCommand
         Dim SqlConnection As SqlConnection
-        FillInvoiceSearchQR()
+        Try
+            FillInvoiceSearchQR()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
+            Exit Sub
+        End Try
         SqlConnection = New SqlClient.SqlConnection
         SqlConnection.ConnectionString = SqlConstring
         If SqlConnection.State = ConnectionState.Closed Then SqlConnection.Open()
