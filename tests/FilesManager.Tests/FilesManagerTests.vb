@@ -281,4 +281,92 @@ Public Class FilesManagerTests
         Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaid")))
         Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from MoveGaidDetails")))
     End Sub
+
+    <Fact>
+    Public Sub AccountPermissionsShownAreThoseOfTheSelectedUser()
+        Dim Con = TestSession.Login()
+        Execute(Con, "insert into UsersData (UserID, UserName, UserPassword, DiscountCash, DiscountCredit, NoActive, Notes, TypeUser, MinuteWait, UserDocPassword) values " &
+                     "(1001, N'ann', N'1cnzWdpZMsa+vIcZ6uGODg==', 0, 0, 0, N'', 1, 0, N''), (1002, N'bea', N'1cnzWdpZMsa+vIcZ6uGODg==', 0, 0, 0, N'', 1, 0, N''); " &
+                     "insert into UserDataPermission (UserID, BranchID, PermssisonString, PermssisonStringAcc) values (1001, 1, N'', N'1101,'), (1002, 1, N'', N'1102,')")
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmPermissionsUsers
+            F.Show()
+            Application.DoEvents()
+            Dim Acc = Function(ID As String) F.TreeViewAccount.Nodes.Find(ID, True)(0).Checked
+            F.LisBSearch.SelectedValue = 1001
+            Assert.True(Acc("1101"))
+            F.LisBSearch.SelectedValue = 1002
+            Assert.False(Acc("1101"))
+            Assert.True(Acc("1102"))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RestoreFromAMissingFileIsReportedAndTheDatabaseStaysOnline()
+        Dim Con = TestSession.Login()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmBackupRestor
+            F.Show()
+            Application.DoEvents()
+            F.TxtPathRestore.Text = IO.Path.Combine(NewFolder(), "missing.bak")
+            F.BtnRestore.PerformClick()
+            F.Close()
+            Assert.Single(Boxes.Texts)
+        End Using
+        Assert.Equal("1000", SettingSystem.ModStart.CheckLogin(Con, "admin", "123"))
+    End Sub
+
+    <Fact>
+    Public Sub NewFinancialYearNameWithAnUnderscoreIsNotTakenForAnotherDatabase()
+        Dim Con = TestSession.Login()
+        Dim Other As New SqlClient.SqlConnectionStringBuilder(Con) With {.InitialCatalog = ModFilesvb.DBName & "x2025"}
+        TestSession.Scalar(Other.ConnectionString, "select count(*) from UsersData")
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmStartCloseFinancialYearInformation
+            F.Show()
+            Application.DoEvents()
+            F.TxtFinicialName.Text = ModFilesvb.DBName & "_2025"
+            Assert.True(F.Validations())
+            F.Close()
+            Assert.Empty(Boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttendanceFileImportedAfterADeviceReadAttempt()
+        Dim Con = TestSession.Login()
+        Dim Cls As New ClsClasses
+        Cls.SetCommCurrentUserVar(Cls.GetApplicationName(), "DBAttandance", "")
+        Dim File = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(File, {"15 2024/03/10 08:01:00 1", "15 2024/03/10 16:30:00 1"})
+        Try
+            Using Boxes As New MessageBoxes()
+                Dim F As New FrmAttendanceNotes
+                F.Show()
+                Application.DoEvents()
+                F.DtOrderFrom.Text = "2024/03/01"
+                F.DtOrderTo.Text = "2024/03/31"
+                ' The clock stand-in finds no device, and the attempt binds the grid.
+                F.TxtIPAddress.Text = "10.0.0.9"
+                F.BtnReadItem.Enabled = True
+                F.BtnReadItem.PerformClick()
+                Application.DoEvents()
+                Boxes.Texts.Clear()
+                F.TxtPath.Text = File
+                F.ReadFileSql()
+                Assert.Equal(2, F.DataGridView1.RowCount)
+                Assert.Single(Boxes.Texts)
+                ' A file with no punch in the range imports nothing and reports no transfer.
+                F.DtOrderFrom.Text = "2024/04/01"
+                F.DtOrderTo.Text = "2024/04/30"
+                F.ReadFileSql()
+                Assert.Single(Boxes.Texts)
+                F.Close()
+            End Using
+            Assert.Equal(2, CInt(TestSession.Scalar(Con, "select count(*) from AttendanceEmployessAutomated")))
+        Finally
+            IO.File.Delete(File)
+        End Try
+    End Sub
 End Class
