@@ -303,6 +303,28 @@ Public Class FilesManagerTests
     End Sub
 
     <Fact>
+    Public Sub UsersPrintedByAnOrdinaryUserAreThoseOfItsList()
+        Dim Con = TestSession.Login()
+        Execute(Con, "insert into UsersData (UserID, UserName, UserPassword, DiscountCash, DiscountCredit, NoActive, Notes, TypeUser, MinuteWait, UserDocPassword) values " &
+                     "(1001, N'ann', N'1cnzWdpZMsa+vIcZ6uGODg==', 0, 0, 0, N'', 1, 0, N''); " &
+                     "insert into UserDataPermission (UserID, BranchID, PermssisonString) select 1001, BranchID, PermssisonString from UserDataPermission where UserID=1000")
+        SettingSystem.ModStart.SetSession(Con, "1001", "1", "1", "en-Us")
+        Dim F As New FrmPermissionsUsers
+        F.Show()
+        Application.DoEvents()
+        Assert.Equal(1, F.LisBSearch.Items.Count)
+        Using Boxes As New MessageBoxes(DialogResult.No)
+            F.BtnPrint.PerformClick()
+            Application.DoEvents()
+        End Using
+        Dim Main = Application.OpenForms.Cast(Of Form).Last(Function(X) TypeOf X Is Reports.FrmMainReport)
+        Dim Doc As Object = CType(Main.Controls.Find("CrystalReportViewer1", True).First(), Object).ReportSource
+        Assert.Equal(1, CType(Doc.DataSource, DataSet).Tables("UsersData").Rows.Count)
+        Main.Close()
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub RestoreFromAMissingFileIsReportedAndTheDatabaseStaysOnline()
         Dim Con = TestSession.Login()
         Using Boxes As New MessageBoxes()
