@@ -167,6 +167,39 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub SmsToOneCustomerOrEmployeeAfterAGroupWasPicked()
+        Dim Con As String = TestSession.Login()
+        Dim User As String = "u" & Guid.NewGuid().ToString("N").Substring(0, 10)
+        TestSession.Scalar(Con, "insert into SMSSettings (SenderName,UserName,Password,TypeID) values ('Shop','" & User & "','pw',0);" &
+            "insert into MainData (MDCode,MBranchID,MName,MNameEng,MFrmValue) values (5,1,N'مجموعة','Group',7);" &
+            "insert into ProviderCustomers (ProviderCustomerID,BranchID,PCName,PCNameEng,Mobile,FrmValueCust,GroupNo) values " &
+            "(1,1,N'عميل 1','Customer 1','0501234567',0,5),(2,1,N'عميل 2','Customer 2','0559876543',0,5);" &
+            "insert into Departments (DepartmentID,DepartmentNameA,DepartmentNameE) values (3,N'قسم','Sales');" &
+            "insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,Mobile,BranchID,DepartmentID) values " &
+            "('101',N'موظف 1','Employee 1','0561111111',1,3),('102',N'موظف 2','Employee 2','0562222222',1,3)")
+        Dim F = Open(Of FrmSendSMS)()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            ' The group is picked first, then the single-recipient mode and one recipient.
+            F.RbGroupCustomer.Checked = True
+            F.CmbGroupCustomer.SelectedValue = "5"
+            F.RbSendCustomer.Checked = True
+            F.CmbCustomer.SelectedValue = "2"
+            F.TxtNotes.Text = "Your order is ready"
+            F.BtnSend.PerformClick()
+            F.RbGroupEmployee.Checked = True
+            F.CmbDepEmplyee.SelectedValue = "3"
+            F.RbSendEmployessData.Checked = True
+            F.CmbEmployeeData.SelectedValue = "101"
+            F.TxtNotes.Text = "Meeting at nine"
+            F.BtnSend.PerformClick()
+        End Using
+        F.Close()
+
+        Dim Sent = IO.File.ReadAllLines(Environment.GetEnvironmentVariable("ERP_SMS_RECORD")).Where(Function(L) L.Contains(vbTab & User & vbTab)).Select(Function(L) L.Split(ChrW(9))(4)).ToList()
+        Assert.Equal({"966559876543", "966561111111"}, Sent)
+    End Sub
+
+    <Fact>
     Public Sub EventAddedToTheCalendarShownInItsMonth()
         Dim Con As String = TestSession.Login()
         Dim F = Open(Of FrmCalEvent)()
