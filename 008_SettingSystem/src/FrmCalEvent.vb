@@ -13,13 +13,16 @@ Public Class FrmCalEvent
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
         If keyData = Keys.F7 Then
             ' F7 redraws only while the Show button is enabled.
             If BtnShow.Enabled Then
                 DrawDays()
+                Return True
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub DrawWeek()

@@ -392,13 +392,14 @@ Public Class FrmCalendarEvcent
         End If
 
         ' Each shortcut runs only when its button is enabled, so keys obey the same permission and
-        ' mode rules as the buttons. The function returns False, so the key is still passed on to
-        ' normal processing.
+        ' mode rules as the buttons. A key whose action runs is handled here; any other key goes on
+        ' to normal processing.
         If keyData = (Keys.F8) Then
 
             If BtnDelete.Enabled = True Then
                
                 Call DELETEDRECORD()
+                Return True
             Else
             End If
         End If
@@ -407,6 +408,7 @@ Public Class FrmCalendarEvcent
 
             If BtnNew.Enabled = True Then
                 Call BTNADDRECORD()
+                Return True
 
             Else
             End If
@@ -415,6 +417,7 @@ Public Class FrmCalendarEvcent
 
             If BtnUndo.Enabled = True Then
                 Call BTNUNDORECORD()
+                Return True
             Else
             End If
         End If
@@ -422,6 +425,7 @@ Public Class FrmCalendarEvcent
 
             If BtnEdit.Enabled = True Then
                 Call BTNUPDATERECORD()
+                Return True
             Else
             End If
         End If
@@ -429,6 +433,7 @@ Public Class FrmCalendarEvcent
 
             If BtnSave.Enabled = True Then
                 Call BTNSAVEANDUPDATERECORD()
+                Return True
 
             Else
 
@@ -438,12 +443,14 @@ Public Class FrmCalendarEvcent
 
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
 
             Else
 
             End If
         End If
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Sub DELETEDRECORD()

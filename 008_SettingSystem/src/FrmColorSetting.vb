@@ -12,8 +12,10 @@ Public Class FrmColorSetting
 
         If keyData = Keys.Escape Then
             Close()
+            Return True
         End If
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 #Region "EVENTS"
 

@@ -12,7 +12,9 @@ Public Class FrmEmail_Task
         End If
         If (keyData = Keys.Escape) Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub FrmEmail_Task_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

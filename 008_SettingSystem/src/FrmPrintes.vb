@@ -162,8 +162,7 @@ Public Class FrmPrintes
     End Sub
 
     ''' <summary>
-    ''' No value is assigned, so this always returns False and keys still go on to normal processing
-    ''' after these actions.
+    ''' A key whose action runs is handled here; every other key goes on to normal processing.
     ''' </summary>
     Protected Overloads Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.Enter Then
@@ -175,13 +174,16 @@ Public Class FrmPrintes
             ' also disables its shortcut.
             If BtnSave.Enabled = True Then
                 BTNSAVEANDUPDATERECORD()
+                Return True
             End If
         End If
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     ''' <summary>

@@ -19,7 +19,9 @@ Public Class FrmReportDesign
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
 

@@ -139,7 +139,7 @@ Public Class FrmReportPrintCheck
     End Sub
 
     ''' <summary>
-    ''' Returns False, so F7 and Escape still reach the focused control. F7 searches only while
+    ''' F7 and Escape are handled here; other keys go on to normal processing. F7 searches only while
     ''' BtnShow is enabled.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
@@ -148,15 +148,18 @@ Public Class FrmReportPrintCheck
 
             If BtnShow.Enabled = True Then
                 FillGridSearch()
+                Return True
             Else
             End If
 
         ElseIf keyData = Keys.Escape Then
 
             Close()
+            Return True
         End If
 
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub DGVINVOICE_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick

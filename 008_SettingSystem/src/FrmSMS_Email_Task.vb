@@ -24,7 +24,9 @@ Public Class FrmSMS_Email_Task
         End If
         If keyData = Keys.Escape Then
             Me.Close()
+            Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Private Sub FillDataSMS()

@@ -148,6 +148,7 @@ Public Class FrmSendSMS
         If keyData = Keys.F5 Then
             If BtnSend.Enabled = True Then
                 BTNSENDSMS()
+                Return True
             Else
 
             End If
@@ -156,10 +157,12 @@ Public Class FrmSendSMS
         If keyData = Keys.Escape Then
             If BtnExit.Enabled = True Then
                 Me.Close()
+                Return True
             Else
 
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Function SelectAllCustomerQtafi() As String
         Dim strphone As String
