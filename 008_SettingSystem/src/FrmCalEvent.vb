@@ -218,6 +218,7 @@ Public Class FrmCalEvent
                 If Not FrmEmp.NOR = "0" Then
                     CmbEmpName.SelectedValue = FrmEmp.NOR
                 End If
+                FrmEmp.Dispose()
         End Select
     End Sub
 
@@ -236,6 +237,7 @@ Public Class FrmCalEvent
                 If Not FrmEmp.NOR = "0" Then
                     CmbCostCenter.SelectedValue = FrmEmp.NOR
                 End If
+                FrmEmp.Dispose()
         End Select
     End Sub
 

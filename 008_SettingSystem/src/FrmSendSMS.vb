@@ -666,6 +666,7 @@ Public Class FrmSendSMS
                     CmbEmployeeData.SelectedValue = frm.NOR
 
                 End If
+                frm.Dispose()
         End Select
     End Sub
 
@@ -686,6 +687,7 @@ Public Class FrmSendSMS
                     CmbDepEmplyee.SelectedValue = frm.NOR
 
                 End If
+                frm.Dispose()
         End Select
     End Sub
 
@@ -705,6 +707,7 @@ Public Class FrmSendSMS
                     CmbGroupCustomer.SelectedValue = frm.NOR
 
                 End If
+                frm.Dispose()
         End Select
     End Sub
 
@@ -724,6 +727,7 @@ Public Class FrmSendSMS
                     CmbCustomer.SelectedValue = frm.NOR
 
                 End If
+                frm.Dispose()
         End Select
     End Sub
 
@@ -743,6 +747,7 @@ Public Class FrmSendSMS
                     CmbProvider.SelectedValue = frm.NOR
 
                 End If
+                frm.Dispose()
         End Select
     End Sub
 
@@ -762,6 +767,7 @@ Public Class FrmSendSMS
                     CmbCustomerQutfi.SelectedValue = frm.NOR
 
                 End If
+                frm.Dispose()
         End Select
     End Sub
 
