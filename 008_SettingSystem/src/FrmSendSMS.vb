@@ -509,7 +509,7 @@ Public Class FrmSendSMS
     Private Sub GetBalance4Jawaly(ByVal username As String, ByVal password As String)
         Dim strFila1 As String = ""
         Dim objStream As System.IO.StreamReader
-        Dim URL As String = "http://www.4jawaly.net/api/getbalance.php?username=" & username & "&password=" & password
+        Dim URL As String = "http://www.4jawaly.net/api/getbalance.php?username=" & System.Uri.EscapeDataString(username) & "&password=" & System.Uri.EscapeDataString(password)
 
         Dim objWebRequest As System.Net.WebRequest
         Dim objWebResponse As System.Net.WebResponse
@@ -540,7 +540,7 @@ Public Class FrmSendSMS
         ReqPst.Method = "POST"
         ReqPst.ContentType = "application/x-www-form-urlencoded"
 
-        Page = "mobile=" & username & "&password=" & password
+        Page = "mobile=" & System.Uri.EscapeDataString(username) & "&password=" & System.Uri.EscapeDataString(password)
 
         ReqPst.ContentLength = Page.Length
 
@@ -570,7 +570,7 @@ Public Class FrmSendSMS
         ReqPst.Method = "POST"
         ReqPst.ContentType = "application/x-www-form-urlencoded"
 
-        Page = "userid=" & "'" & username & "'" & "&password=" & password
+        Page = "userid=" & "'" & System.Uri.EscapeDataString(username) & "'" & "&password=" & System.Uri.EscapeDataString(password)
 
         ReqPst.ContentLength = Page.Length
 
