@@ -554,7 +554,11 @@ Public Class FrmSendSMS
 
         Dim Value As String() = Split(Resp, "/")
 
-        LblBalance.Text = Value(1)
+        If UBound(Value) >= 1 Then
+            LblBalance.Text = Value(1)
+        Else
+            LblBalance.Text = Resp
+        End If
 
     End Sub
     Private Sub GetBalanceResalty(ByVal username As String, ByVal password As String)
