@@ -84,8 +84,8 @@ Public Class FrmSMS_Email_Task
     End Sub
 
     Public Function SelectDataSMS()
+        Dim cn As New SqlConnection
         Try
-            Dim cn As New SqlConnection
             Dim com As New SqlCommand
             cn.ConnectionString = SqlConstring
             com.Connection = cn
@@ -112,6 +112,8 @@ Public Class FrmSMS_Email_Task
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
+            MessageBox.Show(ex.Message)
         End Try
     End Function
 
