@@ -253,7 +253,11 @@ Public Class FrmReportOfDeleteDoc
             ' This runs after the commit, so its work is not part of the rolled-back unit.
             Clsmain.UPDATERECORDGAIDDEBITORCREDIT(MoveID)
         Catch ex As Exception
-            SqlTrans.Rollback()
+            If SqlTrans.Connection IsNot Nothing Then
+                SqlTrans.Rollback()
+            Else
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End Try
         cmd.Dispose()
         cn.Close()
@@ -308,7 +312,11 @@ Public Class FrmReportOfDeleteDoc
             SqlTrans.Commit()
             Clsmain.UPDATERECORDGAIDDEBITORCREDIT(MoveID)
         Catch ex As Exception
-            SqlTrans.Rollback()
+            If SqlTrans.Connection IsNot Nothing Then
+                SqlTrans.Rollback()
+            Else
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End Try
         cmd.Dispose()
         cn.Close()
