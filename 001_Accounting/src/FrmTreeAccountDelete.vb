@@ -69,11 +69,11 @@ Public Class FrmTreeAccountDelete
                                     node.Nodes.Add(GroupID, " " & str("AccID") & "||" & str("AccNameEng"), 0, 3).Tag = str("AccID")
                                 End If
                                 node = node.Nodes(GroupID)
-                                If str("MainFinalAccount") = 0 Then
+                                If Val(str("MainFinalAccount").ToString) = 0 Then
                                     node.ForeColor = Color.Maroon
-                                ElseIf str("MainFinalAccount") = 1 Then
+                                ElseIf Val(str("MainFinalAccount").ToString) = 1 Then
                                     node.ForeColor = Color.Black
-                                ElseIf str("MainFinalAccount") = 2 Then
+                                ElseIf Val(str("MainFinalAccount").ToString) = 2 Then
                                     node.ForeColor = Color.DarkGreen
                                 End If
 

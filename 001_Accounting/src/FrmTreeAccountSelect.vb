@@ -81,12 +81,12 @@ Public Class FrmTreeAccountSelect
 
 
                                 ' The colour goes on the added child node.
-                                If dr("MainFinalAccount") = 0 Then
+                                If Val(dr("MainFinalAccount").ToString) = 0 Then
                                     Nnod.ForeColor = Color.Maroon
-                                ElseIf dr("MainFinalAccount") = 1 Then
+                                ElseIf Val(dr("MainFinalAccount").ToString) = 1 Then
 
                                     Nnod.ForeColor = Color.Black
-                                ElseIf dr("MainFinalAccount") = 2 Then
+                                ElseIf Val(dr("MainFinalAccount").ToString) = 2 Then
 
                                     Nnod.ForeColor = Color.DarkGreen
                                 End If

@@ -76,11 +76,11 @@ Public Class FrmTreeAccountCopyBranch
                                 ElseIf currentLanguage = "en-Us" Then
                                     ParentNode.Nodes.Add(AccID, " " & Drd("AccID") & "||" & Drd("AccNameEng"), 0, 3).Tag = Drd("AccID")
                                 End If
-                                If Drd("MainFinalAccount") = 0 Then
+                                If Val(Drd("MainFinalAccount").ToString) = 0 Then
                                     ParentNode.Nodes(AccID).ForeColor = Color.Maroon
-                                ElseIf Drd("MainFinalAccount") = 1 Then
+                                ElseIf Val(Drd("MainFinalAccount").ToString) = 1 Then
                                     ParentNode.Nodes(AccID).ForeColor = Color.Black
-                                ElseIf Drd("MainFinalAccount") = 2 Then
+                                ElseIf Val(Drd("MainFinalAccount").ToString) = 2 Then
                                     ParentNode.Nodes(AccID).ForeColor = Color.DarkGreen
                                 End If
 

@@ -138,11 +138,11 @@ Partial Public Class FrmPermissionsUsers
                                 End If
                                 NodeMain = NodeMain.Nodes(NoVar2)
 
-                                If sqlreader("MainFinalAccount") = 0 Then
+                                If Val(sqlreader("MainFinalAccount").ToString) = 0 Then
                                     NodeMain.ForeColor = Color.Maroon
-                                ElseIf sqlreader("MainFinalAccount") = 1 Then
+                                ElseIf Val(sqlreader("MainFinalAccount").ToString) = 1 Then
                                     NodeMain.ForeColor = Color.Black
-                                ElseIf sqlreader("MainFinalAccount") = 2 Then
+                                ElseIf Val(sqlreader("MainFinalAccount").ToString) = 2 Then
                                     NodeMain.ForeColor = Color.DarkGreen
                                 End If
                             Catch ex As Exception
