@@ -515,9 +515,9 @@ Partial Public Class ClsClasses
         Dim Resp As String = ""
         Try
             If If(Numbers, "").Trim = "" Then Return ""
-            Dim User As String = GetEnter2("SMSSettings", "UserName").ToString
-            Dim Pass As String = GetEnter2("SMSSettings", "Password").ToString
-            Dim Sender As String = GetEnter2("SMSSettings", "SenderName").ToString
+            Dim User As String = Uri.EscapeDataString(GetEnter2("SMSSettings", "UserName").ToString)
+            Dim Pass As String = Uri.EscapeDataString(GetEnter2("SMSSettings", "Password").ToString)
+            Dim Sender As String = Uri.EscapeDataString(GetEnter2("SMSSettings", "SenderName").ToString)
             Dim Msg As String = Uri.EscapeDataString(If(Message, ""))
             Select Case Val(GetEnter2("SMSSettings", "TypeID").ToString)
                 Case 0
