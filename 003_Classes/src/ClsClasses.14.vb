@@ -410,6 +410,7 @@ Partial Public Class ClsClasses
             COMBO.ValueMember = FIELD1
             da.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>

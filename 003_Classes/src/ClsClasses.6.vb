@@ -200,6 +200,7 @@ Partial Public Class ClsClasses
             COMBO.DataSource = DS.Tables("TBL")
             A.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOXUSER8(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal COMBO As Object, ByVal InvNo As String, ByVal PermissionStringR As String)
@@ -236,6 +237,7 @@ Partial Public Class ClsClasses
             COMBO.DataSource = DS.Tables("TBL")
             A.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub FILLCOMBOBOXVOUVHAERSUSER8(ByVal TABLE As String, ByVal FIELD As String, ByVal FIELD1 As String, ByVal FIELD2 As String, ByVal FIELD3 As String, ByVal FIELD4 As String, ByVal FIELD5 As String, ByVal COMBO As Object, ByVal InvNo As String, ByVal PermissionStringR As String)
@@ -272,6 +274,7 @@ Partial Public Class ClsClasses
             COMBO.DataSource = DS.Tables("TBL")
             A.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
