@@ -335,23 +335,16 @@ Public Class FrmMainReport
                 Me.Close()
             End If
 
-            ' Clears the shared values so the next report does not inherit them. An earlier
-            ' exception does this reset in the Catch below.
-            XValue = 0
-            XText = ""
-            NameR = ""
-            NameR1 = ""
-            NameR2 = ""
-            FrmPer = ""
         Catch ex As Exception
-            XValue = 0
-            XText = ""
-            NameR = ""
-            NameR1 = ""
-            NameR2 = ""
-            FrmPer = ""
             MessageBox.Show(ex.Message)
         End Try
+        ' Clears the shared values so the next report does not inherit them, after an exception too.
+        XValue = 0
+        XText = ""
+        NameR = ""
+        NameR1 = ""
+        NameR2 = ""
+        FrmPer = ""
     End Function
 
 
