@@ -452,8 +452,10 @@ Public Class FrmUpdateSetting
         For i = 0 To Tb.Tables("AllInvoices").Rows.Count - 1
             SqlCommand.Parameters.Clear()
             ' The update matches on InvoiceCode together with the row's branch and FrmValue.
-            SqlCommand.CommandText = "Update AllInvoices set QrCode=@QrCode Where InvoiceCode=" & Tb.Tables("AllInvoices").Rows(i)("InvoiceCode").ToString() & " and BranchID=" & Tb.Tables("AllInvoices").Rows(i)("BranchID").ToString() & " and FrmValue=" & Tb.Tables("AllInvoices").Rows(i)("FrmValue").ToString() & ""
+            SqlCommand.CommandText = "Update AllInvoices set QrCode=@QrCode Where InvoiceCode=" & Tb.Tables("AllInvoices").Rows(i)("InvoiceCode").ToString() & " and BranchID=@BranchID and FrmValue=@FrmValue"
             SqlCommand.Parameters.Add("@QrCode", SqlDbType.Image).Direction = ParameterDirection.Input
+            SqlCommand.Parameters.AddWithValue("@BranchID", Tb.Tables("AllInvoices").Rows(i)("BranchID"))
+            SqlCommand.Parameters.AddWithValue("@FrmValue", Tb.Tables("AllInvoices").Rows(i)("FrmValue"))
             ' The timestamp joins the date part of DateGr with the time part of TimeIN as
             ' "yyyy-MM-dd HH:mm:ss". Seller data comes from ObInformation(2) and (3), and the
             ' totals from NetInv and TaxAmount.
