@@ -20,6 +20,7 @@ Public Class UserBranches
     Public Overrides Property Text() As String
         Get
             ' Reading Text can check list items as a side effect.
+            ' Not while the list closes: the stored codes would undo the user's new checks.
             If Not ReadingCreateParams Then ShowSelectBranch()
             Return TxtValue.Text
         End Get
@@ -27,21 +28,6 @@ Public Class UserBranches
             ShowSelectBranch()
             TxtValue.Text = value
         End Set
-    End Property
-    Private ReadingCreateParams As Boolean = False
-    ''' <summary>
-    ''' Mono reads CreateParams, and with it Text, whenever the control's bounds change (the list
-    ''' closing); that read must not check the stored codes again over the user's new checks.
-    ''' </summary>
-    Protected Overrides ReadOnly Property CreateParams As CreateParams
-        Get
-            ReadingCreateParams = True
-            Try
-                Return MyBase.CreateParams
-            Finally
-                ReadingCreateParams = False
-            End Try
-        End Get
     End Property
     Const BorderThickness As Integer = 1
     Public Sub New()

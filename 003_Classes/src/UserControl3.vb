@@ -52,21 +52,6 @@ Public Class UserControl3
         End Set
 
     End Property
-    Private ReadingCreateParams As Boolean = False
-    ''' <summary>
-    ''' Mono reads CreateParams, and with it Text, whenever the control's bounds change (the list
-    ''' opening as the user types); that read must not refresh the name box over the typed search.
-    ''' </summary>
-    Protected Overrides ReadOnly Property CreateParams As CreateParams
-        Get
-            ReadingCreateParams = True
-            Try
-                Return MyBase.CreateParams
-            Finally
-                ReadingCreateParams = False
-            End Try
-        End Get
-    End Property
 
 #End Region
     Public Sub New()
