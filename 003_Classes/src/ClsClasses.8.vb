@@ -7,7 +7,7 @@ Partial Public Class ClsClasses
             ' whether separators are applied.
             Dim num As String = Math.Round(Val(Amount))
             Dim numabs As Double = Math.Abs(Val(Amount))
-            bal = CStr(Amount)
+            bal = Amount
             If bal > 0 Then
                 ' "#,000.00" pads to at least three integer digits. Short amounts are returned as
                 ' given, so 12 stays 12 rather than 012.00. For example, 1234.5 gives 1,234.50.
@@ -34,7 +34,7 @@ Partial Public Class ClsClasses
     Public Function GetDisNo(ByVal Amount As String)
         Dim bal As Double = 0
         If Amount.ToString <> "" Then
-            bal = CStr(Amount)
+            bal = Amount
             If Len(Amount) > 2 Then
                 Return Format(bal)
             Else
