@@ -48,9 +48,9 @@ Public Class UserCustomer
         Dim cmdDsSSearch As New SqlClient.SqlDataAdapter(QryT1, SqlConstring)
         Dim cmdDsSSearch0 As New SqlClient.SqlDataAdapter(QryT2, SqlConstring)
         cmdDsSSearch.SelectCommand.Parameters.AddWithValue("@Search", TxtSearchItem.Text)
-        cmdDsSSearch.SelectCommand.Parameters.AddWithValue("@BranchID", CStr(BranchID))
+        cmdDsSSearch.SelectCommand.Parameters.AddWithValue("@BranchID", BranchID)
         cmdDsSSearch0.SelectCommand.Parameters.AddWithValue("@Search", TxtSearchItem.Text)
-        cmdDsSSearch0.SelectCommand.Parameters.AddWithValue("@BranchID", CStr(BranchID))
+        cmdDsSSearch0.SelectCommand.Parameters.AddWithValue("@BranchID", BranchID)
         cmdDsSSearch.Fill(DsSSearch, "TBL")
         cmdDsSSearch0.Fill(DsSSearch0, "TBL")
 
