@@ -199,8 +199,6 @@ Partial Public Class ClsClasses
 
 
         Try
-            Dim dateval As Date
-            dateval = CDate(dt)
             ' A TypeCalendarNo setting of 1 gives en-US Gregorian text. Any other value formats
             ' with ar-SA's default calendar, so the year written is not Gregorian.
             If Val(GetEnter2("SettingSystem", "TypeCalendarNo")) = 1 Then
