@@ -4,7 +4,6 @@ Partial Public Class ClsClasses
     Private Shared ReadOnly RenameRandom As New Random
     Public Function getRandomRename(ByVal s As String) As String
         Dim out As Double
-        Dim q As Random
         Dim ext As String = ""
         Dim fn As Integer
         Dim end1 As Integer
@@ -15,9 +14,8 @@ Partial Public Class ClsClasses
         End If
 
         Randomize()
-        q = RenameRandom
         SyncLock RenameRandom
-            out = q.Next(111111111, 999999999)
+            out = RenameRandom.Next(111111111, 999999999)
         End SyncLock
         Return out & ext
     End Function
