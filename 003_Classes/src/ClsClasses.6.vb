@@ -60,9 +60,9 @@ Partial Public Class ClsClasses
         Dim Get_Item As DataRow()
         Get_Item = GetChildsCostCenter(ParrentID)
         Dim ParrentID0 As String
-        For Each Customer As DataRow In Get_Item
-            Childs = Childs & "," & Customer("MDCode").ToString.Trim & ""
-            ParrentID0 = "" & Customer("MDCode").ToString.Trim & ""
+        For Each CostCenter As DataRow In Get_Item
+            Childs = Childs & "," & CostCenter("MDCode").ToString.Trim & ""
+            ParrentID0 = "" & CostCenter("MDCode").ToString.Trim & ""
             PopulateTreeViewCosteCenter(ParrentID0, Childs)
         Next
     End Sub
