@@ -1086,8 +1086,8 @@ Public Class FrmUsersGroups
                 pathAddPicture = Application.StartupPath & "\GroupUsersEng.rpt"
             End If
 
-            Dim SSSS As New Reports.ClsReport
-            SSSS.SetvaluesForReport(strSQL, DSReport, pathAddPicture, "UsersGroups")
+            Dim clsrep As New Reports.ClsReport
+            clsrep.SetvaluesForReport(strSQL, DSReport, pathAddPicture, "UsersGroups")
 
             Dim FrmMainReport As New Reports.FrmMainReport
             FrmMainReport.Show()
