@@ -1078,16 +1078,16 @@ Public Class FrmUsersGroups
             ' FrmValue.
             strSQL = "Select GroupUserNo,GroupUserName,GroupUserNameEng,(Select Count(*) from UsersData where UserID in (Select UserID from UserDataPermission where UserGroupID=UsersGroups.GroupUserNo)) as FrmValue from UsersGroups Where FrmValue=1"
 
-            Dim pathAddPicture As String = ""
+            Dim rptstr As String = ""
             ' The report file follows the language. Any other language leaves the path empty.
             If currentLanguage = "ar-Sa" Then
-                pathAddPicture = Application.StartupPath & "\GroupUsers.rpt"
+                rptstr = Application.StartupPath & "\GroupUsers.rpt"
             ElseIf currentLanguage = "en-Us" Then
-                pathAddPicture = Application.StartupPath & "\GroupUsersEng.rpt"
+                rptstr = Application.StartupPath & "\GroupUsersEng.rpt"
             End If
 
             Dim clsrep As New Reports.ClsReport
-            clsrep.SetvaluesForReport(strSQL, DSReport, pathAddPicture, "UsersGroups")
+            clsrep.SetvaluesForReport(strSQL, DSReport, rptstr, "UsersGroups")
 
             Dim FrmMainReport As New Reports.FrmMainReport
             FrmMainReport.Show()
