@@ -408,7 +408,7 @@ Partial Public Class FrmPermissionsUsers
             If TxtPermssisonString.Text <> "" Then
                 Call AssignPermission(TxtPermssisonString.Text)
             Else
-                Call AssignPermission(CStr(0).PadLeft(CInt(ClsPer.PermissionStringLength), "0"c))
+                Call AssignPermission(CStr(0).PadLeft(ClsPer.PermissionStringLength, "0"c))
             End If
         Catch ex As Exception
         End Try

@@ -37,7 +37,7 @@ Partial Public Class FrmPermissionsUsers
                 PerStr = TxtPermssisonString.Text
                 ' An empty string becomes PermissionStringLength zeros, so Mid can index into it.
                 If PerStr = "" Then
-                    PerStr = 0.ToString.PadLeft(CInt(ClsPer.PermissionStringLength), "0")
+                    PerStr = 0.ToString.PadLeft(ClsPer.PermissionStringLength, "0")
                 End If
 
                 If PerVal <> CInt(Mid(PerStr, PerNum, 1)) Then
@@ -70,7 +70,7 @@ Partial Public Class FrmPermissionsUsers
                 End If
                 PerStr = TxtPermssisonStringHr.Text
                 If PerStr = "" Then
-                    PerStr = 0.ToString.PadLeft(CInt(ClsPer.PermissionStringLengthHR), "0")
+                    PerStr = 0.ToString.PadLeft(ClsPer.PermissionStringLengthHR, "0")
                 End If
 
                 If PerVal <> CInt(Mid(PerStr, PerNum, 1)) Then
@@ -96,7 +96,7 @@ Partial Public Class FrmPermissionsUsers
         If Len(PerSa) = ClsPer.PermissionStringLength Then
             PerSa = PerSa
         ElseIf Len(PerSa) > ClsPer.PermissionStringLength Then
-            PerSa = PerSa.Substring(0, CInt(ClsPer.PermissionStringLength))
+            PerSa = PerSa.Substring(0, ClsPer.PermissionStringLength)
         ElseIf Len(PerSa) < ClsPer.PermissionStringLength Then
             plen = ClsPer.PermissionStringLength - Len(PerSa)
             For y = 1 To plen
@@ -118,12 +118,12 @@ Partial Public Class FrmPermissionsUsers
         Dim plen As Integer = 0
 
         y = 0
-        If Len(PerSa) = CInt(ClsPer.PermissionStringLengthHR) Then
+        If Len(PerSa) = ClsPer.PermissionStringLengthHR Then
             PerSa = PerSa
-        ElseIf Len(PerSa) > CInt(ClsPer.PermissionStringLengthHR) Then
-            PerSa = PerSa.Substring(0, CInt(ClsPer.PermissionStringLengthHR))
-        ElseIf Len(PerSa) < CInt(ClsPer.PermissionStringLengthHR) Then
-            plen = CInt(ClsPer.PermissionStringLengthHR) - Len(PerSa)
+        ElseIf Len(PerSa) > ClsPer.PermissionStringLengthHR Then
+            PerSa = PerSa.Substring(0, ClsPer.PermissionStringLengthHR)
+        ElseIf Len(PerSa) < ClsPer.PermissionStringLengthHR Then
+            plen = ClsPer.PermissionStringLengthHR - Len(PerSa)
             For y = 1 To plen
                 PerSa = PerSa & "0"
 
