@@ -11,7 +11,7 @@ Partial Public Class Synchroniz
 
         Dim Sqlconnectio_2 As New SqlConnection
         Dim SqlcommandTo As SqlCommand
-        Dim ycn As Integer
+        Dim Affected As Integer
         Dim CodeID As String
         Sqlconnectio_2.ConnectionString = SqlConTo
 
@@ -98,10 +98,10 @@ Partial Public Class Synchroniz
                 SqlcommandTo.Parameters(14).Value = Tb1.Tables("Salesman").Rows(0).Item("Mobile").ToString
                 SqlcommandTo.Parameters(15).Value = Tb1.Tables("Salesman").Rows(0).Item("SalNameEng").ToString
                 SqlcommandTo.Parameters(16).Value = Tb1.Tables("Salesman").Rows(0).Item("SalType").ToString
-                ycn = SqlcommandTo.ExecuteNonQuery()
+                Affected = SqlcommandTo.ExecuteNonQuery()
             End If
 
-            If ycn > 0 Then
+            If Affected > 0 Then
             End If
         Catch exp As Exception
             ' Conf is only ever set to False in these methods, never back to True.
@@ -120,7 +120,7 @@ Partial Public Class Synchroniz
 
         Dim Sqlconnectio_2 As New SqlConnection
         Dim SqlcommandTo As SqlCommand
-        Dim ycn As Integer
+        Dim Affected As Integer
         Sqlconnectio_2.ConnectionString = SqlConTo
 
         If Sqlconnectio_2.State = ConnectionState.Closed Then Sqlconnectio_2.Open()
@@ -157,9 +157,9 @@ Partial Public Class Synchroniz
                 SqlcommandTo.Parameters(3).Value = Tb1.Tables("ComissionBank").Rows(I).Item("BranchID").ToString
                 SqlcommandTo.Parameters(4).Value = Tb1.Tables("ComissionBank").Rows(I).Item("FundID").ToString
                 SqlcommandTo.Parameters(5).Value = Tb1.Tables("ComissionBank").Rows(I).Item("TypeCash").ToString
-                ycn = SqlcommandTo.ExecuteNonQuery()
+                Affected = SqlcommandTo.ExecuteNonQuery()
             Next
-            If ycn > 0 Then
+            If Affected > 0 Then
             End If
         Catch exp As Exception
             Conf = False
@@ -174,7 +174,7 @@ Partial Public Class Synchroniz
 
         Dim Sqlconnectio_2 As New SqlConnection
         Dim SqlcommandTo As SqlCommand
-        Dim ycn As Integer
+        Dim Affected As Integer
         Dim InserData As Boolean
         Dim CodeID As String
         Dim CodeUpID As String
@@ -276,10 +276,10 @@ Partial Public Class Synchroniz
                     ' A LimitOrder that is not numeric is sent as 0.
                     SqlcommandTo.Parameters(10).Value = Val(Tb1.Tables("MainData").Rows(0).Item("LimitOrder").ToString)
                 End If
-                ycn = SqlcommandTo.ExecuteNonQuery()
+                Affected = SqlcommandTo.ExecuteNonQuery()
             End If
 
-            If ycn > 0 Then
+            If Affected > 0 Then
             End If
 
         Catch exp As Exception
@@ -297,7 +297,7 @@ Partial Public Class Synchroniz
 
         Dim Sqlconnectio_2 As New SqlConnection
         Dim SqlcommandTo As SqlCommand
-        Dim ycn As Integer
+        Dim Affected As Integer
         Sqlconnectio_2.ConnectionString = SqlConTo
 
         If Sqlconnectio_2.State = ConnectionState.Closed Then Sqlconnectio_2.Open()
@@ -332,9 +332,9 @@ Partial Public Class Synchroniz
                 SqlcommandTo.Parameters(3).Value = Tb1.Tables("AttendanceEmployessAutomated").Rows(I).Item("Type").ToString
                 SqlcommandTo.Parameters(4).Value = Tb1.Tables("AttendanceEmployessAutomated").Rows(I).Item("Done").ToString
                 SqlcommandTo.Parameters(5).Value = Tb1.Tables("AttendanceEmployessAutomated").Rows(I).Item("DayID").ToString
-                ycn = SqlcommandTo.ExecuteNonQuery()
+                Affected = SqlcommandTo.ExecuteNonQuery()
             Next
-            If ycn > 0 Then
+            If Affected > 0 Then
             End If
         Catch exp As Exception
             ' Unlike the other save methods, this neither clears Conf nor writes the error to the
@@ -349,7 +349,7 @@ Partial Public Class Synchroniz
 
         Dim Sqlconnectio_2 As New SqlConnection
         Dim SqlcommandTo As SqlCommand
-        Dim ycn As Integer
+        Dim Affected As Integer
         Sqlconnectio_2.ConnectionString = SqlConTo
 
         If Sqlconnectio_2.State = ConnectionState.Closed Then Sqlconnectio_2.Open()
@@ -388,9 +388,9 @@ Partial Public Class Synchroniz
                 ' Every inserted row is forced to form value 16, matching the delete above.
                 SqlcommandTo.Parameters(5).Value = 16
                 SqlcommandTo.Parameters(6).Value = Tb1.Tables("MainData").Rows(I).Item("MAccID").ToString
-                ycn = SqlcommandTo.ExecuteNonQuery()
+                Affected = SqlcommandTo.ExecuteNonQuery()
             Next
-            If ycn > 0 Then
+            If Affected > 0 Then
             End If
         Catch exp As Exception
             Conf = False
