@@ -217,13 +217,13 @@ Public Class FrmReportOfDeleteDoc
         cmd.CommandType = CommandType.StoredProcedure
 
         Try
-            Dim rounded As Integer
+            Dim Affected As Integer
             cmd.Parameters.Clear()
             cmd.CommandText = "Delete_AllInvioces"
             cmd.Parameters.Add("@InvoiceCode", SqlDbType.Int).Direction = ParameterDirection.Input
             ' A non-numeric InID throws here, and the Catch then rolls back.
             cmd.Parameters(0).Value = CInt(InID)
-            rounded = cmd.ExecuteNonQuery()
+            Affected = cmd.ExecuteNonQuery()
 
             ' The journal entry is found by document number (InvoiceID), branch, fiscal year and
             ' FrmValue. An empty result means there is nothing to remove.
@@ -236,7 +236,7 @@ Public Class FrmReportOfDeleteDoc
                     cmd.CommandText = "Delete_MoveGaid"
                     cmd.Parameters.Add("@MoveID", SqlDbType.Int).Direction = ParameterDirection.Input
                     cmd.Parameters(0).Value = CInt(MoveID)
-                    rounded = cmd.ExecuteNonQuery()
+                    Affected = cmd.ExecuteNonQuery()
                 Else
                     cmd.Parameters.Clear()
                     cmd.CommandText = "Delete_MoveGaidDetail"
@@ -246,7 +246,7 @@ Public Class FrmReportOfDeleteDoc
                     cmd.Parameters(0).Value = CInt(MoveID)
                     cmd.Parameters(1).Value = InNo
                     cmd.Parameters(2).Value = FrmID
-                    rounded = cmd.ExecuteNonQuery()
+                    Affected = cmd.ExecuteNonQuery()
                 End If
             End If
             SqlTrans.Commit()
@@ -282,12 +282,12 @@ Public Class FrmReportOfDeleteDoc
         cmd.CommandType = CommandType.StoredProcedure
 
         Try
-            Dim rounded As Integer
+            Dim Affected As Integer
             cmd.Parameters.Clear()
             cmd.CommandText = "Delete_Vouchaers"
             cmd.Parameters.Add("@VoucherID", SqlDbType.Int).Direction = ParameterDirection.Input
             cmd.Parameters(0).Value = CInt(InID)
-            rounded = cmd.ExecuteNonQuery()
+            Affected = cmd.ExecuteNonQuery()
 
             Dim MoveID As String = Clsmain.GetEnter10("ViewMovementsEntry", "MoveID", "DocNo", InNo, "BranchID", BranchID, "FinancialID", FinancialID, "GaneralType", FrmID).ToString
             If MoveID <> "" Then
@@ -296,7 +296,7 @@ Public Class FrmReportOfDeleteDoc
                     cmd.CommandText = "Delete_MoveGaid"
                     cmd.Parameters.Add("@MoveID", SqlDbType.Int).Direction = ParameterDirection.Input
                     cmd.Parameters(0).Value = CInt(MoveID)
-                    rounded = cmd.ExecuteNonQuery()
+                    Affected = cmd.ExecuteNonQuery()
                 Else
                     cmd.Parameters.Clear()
                     cmd.CommandText = "Delete_MoveGaidDetail"
@@ -306,7 +306,7 @@ Public Class FrmReportOfDeleteDoc
                     cmd.Parameters(0).Value = CInt(MoveID)
                     cmd.Parameters(1).Value = InNo
                     cmd.Parameters(2).Value = FrmID
-                    rounded = cmd.ExecuteNonQuery()
+                    Affected = cmd.ExecuteNonQuery()
                 End If
             End If
             SqlTrans.Commit()
@@ -337,12 +337,12 @@ Public Class FrmReportOfDeleteDoc
         cmd.Connection = cn
         cmd.CommandType = CommandType.StoredProcedure
         Try
-            Dim rounded As Integer
+            Dim Affected As Integer
             cmd.Parameters.Clear()
             cmd.CommandText = "Delete_MoveGaid"
             cmd.Parameters.Add("@MoveID", SqlDbType.Int).Direction = ParameterDirection.Input
             cmd.Parameters(0).Value = InID
-            rounded = cmd.ExecuteNonQuery()
+            Affected = cmd.ExecuteNonQuery()
         Catch ex As Exception
         End Try
         cmd.Dispose()
