@@ -79,7 +79,7 @@ Public Class FrmUpdateSetting
 
         Dim SqlCom As SqlCommand
         Dim Sqlcon As SqlConnection
-        Dim Themax As Integer
+        Dim Affected As Integer
         Dim S As String = ""
         ' A warehouse value of 0 means every warehouse of the branch.
         If CmbWarehouse.SelectedValue <> 0 Then S &= " and WareHouseID=" & CmbWarehouse.SelectedValue & ""
@@ -92,10 +92,10 @@ Public Class FrmUpdateSetting
         SqlCom.Parameters.Clear()
         SqlCom.CommandText = "Update [Quantity]  Set QuantityIn=0 " &
                              "WHERE BranchID=" & BranchID & S & " "
-        Themax = SqlCom.ExecuteNonQuery()
-        If Themax > 0 Then
+        Affected = SqlCom.ExecuteNonQuery()
+        If Affected > 0 Then
             ' No message appears when nothing matched.
-            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Themax, Clsmain.GetMsg("HeaderRepN"))
+            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Affected, Clsmain.GetMsg("HeaderRepN"))
         End If
         SqlCom.Dispose()
         Sqlcon.Close()
@@ -103,7 +103,7 @@ Public Class FrmUpdateSetting
     Private Sub UpdateQpenBal()
         Dim SqlCom As SqlCommand
         Dim Sqlcon As SqlConnection
-        Dim Themax As Integer
+        Dim Affected As Integer
         Dim S As String = ""
         ' -1 is the value set at load and means all accounts in the branch. 3 covers
         ' MainFinalAccount 0 and 1 together. Any other value must match exactly.
@@ -122,9 +122,9 @@ Public Class FrmUpdateSetting
         SqlCom.Parameters.Clear()
         SqlCom.CommandText = "Update [AccountBalance]  Set StartDebit=0,StartCredit=0 " &
                              "WHERE BranchID=" & BranchID & S & " "
-        Themax = SqlCom.ExecuteNonQuery()
-        If Themax > 0 Then
-            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Themax, Clsmain.GetMsg("HeaderRepN"))
+        Affected = SqlCom.ExecuteNonQuery()
+        If Affected > 0 Then
+            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Affected, Clsmain.GetMsg("HeaderRepN"))
         End If
         SqlCom.Dispose()
         Sqlcon.Close()
@@ -151,7 +151,7 @@ Public Class FrmUpdateSetting
     Private Sub UpdateZeroPrice()
         Dim SqlCom As SqlCommand
         Dim Sqlcon As SqlConnection
-        Dim Themax As Integer
+        Dim Affected As Integer
         Sqlcon = New SqlClient.SqlConnection
         Sqlcon.ConnectionString = SqlConstring
         Sqlcon.Open()
@@ -184,9 +184,9 @@ Public Class FrmUpdateSetting
             SqlCom.CommandText = "Update [UnitsItems]  Set UnitPriceCostOpen=0 " &
                                  "WHERE BranchID=" & BranchID & ""
         End If
-        Themax = SqlCom.ExecuteNonQuery()
-        If Themax > 0 Then
-            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Themax, Clsmain.GetMsg("HeaderRepN"))
+        Affected = SqlCom.ExecuteNonQuery()
+        If Affected > 0 Then
+            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Affected, Clsmain.GetMsg("HeaderRepN"))
         End If
         SqlCom.Dispose()
         Sqlcon.Close()
@@ -221,7 +221,7 @@ Public Class FrmUpdateSetting
     Private Sub UpdateProfitPrice()
         Dim SqlCom As SqlCommand
         Dim Sqlcon As SqlConnection
-        Dim Themax As Integer
+        Dim Affected As Integer
         Sqlcon = New SqlClient.SqlConnection
         Sqlcon.ConnectionString = SqlConstring
         Sqlcon.Open()
@@ -235,9 +235,9 @@ Public Class FrmUpdateSetting
         ' item filter, so every unit row in the branch is rewritten.
         SqlCom.CommandText = "Update [UnitsItems]  Set UnitSalesPrice=Round(UnitPriceAverage+((UnitPriceAverage*" & Val(TxtPerProfit.Text) & "))/100,3) " &
                              "WHERE BranchID=" & BranchID & ""
-        Themax = SqlCom.ExecuteNonQuery()
-        If Themax > 0 Then
-            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Themax, Clsmain.GetMsg("HeaderRepN"))
+        Affected = SqlCom.ExecuteNonQuery()
+        If Affected > 0 Then
+            MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Affected, Clsmain.GetMsg("HeaderRepN"))
         End If
         SqlCom.Dispose()
         Sqlcon.Close()
@@ -256,7 +256,7 @@ Public Class FrmUpdateSetting
         End If
     End Sub
     Private Sub UpdateSerialGaidNo()
-        Dim Themax As Integer
+        Dim Affected As Integer
         Dim SqlCommand As SqlCommand
         Dim SqlConnection As SqlConnection
         Dim StartSerial As Integer
@@ -316,7 +316,7 @@ Public Class FrmUpdateSetting
 
     End Sub
     Private Sub UpdateSerialBarcodeNo()
-        Dim Themax As Integer
+        Dim Affected As Integer
         Dim SqlCommand As SqlCommand
         Dim SqlConnection As SqlConnection
         Dim Barcode As Integer
@@ -373,7 +373,7 @@ Public Class FrmUpdateSetting
     Private Sub DeleteRecord()
         Dim SqlCom As SqlCommand
         Dim Sqlcon As SqlConnection
-        Dim Themax As Integer
+        Dim Affected As Integer
         Try
             FillGridSearchDelete()
         Catch ex As Exception
@@ -393,7 +393,7 @@ Public Class FrmUpdateSetting
         ' is passed as text into an Int parameter.
         For i = 0 To Tb.Tables("MoveGaid").Rows.Count - 1
             SqlCom.Parameters(0).Value = Tb.Tables("MoveGaid").Rows(i)("MoveID").ToString()
-            Themax = SqlCom.ExecuteNonQuery()
+            Affected = SqlCom.ExecuteNonQuery()
             Clsmain.SaveAllTransfer("حذف سند قيد", 35, 2, Tb.Tables("MoveGaid").Rows(i)("MoveCode").ToString(), BranchID)
         Next
         MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد السجلات = " & Tb.Tables("MoveGaid").Rows.Count, Clsmain.GetMsg("HeaderRepN"))
@@ -434,7 +434,7 @@ Public Class FrmUpdateSetting
         End Try
     End Sub
     Private Sub UpdateQRCode()
-        Dim Themax As Integer
+        Dim Affected As Integer
         Dim SqlCommand As SqlCommand
         Dim SqlConnection As SqlConnection
         Try
@@ -460,7 +460,7 @@ Public Class FrmUpdateSetting
             ' "yyyy-MM-dd HH:mm:ss". Seller data comes from ObInformation(2) and (3), and the
             ' totals from NetInv and TaxAmount.
             SqlCommand.Parameters(0).Value = ClsTlv.toQrCode(ObInformation(2), ObInformation(3), Format(Convert.ToDateTime(Tb.Tables("AllInvoices").Rows(i)("DateGr").ToString()), "yyyy-MM-dd") & " " & Format(Convert.ToDateTime(Tb.Tables("AllInvoices").Rows(i)("TimeIN").ToString()), "HH:mm:ss"), Val(Tb.Tables("AllInvoices").Rows(i)("NetInv").ToString()), Val(Tb.Tables("AllInvoices").Rows(i)("TaxAmount").ToString()))
-            Themax = SqlCommand.ExecuteNonQuery()
+            Affected = SqlCommand.ExecuteNonQuery()
         Next
         MessageBox.Show(Clsmain.GetMsg("FinishSave") & " | عدد الفواتير = " & Tb.Tables("AllInvoices").Rows.Count, Clsmain.GetMsg("HeaderRepN"))
         SqlCommand.Dispose()
@@ -486,8 +486,8 @@ Public Class FrmUpdateSetting
             ' ShowDateEdit reads back.
             cmden.Parameters(0).Value = DTFrom.Text
 
-            Dim Themax As Integer = cmden.ExecuteNonQuery()
-            If Themax > 0 Then MessageBox.Show(Clsmain.GetMsg("SaveRecord") & Clsmain.GetMsg("HeaderRepN"))
+            Dim Affected As Integer = cmden.ExecuteNonQuery()
+            If Affected > 0 Then MessageBox.Show(Clsmain.GetMsg("SaveRecord") & Clsmain.GetMsg("HeaderRepN"))
         Catch ex As Exception
             MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
 
