@@ -218,8 +218,6 @@ Partial Public Class FrmPermissionsUsers
     End Sub
     Public Sub flipflop()
         For Each controlX As Control In Me.Controls
-            Dim layoutControl As Control = controlX
-            layoutControl = Nothing
             Dim controlY As Control
             For Each controlY In controlX.Controls
 
@@ -228,13 +226,11 @@ Partial Public Class FrmPermissionsUsers
                     Dim controlZ As Control
                     For Each controlZ In controlY.Controls
 
-                        Dim layout As Control = controlZ
                         ' The control is mirrored horizontally inside its tab page: new Left =
                         ' page width - (Left + Width). For example, width 600, Left 50 and Width
                         ' 100 give 450. Only controls in TabPages nested one level under the form
                         ' are moved.
-                        layout.Location = New Point(CInt(Val(controlY.Width - (controlZ.Left + controlZ.Width))), controlZ.Top)
-                        layout = Nothing
+                        controlZ.Location = New Point(CInt(Val(controlY.Width - (controlZ.Left + controlZ.Width))), controlZ.Top)
                     Next controlZ
 
                 End If

@@ -46,12 +46,10 @@ Public Class FrmStartCloseFinancialYearInformation
         Dim ctl2 As Control
         For Each ctl In Me.Controls
             If TypeOf ctl Is GroupBox Then
-                Dim c As Control = (ctl)
-                For Each ctl2 In c.Controls
-                    Dim ctl1 As Control = (ctl2)
+                For Each ctl2 In ctl.Controls
                     ' Mirrors a child inside its GroupBox: width 200, Left 10, Width 50 gives a
                     ' new Left of 140.
-                    ctl1.Location = New Point(Val(ctl.Width - (ctl2.Left + ctl2.Width)), ctl2.Top)
+                    ctl2.Location = New Point(Val(ctl.Width - (ctl2.Left + ctl2.Width)), ctl2.Top)
                 Next ctl2
             End If
         Next
