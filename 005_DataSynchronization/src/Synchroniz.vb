@@ -181,7 +181,7 @@ Partial Public Class Synchroniz
             ComD.Parameters.AddWithValue("@NoR", If(NoR, ""))
             ComD.Parameters.AddWithValue("@Frm", If(Frm, ""))
             ComD.Parameters.AddWithValue("@BraID", If(BraID, ""))
-            Dim E As Integer = ComD.ExecuteNonQuery
+            ComD.ExecuteNonQuery()
         Catch ex As Exception
             Throw
         Finally

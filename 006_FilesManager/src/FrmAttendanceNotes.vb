@@ -25,7 +25,6 @@ Public Class FrmAttendanceNotes
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog1.Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
         If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim path As String = OpenFileDialog1.FileName
             Me.TxtPath.Text = OpenFileDialog1.FileName.ToString
             ReadFileSql()
         End If

@@ -18,7 +18,6 @@ Public Class FrmReportOfDeleteDoc
         Application.DoEvents()
         Try
             Dim adjuR As String = ""
-            Dim wh As String = ""
             ' The date clause is added only when neither picker shows its bare mask text, so one
             ' empty date turns date filtering off.
             If DTFrom.Text.Trim <> "/  /" And DTTo.Text.Trim <> "/  /" Then
