@@ -25,7 +25,7 @@ Public Class FrmAttendanceNotes
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog1.Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
         If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Me.TxtPath.Text = OpenFileDialog1.FileName.ToString
+            Me.TxtPath.Text = OpenFileDialog1.FileName
             ReadFileSql()
         End If
         MoveRow()
@@ -196,7 +196,7 @@ Public Class FrmAttendanceNotes
                         r("EmployeeNameA") = GetEnter4("EmployeesDetails", "EmployeeNameA", "EmployeeCode", sdwEnrollNumber)
                         r("DateInsert") = DateOld
                         r("TimeInsert") = TimeOld
-                        r("DeveID") = CmbDeveic.Text.ToString
+                        r("DeveID") = CmbDeveic.Text
                         ' In/out mode 0 is labelled as check-in, and any other value as check-out.
                         If idwInOutMode.ToString = "0" Then
                             r("TypeAt") = "حضور"
@@ -208,7 +208,7 @@ Public Class FrmAttendanceNotes
                         ' The device text goes into SAVERECORD's Integer parameter. Non-numeric
                         ' text fails that conversion here and the loop's Catch absorbs it, so the
                         ' row stays in the grid but is not stored.
-                        If Not CBool(SAVERECORD(sdwEnrollNumber, DateOld, TimeOld, CmbDeveic.Text.ToString)) Then
+                        If Not CBool(SAVERECORD(sdwEnrollNumber, DateOld, TimeOld, CmbDeveic.Text)) Then
                             Tb.Rows.Remove(r)
                         ElseIf AppTyp = 0 Then
                             ' This finds the inserted row by code, date and time. With duplicates
