@@ -40,15 +40,10 @@ Partial Public Class FrmBackupRestor
         For Each top As Control In Me.Controls
             If TypeOf top Is GroupBox Then
                 For Each element As Control In top.Controls
-                    Dim pos As Control
-                    pos = element
-
                     ' Mirrors each child horizontally inside its GroupBox: new Left = box width
                     ' minus the child's right edge. For example, width 400, Left 50, Width 100
                     ' gives Left 250. Controls placed directly on the form are not moved.
-                    pos.Location = New Point(Val(top.Width - (element.Left + element.Width)), element.Top)
-
-                    pos = Nothing
+                    element.Location = New Point(Val(top.Width - (element.Left + element.Width)), element.Top)
                 Next
             End If
         Next
