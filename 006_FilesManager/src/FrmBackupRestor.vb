@@ -124,8 +124,7 @@ Partial Public Class FrmBackupRestor
         Else
             ' A missing folder is created here and validation still returns True.
             If System.IO.Directory.Exists(TxtPathBackup.Text) = False Then
-                Dim myDirctory As System.IO.DirectoryInfo
-                myDirctory = System.IO.Directory.CreateDirectory(TxtPathBackup.Text)
+                System.IO.Directory.CreateDirectory(TxtPathBackup.Text)
             Else
             End If
 
