@@ -685,7 +685,7 @@ Public Class FrmBanksCash
 
         ' AccNoR is set by the account tree dialog, and "0" means nothing was picked. It is reset
         ' afterwards so a later open does not reuse the old choice.
-        If CStr(AccNoR) <> "0" Then
+        If AccNoR <> "0" Then
             TxtAccountNo.Text = AccNoR
             ' Picking an account also copies its Arabic and English names into the name boxes.
             ShowDataReady(TxtAccountNo.Text)

@@ -816,7 +816,7 @@ Public Class FrmBranches
         Frm.ShowDialog()
         ' AccNoR is set by FrmTreeAccount, and "0" means no account was picked. It is reset to 0
         ' afterwards so a later browse does not reuse an old choice.
-        If CStr(AccNoR) <> "0" Then
+        If AccNoR <> "0" Then
             TxtAccountNo.Text = AccNoR
             ' Picking an account overwrites both branch names with the account's names.
             ShowDataReady(AccNoR)
