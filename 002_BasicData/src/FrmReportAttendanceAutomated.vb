@@ -1012,36 +1012,36 @@ Public Class FrmReportAttendanceAutomated
                     If ((row.Cells("Incom1").Value.ToString <> "") And (row.Cells("Outcom1").Value.ToString <> "")) Then
                         If ((row.Cells("Incom1").Value.ToString <> "__:__:__") And (row.Cells("Outcom1").Value.ToString <> "__:__:__")) Then
                             ' The row's single Notes value goes to all four records of the day.
-                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 0, CInt(1), row.Cells("Incom1").Value.ToString, row.Cells("Notes").Value.ToString)
+                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 0, 1, row.Cells("Incom1").Value.ToString, row.Cells("Notes").Value.ToString)
                         Else
-                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 0, CInt(1), row.Cells("Incom1").Value.ToString, row.Cells("Notes").Value.ToString)
+                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 0, 1, row.Cells("Incom1").Value.ToString, row.Cells("Notes").Value.ToString)
                         End If
                     End If
                 End If
                 If ((row.Cells("Incom1").Value.ToString <> "-------") And (row.Cells("Outcom1").Value.ToString <> "-------")) Then
                     If ((row.Cells("Incom1").Value.ToString <> "") And (row.Cells("Outcom1").Value.ToString <> "")) Then
                         If ((row.Cells("Incom1").Value.ToString <> "__:__:__") And (row.Cells("Outcom1").Value.ToString <> "__:__:__")) Then
-                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 1, CInt(1), row.Cells("Outcom1").Value.ToString, row.Cells("Notes").Value.ToString)
+                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 1, 1, row.Cells("Outcom1").Value.ToString, row.Cells("Notes").Value.ToString)
                         Else
-                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 1, CInt(1), row.Cells("Outcom1").Value.ToString, row.Cells("Notes").Value.ToString)
+                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 1, 1, row.Cells("Outcom1").Value.ToString, row.Cells("Notes").Value.ToString)
                         End If
                     End If
                 End If
                 If ((row.Cells("Incom2").Value.ToString <> "-------") And (row.Cells("Outcom2").Value.ToString <> "-------")) Then
                     If ((row.Cells("Incom2").Value.ToString <> "") And (row.Cells("Outcom2").Value.ToString <> "")) Then
                         If ((row.Cells("Incom2").Value.ToString <> "__:__:__") And (row.Cells("Outcom2").Value.ToString <> "__:__:__")) Then
-                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 0, CInt(2), row.Cells("Incom2").Value.ToString, row.Cells("Notes").Value.ToString)
+                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 0, 2, row.Cells("Incom2").Value.ToString, row.Cells("Notes").Value.ToString)
                         Else
-                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 0, CInt(2), row.Cells("Incom2").Value.ToString, row.Cells("Notes").Value.ToString)
+                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 0, 2, row.Cells("Incom2").Value.ToString, row.Cells("Notes").Value.ToString)
                         End If
                     End If
                 End If
                 If ((row.Cells("Incom2").Value.ToString <> "-------") And (row.Cells("Outcom2").Value.ToString <> "-------")) Then
                     If ((row.Cells("Incom2").Value.ToString <> "") And (row.Cells("Outcom2").Value.ToString <> "")) Then
                         If ((row.Cells("Incom2").Value.ToString <> "__:__:__") And (row.Cells("Outcom2").Value.ToString <> "__:__:__")) Then
-                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 1, CInt(2), row.Cells("Outcom2").Value.ToString, row.Cells("Notes").Value.ToString)
+                            SAVERECORD(row.Cells("" & NameEnter & "").Value.ToString, 1, 2, row.Cells("Outcom2").Value.ToString, row.Cells("Notes").Value.ToString)
                         Else
-                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 1, CInt(2), row.Cells("Outcom2").Value.ToString, row.Cells("Notes").Value.ToString)
+                            DeleteDayAttendance(row.Cells("" & NameEnter & "").Value.ToString, 1, 2, row.Cells("Outcom2").Value.ToString, row.Cells("Notes").Value.ToString)
                         End If
                     End If
                 End If
