@@ -882,27 +882,27 @@ Public Class FrmLoans
     ''' <summary>
     ''' Rebalances the schedule after the amount in row RD is edited. Rows 0..RD keep their amounts,
     ''' and what is left of the loan amount is split evenly over the later rows. Example: amount
-    ''' 1200 over 4 rows, with row 0 set to 300, gives hhh = 300, so rows 1 to 3 each get (1200 -
+    ''' 1200 over 4 rows, with row 0 set to 300, gives KeptSum = 300, so rows 1 to 3 each get (1200 -
     ''' 300) / 3 = 300. The divisor Rows.Count - RD - 1 is only evaluated for a row whose index is
     ''' above RD, so it is at least 1.
     ''' </summary>
-    Public Function Loansddd(ByVal RD As Short)
+    Public Function RebalanceInstalments(ByVal RD As Short)
         Try
-            Dim hhh As Double = 0
+            Dim KeptSum As Double = 0
             Dim C As Double = 0
             For Each rr As DataGridViewRow In DataGridView2.Rows
                 If rr.Index > RD Then
                     ' C is worked out once, at the first row after RD, and reused for the rest.
-                    ' Rows are visited in index order, so by then hhh already holds the full sum
+                    ' Rows are visited in index order, so by then KeptSum already holds the full sum
                     ' of rows 0..RD.
                     If Val(C) = 0 Then
-                        C = Math.Round(((Val(TxtAmount.Text) - Val(hhh)) / (DataGridView2.Rows.Count - RD - 1)), 2)
+                        C = Math.Round(((Val(TxtAmount.Text) - Val(KeptSum)) / (DataGridView2.Rows.Count - RD - 1)), 2)
                     End If
 
                     rr.Cells("InstallAmount").Value = Val(C)
                     rr.Cells("RemainPa").Value = Val(rr.Cells("InstallAmount").Value) - Val(rr.Cells("PaymentAmount").Value)
                 Else
-                    hhh = Val(rr.Cells("InstallAmount").Value) + Val(hhh)
+                    KeptSum = Val(rr.Cells("InstallAmount").Value) + Val(KeptSum)
                     rr.Cells("RemainPa").Value = Val(rr.Cells("InstallAmount").Value) - Val(rr.Cells("PaymentAmount").Value)
                 End If
             Next
@@ -981,7 +981,7 @@ Public Class FrmLoans
             Dim S As Integer = e.RowIndex
             If BtnSave.Enabled = True Then
                 If e.ColumnIndex = DataGridView2.Columns("InstallAmount").Index.ToString Then
-                    Loansddd(S)
+                    RebalanceInstalments(S)
                 ElseIf e.ColumnIndex = DataGridView2.Columns("PaymentAmount").Index.ToString Then
                     If Val(DataGridView2.CurrentRow.Cells("InstallAmount").Value.ToString) < Val(DataGridView2.CurrentRow.Cells("PaymentAmount").Value.ToString) Then
                         DataGridView2.CurrentRow.Cells("PaymentAmount").Value = DataGridView2.CurrentRow.Cells("InstallAmount").Value.ToString
