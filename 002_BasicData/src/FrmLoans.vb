@@ -848,12 +848,12 @@ Public Class FrmLoans
                 Do While Val(TxtInsNo.Text) >= Ir
                     Total1 = QueryValue("select isnull(SUM(Loan),0) As D from PayRoll where EmployeeCode=@EmployeeCode and PayRollDate=@PayRollDate", New SqlParameter("@EmployeeCode", CmbEmpNo.Text), New SqlParameter("@PayRollDate", M))
                     Total = Val(C) - Val(Total1)
-                    Dim Rrrr As DataRow = TbL.Tables("Loans").NewRow
-                    Rrrr("MonthDate") = Format(DateAdd("M", 0, M), "yyyy/MM")
-                    Rrrr("InstallAmount") = Math.Round(Val(C), 2)
-                    Rrrr("PaymentAmount") = Math.Round(Val(Total1), 2)
-                    Rrrr("RemainPa") = Math.Round(Val(Total), 2)
-                    TbL.Tables("Loans").Rows.Add(Rrrr)
+                    Dim InstalmentRow As DataRow = TbL.Tables("Loans").NewRow
+                    InstalmentRow("MonthDate") = Format(DateAdd("M", 0, M), "yyyy/MM")
+                    InstalmentRow("InstallAmount") = Math.Round(Val(C), 2)
+                    InstalmentRow("PaymentAmount") = Math.Round(Val(Total1), 2)
+                    InstalmentRow("RemainPa") = Math.Round(Val(Total), 2)
+                    TbL.Tables("Loans").Rows.Add(InstalmentRow)
 
                     Ir = Ir + 1
                     ' M is both the PayRoll lookup key in the query above and the source of the
