@@ -673,7 +673,7 @@ Public Class FrmBanksCash
     End Sub
     Private Sub TxtUnitNo_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TxtCashNo.KeyPress
         ' Only digits, Enter, Backspace and the null character are accepted.
-        If Not ((Asc(e.KeyChar) = 13) OrElse (Asc(e.KeyChar) = Keys.None) OrElse (Asc(e.KeyChar) = Keys.Back) OrElse IsNumeric(e.KeyChar)) Then
+        If Not ((Asc(e.KeyChar) = Keys.Enter) OrElse (Asc(e.KeyChar) = Keys.None) OrElse (Asc(e.KeyChar) = Keys.Back) OrElse IsNumeric(e.KeyChar)) Then
             e.Handled = True
         End If
     End Sub
