@@ -444,7 +444,7 @@ Public Class FrmFxiedAssetRemove
                     New SqlParameter("@AssetCode", SqlDbType.NVarChar, 50) With {.Value = TxtAssetNo.Text},
                     New SqlParameter("@BranchID", SqlDbType.Int) With {.Value = BranchID},
                     New SqlParameter("@FinancialID", SqlDbType.Int) With {.Value = FinancialID}))
-                ' Setting this text fires the recalculation at 858, so it must follow the price
+                ' Setting this text fires the recalculation in TxtAmountPeriod_TextChanged, so it must follow the price
                 ' and opening lines above. If the text does not change, no recalculation happens.
                 TxtAmountPeriod.Text = Val(GetPeriodDepreciation())
             Else
@@ -484,9 +484,9 @@ Public Class FrmFxiedAssetRemove
         ShowAsstes(TxtID.Text)
     End Sub
     ''' <summary>
-    ''' TxtAssetNo and TxtPrice are also handled at 824. Neither handler sets Handled back to False,
+    ''' TxtAssetNo and TxtPrice are also handled by TxtCustomerNo_KeyPress. Neither handler sets Handled back to False,
     ''' so a key rejected by either stays rejected. Enter is rejected here, but KeyUp still fires,
-    ''' so 850 still moves focus.
+    ''' so TxtAmountPeriod_KeyUp still moves focus.
     ''' </summary>
     Private Sub TxtPayment_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAssetNo.KeyPress, TxtPrice.KeyPress, TxtAmountRemove.KeyPress
         If (Asc(e.KeyChar) >= Asc("0") And Asc(e.KeyChar) <= Asc("9")) Then
@@ -517,7 +517,7 @@ Public Class FrmFxiedAssetRemove
         TxtProfit.Text = Math.Round(Val(TxtAmountRemove.Text) - Val(TxtBookingAmount.Text), 2)
     End Sub
     Private Sub DTRemove_Leave(sender As Object, e As EventArgs) Handles DTRemove.Leave
-        ' Leaving the date picker refreshes period depreciation, and through 858 the book value
+        ' Leaving the date picker refreshes period depreciation, and through TxtAmountPeriod_TextChanged the book value
         ' and gain.
         TxtAmountPeriod.Text = Val(GetPeriodDepreciation())
     End Sub
