@@ -63,11 +63,11 @@ Public Class FrmAccountLedger
         Application.DoEvents()
         Try
             Dim ser As String = ""
-            Dim sss As String = "" : Dim AccountNo As String
+            Dim StrName As String = "" : Dim AccountNo As String
             If currentLanguage = "ar-Sa" Then
-                sss = " AccName"
+                StrName = " AccName"
             ElseIf currentLanguage = "en-Us" Then
-                sss = " AccNameEng"
+                StrName = " AccNameEng"
             End If
             If CmbAccountName.SelectedValue <> "0" Then
                 AccountNo = Clsmain.LoadTreeDate(CmbLevel.Text, CmbAccountName.SelectedValue, "")
@@ -91,17 +91,17 @@ Public Class FrmAccountLedger
             ElseIf CmbTypeRport.SelectedIndex = 2 Then
                 ser += "  And MainOrSub=1 "
             End If
-            Ad = New SqlClient.SqlDataAdapter("Select AccID," & sss & " as AccName,MainFinalAccount," & GetBalance("S") & " AS StartDebit," & GetBalance("DB") & " as BalanceDebit, " & GetBalance("CB") & "  as BalanceCredit, " & GetBalance("S") & "+" & GetBalance("DB") & "-" & GetBalance("CB") & " as Bal,LevelAccount,MainOrSub from dbo.TreeAccount where  AccID <>'0'  " & ser & "  Order By AccID ", SqlConstring)
+            Ad = New SqlClient.SqlDataAdapter("Select AccID," & StrName & " as AccName,MainFinalAccount," & GetBalance("S") & " AS StartDebit," & GetBalance("DB") & " as BalanceDebit, " & GetBalance("CB") & "  as BalanceCredit, " & GetBalance("S") & "+" & GetBalance("DB") & "-" & GetBalance("CB") & " as Bal,LevelAccount,MainOrSub from dbo.TreeAccount where  AccID <>'0'  " & ser & "  Order By AccID ", SqlConstring)
             cmd = New SqlClient.SqlCommandBuilder(Ad)
 
             Tb.Clear()
             Ad.Fill(Tb, "ViewChartOfAccount")
 
             If ChKStartBalance.Checked = True Then
-                Dim ss As Boolean
+                Dim AllZero As Boolean
                 For I = 0 To Tb.Tables("ViewChartOfAccount").Rows.Count - 1
-                    ss = Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("StartDebit")) = 0 And Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceDebit")) = 0 And Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceCredit")) = 0 And Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("Bal")) = 0
-                    If (ss) Then
+                    AllZero = Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("StartDebit")) = 0 And Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceDebit")) = 0 And Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceCredit")) = 0 And Val(Tb.Tables("ViewChartOfAccount").Rows(I).Item("Bal")) = 0
+                    If (AllZero) Then
                         Tb.Tables("ViewChartOfAccount").Rows(I).BeginEdit()
                         Tb.Tables("ViewChartOfAccount").Rows(I).Delete()
 
@@ -109,10 +109,10 @@ Public Class FrmAccountLedger
                 Next
                 Tb.Tables("ViewChartOfAccount").AcceptChanges()
             End If
-            Dim Jk As Boolean
+            Dim HideBalance As Boolean
             For I = 0 To Tb.Tables("ViewChartOfAccount").Rows.Count - 1
-                Jk = Clsmain.GetBalanceAcc(Tb.Tables("ViewChartOfAccount").Rows(I).Item("AccID"), PermissionStringAcc)
-                If (Jk) Then
+                HideBalance = Clsmain.GetBalanceAcc(Tb.Tables("ViewChartOfAccount").Rows(I).Item("AccID"), PermissionStringAcc)
+                If (HideBalance) Then
                     Tb.Tables("ViewChartOfAccount").Rows(I).Item("StartDebit") = DBNull.Value
                     Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceDebit") = DBNull.Value
                     Tb.Tables("ViewChartOfAccount").Rows(I).Item("BalanceCredit") = DBNull.Value
