@@ -365,8 +365,7 @@ Public Class FrmMainAccount
                 Dim frm As FrmTreeAccount
                 xR = 1
                 If e.ColumnIndex = DataGridView2.Columns.Item("AddAcc1").Index.ToString Then
-                    Dim t100 As String = e.RowIndex
-                    DataGridView2.Rows.RemoveAt(t100)
+                    DataGridView2.Rows.RemoveAt(e.RowIndex)
                 ElseIf e.ColumnIndex = DataGridView2.Columns.Item("BtnAcc").Index.ToString Then
                     frm = New FrmTreeAccount
                     frm.Frmv = "1"
