@@ -60,7 +60,7 @@ Public Class FrmAccountLedgerDetails
         Try
             Dim x As String = ""
             Dim Cond As String = ""
-            Dim GidsHh As String = ""
+            Dim IDList As String = ""
             Dim MainName As String = ""
             Dim TypeName As String = ""
 
@@ -74,8 +74,8 @@ Public Class FrmAccountLedgerDetails
             If CmbCostCenter.SelectedValue = "0" Then
 
             Else
-                GidsHh = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
-                x = " And CostCenterID  in (" & GidsHh & ") "
+                IDList = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
+                x = " And CostCenterID  in (" & IDList & ") "
             End If
             x += " And BranchID in (" & CmbBranch.Text & ")"
             Dim cn As New SqlConnection
@@ -121,7 +121,7 @@ Public Class FrmAccountLedgerDetails
         Try
             Dim x As String = ""
             Dim Cond As String = ""
-            Dim GidsHh As String = ""
+            Dim IDList As String = ""
             Dim MainName As String = ""
 
             If currentLanguage = "ar-Sa" Then
@@ -130,8 +130,8 @@ Public Class FrmAccountLedgerDetails
                 MainName = " AccNameEng"
             End If
             If CmbAccountName.SelectedValue <> "0" Then
-                GidsHh = Clsmain.LoadTreeDate(CmbLevel.Text, CmbAccountName.SelectedValue, "")
-                x += " And AccID  in (" & GidsHh & ")"
+                IDList = Clsmain.LoadTreeDate(CmbLevel.Text, CmbAccountName.SelectedValue, "")
+                x += " And AccID  in (" & IDList & ")"
             End If
             If CmbLevel.SelectedValue = "0" Then
 
