@@ -132,7 +132,7 @@ Partial Public Class FrmMovementsEntry
     Try
       If DGVINVOICE.Rows.Count > 0 Then
         Dim currentRow As Integer
-        currentRow = CInt(DGVINVOICE.Rows.Count) - 1
+        currentRow = DGVINVOICE.Rows.Count - 1
         DGVINVOICE.CurrentCell = DGVINVOICE(0, currentRow)
       End If
     Catch ex As Exception
