@@ -158,7 +158,7 @@ Partial Public Class FrmDiscountVouchers
 
             ' If the requested voucher is not in the list, the text does not match and the last
             ' voucher is shown after the message.
-            If LisNo.Text.ToString() = DocNoR.ToString() And TxtID.Text <> "" Then
+            If LisNo.Text = DocNoR.ToString() And TxtID.Text <> "" Then
                 GetInvoiceShow()
             Else
                 MessageBox.Show(Clsmain.GetMsg("NotShowInvoie"), Clsmain.GetMsg("HeaderRepN"))

@@ -129,7 +129,7 @@ Partial Public Class FrmMovementsEntry
         If Not DocNoR.ToString = "" Then
             LisNo.Text = DocNoR
             TxtID.Text = LisNo.SelectedValue
-            If LisNo.Text.ToString = DocNoR.ToString And Not TxtID.Text = "" Then
+            If LisNo.Text = DocNoR.ToString And Not TxtID.Text = "" Then
                 GetInvoiceShow()
             Else
                 MessageBox.Show(Clsmain.GetMsg("NotShowInvoie"), Clsmain.GetMsg("HeaderRepN"))

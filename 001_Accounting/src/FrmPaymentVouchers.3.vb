@@ -27,7 +27,7 @@ Partial Public Class FrmPaymentVouchers
             TxtID.Text = LisNo.SelectedValue
             ' If the requested document is not in the list filled above, Text does not take the
             ' value. The user is told, and the last record is shown.
-            If LisNo.Text.ToString() = DocNoR.ToString() And TxtID.Text <> "" Then
+            If LisNo.Text = DocNoR.ToString() And TxtID.Text <> "" Then
                 GetInvoiceShow()
             Else
                 MessageBox.Show(Clsmain.GetMsg("NotShowInvoie"), Clsmain.GetMsg("HeaderRepN"))

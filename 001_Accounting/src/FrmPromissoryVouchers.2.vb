@@ -182,7 +182,7 @@ Partial Public Class FrmPromissoryVouchers
             TxtID.Text = LisNo.SelectedValue
             ' If the requested code is not in the list filled under the user's permissions, the
             ' selection does not match, so a message is shown and the last record loads instead.
-            If LisNo.Text.ToString = DocNoR.ToString And TxtID.Text <> "" Then
+            If LisNo.Text = DocNoR.ToString And TxtID.Text <> "" Then
                 GetInvoiceShow()
             Else
                 MessageBox.Show(Clsmain.GetMsg("NotShowInvoie"), Clsmain.GetMsg("HeaderRepN"))

@@ -154,7 +154,7 @@ Partial Public Class FrmReceiptVouchers
         If DocNoR.ToString <> "" Then
             LisNo.Text = DocNoR
             TxtID.Text = LisNo.SelectedValue
-            If LisNo.Text.ToString = DocNoR.ToString And TxtID.Text <> "" Then
+            If LisNo.Text = DocNoR.ToString And TxtID.Text <> "" Then
                 GetInvoiceShow()
             Else
                 MessageBox.Show(Clsmain.GetMsg("NotShowInvoie"), Clsmain.GetMsg("HeaderRepN"))
