@@ -52,14 +52,10 @@ Public Class FrmFxiedAssetRemove
     ''' </summary>
     Private Sub CLEARDATA()
         For Each ctrl As Control In Me.Controls
-            Dim ctrs = ctrl
             If TypeOf ctrl Is TextBox Or TypeOf ctrl Is ComboBox Then ctrl.Text = ""
-            ctrs = Nothing
             For Each ctrl2 As Control In ctrl.Controls
                 If TypeOf ctrl2 Is TextBox Or TypeOf ctrl2 Is ComboBox Then
-                    Dim ctrs2 As Control = ctrl2
-                    ctrs2.Text = ""
-                    ctrs2 = Nothing
+                    ctrl2.Text = ""
                 End If
             Next
         Next
