@@ -88,9 +88,9 @@ Public Class FrmReportOfVouchersPayment
 
                 ' The returned text is placed inside IN (...), so it must be a comma-separated
                 ' list of IDs.
-                Dim aa As String = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
-                Dim bb As String = " And CostCenterID  in (" & aa & ") "
-                Condetion += bb
+                Dim CostCenterIDs As String = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
+                Dim CostCenterIN As String = " And CostCenterID  in (" & CostCenterIDs & ") "
+                Condetion += CostCenterIN
             End If
             If TxtPurNo.Text.Trim <> "" Then
                 Condetion += "  And InvoiceNo=@InvoiceNo"

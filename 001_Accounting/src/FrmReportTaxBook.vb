@@ -376,8 +376,8 @@ Public Class FrmReportTaxBook
             If CmbCostCenter.SelectedValue = "0" Then
             Else
                 Dim GetCostV As String = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
-                Dim To11 As String = " And CostCenterID  in (" & GetCostV & ") "
-                ItmCode = ItmCode & To11
+                Dim CostCenterIN As String = " And CostCenterID  in (" & GetCostV & ") "
+                ItmCode = ItmCode & CostCenterIN
             End If
 
             If CT = "0S" Or CT = "00S" Then
