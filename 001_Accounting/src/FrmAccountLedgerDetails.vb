@@ -230,12 +230,12 @@ Public Class FrmAccountLedgerDetails
         Dim Str As String = ""
 
 
-        Dim Gidshh As String
+        Dim IDList As String
         If CmbCostCenter.SelectedValue = "0" Then
 
         Else
-            Gidshh = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
-            Str = " And TrialBal.CostCenterID  in (" & Gidshh & ") "
+            IDList = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
+            Str = " And TrialBal.CostCenterID  in (" & IDList & ") "
         End If
         If T = "S" Then
             Return "isnull((select Sum(isnull(StartDebit,0)-isnull(StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & CmbBranch.Text & ")),0)"
