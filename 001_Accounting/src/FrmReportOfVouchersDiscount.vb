@@ -109,12 +109,12 @@ Public Class FrmReportOfVouchersDiscount
             If CmbCostCenter.SelectedValue = "0" Then
             Else
                 Dim StrcostCenter As String
-                Dim str23 As String
+                Dim CostCenterIN As String
                 StrcostCenter = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
                 ' LoadTreeCostCenter's result goes inside IN (...), so it must come back as a list
                 ' of IDs.
-                str23 = " and  CostCenterID  in (" & StrcostCenter & ") "
-                strSerach &= str23
+                CostCenterIN = " and  CostCenterID  in (" & StrcostCenter & ") "
+                strSerach &= CostCenterIN
             End If
             '------------------------------------------------------------------------------
             'TxtPurNo
