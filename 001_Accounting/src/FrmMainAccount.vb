@@ -106,7 +106,7 @@ Public Class FrmMainAccount
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         If BtnSave.Enabled = True Then
             Dim frm As FrmTreeAccount
-            xR = 1
+            SyncPending = 1
 
             If e.ColumnIndex = DataGridView1.Columns.Item("AddAcc").Index.ToString Then
                 ' The row with AccountValue 20 opens the purchase-expense list instead of the tree
@@ -141,10 +141,10 @@ Public Class FrmMainAccount
     End Sub
 
     Private Sub DataGridView1_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
-        If xR = 1 Then
+        If SyncPending = 1 Then
             Try
                 ' Cleared before the rows are synchronised: Mono raises CellValueChanged for each value set here.
-                xR = 0
+                SyncPending = 0
                 For Each row As DataGridViewRow In DataGridView1.Rows
                     If Not row.IsNewRow Then
                         If e.ColumnIndex = DataGridView1.Columns.Item("AccountID").Index.ToString Then
@@ -190,7 +190,7 @@ Public Class FrmMainAccount
             ' when nothing was inserted.
             If xrReturnValueMain > 0 Then
                 DataGridView2.Visible = False
-                xR = 0
+                SyncPending = 0
             End If
         Catch ex As Exception
         End Try
@@ -234,7 +234,7 @@ Public Class FrmMainAccount
                 If DataGridView2.Visible = True Then
                     SAVERECORD()
                 End If
-                xR = 0
+                SyncPending = 0
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -272,10 +272,10 @@ Public Class FrmMainAccount
     End Sub
 
     ''' <summary>
-    ''' xR set to 1 arms a single sync pass in the CellValueChanged handlers, which set it back to
+    ''' SyncPending set to 1 arms a single sync pass in the CellValueChanged handlers, which set it back to
     ''' 0, so each later edit has to re-arm it.
     ''' </summary>
-    Dim xR As Integer = 0
+    Dim SyncPending As Integer = 0
 
     ''' <summary>
     ''' CellClick checks BtnSave.Enabled rather than this ReadOnly flag, so the picker column still
@@ -284,7 +284,7 @@ Public Class FrmMainAccount
     Sub BTNUPDATERECORD()
         DataGridView1.Columns("AddAcc").ReadOnly = True
         BtnEnableFalse()
-        xR = 1
+        SyncPending = 1
 
     End Sub
 
@@ -293,7 +293,7 @@ Public Class FrmMainAccount
         BTNENABLEDTRUE()
         DataGridView2.Visible = False
         DataGridView1.Columns("AddAcc").ReadOnly = False
-        xR = 0
+        SyncPending = 0
         ' Reloading from the database drops unsaved edits, and the purchase-expense grid is hidden
         ' without being saved.
         LoadDisplayMainAccount()
@@ -363,7 +363,7 @@ Public Class FrmMainAccount
         Try
             If BtnSave.Enabled = True Then
                 Dim frm As FrmTreeAccount
-                xR = 1
+                SyncPending = 1
                 If e.ColumnIndex = DataGridView2.Columns.Item("AddAcc1").Index.ToString Then
                     DataGridView2.Rows.RemoveAt(e.RowIndex)
                 ElseIf e.ColumnIndex = DataGridView2.Columns.Item("BtnAcc").Index.ToString Then
@@ -383,7 +383,7 @@ Public Class FrmMainAccount
     End Sub
 
     Private Sub DataGridView2_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellValueChanged
-        If xR = 1 Then
+        If SyncPending = 1 Then
             Try
                 For Each row As DataGridViewRow In DataGridView2.Rows
                     If Not row.IsNewRow Then
@@ -395,7 +395,7 @@ Public Class FrmMainAccount
                         End If
                     End If
                 Next
-                xR = 0
+                SyncPending = 0
             Catch ex As Exception
             End Try
         End If
