@@ -463,7 +463,7 @@ GetMaxNumber:
 
     Private Sub TxtTaxNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtTaxNo.KeyPress
         ' Digits, Enter, Backspace and character 0 only.
-        If Not (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 0 Or Asc(e.KeyChar) = 8 Or IsNumeric(e.KeyChar)) Then
+        If Not (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 0 Or Asc(e.KeyChar) = Keys.Back Or IsNumeric(e.KeyChar)) Then
             e.Handled = True
         End If
     End Sub
