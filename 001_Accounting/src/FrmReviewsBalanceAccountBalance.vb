@@ -95,8 +95,8 @@ Public Class FrmReviewsBalanceAccountBalance
     Private Sub SetThisFormPermissions()
         Dim ClsPermissions As New ClsPermissions
 
-        CmbBranch.Enabled = ClsPermissions.HasPermission(PermissionString, 471)
-        BtnPrint.Enabled = ClsPermissions.HasPermission(PermissionString, 279)
+        CmbBranch.Enabled = ClsPermissions.HasPermission(PermissionString, EnumPermissions.VisibleBranchfilter)
+        BtnPrint.Enabled = ClsPermissions.HasPermission(PermissionString, EnumPermissions.PrintFromStatmentOfAccount)
     End Sub
 
     Private Sub FillGridSearch()
