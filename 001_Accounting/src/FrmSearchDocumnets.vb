@@ -94,16 +94,16 @@ Public Class FrmSearchDocumnets
                                              DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString, "FrmValueVoucher", "0",
                               "BranchID", BranchID, "FinancialID", FinancialID) = 1 Then
 
-                        Dim Frm00370 As New FrmPaymentVouchers()
+                        Dim DocForm As New FrmPaymentVouchers()
                         ' A stored width of "0" keeps the designer width of the opened form.
-                        If Clsmain.GetSizeWForm("Vou") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Vou")
-                        Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                        Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                        If Clsmain.GetSizeWForm("Vou") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Vou")
+                        DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                        DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                     Else
-                        Dim Frm00370 As New FrmPaymentVouchersComposite()
-                        If Clsmain.GetSizeWForm("Vou") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Vou")
-                        Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                        Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                        Dim DocForm As New FrmPaymentVouchersComposite()
+                        If Clsmain.GetSizeWForm("Vou") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Vou")
+                        DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                        DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                     End If
 
                 End If
@@ -114,57 +114,57 @@ Public Class FrmSearchDocumnets
                     If Clsmain.GetCount9("ViewAllVouchers_VouchersDetails", "VoucherCode",
                                             DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString, "FrmValueVoucher", "1",
                                     "BranchID", BranchID, "FinancialID", FinancialID) = 1 Then
-                        Dim Frm00370 As New FrmReceiptVouchers()
-                        If Clsmain.GetSizeWForm("Vou") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Vou")
-                        Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                        Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                        Dim DocForm As New FrmReceiptVouchers()
+                        If Clsmain.GetSizeWForm("Vou") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Vou")
+                        DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                        DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                     Else
-                        Dim Frm00370 As New FrmReceiptVouchersComposite()
-                        If Clsmain.GetSizeWForm("Vou") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Vou")
-                        Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                        Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                        Dim DocForm As New FrmReceiptVouchersComposite()
+                        If Clsmain.GetSizeWForm("Vou") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Vou")
+                        DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                        DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                     End If
 
                 End If
                 'Now Form  Discount
             ElseIf DGVINVOICE.CurrentRow.Cells("FrmValue").Value.ToString = 17 Then
                 If ClsPer.HasPermission(PermissionString, 313) Then
-                    Dim Frm00370 As New FrmDiscountVouchers()
-                    If Clsmain.GetSizeWForm("Vou") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Vou")
-                    Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                    Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                    Dim DocForm As New FrmDiscountVouchers()
+                    If Clsmain.GetSizeWForm("Vou") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Vou")
+                    DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                    DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                 End If
 
             ElseIf DGVINVOICE.CurrentRow.Cells("FrmValue").Value.ToString = 35 Then
                 If ClsPer.HasPermission(PermissionString, 679) Then
-                    Dim Frm00370 As New FrmPromissoryVouchers()
-                    If Clsmain.GetSizeWForm("Vou") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Vou")
-                    Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                    Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                    Dim DocForm As New FrmPromissoryVouchers()
+                    If Clsmain.GetSizeWForm("Vou") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Vou")
+                    DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                    DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                 End If
 
                 'Now Form  Movemnets
             ElseIf DGVINVOICE.CurrentRow.Cells("FrmValue").Value.ToString = 16 Then
                 If ClsPer.HasPermission(PermissionString, 44) Then
-                    Dim Frm00370 As New FrmMovementsEntry()
-                    Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                    Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                    Dim DocForm As New FrmMovementsEntry()
+                    DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                    DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                 End If
                 'Now Form  AssetRecive
             ElseIf DGVINVOICE.CurrentRow.Cells("FrmValue").Value.ToString = 21 Or DGVINVOICE.CurrentRow.Cells("FrmValue").Value.ToString = 22 Then
                 If ClsPer.HasPermission(PermissionString, 389) Then
-                    Dim Frm00370 As New FrmFxiedAsset()
-                    If Clsmain.GetSizeWForm("Ass") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Ass")
-                    Frm00370.GetTypeAddjR(DGVINVOICE.CurrentRow.Cells("InvoiceCode").Value.ToString)
-                    Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                    Dim DocForm As New FrmFxiedAsset()
+                    If Clsmain.GetSizeWForm("Ass") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Ass")
+                    DocForm.GetTypeAddjR(DGVINVOICE.CurrentRow.Cells("InvoiceCode").Value.ToString)
+                    DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                 End If
                 'Now Form  Bank Deposit
             ElseIf DGVINVOICE.CurrentRow.Cells("FrmValue").Value.ToString = 37 Then
                 If ClsPer.HasPermission(PermissionString, 769) Then
-                    Dim Frm00370 As New FrmBankDeposits()
-                    If Clsmain.GetSizeWForm("Vou") <> "0" Then Frm00370.Width = Clsmain.GetSizeWForm("Vou")
-                    Frm00370.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
-                    Frm00370.MdiParent = Me.MdiParent : Frm00370.Show()
+                    Dim DocForm As New FrmBankDeposits()
+                    If Clsmain.GetSizeWForm("Vou") <> "0" Then DocForm.Width = Clsmain.GetSizeWForm("Vou")
+                    DocForm.GetTypeAddj(0, DGVINVOICE.CurrentRow.Cells("DocNo").Value.ToString)
+                    DocForm.MdiParent = Me.MdiParent : DocForm.Show()
                 End If
 
             End If
