@@ -158,7 +158,7 @@ Public Module Engine
         Try
             status = CallProc(s, w, name, ps, Nothing)
         Catch ex As SqlError
-            LogError(ex, name & " " & If(ps.Count > 0 AndAlso String.IsNullOrEmpty(ps(0).Name), CStr(TryCast(ps(0).Value, String)), ""))
+            LogError(ex, name & " " & If(ps.Count > 0 AndAlso String.IsNullOrEmpty(ps(0).Name), TryCast(ps(0).Value, String), ""))
             w.Message(True, ex.Number, ex.State, ex.Severity, ex.Message, name)
             failed = True
         End Try

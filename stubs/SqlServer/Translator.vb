@@ -439,7 +439,7 @@ Public Class Tr
                 Return Param("scope_identity", Function() cx.ScopeIdentity)
             Case "ident_current"
                 t = New SqlT("numeric", 0, 38, 0)
-                Dim ti = C.Db.GetTable(CStr(TextOf(ps(0))).Trim("'"c, "N"c).Split("."c).Last().Trim("["c, "]"c))
+                Dim ti = C.Db.GetTable(TextOf(ps(0)).Trim("'"c, "N"c).Split("."c).Last().Trim("["c, "]"c))
                 If ti?.Identity Is Nothing Then Return "NULL"
                 Return "(SELECT max(" & Q(ti.Identity.Name) & ") FROM " & ti.SqlName & ")"
             Case "db_name" : t = New SqlT("nvarchar", 128) : Return Lit(C.Db.Name)
