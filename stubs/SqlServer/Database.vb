@@ -258,10 +258,8 @@ Public Class Db
         Forget(t.Name)
         Dim i = 0
         For Each c In t.Cols
-            Dim cc = c
             i += 1
-            Dim ord = i
-            Dim vals As Object() = {t.Name, CLng(ord), cc.Name, cc.Type.ToString(), If(cc.IsKey, 1L, 0L), If(cc.IsIdentity, 1L, 0L), If(cc.NotNull, 1L, 0L), If(t.IsView, 1L, 0L), cc.BaseTable, cc.BaseCol}
+            Dim vals As Object() = {t.Name, CLng(i), c.Name, c.Type.ToString(), If(c.IsKey, 1L, 0L), If(c.IsIdentity, 1L, 0L), If(c.NotNull, 1L, 0L), If(t.IsView, 1L, 0L), c.BaseTable, c.BaseCol}
             L.Run("INSERT INTO __tsql_cols VALUES (@v0, @v1, @v2, @v3, @v4, @v5, @v6, @v7, @v8, @v9)", Function(n) vals(CInt(n.Substring(2))))
         Next
     End Sub
