@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' The chart of accounts and the settings jobs: opening balances saved and rebuilt, documents posted and found, the
+''' The chart of accounts and the settings forms: opening balances saved and rebuilt, documents posted and found, the
 ''' company's linked accounts, the tree tools on the seeded chart, and the rebuild of balances.
 ''' </summary>
 Public Class ChartTests

@@ -2,7 +2,7 @@ Imports Data_Synchronization
 Imports Xunit
 
 ''' <summary>
-''' The job of 005: the synchronisation settings, a run that pulls the main server's log into this
+''' What 005 does: the synchronisation settings, a run that pulls the main server's log into this
 ''' database, and the reset, on two databases of the SQL Server stand-in.
 ''' </summary>
 Public Class SynchronizationTests

@@ -3,7 +3,7 @@ Imports FilesManager
 Imports Xunit
 
 ''' <summary>
-''' The jobs of 006: each form driven as the main window opens it, on a fresh database.
+''' The forms of 006: each driven as the main window opens it, on a fresh database.
 ''' </summary>
 Public Class FilesManagerTests
 

@@ -2,7 +2,7 @@ Imports SettingSystem
 Imports Xunit
 
 ''' <summary>
-''' The settings jobs of 008, each form opened as the main window's Settings menu opens it.
+''' The settings forms of 008, each opened as the main window's Settings menu opens it.
 ''' </summary>
 Public Class SettingsTests
 
