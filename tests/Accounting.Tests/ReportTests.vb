@@ -99,7 +99,7 @@ Friend Module Books
     ''' <summary>Logs in with the books of March and April seeded.</summary>
     Function Open() As String
         Dim Con = TestSession.Login()
-        ' The user's fixed cost centre and salesman (UserDataPermission, 0: none), which the start does not set yet.
+        ' The user's fixed cost centre and salesman (UserDataPermission, 0: none).
         Accounting.ModAccounting.CostCenterPosID = "0"
         Accounting.ModAccounting.SalesmanPosID = "0"
         Seed(Con)
