@@ -211,7 +211,7 @@ Public Class FrmMainReport
 
     Function PRINTANYTABLE()
         'Create the connection.
-        Dim notePad As String
+        Dim Answer As String
         Try
             Dim cnsql As New SqlConnection()
             Dim SDA As SqlDataAdapter
@@ -318,12 +318,12 @@ Public Class FrmMainReport
                     Me.Close()
                 Else
                     CrystalReportViewer1.Zoom(1)
-                    notePad = ""
-                    notePad = MessageBox.Show("هل تريدالطباعه" & vbNewLine & namePrinter, "طباعه", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                    Answer = ""
+                    Answer = MessageBox.Show("هل تريدالطباعه" & vbNewLine & namePrinter, "طباعه", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
                     ' MessageBox returns a DialogResult, which is compared with vbYes; the two Yes
                     ' values share the same number.
-                    If notePad = vbYes Then
+                    If Answer = vbYes Then
                         Report.PrintToPrinter(1, True, 0, 0)
                         Me.Close()
                     End If
