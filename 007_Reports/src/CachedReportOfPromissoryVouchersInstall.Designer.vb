@@ -41,9 +41,9 @@ Public Class CachedReportOfPromissoryVouchersInstall
     End Property
     
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim TRValue As ReportOfPromissoryVouchersInstall = New ReportOfPromissoryVouchersInstall
-        TRValue.Site = Me.Site
-        Return TRValue
+        Dim rpt As ReportOfPromissoryVouchersInstall = New ReportOfPromissoryVouchersInstall
+        rpt.Site = Me.Site
+        Return rpt
     End Function
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey

@@ -41,9 +41,9 @@ Public Class CachedReportPostDoc
     End Property
     
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim TRValue As ReportPostDoc = New ReportPostDoc
-        TRValue.Site = Me.Site
-        Return TRValue
+        Dim rpt As ReportPostDoc = New ReportPostDoc
+        rpt.Site = Me.Site
+        Return rpt
     End Function
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
