@@ -261,72 +261,72 @@ Partial Public Class FrmOptionsSystem
             sqlcomand.Connection = cn
             cn.Open()
             sqlcomand.CommandText = "select * from SettingSystem"
-            Dim reher As SqlClient.SqlDataReader
-            reher = sqlcomand.ExecuteReader
+            Dim dr As SqlClient.SqlDataReader
+            dr = sqlcomand.ExecuteReader
             ' Only the first row of SettingSystem is read. With no rows, the controls keep their
             ' designer values.
-            If reher.Read Then
+            If dr.Read Then
                 ' Checkbox and index fields receive the column text, which VB converts
                 ' ("True"/"False" or a number). The first value that cannot be converted ends
                 ' loading through the catch, so the later fields are not filled and the language
                 ' and database fields are not set.
-                CKPrintNameC.Checked = reher("PrintNameC").ToString
-                TxtDueInvoice.Text = reher("WarningDays").ToString
-                TxtReturnInvoice.Text = reher("afterDays").ToString
-                CkCreateBEP.Checked = reher("CeateBackupExitP").ToString
-                TxtBackupPath.Text = reher("BackupPath").ToString
-                DUCalendar.SelectedIndex = reher("TypeCalendarNo").ToString
-                ChkPrintInvoice.Checked = reher("ChSelectPrint").ToString
-                CBBarcode.Checked = reher("BarcodeInvoice").ToString
-                ChICons.Checked = reher("ShowIcons").ToString
-                ChkPost.Checked = reher("PostType").ToString
-                ChExpress.Checked = reher("ExpressInvoicePrint").ToString
-                ChShowFormCashier.Checked = reher("ShowFormSalesman").ToString
-                TxtDayChange.Text = reher("WarningDaysCh").ToString
-                ChSerialItems.Checked = reher("ItemSerail").ToString
-                ChSerialGroup.Checked = reher("ItemSerialGroup").ToString
-                ChRepetDis.Checked = reher("RepDescGaid").ToString
-                ChAddUnit.Checked = reher("AddWarehouseAuto").ToString
-                CmbPrice.SelectedIndex = reher("SalesmanPrice").ToString
-                ChTableIn.Checked = reher("TableInvoice").ToString
-                ChGaidOnly.Checked = reher("GaidOnly").ToString
-                ChUpdatePrice.Checked = reher("UpdatePirce").ToString
-                CmbType.SelectedIndex = Val(reher("TypeIn").ToString)
+                CKPrintNameC.Checked = dr("PrintNameC").ToString
+                TxtDueInvoice.Text = dr("WarningDays").ToString
+                TxtReturnInvoice.Text = dr("afterDays").ToString
+                CkCreateBEP.Checked = dr("CeateBackupExitP").ToString
+                TxtBackupPath.Text = dr("BackupPath").ToString
+                DUCalendar.SelectedIndex = dr("TypeCalendarNo").ToString
+                ChkPrintInvoice.Checked = dr("ChSelectPrint").ToString
+                CBBarcode.Checked = dr("BarcodeInvoice").ToString
+                ChICons.Checked = dr("ShowIcons").ToString
+                ChkPost.Checked = dr("PostType").ToString
+                ChExpress.Checked = dr("ExpressInvoicePrint").ToString
+                ChShowFormCashier.Checked = dr("ShowFormSalesman").ToString
+                TxtDayChange.Text = dr("WarningDaysCh").ToString
+                ChSerialItems.Checked = dr("ItemSerail").ToString
+                ChSerialGroup.Checked = dr("ItemSerialGroup").ToString
+                ChRepetDis.Checked = dr("RepDescGaid").ToString
+                ChAddUnit.Checked = dr("AddWarehouseAuto").ToString
+                CmbPrice.SelectedIndex = dr("SalesmanPrice").ToString
+                ChTableIn.Checked = dr("TableInvoice").ToString
+                ChGaidOnly.Checked = dr("GaidOnly").ToString
+                ChUpdatePrice.Checked = dr("UpdatePirce").ToString
+                CmbType.SelectedIndex = Val(dr("TypeIn").ToString)
                 ' The stored value is one lower than the list index, so a stored -1 selects item 0
                 ' and a stored 0 selects item 1.
-                CmbPriceTransfer.SelectedIndex = Val(reher("PriceTransferQty").ToString) + 1
-                ChOptionPrintDoc.Checked = reher("PrintOptionDoc").ToString
-                ChPaymentPos.Checked = reher("ShowPaymentPos").ToString
-                ChDep.Checked = reher("SelectDepPos").ToString
+                CmbPriceTransfer.SelectedIndex = Val(dr("PriceTransferQty").ToString) + 1
+                ChOptionPrintDoc.Checked = dr("PrintOptionDoc").ToString
+                ChPaymentPos.Checked = dr("ShowPaymentPos").ToString
+                ChDep.Checked = dr("SelectDepPos").ToString
                 ' Val turns a NULL or non-numeric value into 0, so these boxes show "0" instead of
                 ' being empty.
-                TxtBookDay.Text = Val(reher("BookingDay").ToString)
-                TxtExpirDate.Text = Val(reher("ExpireDate").ToString)
-                TMClose.Text = reher("TimeOrder").ToString
-                CmbQtyDei.Text = reher("QtyDeci").ToString
-                CmbPriceDei.Text = reher("PriceDeci").ToString
-                TxtArchivePath.Text = reher("PathArchiveDoc").ToString
-                TxtSalesTax.Text = Val(reher("PerSalesTax").ToString)
-                ChRoundSales.Checked = reher("ChRoundSales").ToString
-                ChkTaxBounsSales.Checked = reher("ChTaxBounsSales").ToString
-                ChkTaxBounsPurchase.Checked = reher("ChTaxBounsPurch").ToString
-                ChkNotesGaid.Checked = reher("SerialInvoiceNo").ToString
-                TxtDayPostNo.Text = Val(reher("DayNoEditInvoice").ToString)
-                TxtPayInstallNo.Text = Val(reher("DayNoInstallement").ToString)
-                ChGaidSerialNo.Checked = reher("GaidNoSerial").ToString
-                ChDetialDocForms.Checked = reher("ShowDetailsForm").ToString
-                ChItemsPointQty.Checked = reher("ChRequsetQty").ToString
-                ChExpiredItem.Checked = reher("ActiveExpired").ToString
-                ChBatchNo.Checked = reher("ActiveBatchNo").ToString
-                ChSerialBatchNo.Checked = reher("SerialBatchNo").ToString
-                ChEditUnit.Checked = reher("UpdateWarehouseAuto").ToString
-                ChPrintInvoice.Checked = reher("PrintSalesInvoice").ToString
-                ChKPriceTax.Checked = reher("ChPriceTaxAdd").ToString
-                ChAddWare.Checked = reher("AddItemWare").ToString
-                ChBarcodStock.Checked = reher("BarcodeStock").ToString
-                ChUserOld.Checked = reher("ChangeUserDoc").ToString
+                TxtBookDay.Text = Val(dr("BookingDay").ToString)
+                TxtExpirDate.Text = Val(dr("ExpireDate").ToString)
+                TMClose.Text = dr("TimeOrder").ToString
+                CmbQtyDei.Text = dr("QtyDeci").ToString
+                CmbPriceDei.Text = dr("PriceDeci").ToString
+                TxtArchivePath.Text = dr("PathArchiveDoc").ToString
+                TxtSalesTax.Text = Val(dr("PerSalesTax").ToString)
+                ChRoundSales.Checked = dr("ChRoundSales").ToString
+                ChkTaxBounsSales.Checked = dr("ChTaxBounsSales").ToString
+                ChkTaxBounsPurchase.Checked = dr("ChTaxBounsPurch").ToString
+                ChkNotesGaid.Checked = dr("SerialInvoiceNo").ToString
+                TxtDayPostNo.Text = Val(dr("DayNoEditInvoice").ToString)
+                TxtPayInstallNo.Text = Val(dr("DayNoInstallement").ToString)
+                ChGaidSerialNo.Checked = dr("GaidNoSerial").ToString
+                ChDetialDocForms.Checked = dr("ShowDetailsForm").ToString
+                ChItemsPointQty.Checked = dr("ChRequsetQty").ToString
+                ChExpiredItem.Checked = dr("ActiveExpired").ToString
+                ChBatchNo.Checked = dr("ActiveBatchNo").ToString
+                ChSerialBatchNo.Checked = dr("SerialBatchNo").ToString
+                ChEditUnit.Checked = dr("UpdateWarehouseAuto").ToString
+                ChPrintInvoice.Checked = dr("PrintSalesInvoice").ToString
+                ChKPriceTax.Checked = dr("ChPriceTaxAdd").ToString
+                ChAddWare.Checked = dr("AddItemWare").ToString
+                ChBarcodStock.Checked = dr("BarcodeStock").ToString
+                ChUserOld.Checked = dr("ChangeUserDoc").ToString
             End If
-            reher.Close()
+            dr.Close()
             cn.Close()
             ' Any registry language other than "ar-Sa" selects the second language entry.
             If Clsmain.GetRegValue(Clsmain.GetApplicationName, "Lang") = "ar-Sa" Then
