@@ -6,7 +6,7 @@ Partial Public Class FrmOptionsSystem
     Private Sub FrmOptionsSystem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the flag tested in ListBoxLeave_ItemCheck, so check states set by code while the
         ' form loads are not saved as leave changes.
-        t = 0
+        LeaveClicked = 0
     End Sub
 
     Private Sub FrmOptionsSystem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -84,10 +84,10 @@ Partial Public Class FrmOptionsSystem
     Private Sub ListBoxLeave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxLeave.Click
         ' A mouse click arms saving. From then on every ItemCheck saves, including checks raised
         ' by code.
-        t = 1
+        LeaveClicked = 1
     End Sub
     Private Sub ListBoxLeave_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles ListBoxLeave.ItemCheck
-        If t <> 0 Then
+        If LeaveClicked <> 0 Then
             ' NewValue is the state about to be applied, not yet visible in CheckedItems. A tick
             ' is stored as "0" and an untick as "1", the inverse of the check.
             Select Case e.NewValue

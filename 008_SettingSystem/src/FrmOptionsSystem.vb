@@ -96,7 +96,7 @@ Partial Public Class FrmOptionsSystem
     ''' </summary>
     Dim Clsmain As New Classes.ClsClasses
     Dim X As Boolean = True
-    Dim t As Integer = 0
+    Dim LeaveClicked As Integer = 0
 
     ''' <summary>
     ''' Every control field is Nothing until InitializeComponent creates it. Any setup added to this
