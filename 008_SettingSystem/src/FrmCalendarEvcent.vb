@@ -60,13 +60,13 @@ Public Class FrmCalendarEvcent
 
         ' Mirrors the horizontal position of each control inside a GroupBox. For example, in a box
         ' 300 wide, a control with Left 20 and Width 80 moves to Left 200.
-        For Each fff As Control In Me.Controls
-            If TypeOf fff Is GroupBox Then
+        For Each ctrlParent As Control In Me.Controls
+            If TypeOf ctrlParent Is GroupBox Then
 
-                For Each LFHFHDF As Control In fff.Controls
+                For Each ctrlChild As Control In ctrlParent.Controls
 
-                    With LFHFHDF
-                        .Location = New Point(Val(fff.Width - (LFHFHDF.Left + LFHFHDF.Width)), LFHFHDF.Top)
+                    With ctrlChild
+                        .Location = New Point(Val(ctrlParent.Width - (ctrlChild.Left + ctrlChild.Width)), ctrlChild.Top)
                     End With
 
                 Next
