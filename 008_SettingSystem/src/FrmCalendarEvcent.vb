@@ -332,12 +332,12 @@ Public Class FrmCalendarEvcent
             If Result > 0 Then
 
                 Call BTNENABLEDTRUE()
-                Dim xx As Integer
+                Dim Position As Integer
                 ' FillCom rebuilds the list, so the selection is restored by position. That
                 ' position is the same event only while the list order is unchanged.
-                xx = LisBSearch.SelectedIndex
+                Position = LisBSearch.SelectedIndex
                 Call Me.FillCom()
-                If xx < LisBSearch.Items.Count Then LisBSearch.SelectedIndex = xx
+                If Position < LisBSearch.Items.Count Then LisBSearch.SelectedIndex = Position
 
             End If
         Catch ex As Exception
