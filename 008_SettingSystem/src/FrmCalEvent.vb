@@ -178,9 +178,9 @@ Public Class FrmCalEvent
 
         Dim RoomB As New TextBox
         RoomB = sender
-        Dim t As New FrmCalendarEvcent
-        t.DtNow = RoomB.Name
-        t.ShowDialog()
+        Dim FrmEvent As New FrmCalendarEvcent
+        FrmEvent.DtNow = RoomB.Name
+        FrmEvent.ShowDialog()
         ' Redraws after the editor closes so that edited events appear.
         DrawDays()
     End Sub
