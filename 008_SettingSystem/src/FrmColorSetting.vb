@@ -19,7 +19,7 @@ Public Class FrmColorSetting
     End Function
 #Region "EVENTS"
 
-    Private Sub FrmColorSetting_FormClosed(ByVal sender As Object, _
+    Private Sub FrmColorSetting_FormClosing(ByVal sender As Object, _
                                            ByVal e As System.Windows.Forms.FormClosingEventArgs) _
                                            Handles Me.FormClosing
 
