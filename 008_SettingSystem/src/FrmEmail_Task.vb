@@ -18,9 +18,9 @@ Public Class FrmEmail_Task
     End Function
 
     Private Sub FrmEmail_Task_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        SelectDataSMS()
+        SelectDataEmail()
     End Sub
-    Function SelectDataSMS()
+    Function SelectDataEmail()
         Try
             Using Sql As New SqlClient.SqlConnection
             Sql.ConnectionString = SqlConstring
@@ -109,11 +109,11 @@ Public Class FrmEmail_Task
         ' The document flags are saved first, because SAVERECORD closes the form once its insert
         ' affects a row.
         AutoSaveFailed = False
-        SAVERECORDAUTOSMS()
+        SAVERECORDAUTOEMAIL()
         If AutoSaveFailed Then Exit Sub
         SAVERECORD()
     End Sub
-    Private Sub SAVERECORDAUTOSMS()
+    Private Sub SAVERECORDAUTOEMAIL()
         Dim cn As New SqlClient.SqlConnection
         cn.ConnectionString = SqlConstring
         Call cn.Open()
@@ -156,7 +156,7 @@ Public Class FrmEmail_Task
         Try
             cmd.Transaction = cn.BeginTransaction()
             cmd.Parameters.Clear()
-            ' EmailSettings is cleared before the insert, so it holds one row. SelectDataSMS reads
+            ' EmailSettings is cleared before the insert, so it holds one row. SelectDataEmail reads
             ' only the first row it finds.
             cmd.CommandText = "Delete From EmailSettings"
             Rowsaffected = cmd.ExecuteNonQuery
