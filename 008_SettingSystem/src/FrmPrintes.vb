@@ -196,93 +196,93 @@ Public Class FrmPrintes
         Try
 
             'CmbBarcode
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printbarcode")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "printbarcode") = "" Then
                 CmbBarcde.SelectedIndex = 0
             Else
                 ' On a DropDownList, setting Text selects the item with the same name. The stored
                 ' name must match a printer listed by LoadPrinter.
-                CmbBarcde.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printbarcode"))
+                CmbBarcde.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "printbarcode")
             End If
             'CmbCashier
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier") = "" Then
                 CmbCashier1.SelectedIndex = 0
             Else
-                CmbCashier1.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier"))
+                CmbCashier1.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier")
             End If
             'CmbCashier1
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier1")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier1") = "" Then
                 CmbCashier2.SelectedIndex = 0
             Else
-                CmbCashier2.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier1"))
+                CmbCashier2.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "printcashier1")
             End If
             'CmbPrintInvoice
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice") = "" Then
                 CmbPrintInvoice1.SelectedIndex = 0
             Else
-                CmbPrintInvoice1.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice"))
+                CmbPrintInvoice1.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice")
             End If
             'CmbPrintInvoice2
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice1")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice1") = "" Then
                 CmbPrintInvoice2.SelectedIndex = 0
             Else
-                CmbPrintInvoice2.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice1"))
+                CmbPrintInvoice2.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "printinvoice1")
             End If
             'CompanyName
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "CompanyName")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "CompanyName") = "" Then
                 TxtCompanyName.Text = ""
             Else
-                TxtCompanyName.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "CompanyName"))
+                TxtCompanyName.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "CompanyName")
             End If
             'CmbVouchars
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printvouchars")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "printvouchars") = "" Then
                 CmbVouchers.SelectedIndex = 0
             Else
-                CmbVouchers.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printvouchars"))
+                CmbVouchers.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "printvouchars")
             End If
 
             'CmbReport
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printreport")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "printreport") = "" Then
                 CmbReport.SelectedIndex = 0
             Else
-                CmbReport.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "printreport"))
+                CmbReport.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "printreport")
             End If
             'txtunder
-            If CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "CashierFooter")) = "" Then
+            If Clsmain.GetRegValue(Clsmain.GetApplicationName, "CashierFooter") = "" Then
                 TxtUnder.Text = ""
             Else
-                TxtUnder.Text = CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "CashierFooter"))
+                TxtUnder.Text = Clsmain.GetRegValue(Clsmain.GetApplicationName, "CashierFooter")
             End If
 
             'Chprintinvoice
-            ChPIn.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "Chprintinvoice")))
+            ChPIn.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "Chprintinvoice"))
             'Chprintvouchars
-            ChVIn.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "Chprintvouchars")))
+            ChVIn.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "Chprintvouchars"))
             'ChprintQuotation
-            ChPQutatoin.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintQuotation")))
+            ChPQutatoin.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintQuotation"))
             'Chprintpuschases
-            ChPPurchase.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintPurchases")))
+            ChPPurchase.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintPurchases"))
             'ChprintTransfer
-            ChPTransfer.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintTransfer")))
+            ChPTransfer.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintTransfer"))
 
             'ChprintReceipt
-            ChPrintOutSales.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintReceipt")))
+            ChPrintOutSales.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintReceipt"))
             'ChprintBarcode
-            ChPBarcode.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintBarcode")))
+            ChPBarcode.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintBarcode"))
             'Barcode_Type_Setting
-            ChBIn.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "TypeBarcode")))
+            ChBIn.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "TypeBarcode"))
             'Barcode_standardtype_Setting
-            ChCIn.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "StandBarcode")))
+            ChCIn.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "StandBarcode"))
 
             'Chreceiptcashier
-            ChPrintReciveVou.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChReceiptCashier")))
+            ChPrintReciveVou.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChReceiptCashier"))
             'ChpaymentCasher
-            ChPrintPayVou.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChPaymentCashier")))
+            ChPrintPayVou.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChPaymentCashier"))
             'ChprintRePurchases
-            ChRPPurchase.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintRePurchases")))
+            ChRPPurchase.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintRePurchases"))
             'ChprintReSales
-            ChRPSales.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintReSales")))
+            ChRPSales.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintReSales"))
 
-            ChCashIn.Checked = CBool(CStr(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintCashier")))
+            ChCashIn.Checked = CBool(Clsmain.GetRegValue(Clsmain.GetApplicationName, "ChprintCashier"))
 
 
         Catch ex As Exception
