@@ -41,7 +41,7 @@ Partial Public Class FrmOptionsSystem
 
     Private Sub TxtSalesTax_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtSalesTax.Leave
         ' Val reads only the leading number, so "150" resets to 0 while "99.5" stays.
-        If CDbl(Val(TxtSalesTax.Text)) > 100 Then TxtSalesTax.Text = 0
+        If Val(TxtSalesTax.Text) > 100 Then TxtSalesTax.Text = 0
     End Sub
 
     Private Sub BindDatabaseNames(ByVal SqlAuth As Boolean, ByVal cmbDataBase1 As Object)
