@@ -22,8 +22,7 @@ Public Class FrmLogin
         AcceptButton = BtnLogin : CancelButton = BtnCancel
         Dim y As Integer = 12
         For Each c As Control In New Control() {TxtUserName, TxtPassword, CmbBranch, CmbFinancial, CmbLanguage}
-            Dim Lbl As New Label With {.Text = c.Name, .Location = New Point(12, y + 3), .Size = New Size(110, 20)}
-            Controls.Add(Lbl)
+            Controls.Add(New Label With {.Text = c.Name, .Location = New Point(12, y + 3), .Size = New Size(110, 20)})
             c.Location = New Point(130, y) : c.Size = New Size(210, 23)
             Controls.Add(c)
             y += 32
