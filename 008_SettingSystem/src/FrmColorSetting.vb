@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 
 Public Class FrmColorSetting
     ''' <summary>
-    ''' Enter is turned into Tab and Escape closes the form. With no Return, the function gives
-    ''' False, so every key still goes on to normal processing.
+    ''' Enter is turned into Tab and Escape closes the form. Escape is handled here; every other
+    ''' key, Enter included, still goes on to normal processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Enter Then

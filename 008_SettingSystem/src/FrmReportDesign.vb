@@ -10,8 +10,8 @@ Public Class FrmReportDesign
     End Sub
 
     ''' <summary>
-    ''' Enter moves focus to the next control as Tab would, and Escape closes the form. No value is
-    ''' returned, so the result is False and the key still goes on to the form's normal processing.
+    ''' Enter moves focus to the next control as Tab would, and Escape closes the form. Escape is
+    ''' handled here; every other key, Enter included, still goes on to the form's normal processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Enter Then
