@@ -26,8 +26,6 @@ Partial Public Class ClsClasses
             CURCOM.Parameters.AddWithValue("@BranchID", BranchID)
             CONTUP = CURCOM.ExecuteNonQuery()
 
-        Catch ex As Exception
-            Throw
         Finally
             CURCOM.Dispose()
             Sqlcu1.Close()

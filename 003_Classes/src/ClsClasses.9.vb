@@ -285,8 +285,6 @@ Partial Public Class ClsClasses
             cmd.Dispose()
             read.Close()
             Cnn1.Close()
-        Catch ex As Exception
-            Throw
         Finally
             If Cnn1 IsNot Nothing Then Cnn1.Close()
         End Try

@@ -182,8 +182,6 @@ Partial Public Class Synchroniz
             ComD.Parameters.AddWithValue("@Frm", If(Frm, ""))
             ComD.Parameters.AddWithValue("@BraID", If(BraID, ""))
             ComD.ExecuteNonQuery()
-        Catch ex As Exception
-            Throw
         Finally
             ComD.Dispose()
             D.Close()
@@ -211,8 +209,6 @@ Partial Public Class Synchroniz
             ' Val reads leading digits with "." as the decimal point whatever the culture, e.g.
             ' "1250.75" gives 1250.75.
             If Dr.Read Then SumExpress = Val(Dr("D").ToString)
-        Catch ex As Exception
-            Throw
         Finally
             If Dr IsNot Nothing Then Dr.Close()
             ComD.Dispose()
@@ -238,8 +234,6 @@ Partial Public Class Synchroniz
             ComD.Parameters.AddWithValue("@Frm", If(Frm, ""))
             Dr = ComD.ExecuteReader
             If Dr.Read Then GetNetInvoice = Val(Dr("NetInv").ToString)
-        Catch ex As Exception
-            Throw
         Finally
             If Dr IsNot Nothing Then Dr.Close()
             ComD.Dispose()
