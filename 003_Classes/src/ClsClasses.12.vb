@@ -238,7 +238,7 @@ Partial Public Class ClsClasses
             cn.Open()
             ' The cast to Int makes MAX compare text keys as numbers. For stored "9" and "10" the
             ' result is 11, where MaxRecord2 would give 10. A single non-numeric value makes the
-            ' cast fail, and the method then returns 1.
+            ' cast fail, and the method then shows the error and returns 1.
             cmd.CommandText = "select max(Cast(" & Filed1 & " as Int)) As Max from " & Tab & " "
             Dim dr As SqlDataReader = cmd.ExecuteReader()
             If dr.Read = True Then
@@ -251,6 +251,7 @@ Partial Public Class ClsClasses
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
         Return MaxRec

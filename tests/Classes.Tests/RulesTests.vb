@@ -56,6 +56,17 @@ Public Class RulesTests
     End Sub
 
     <Fact>
+    Public Sub NextOrderNumberThatCannotBeCountedIsNotHidden()
+        ' An order number typed as text: the next number cannot be counted, and the user is told.
+        Dim Con = TestSession.Login()
+        TestSession.Scalar(Con, "insert into LeaveOrder (LeaveOrderNo, EmployeeCode) values (N'5', N'1'), (N'A6', N'1')")
+        Using Boxes As New MessageBoxes(DialogResult.OK)
+            Cls.MaxRecordC2("LeaveOrder", "LeaveOrderNo")
+            Assert.Single(Boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub InvoiceQrCodeHoldsTheTlvFields()
         Dim Q As New TLV
         Dim Bytes = Convert.FromBase64String(Q.toTlvBase64("Shop", "300000000000003", "2024-01-01T10:00:00Z", 115, 15))
