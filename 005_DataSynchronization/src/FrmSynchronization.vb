@@ -159,12 +159,12 @@ Public Class FrmSynchronization
                 Dim r As Integer = .ExecuteNonQuery
 
                 ' The confirmation is shown only if the insert added a row. A failed save shows
-                ' nothing because the exception is swallowed.
+                ' the error instead.
                 If r > 0 Then
                     MessageBox.Show(Clsmain.GetMsg("SaveRecord"), Clsmain.GetMsg("HeaderRepN"))
                 End If
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
             End Try
         End With
         Cmd.Dispose()

@@ -107,6 +107,26 @@ Public Class SynchronizationTests
     End Sub
 
     <Fact>
+    Public Sub SaveThatFailsIsShown()
+        ' The settings saved with the ID box left empty: nothing is saved, and the user is told.
+        Dim Con = TestSession.Login()
+        Using Boxes As New MessageBoxes(DialogResult.OK)
+            Dim F As New FrmSynchronization
+            F.Show()
+            Application.DoEvents()
+            F.RBManual.Checked = True
+            F.TxtServerName.Text = "127.0.0.1"
+            F.TxtPublication.Text = "ERP"
+            F.txtwebuserurl.Text = "sa"
+            F.txtwebpasswordurl.Text = "sa"
+            F.BtnSave.PerformClick()
+            F.Close()
+            Assert.Single(Boxes.Texts)
+        End Using
+        Assert.Equal(0, CInt(TestSession.Scalar(Con, "select count(*) from Synchronization")))
+    End Sub
+
+    <Fact>
     Public Sub RunCopiesNamesNumbersAndFractionsWhole()
         ' On a machine whose culture writes decimals with a comma: a city name longer than ten
         ' characters, a customer's point balance and an invoice's tax with fractions, and a tax
