@@ -302,7 +302,7 @@ Public Class FrmPayrollSettingMontly
                     As1 = DateDiff("D", Clsmain.GetEnter4("EmployeesDetails", "HireDate", "EmployeeCode", Tb.Tables("TapEmp").Rows(i)("EmployeeCode").ToString), DTPPay.Text & "/" & DaNo) + 1
                 Catch ex As Exception
                     MessageBox.Show(Clsmain.GetMsg("ZDateHire") & vbCrLf & Tb.Tables("TapEmp").Rows(i)("EmployeeNameA").ToString, Clsmain.GetMsg("HeaderRepN"))
-                    ThisTransaction.Commit()
+                    ThisTransaction.Rollback()
                     Exit Sub
                 End Try
                 ' Leave days falling inside this month, from GetDataLeave.

@@ -273,6 +273,19 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub PayrollRunWithAnEmployeeWithoutHireDatePostsNothing()
+        Dim Con = LoginWithEmployee()
+        Run(Con, "Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,Passwords) Values ('102',N'موظف ثان','Second Employee',1,1,1,1,'8765')")
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
+            F.BtnPost.PerformClick() : Application.DoEvents()
+            Assert.Single(Boxes.Texts)
+            Assert.Equal(0, CInt(Scalar(Con, "select count(*) from PayRoll")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReportAttendanceAutomated()
         Dim Con = LoginWithEmployee()
         ' Two punches of the clock today, as the attendance import stores them.
