@@ -221,9 +221,9 @@ Public Class FrmPayrollSettingMontly
             CmbBanck.Focus()
             Return False
         End If
-        ' This compares text, not dates, so the picker text and the financial year bounds must use
-        ' matching formats to order correctly.
-        If DTPPay.Text & "01" > Clsmain.GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", FinancialID) Or DTPPay.Text & "01" < Clsmain.GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", FinancialID) Then
+        ' This compares text, not dates, so the month's first day is written in the yyyy/MM/dd form
+        ' of the financial year bounds, whatever the picker shows.
+        If Format(DTPPay.Value, "yyyy/MM") & "/01" > Clsmain.GetEnter4("FinancialYear", "EndingFYGr", "FinancialID", FinancialID) Or Format(DTPPay.Value, "yyyy/MM") & "/01" < Clsmain.GetEnter4("FinancialYear", "BeginingFYGr", "FinancialID", FinancialID) Then
             MessageBox.Show(Clsmain.GetMsg("DateNotInYearN"), Clsmain.GetMsg("HeaderRepN"))
             DTPPay.Focus()
             Return False

@@ -286,6 +286,19 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub PayrollPostsTheLastMonthOfTheYear()
+        Dim Con = LoginWithEmployee()
+        Run(Con, "Update FinancialYear set EndingFYGr=@P0", Now.ToString("yyyy/MM/") & Date.DaysInMonth(Now.Year, Now.Month))
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
+            F.BtnPost.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal(1, CInt(Scalar(Con, "select count(*) from PayRoll")))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReportAttendanceAutomated()
         Dim Con = LoginWithEmployee()
         ' Two punches of the clock today, as the attendance import stores them.
