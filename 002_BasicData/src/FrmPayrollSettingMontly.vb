@@ -414,8 +414,8 @@ Public Class FrmPayrollSettingMontly
     End Function
     ''' <summary>
     ''' T = "0" returns the summed Amount and T = "1" the summed CountDayLeave. It only counts leave
-    ''' orders paid in this month (DateAddPayment = month start). With no match SUM yields NULL,
-    ''' which reads as 0 through Val.
+    ''' orders paid in this month (DateAddPayment = month start, in the yyyy/MM/dd form of the leave
+    ''' orders, whatever the picker shows). With no match SUM yields NULL, which reads as 0 through Val.
     ''' </summary>
     Function GetLeaveAmount(ByVal EmpID As String, ByVal T As String)
         Try
@@ -429,7 +429,7 @@ Public Class FrmPayrollSettingMontly
             Conn.Open()
             CMD.CommandText = "Select sum(Amount) as N,sum(CountDayLeave) As D from LeaveOrder where EmployeeCode =@EmpID and DateAddPayment=@MonthStart and ChPayment='True'"
             CMD.Parameters.AddWithValue("@EmpID", EmpID)
-            CMD.Parameters.AddWithValue("@MonthStart", DTPPay.Text & "/01")
+            CMD.Parameters.AddWithValue("@MonthStart", Format(DTPPay.Value, "yyyy/MM") & "/01")
 
             Dim RDSale As SqlDataReader = CMD.ExecuteReader
 
@@ -448,8 +448,9 @@ Public Class FrmPayrollSettingMontly
         End Try
     End Function
     ''' <summary>
-    ''' Counts leave days of the chosen month across leave orders marked ChPayment that overlap it.
-    ''' Tb1 is a form field and is cleared on every call.
+    ''' Counts leave days of the chosen month across leave orders marked ChPayment that overlap it;
+    ''' the month's bounds are compared in the yyyy/MM/dd form of the leave orders, whatever the picker
+    ''' shows. Tb1 is a form field and is cleared on every call.
     ''' </summary>
     Function GetDataLeave(ByVal EmpID As String)
         Try
@@ -464,8 +465,8 @@ Public Class FrmPayrollSettingMontly
             CMD.CommandType = CommandType.Text
             CMD.CommandText = "Select * from LeaveOrder where EmployeeCode =@EmpID and ChPayment='True' and LeaveStart <=@PayDate and ReDate>=@MonthStart"
             CMD.Parameters.AddWithValue("@EmpID", EmpID)
-            CMD.Parameters.AddWithValue("@PayDate", Me.DTPPay.Text & "/" & DaNo)
-            CMD.Parameters.AddWithValue("@MonthStart", Me.DTPPay.Text & "/01")
+            CMD.Parameters.AddWithValue("@PayDate", Format(Me.DTPPay.Value, "yyyy/MM") & "/" & DaNo)
+            CMD.Parameters.AddWithValue("@MonthStart", Format(Me.DTPPay.Value, "yyyy/MM") & "/01")
 
             Dim da As New SqlDataAdapter(CMD.CommandText, CONN)
             da.SelectCommand = CMD

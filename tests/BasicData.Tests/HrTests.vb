@@ -299,6 +299,23 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub PayrollOnTheSecondCalendarCountsThePaidLeave()
+        Dim Con = LoginWithEmployee()
+        Run(Con, "Update SettingSystem set TypeCalendarNo=1")
+        ' A paid leave from the 3rd to the 5th of this month, its 100 paid with this month's salary.
+        Dim First As New Date(Now.Year, Now.Month, 1)
+        Run(Con, "Insert into LeaveOrder (LeaveOrderNo,EmployeeCode,TypeLeaveID,LeaveStart,LeaveEnd,CountDayLeave,ReDate,ChPayment,Amount,DateAddPayment) Values (1,@P0,1,@P1,@P2,3,@P3,1,100,@P4)",
+            Emp, First.AddDays(2).ToString("yyyy/MM/dd"), First.AddDays(4).ToString("yyyy/MM/dd"), First.AddDays(5).ToString("yyyy/MM/dd"), First.ToString("yyyy/MM/dd"))
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
+            F.BtnPost.PerformClick() : Application.DoEvents()
+            Assert.Empty(Boxes.Texts)
+            Assert.Equal({"3", "100"}, {"WorkDayNo", "AllowanceLeave"}.Select(Function(c) CDbl(Scalar(Con, "select " & c & " from PayRoll where EmployeeCode='101'")).ToString))
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReportAttendanceAutomated()
         Dim Con = LoginWithEmployee()
         ' Two punches of the clock today, as the attendance import stores them.
