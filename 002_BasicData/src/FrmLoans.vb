@@ -287,6 +287,7 @@ Public Class FrmLoans
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
@@ -386,6 +387,7 @@ Public Class FrmLoans
                 Beep()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()

@@ -71,6 +71,26 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub LoanWithATakenNumberIsNotSavedSilently()
+        LoginWithEmployee()
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmLoans : F.Show() : Application.DoEvents()
+            F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
+            F.BtnNew.PerformClick()
+            Dim No = F.TxtOrderNo.Text
+            F.TxtAmount.Text = "1000" : F.TxtInsNo.Text = "2"
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            ' A second loan, over other months, is typed with the first one's number: the save fails and says so.
+            F.BtnNew.PerformClick()
+            F.DTADDMonth.Value = New Date(2031, 3, 1) : F.TxtOrderNo.Text = No : F.TxtAmount.Text = "600" : F.TxtInsNo.Text = "3"
+            F.BtnSave.PerformClick() : Application.DoEvents()
+            Assert.Single(Boxes.Texts)
+            Assert.True(F.BtnSave.Enabled)
+            F.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BounsOrder()
         Dim Con = LoginWithEmployee()
         Using Boxes As New MessageBoxes()
