@@ -295,7 +295,7 @@ Public Class FrmLoans
     ''' <summary>
     ''' Writes the schedule rows in one transaction. In edit mode (X True) it first deletes the
     ''' loan's existing rows, so the grid replaces them completely. Any failure rolls back both the
-    ''' delete and the inserts and leaves the previous schedule. The Loans row has already been
+    ''' delete and the inserts, leaves the previous schedule and is shown. The Loans row has already been
     ''' written on a separate connection and is not part of this transaction.
     ''' </summary>
     Public Sub SAVERECORDLoan()
@@ -342,6 +342,7 @@ Public Class FrmLoans
             trans.Commit()
         Catch e As Exception
             trans.Rollback()
+            MessageBox.Show(e.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         con.Close()
