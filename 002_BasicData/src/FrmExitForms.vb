@@ -336,7 +336,7 @@ Public Class FrmExitForms
             BtnNew.Enabled = False
             Dim str As String
             str = Clsmain.GetEnter4("EmployeesDetails", "Passwords", "EmployeeCode", CmbEmpNo.Text)
-            If str.Trim = TxtPasswordNo.Text.Trim Then
+            If TxtPasswordNo.Text.Trim <> "" And str.Trim = TxtPasswordNo.Text.Trim Then
                 Call SHOWPHOTO()
                 LoadLeave("1")
                 BtnSave.Enabled = False

@@ -307,7 +307,7 @@ Public Class FrmLeaveForms
             BtnNew.Enabled = False
             Dim Passwords As String
             Passwords = Clsmain.GetEnter4("EmployeesDetails", "Passwords", "EmployeeCode", CmbEmpNo.Text)
-            If Passwords.Trim = TxtPasswordNo.Text.Trim Then
+            If TxtPasswordNo.Text.Trim <> "" And Passwords.Trim = TxtPasswordNo.Text.Trim Then
                 Call SHOWPHOTO()
                 LoadLeave("1")
                 BtnSave.Enabled = False

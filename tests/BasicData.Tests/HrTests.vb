@@ -254,6 +254,21 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub RequestFormsStayLockedForAnEmployeeWithoutPassword()
+        Dim Con = LoginWithEmployee()
+        Run(Con, "Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,HireDate,Passwords) Values ('102',N'موظف ثان','Second Employee',1,1,1,1,'2020/01/01','')")
+        For Each F As Form In New List(Of Form) From {New FrmLeaveForms, New FrmExitForms}
+            F.Show() : Application.DoEvents()
+            Dim Ctl = Function(Name As String) F.Controls.Find(Name, True)(0)
+            ' Picking him after another employee's password clears the box; an empty box opens nothing.
+            CType(Ctl("CmbEmpNo"), ComboBox).SelectedValue = Emp : Ctl("TxtPasswordNo").Text = "4321" : Application.DoEvents()
+            CType(Ctl("CmbEmpNo"), ComboBox).SelectedValue = "102" : Application.DoEvents()
+            Assert.False(Ctl("BtnNew").Enabled, F.Name)
+            F.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub LoansForms()
         Dim Con = LoginWithEmployee()
         Using Boxes As New MessageBoxes()
