@@ -308,7 +308,7 @@ Public Class FrmLoansForms
         Try
             BtnNew.Enabled = False
             Dim CurPass As String = Clsmain.GetEnter4("EmployeesDetails", "Passwords", "EmployeeCode", CmbEmpNo.Text)
-            If CurPass.Trim = TxtPasswordNo.Text.Trim Then
+            If TxtPasswordNo.Text.Trim <> "" And CurPass.Trim = TxtPasswordNo.Text.Trim Then
                 SHOWPHOTO()
                 LoadLeave("1")
                 BtnSave.Enabled = False

@@ -257,7 +257,7 @@ Public Class HrTests
     Public Sub RequestFormsStayLockedForAnEmployeeWithoutPassword()
         Dim Con = LoginWithEmployee()
         Run(Con, "Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,HireDate,Passwords) Values ('102',N'موظف ثان','Second Employee',1,1,1,1,'2020/01/01','')")
-        For Each F As Form In New List(Of Form) From {New FrmLeaveForms, New FrmExitForms}
+        For Each F As Form In New List(Of Form) From {New FrmLeaveForms, New FrmExitForms, New FrmLoansForms}
             F.Show() : Application.DoEvents()
             Dim Ctl = Function(Name As String) F.Controls.Find(Name, True)(0)
             ' Picking him after another employee's password clears the box; an empty box opens nothing.
