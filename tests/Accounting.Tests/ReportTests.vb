@@ -707,4 +707,20 @@ Public Class ReportTests
         Assert.Equal("StatmentBalanceEng.rpt", Print(F, "ViewStatmentsBalance").Item1)
         F.Close()
     End Sub
+
+    <Fact>
+    Public Sub GeneralLedgerOfABranchListEndingInAComma()
+        Open()
+        Rebuild()
+        Using Boxes As New MessageBoxes()
+            Dim F = Show(Of Accounting.FrmAccountLedger)()
+            F.CmbAccountName.SelectedIndex = 0
+            ' The branch typed into the picker's box with a comma after it.
+            F.CmbBranch.Text = "1,"
+            F.BtnShow.PerformClick()
+            Assert.Empty(Boxes.Texts)
+            Assert.Contains("|Total|0|990|990|0", Rows(F.DGVINVOICE, "AccID", "AccName", "StartDebit", "BalanceDebit", "BalanceCredit", "Bal"))
+            F.Close()
+        End Using
+    End Sub
 End Class
