@@ -723,4 +723,18 @@ Public Class ReportTests
             F.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CashFlowStatementOfABranchListEndingInAComma()
+        Open()
+        Rebuild()
+        Using Boxes As New MessageBoxes()
+            Dim F = Show(Of Accounting.FrmStatementFlowCash)()
+            F.CmbBranch.Text = "1,"
+            F.BtnShow.PerformClick()
+            Assert.Empty(Boxes.Texts)
+            Assert.Contains("|Net cash flow|310|13", Rows(F.DGVINVOICE, "AccID", "AccName", "DebitCurr", "TypeCash"))
+            F.Close()
+        End Using
+    End Sub
 End Class
