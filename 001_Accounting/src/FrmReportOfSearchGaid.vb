@@ -165,6 +165,7 @@ Public Class FrmReportOfSearchGaid
 
     Private Sub FrmReportOfSearchGaid_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' This fires after Load, so the combo defaults are already set when the first search runs.
+        SetThisFormPermissions()
         FillGridSearch()
     End Sub
 

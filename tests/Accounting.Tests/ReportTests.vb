@@ -737,4 +737,16 @@ Public Class ReportTests
             F.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SearchJournalEntriesWithoutTheTransferRight()
+        Open()
+        ' The rights the start read for the user, without moving a document to another entry (269).
+        Dim Rights = Accounting.ModAccounting.PermissionString.ToCharArray()
+        Rights(269 - 1) = "0"c
+        Accounting.ModAccounting.PermissionString = New String(Rights)
+        Dim F = Show(Of Accounting.FrmReportOfSearchGaid)()
+        Assert.False(F.BtnTransfer.Enabled)
+        F.Close()
+    End Sub
 End Class
