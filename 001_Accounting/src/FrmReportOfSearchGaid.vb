@@ -81,7 +81,7 @@ Public Class FrmReportOfSearchGaid
             Ad.Fill(Tb, "ViewGaidEntry")
             Me.DGVINVOICE.DataSource = Tb.Tables("ViewGaidEntry")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         ' This runs after the Try, so it still runs when the query fails. The wait form also still
         ' closes in that case.

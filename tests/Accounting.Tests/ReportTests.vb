@@ -749,4 +749,19 @@ Public Class ReportTests
         Assert.False(F.BtnTransfer.Enabled)
         F.Close()
     End Sub
+
+    <Fact>
+    Public Sub SearchJournalEntriesTellsWhyItFailed()
+        Open()
+        Dim F = Show(Of Accounting.FrmReportOfSearchGaid)()
+        Dim Con = Accounting.ModAccounting.SqlConstring
+        Using Boxes As New MessageBoxes()
+            ' The database is out of reach for the second search.
+            Accounting.ModAccounting.SqlConstring = "Data Source=127.0.0.1,1;Initial Catalog=T;User ID=sa;Password=sa;Connect Timeout=3"
+            F.BtnShow.PerformClick()
+            Accounting.ModAccounting.SqlConstring = Con
+            Assert.NotEmpty(Boxes.Texts)
+        End Using
+        F.Close()
+    End Sub
 End Class
