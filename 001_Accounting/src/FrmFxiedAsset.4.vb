@@ -275,7 +275,8 @@ Partial Public Class FrmFxiedAsset
         SqlCmd1.Connection = SqlConn1
         SqlCmd1.CommandType = CommandType.Text
         ' All rows for this asset and branch are deleted first, so saving again replaces the
-        ' schedule. This delete runs outside the Try, so its errors reach the caller.
+        ' schedule. Errors of this delete and of the inserts below reach the caller, which shows
+        ' them.
         SqlCmd1.CommandText = "Delete  from FxiedAssetsDetails where AssetID=@AssetID and BranchID=@BranchID"
         SqlCmd1.Parameters.AddWithValue("@AssetID", TxtID.Text)
         SqlCmd1.Parameters.AddWithValue("@BranchID", BranchID)
@@ -320,7 +321,7 @@ Partial Public Class FrmFxiedAsset
                 Next
             End If
         Catch ex As Exception
-
+            Throw
         End Try
         Finally
             SqlConn1.Close()

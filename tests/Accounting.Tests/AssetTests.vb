@@ -164,6 +164,33 @@ Public Class AssetTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ScheduleOrAdditionsRefusedByTheDatabaseAreShown()
+        Dim Con = TestSession.Login()
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmFxiedAsset
+            F.Show()
+            Application.DoEvents()
+            ' The schedule's rows are refused: the save says so.
+            TestSession.Scalar(Con, "create trigger NoSchedule on FxiedAssetsDetails after insert as raiserror('Schedule refused', 16, 1)")
+            NewAsset(F, "1103")
+            F.BtnSave.PerformClick()
+            Assert.Contains("Schedule refused", String.Join(" ", Boxes.Texts))
+
+            ' An addition is refused while the asset is edited: the save says so.
+            TestSession.Scalar(Con, "create trigger NoAddition on FxiedAssetsAdded after insert as raiserror('Addition refused', 16, 1)")
+            F.BtnEdit.PerformClick()
+            F.TabControl1.SelectedTab = F.TabPage2
+            F.TxtNoteAdded.Text = "Extension"
+            F.TxtAddAmount.Text = "600"
+            F.DateFixedAdd.Text = F.DtStart.Text
+            F.BtnAddWare.PerformClick()
+            F.BtnSave.PerformClick()
+            Assert.Contains("Addition refused", String.Join(" ", Boxes.Texts))
+            F.Close()
+        End Using
+    End Sub
+
     ''' <summary>The disposal form of the open asset, from its Finish button.</summary>
     Private Shared Function OpenRemove(ByVal F As Accounting.FrmFxiedAsset) As Accounting.FrmFxiedAssetRemove
         F.BtnFinised.PerformClick()
