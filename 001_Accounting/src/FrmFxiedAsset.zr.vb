@@ -232,7 +232,8 @@ Partial Public Class FrmFxiedAsset
     ''' <summary>
     ''' Rewrites the asset's additions for this branch from DataGridView1: it deletes every stored
     ''' row, then inserts one row per grid line. Both steps share one transaction, so a failed
-    ''' insert rolls back the delete too. An empty grid leaves the asset with no additions.
+    ''' insert rolls back the delete too, and its error goes on to the caller, which shows it. An
+    ''' empty grid leaves the asset with no additions.
     ''' </summary>
     Private Sub InsertAddedFixed()
         Dim cn As New SqlConnection
@@ -275,6 +276,7 @@ Partial Public Class FrmFxiedAsset
             cn.Close()
         Catch ex As Exception
             trans.Rollback()
+            Throw
         End Try
     End Sub
     ''' <summary>
