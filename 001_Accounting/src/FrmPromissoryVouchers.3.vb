@@ -562,6 +562,7 @@ Back:
             End If
         Catch ex As Exception
             If tran.Connection IsNot Nothing Then tran.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
         End Try
         cmd.Dispose()
         Mycon.Close()

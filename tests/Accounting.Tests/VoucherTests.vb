@@ -391,6 +391,25 @@ Public Class VoucherTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PromissoryNoteRefusedByTheDatabaseIsShown()
+        Dim Con = LoginPosting()
+        TestSession.Scalar(Con, "create trigger NoLine on AllVouchersDetails after insert as raiserror('Line refused', 16, 1)")
+        Using Boxes As New MessageBoxes(DialogResult.Yes)
+            Dim F As New Accounting.FrmPromissoryVouchers
+            F.Show()
+            Application.DoEvents()
+            F.BtnNew.PerformClick()
+            F.TxtAccountNo.Text = "1103"
+            F.TxtNet.Text = "300"
+            F.TxtInstallNo.Text = "2"
+            F.BtnSave.PerformClick()
+            Assert.Contains("Line refused", String.Join(" ", Boxes.Texts))
+            Assert.Equal(0L, TestSession.Scalar(Con, "select count(*) from AllVouchers"))
+            F.Close()
+        End Using
+    End Sub
+
     ''' <summary>The line amounts of the vouchers of one kind, in line order.</summary>
     Private Shared Function Amounts(ByVal Con As String, ByVal Kind As Integer) As String
         Dim Tb As New DataTable
