@@ -315,7 +315,7 @@ Public Class FrmMainReport
             If Perview = 0 Then
                 If XValue = "11" Then
                     Report.PrintToPrinter(1, True, 0, 0)
-                    Me.Close()
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                 Else
                     CrystalReportViewer1.Zoom(1)
                     Answer = ""
@@ -325,14 +325,14 @@ Public Class FrmMainReport
                     ' values share the same number.
                     If Answer = vbYes Then
                         Report.PrintToPrinter(1, True, 0, 0)
-                        Me.Close()
+                        Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                     End If
 
                 End If
             Else
 
                 Report.PrintToPrinter(1, True, 0, 0)
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Close))
             End If
 
         Catch ex As Exception

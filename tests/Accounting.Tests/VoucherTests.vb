@@ -210,6 +210,11 @@ Public Class VoucherTests
             F.BtnSave.PerformClick()
             Assert.Equal(100D, CDec(TestSession.Scalar(Con, "select VoucherTotal from AllVouchers where FrmValueVoucher=0 and FromAccID='1101'")))
             Assert.Equal("1101:0:100 2101:30:0 5101:70:0", Journal(Con, 14))
+            ' The viewer prints when asked and closes itself; the copy is counted after it.
+            TestSession.Scalar(Con, "update SettingSystem set PrintOptionDoc=0")
+            F.BtnPrint.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(1, CInt(TestSession.Scalar(Con, "select PrintCopyNo from AllVouchers where FrmValueVoucher=0")))
             F.Close()
 
             F = New Accounting.FrmPaymentVouchersComposite
