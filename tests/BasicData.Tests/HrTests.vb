@@ -326,30 +326,30 @@ Public Class HrTests
         End Using
     End Sub
 
+    ''' <summary>Posts this month's payroll on a new form and returns the message boxes it showed.</summary>
+    Private Shared Function PostPayroll() As List(Of String)
+        Using Boxes As New MessageBoxes()
+            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
+            F.BtnPost.PerformClick() : Application.DoEvents()
+            F.Close()
+            Return Boxes.Texts
+        End Using
+    End Function
+
     <Fact>
     Public Sub PayrollRunWithAnEmployeeWithoutHireDatePostsNothing()
         Dim Con = LoginWithEmployee()
         Run(Con, "Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,Passwords) Values ('102',N'موظف ثان','Second Employee',1,1,1,1,'8765')")
-        Using Boxes As New MessageBoxes()
-            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
-            F.BtnPost.PerformClick() : Application.DoEvents()
-            Assert.Single(Boxes.Texts)
-            Assert.Equal(0, CInt(Scalar(Con, "select count(*) from PayRoll")))
-            F.Close()
-        End Using
+        Assert.Single(PostPayroll())
+        Assert.Equal(0, CInt(Scalar(Con, "select count(*) from PayRoll")))
     End Sub
 
     <Fact>
     Public Sub PayrollPostsTheLastMonthOfTheYear()
         Dim Con = LoginWithEmployee()
         Run(Con, "Update FinancialYear set EndingFYGr=@P0", Now.ToString("yyyy/MM/") & Date.DaysInMonth(Now.Year, Now.Month))
-        Using Boxes As New MessageBoxes()
-            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
-            F.BtnPost.PerformClick() : Application.DoEvents()
-            Assert.Empty(Boxes.Texts)
-            Assert.Equal(1, CInt(Scalar(Con, "select count(*) from PayRoll")))
-            F.Close()
-        End Using
+        Assert.Empty(PostPayroll())
+        Assert.Equal(1, CInt(Scalar(Con, "select count(*) from PayRoll")))
     End Sub
 
     <Fact>
@@ -360,13 +360,8 @@ Public Class HrTests
         Dim First As New Date(Now.Year, Now.Month, 1)
         Run(Con, "Insert into LeaveOrder (LeaveOrderNo,EmployeeCode,TypeLeaveID,LeaveStart,LeaveEnd,CountDayLeave,ReDate,ChPayment,Amount,DateAddPayment) Values (1,@P0,1,@P1,@P2,3,@P3,1,100,@P4)",
             Emp, First.AddDays(2).ToString("yyyy/MM/dd"), First.AddDays(4).ToString("yyyy/MM/dd"), First.AddDays(5).ToString("yyyy/MM/dd"), First.ToString("yyyy/MM/dd"))
-        Using Boxes As New MessageBoxes()
-            Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
-            F.BtnPost.PerformClick() : Application.DoEvents()
-            Assert.Empty(Boxes.Texts)
-            Assert.Equal({"3", "100"}, {"WorkDayNo", "AllowanceLeave"}.Select(Function(c) CDbl(Scalar(Con, "select " & c & " from PayRoll where EmployeeCode='101'")).ToString))
-            F.Close()
-        End Using
+        Assert.Empty(PostPayroll())
+        Assert.Equal({"3", "100"}, {"WorkDayNo", "AllowanceLeave"}.Select(Function(c) CDbl(Scalar(Con, "select " & c & " from PayRoll where EmployeeCode='101'")).ToString))
     End Sub
 
     <Fact>
