@@ -40,32 +40,18 @@ Public Class FrmAccountLedger
     Sub FillCostCenter()
         Dim tb1 As DataSet = New DataSet
         Dim sql As String
-        sql = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & BranchIDList() & ")"
+        sql = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & BranchIDList(CmbBranch.Text) & ")"
         Clsmain.filldataset(CmbCostCenter, tb1, sql, 2)
         CmbCostCenter.SelectedValue = 0
         If CostCenterPosID <> "0" Then
             CmbCostCenter.Enabled = False
             CmbCostCenter.SelectedValue = CostCenterPosID
         End If
-        sql = "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & BranchIDList() & "))"
+        sql = "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & BranchIDList(CmbBranch.Text) & "))"
         Clsmain.filldataset(CmbAccountName, tb1, sql, 1)
         CmbAccountName.SelectedValue = 0
     End Sub
 
-    ''' <summary>
-    ''' Keeps only the comma-separated parts of the branch text that parse as whole numbers and
-    ''' rewrites them in invariant form, so " 3, 7,x" becomes "3,7". With no valid part it returns
-    ''' NULL, and "in (NULL)" matches no branch.
-    ''' </summary>
-    Private Function BranchIDList() As String
-        Dim ids As New List(Of String)
-        For Each part As String In CmbBranch.Text.Split(","c)
-            Dim id As Long
-            If Long.TryParse(part.Trim(), id) Then ids.Add(id.ToString(Globalization.CultureInfo.InvariantCulture))
-        Next
-        If ids.Count = 0 Then Return "NULL"
-        Return String.Join(",", ids)
-    End Function
 
     Private Sub SetThisFormPermissions()
         Dim ClsPerm As ClsPermissions = New ClsPermissions
@@ -174,11 +160,11 @@ Public Class FrmAccountLedger
             Tar = " And TrialBal.CostCenterID  in (" & Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "") & ") "
         End If
         If T = "S" Then
-            Return "isnull((select Sum(isnull(StartDebit,0)-isnull(StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & BranchIDList() & ")),0)"
+            Return "isnull((select Sum(isnull(StartDebit,0)-isnull(StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & BranchIDList(CmbBranch.Text) & ")),0)"
         ElseIf T = "DB" Then
-            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between '" & DTFrom.Text & "' and '" & DTTo.Text & "' and TrialBal.BranchID in (" & BranchIDList() & ") " & Tar & "),0)"
+            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between '" & DTFrom.Text & "' and '" & DTTo.Text & "' and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & Tar & "),0)"
         ElseIf T = "CB" Then
-            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between '" & DTFrom.Text & "' and '" & DTTo.Text & "'  and TrialBal.BranchID in (" & BranchIDList() & ")  " & Tar & "),0)"
+            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between '" & DTFrom.Text & "' and '" & DTTo.Text & "'  and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ")  " & Tar & "),0)"
         End If
     End Function
     Function SumTotal(ByVal T As String)

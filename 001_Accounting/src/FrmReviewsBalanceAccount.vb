@@ -28,7 +28,7 @@ Public Class FrmReviewsBalanceAccount
 
     Sub FillCostCenter()
         Dim ds As New DataSet
-        Dim BranchIDs As String = BranchIDList()
+        Dim BranchIDs As String = BranchIDList(CmbBranch.Text)
         Dim sql As String = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & BranchIDs & ")"
         Clsmain.filldataset(CmbCostCenter, ds, sql, "2")
         CmbCostCenter.SelectedValue = 0
@@ -44,21 +44,6 @@ Public Class FrmReviewsBalanceAccount
         CmbAccountName.SelectedValue = 0
 
     End Sub
-
-    ''' <summary>
-    ''' Keeps only the comma-separated parts of the branch text that parse as whole numbers and
-    ''' rewrites them in invariant form, so " 3, 7,x" becomes "3,7". With no valid part it returns
-    ''' NULL, and "in (NULL)" matches no branch.
-    ''' </summary>
-    Private Function BranchIDList() As String
-        Dim ids As New List(Of String)
-        For Each part As String In CmbBranch.Text.Split(","c)
-            Dim id As Long
-            If Long.TryParse(part.Trim(), id) Then ids.Add(id.ToString(Globalization.CultureInfo.InvariantCulture))
-        Next
-        If ids.Count = 0 Then Return "NULL"
-        Return String.Join(",", ids)
-    End Function
 
     Private Sub DGVINVOICE_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
         ' Only rows with MainOrSub 1 open a statement. The separator and totals rows carry no
@@ -237,7 +222,7 @@ Public Class FrmReviewsBalanceAccount
             CostCenterSTR = " And TrialBal.CostCenterID  in (" & CostCenterID & ") "
         End If
 
-        Dim BranchIDs As String = BranchIDList()
+        Dim BranchIDs As String = BranchIDList(CmbBranch.Text)
         If T = "SDB" Then
             Return "isnull((select Sum(isnull(StartDebit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & BranchIDs & ")),0)"
         ElseIf T = "SCB" Then

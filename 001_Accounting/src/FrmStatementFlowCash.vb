@@ -30,7 +30,7 @@ Public Class FrmStatementFlowCash
     Sub FillCostCenter()
         Dim Tb As New DataSet
         Dim Sql As String
-        Sql = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & BranchIDList() & ")"
+        Sql = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & BranchIDList(CmbBranch.Text) & ")"
         Clsmain.filldataset(CmbCostCenter, Tb, Sql, "2")
         CmbCostCenter.SelectedValue = 0
         If CostCenterPosID <> "0" Then
@@ -38,20 +38,6 @@ Public Class FrmStatementFlowCash
             CmbCostCenter.SelectedValue = CostCenterPosID
         End If
     End Sub
-    ''' <summary>
-    ''' Keeps only the comma-separated parts of the branch text that parse as whole numbers and
-    ''' rewrites them in invariant form, so " 3, 7,x" becomes "3,7". With no valid part it returns
-    ''' NULL, and "in (NULL)" matches no branch.
-    ''' </summary>
-    Private Function BranchIDList() As String
-        Dim ids As New List(Of String)
-        For Each part As String In CmbBranch.Text.Split(","c)
-            Dim id As Long
-            If Long.TryParse(part.Trim(), id) Then ids.Add(id.ToString(Globalization.CultureInfo.InvariantCulture))
-        Next
-        If ids.Count = 0 Then Return "NULL"
-        Return String.Join(",", ids)
-    End Function
     Private Sub DGVINVOICE_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVINVOICE.CellDoubleClick
 
         If DGVINVOICE.CurrentRow.Cells("MainOrSub").Value.ToString = "1" Then
@@ -115,10 +101,10 @@ Public Class FrmStatementFlowCash
                 CostCenter = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, CC)
                 StrCost = " And ViewTrialBalance.CostCenterID  in (" & CostCenter & ") "
             End If
-            objAccMaxX = Clsmain.MaxAccount("Select isnull(sum(credit-Debit),0) from ViewTrialBalance where MainFinalAccount <>2 and LevelAccount  = 1 and BranchID in (" & BranchIDList() & ") and FinancialID=" & FinancialID & "  and DateGr Between '" & DTFrom.Text & "' and '" & DTTo.Text & "' " & StrCost & "")
+            objAccMaxX = Clsmain.MaxAccount("Select isnull(sum(credit-Debit),0) from ViewTrialBalance where MainFinalAccount <>2 and LevelAccount  = 1 and BranchID in (" & BranchIDList(CmbBranch.Text) & ") and FinancialID=" & FinancialID & "  and DateGr Between '" & DTFrom.Text & "' and '" & DTTo.Text & "' " & StrCost & "")
             If ChKStartBalance.Checked Then
 
-                objAccMaxX = Val(objAccMaxX) + Val(Clsmain.MaxAccount("Select isnull(sum(StartCredit-StartDebit),0) from ViewChartOfAccount where MainFinalAccount <>2 and LevelAccount  = 1 and BranchID in (" & BranchIDList() & ") and FinancialID=" & FinancialID & ""))
+                objAccMaxX = Val(objAccMaxX) + Val(Clsmain.MaxAccount("Select isnull(sum(StartCredit-StartDebit),0) from ViewChartOfAccount where MainFinalAccount <>2 and LevelAccount  = 1 and BranchID in (" & BranchIDList(CmbBranch.Text) & ") and FinancialID=" & FinancialID & ""))
             End If
             objAccMaxX = Val(objAccMaxX) + Val(Filter)
 
@@ -266,14 +252,14 @@ Public Class FrmStatementFlowCash
             StrCost = " And TrialBal.CostCenterID  in (" & CostCenter & ") "
         End If
         If T = "S=" Then
-            objAccMaxX = "isnull((select Sum(isnull(StartDebit-StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & BranchIDList() & ")),0)"
+            objAccMaxX = "isnull((select Sum(isnull(StartDebit-StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & BranchIDList(CmbBranch.Text) & ")),0)"
         ElseIf T = "P=" Then
 
-            objAccMaxX = "isnull((Select Sum(isnull(Debit-Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr Between '" & DTFrom.Text & "' and '" & DTTo.Text & "'  and TrialBal.BranchID in (" & BranchIDList() & ") " & StrCost & " ),0)"
+            objAccMaxX = "isnull((Select Sum(isnull(Debit-Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr Between '" & DTFrom.Text & "' and '" & DTTo.Text & "'  and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & StrCost & " ),0)"
         ElseIf T = "P<" Then
 
 
-            objAccMaxX = "isnull((Select Sum(isnull(Debit-Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr < '" & DTFrom.Text & "'  and TrialBal.BranchID in (" & BranchIDList() & ") " & StrCost & "),0)"
+            objAccMaxX = "isnull((Select Sum(isnull(Debit-Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr < '" & DTFrom.Text & "'  and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & StrCost & "),0)"
         End If
         Return objAccMaxX
     End Function

@@ -88,4 +88,18 @@ Module ModAccounting
         ' The values take effect only once they are applied back to the field.
         paramF.ApplyCurrentValues(paramVal)
     End Sub
+    ''' <summary>
+    ''' Keeps only the comma-separated parts of the branch text that parse as whole numbers and
+    ''' rewrites them in invariant form, so " 3, 7,x" becomes "3,7". With no valid part it returns
+    ''' NULL, and "in (NULL)" matches no branch.
+    ''' </summary>
+    Public Function BranchIDList(ByVal BranchText As String) As String
+        Dim ids As New List(Of String)
+        For Each part As String In BranchText.Split(","c)
+            Dim id As Long
+            If Long.TryParse(part.Trim(), id) Then ids.Add(id.ToString(Globalization.CultureInfo.InvariantCulture))
+        Next
+        If ids.Count = 0 Then Return "NULL"
+        Return String.Join(",", ids)
+    End Function
 End Module
