@@ -71,8 +71,8 @@ Public Class HrTests
     End Sub
 
     <Fact>
-    Public Sub LoanWithATakenNumberIsNotSavedSilently()
-        LoginWithEmployee()
+    Public Sub LoanThatCannotBeSavedIsReported()
+        Dim Con = LoginWithEmployee()
         Using Boxes As New MessageBoxes()
             Dim F As New FrmLoans : F.Show() : Application.DoEvents()
             F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
@@ -86,24 +86,12 @@ Public Class HrTests
             F.BtnSave.PerformClick() : Application.DoEvents()
             Assert.Single(Boxes.Texts)
             Assert.True(F.BtnSave.Enabled)
-            F.Close()
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub LoanScheduleThatCannotBeSavedIsReported()
-        Dim Con = LoginWithEmployee()
-        Using Boxes As New MessageBoxes()
-            Dim F As New FrmLoans : F.Show() : Application.DoEvents()
-            F.CmbEmpNo.SelectedValue = Emp : Application.DoEvents()
-            F.BtnNew.PerformClick()
-            F.TxtAmount.Text = "1000" : F.TxtInsNo.Text = "2"
-            F.BtnSave.PerformClick() : Application.DoEvents()
-            ' Editing it, one month of the schedule is typed as 2031/13, which is no month.
+            ' Editing the first, one month of its schedule is typed as 2031/13, which is no month: the save says so too.
+            F.BtnUndo.PerformClick() : F.ShowConData(No)
             F.BtnEdit.PerformClick() : F.TxtAmount.Text = "1200"
             F.DataGridView2.Rows(1).Cells("MonthDate").Value = "2031/13"
             F.BtnSave.PerformClick() : Application.DoEvents()
-            Assert.Single(Boxes.Texts)
+            Assert.Equal(2, Boxes.Texts.Count)
             Assert.Equal(2, CInt(Scalar(Con, "select count(*) from LoansDetails")))
             F.Close()
         End Using
