@@ -387,6 +387,7 @@ Public Class FrmPayrollSettingMontly
             ' Everything inserted in this run is undone, so the counts on screen stay as they
             ' were.
             ThisTransaction.Rollback()
+            MessageBox.Show(ex.Message, Clsmain.GetMsg("HeaderRepN"))
 
         End Try
         CMD.Dispose()

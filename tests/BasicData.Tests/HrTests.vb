@@ -315,9 +315,10 @@ Public Class HrTests
     End Sub
 
     ''' <summary>Posts this month's payroll on a new form and returns the message boxes it showed.</summary>
-    Private Shared Function PostPayroll() As List(Of String)
+    Private Shared Function PostPayroll(Optional Bank As String = Nothing) As List(Of String)
         Using Boxes As New MessageBoxes()
             Dim F As New FrmPayrollSettingMontly : F.Show() : Application.DoEvents()
+            If Bank IsNot Nothing Then F.CmbBanck.SelectedValue = Bank
             F.BtnPost.PerformClick() : Application.DoEvents()
             F.Close()
             Return Boxes.Texts
@@ -329,6 +330,15 @@ Public Class HrTests
         Dim Con = LoginWithEmployee()
         Run(Con, "Insert into EmployeesDetails (EmployeeCode,EmployeeNameA,EmployeenameE,GenderID,BranchID,DepartmentID,Status,Passwords) Values ('102',N'موظف ثان','Second Employee',1,1,1,1,'8765')")
         Assert.Single(PostPayroll())
+        Assert.Equal(0, CInt(Scalar(Con, "select count(*) from PayRoll")))
+    End Sub
+
+    <Fact>
+    Public Sub PayrollThatTheDatabaseRefusesIsReported()
+        Dim Con = LoginWithEmployee()
+        ' A bank on a seventh-level account, whose number is beyond the payslip's whole-number bank column.
+        Run(Con, "Insert into MainData (MDCode,MDCodeID,MBranchID,MName,MNameEng,MNotes,MFrmValue,MAccID) Values (4,3,1,N'بنك فرعي','Sub bank',N'1',0,N'110201010101')")
+        Assert.Single(PostPayroll("110201010101"))
         Assert.Equal(0, CInt(Scalar(Con, "select count(*) from PayRoll")))
     End Sub
 
