@@ -27,13 +27,13 @@ Public Class FrmAccountLedgerDetails
     End Sub
     Sub FillCostCenter()
         Dim Dt As New DataSet
-        Clsmain.filldataset(CmbCostCenter, Dt, "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & CmbBranch.Text & ")", "2")
+        Clsmain.filldataset(CmbCostCenter, Dt, "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & BranchIDList(CmbBranch.Text) & ")", "2")
         CmbCostCenter.SelectedValue = 0
         If CostCenterPosID <> "0" Then
             CmbCostCenter.Enabled = False
             CmbCostCenter.SelectedValue = CostCenterPosID
         End If
-        Clsmain.filldataset(CmbAccountName, Dt, "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & CmbBranch.Text & "))", "1")
+        Clsmain.filldataset(CmbAccountName, Dt, "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & BranchIDList(CmbBranch.Text) & "))", "1")
         CmbAccountName.SelectedValue = 0
     End Sub
     Private Sub SetThisFormPermissions()
@@ -77,7 +77,7 @@ Public Class FrmAccountLedgerDetails
                 IDList = Clsmain.LoadTreeCostCenter(CmbCostCenter.SelectedValue, "")
                 x = " And CostCenterID  in (" & IDList & ") "
             End If
-            x += " And BranchID in (" & CmbBranch.Text & ")"
+            x += " And BranchID in (" & BranchIDList(CmbBranch.Text) & ")"
             Dim cn As New SqlConnection
             cn.ConnectionString = SqlConstring
             Dim cmd As New SqlCommand
@@ -238,11 +238,11 @@ Public Class FrmAccountLedgerDetails
             Str = " And TrialBal.CostCenterID  in (" & IDList & ") "
         End If
         If T = "S" Then
-            Return "isnull((select Sum(isnull(StartDebit,0)-isnull(StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & CmbBranch.Text & ")),0)"
+            Return "isnull((select Sum(isnull(StartDebit,0)-isnull(StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & BranchIDList(CmbBranch.Text) & ")),0)"
         ElseIf T = "DB" Then
-            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between @DateFrom and @DateTo  and TrialBal.BranchID in (" & CmbBranch.Text & ")   " & Str & "),0)"
+            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between @DateFrom and @DateTo  and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ")   " & Str & "),0)"
         ElseIf T = "CB" Then
-            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between @DateFrom and @DateTo  and  TrialBal.BranchID in (" & CmbBranch.Text & ")   " & Str & "),0)"
+            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr between @DateFrom and @DateTo  and  TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ")   " & Str & "),0)"
         End If
         Return Nothing
     End Function

@@ -112,7 +112,7 @@ Public Class FrmMainChartAccount
             ElseIf DUOrder.SelectedIndex = 1 Then
                 OrderBy = " Order By " & OrderByList
             End If
-            Ad = New SqlDataAdapter("Select ROW_NUMBER() OVER(" & OrderBy & ") as Sr,AccID," & OrderByList & " as AccName,MainAccountNo,MainFinalAccount,Case When MainOrSub=0 then '------------------' else  TaxNo End as TaxNo,sum(isnull(StartDebit,0))as StartDebit,sum(isnull(BalanceDebit,0)) AS BalanceDebit ,sum(isnull(StartCredit,0)) as StartCredit,sum(isnull(BalanceCredit,0)) AS BalanceCredit,SUM(StartDebit)+sum(BalanceDebit) AS Debit ,SUM(StartCredit)+SUM(BalanceCredit) AS Credit,SUM(StartDebit)+sum(BalanceDebit)-SUM(StartCredit)-SUM(BalanceCredit) AS Balance,LevelAccount,MainOrSub from dbo.ViewChartOfAccount where  AccID <>'0' and BranchID in (" & CmbBranch.Text & ") " & " " & Where & " Group By AccID," & OrderByList & ",MainFinalAccount,LevelAccount,MainAccountNo,MainOrSub,TaxNo " & OrderBy & "", SqlConstring)
+            Ad = New SqlDataAdapter("Select ROW_NUMBER() OVER(" & OrderBy & ") as Sr,AccID," & OrderByList & " as AccName,MainAccountNo,MainFinalAccount,Case When MainOrSub=0 then '------------------' else  TaxNo End as TaxNo,sum(isnull(StartDebit,0))as StartDebit,sum(isnull(BalanceDebit,0)) AS BalanceDebit ,sum(isnull(StartCredit,0)) as StartCredit,sum(isnull(BalanceCredit,0)) AS BalanceCredit,SUM(StartDebit)+sum(BalanceDebit) AS Debit ,SUM(StartCredit)+SUM(BalanceCredit) AS Credit,SUM(StartDebit)+sum(BalanceDebit)-SUM(StartCredit)-SUM(BalanceCredit) AS Balance,LevelAccount,MainOrSub from dbo.ViewChartOfAccount where  AccID <>'0' and BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & " " & Where & " Group By AccID," & OrderByList & ",MainFinalAccount,LevelAccount,MainAccountNo,MainOrSub,TaxNo " & OrderBy & "", SqlConstring)
 
             cmd = New SqlCommandBuilder(Ad)
             Tb.Clear()
@@ -259,7 +259,7 @@ Public Class FrmMainChartAccount
 
     Public Sub FillAccountName()
         Dim Tb As New DataSet
-        Dim SqlSt As String = "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & CmbBranch.Text & "))"
+        Dim SqlSt As String = "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & BranchIDList(CmbBranch.Text) & "))"
         Clsmain.filldataset(CmbAccountName, Tb, SqlSt, "1")
         CmbAccountName.SelectedValue = 0
     End Sub

@@ -28,7 +28,7 @@ Public Class FrmReviewsBalanceAccountBalance
     Sub FillCostCenter()
         Dim TbCmbBox As New DataSet
         Dim StrComboBox As String
-        StrComboBox = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & CmbBranch.Text & ")"
+        StrComboBox = "SELECT MDCode,MName,MNameEng FROM MainData where MFrmValue=5 and MBranchID in (" & BranchIDList(CmbBranch.Text) & ")"
 
         Clsmain.filldataset(CmbCostCenter, TbCmbBox, StrComboBox, "2")
         CmbCostCenter.SelectedValue = 0
@@ -37,7 +37,7 @@ Public Class FrmReviewsBalanceAccountBalance
             CmbCostCenter.SelectedValue = CostCenterPosID
         End If
 
-        StrComboBox = "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & CmbBranch.Text & "))"
+        StrComboBox = "SELECT AccID,AccName,AccNameEng FROM TreeAccount where AccID<>'0' And AccID in (select AccID from AccountBalance  where BranchID in (" & BranchIDList(CmbBranch.Text) & "))"
 
         Clsmain.filldataset(CmbAccountName, TbCmbBox, StrComboBox, "1")
         CmbAccountName.SelectedValue = 0
@@ -202,20 +202,20 @@ Public Class FrmReviewsBalanceAccountBalance
             StrSearch = " And TrialBal.CostCenterID  in (" & CONAStr & ") "
         End If
         If T = "SDB" Then
-            Return "isnull((select Sum(isnull(StartDebit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & CmbBranch.Text & ")),0)"
+            Return "isnull((select Sum(isnull(StartDebit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID and AccountBalance.BranchID in (" & BranchIDList(CmbBranch.Text) & ")),0)"
             'StartCredit
         ElseIf T = "SCB" Then
-            Return "isnull((select Sum(isnull(StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID  and AccountBalance.BranchID in (" & CmbBranch.Text & ")),0)"
+            Return "isnull((select Sum(isnull(StartCredit,0)) from AccountBalance where FinancialID=" & FinancialID & " and AccountBalance.AccID=TreeAccount.AccID  and AccountBalance.BranchID in (" & BranchIDList(CmbBranch.Text) & ")),0)"
             'TrialBal
         ElseIf T = "DB" Then
-            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr Between @DateFrom and @DateTo  and TrialBal.BranchID in (" & CmbBranch.Text & ") " & StrSearch & "),0)"
+            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr Between @DateFrom and @DateTo  and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & StrSearch & "),0)"
         ElseIf T = "CB" Then
-            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr Between @DateFrom and @DateTo   and TrialBal.BranchID in (" & CmbBranch.Text & ") " & StrSearch & "),0)"
+            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr Between @DateFrom and @DateTo   and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & StrSearch & "),0)"
             'MovementsBefore
         ElseIf T = "DPB" Then
-            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr < @DateFrom  and TrialBal.BranchID in (" & CmbBranch.Text & ") " & StrSearch & "),0)"
+            Return "isnull((Select Sum(isnull(Debit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr < @DateFrom  and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & StrSearch & "),0)"
         ElseIf T = "CPB" Then
-            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr < @DateFrom  and TrialBal.BranchID in (" & CmbBranch.Text & ") " & StrSearch & "),0)"
+            Return "isnull((Select Sum(isnull(Credit,0)) from TrialBal where FinancialID=" & FinancialID & " and TrialBal.AccID=TreeAccount.AccID and TrialBal.DateGr < @DateFrom  and TrialBal.BranchID in (" & BranchIDList(CmbBranch.Text) & ") " & StrSearch & "),0)"
         End If
     End Function
 

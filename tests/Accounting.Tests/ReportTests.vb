@@ -725,6 +725,35 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub BalancesAndLedgerDetailsOfABranchListEndingInAComma()
+        Open()
+        Rebuild()
+        Using Boxes As New MessageBoxes()
+            ' The branch typed into the picker's box with a comma after it, in the three reports that read it as the ledger does.
+            Dim Balances = Show(Of Accounting.FrmReviewsBalanceAccountBalance)()
+            Balances.CmbBranch.Text = "1,"
+            Balances.CmbAccountName.SelectedIndex = 0
+            Balances.BtnShow.PerformClick()
+            Assert.Equal("|0|0|500|500|0", Rows(Balances.DGVINVOICE, "AccID", "SDebit", "SCredit", "Debit", "Credit", "DebitCurr").Last())
+            Balances.Close()
+            Dim Details = Show(Of Accounting.FrmAccountLedgerDetails)()
+            Details.CmbBranch.Text = "1,"
+            Details.CmbAccountName.SelectedIndex = 0
+            Details.CmbLevel.SelectedIndex = 0
+            Details.BtnShow.PerformClick()
+            Assert.Equal("||990|990|0", Rows(Details.DGVINVOICE, "AccID", "DocNo", "BalanceDebit", "BalanceCredit", "Bal").Last())
+            Details.Close()
+            Dim Chart = Show(Of Accounting.FrmMainChartAccount)(False)
+            Chart.CmbBranch.Text = "1,"
+            Chart.CmbAccountName.SelectedIndex = 0
+            Chart.BtnShow.PerformClick()
+            Assert.Equal("|Total|1060|1060|0", Rows(Chart.DGVINVOICE, "AccID", "AccName", "Debit", "Credit", "Balance").Last())
+            Chart.Close()
+            Assert.Empty(Boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CashFlowStatementOfABranchListEndingInAComma()
         Open()
         Rebuild()
