@@ -52,7 +52,6 @@ Public Class FrmAccountLedger
         CmbAccountName.SelectedValue = 0
     End Sub
 
-
     Private Sub SetThisFormPermissions()
         Dim ClsPerm As ClsPermissions = New ClsPermissions
         CmbBranch.Enabled = ClsPerm.HasPermission(PermissionString, 476)
